@@ -1,0 +1,4 @@
+Partial Class all_edahat
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class f_purch
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents k_n_nom As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents countt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents sale_p As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ac_name0 As System.Windows.Forms.TextBox
+    Friend WithEvents ac_code0 As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents fs_pmethod As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents TextEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents stor_name As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents Pic1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents k_khasm0_c As System.Windows.Forms.TextBox
+    Friend WithEvents k_khasm0 As System.Windows.Forms.TextBox
+    Friend WithEvents k_name0 As System.Windows.Forms.TextBox
+    Friend WithEvents hala As System.Windows.Forms.TextBox
+    Friend WithEvents hala2 As System.Windows.Forms.Label
+    Friend WithEvents Split1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents btuch1 As System.Windows.Forms.Button
+    Friend WithEvents btuch2 As System.Windows.Forms.Button
+    Friend WithEvents btuch3 As System.Windows.Forms.Button
+    Friend WithEvents btuch4 As System.Windows.Forms.Button
+    Friend WithEvents btuch5 As System.Windows.Forms.Button
+    Friend WithEvents btuch6 As System.Windows.Forms.Button
+    Friend WithEvents btuch7 As System.Windows.Forms.Button
+    Friend WithEvents btuch8 As System.Windows.Forms.Button
+    Friend WithEvents btuch20 As System.Windows.Forms.Button
+    Friend WithEvents btuch19 As System.Windows.Forms.Button
+    Friend WithEvents btuch11 As System.Windows.Forms.Button
+    Friend WithEvents btuch12 As System.Windows.Forms.Button
+    Friend WithEvents btuch13 As System.Windows.Forms.Button
+    Friend WithEvents btuch14 As System.Windows.Forms.Button
+    Friend WithEvents btuch15 As System.Windows.Forms.Button
+    Friend WithEvents btuch16 As System.Windows.Forms.Button
+    Friend WithEvents btuch17 As System.Windows.Forms.Button
+    Friend WithEvents btuch18 As System.Windows.Forms.Button
+    Friend WithEvents btuch10 As System.Windows.Forms.Button
+    Friend WithEvents btuch9 As System.Windows.Forms.Button
+    Friend WithEvents box_name As System.Windows.Forms.ComboBox
+
+End Class

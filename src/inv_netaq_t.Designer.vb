@@ -1,0 +1,1175 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class inv_netaq_t
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'XtraReport overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the XtraReportVB designer
+    Private components As System.ComponentModel.IContainer
+
+    ' NOTE: The following procedure is required by the XtraReportVB designer
+    ' It can be modified using the XtraReportVB designer.  
+    ' Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim XrSummary1 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
+        Dim XrSummary2 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
+        Dim SelectQuery1 As DevExpress.DataAccess.Sql.SelectQuery = New DevExpress.DataAccess.Sql.SelectQuery()
+        Dim Column1 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression1 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Table1 As DevExpress.DataAccess.Sql.Table = New DevExpress.DataAccess.Sql.Table()
+        Dim Column2 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression2 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column3 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression3 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column4 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression4 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column5 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression5 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column6 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression6 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column7 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression7 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column8 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression8 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column9 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression9 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column10 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression10 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column11 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression11 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column12 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression12 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column13 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression13 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column14 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression14 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column15 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression15 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column16 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression16 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column17 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression17 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column18 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression18 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column19 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression19 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column20 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression20 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(inv_netaq_t))
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.matlop = New DevExpress.XtraReports.UI.XRLabel()
+        Me.sf_k_unit_name = New DevExpress.XtraReports.UI.XRLabel()
+        Me.sf_k_name = New DevExpress.XtraReports.UI.XRLabel()
+        Me.m = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
+        Me.XrLabel16 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel9 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.stor_name = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.fs_memo = New DevExpress.XtraReports.UI.XRLabel()
+        Me.waset = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel35 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.cost_center_w_s = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel31 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.emplo_emplo_name = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel29 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.sapap = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel27 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel14 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.s_kind = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel3 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.fs_date_h = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel20 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel6 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.copmpany_e = New DevExpress.XtraReports.UI.XRLabel()
+        Me.ete = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel7 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.p_oto2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel8 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.fs_date = New DevExpress.XtraReports.UI.XRLabel()
+        Me.fs_code = New DevExpress.XtraReports.UI.XRLabel()
+        Me.eta = New DevExpress.XtraReports.UI.XRLabel()
+        Me.copmpany_a = New DevExpress.XtraReports.UI.XRLabel()
+        Me.xrLabel13 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.xrLabel11 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.xrLabel17 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Pic = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.GroupFooter1 = New DevExpress.XtraReports.UI.GroupFooterBand()
+        Me.XrLabel24 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel25 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel19 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel21 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel23 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel18 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel15 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.sf_count_sum = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel4 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel33 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.user_name = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel32 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.SqlDataSource1 = New DevExpress.DataAccess.Sql.SqlDataSource(Me.components)
+        Me.PageFooter = New DevExpress.XtraReports.UI.PageFooterBand()
+        Me.XrPageInfo2 = New DevExpress.XtraReports.UI.XRPageInfo()
+        Me.XrPageInfo1 = New DevExpress.XtraReports.UI.XRPageInfo()
+        Me.taz = New DevExpress.XtraReports.UI.XRLabel()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.matlop, Me.sf_k_unit_name, Me.sf_k_name, Me.m})
+        Me.Detail.Dpi = 254.0!
+        Me.Detail.HeightF = 71.00001!
+        Me.Detail.KeepTogether = True
+        Me.Detail.KeepTogetherWithDetailReports = True
+        Me.Detail.LockedInUserDesigner = True
+        Me.Detail.Name = "Detail"
+        Me.Detail.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.Detail.SnapLinePadding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.Detail.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'matlop
+        '
+        Me.matlop.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.matlop.BorderWidth = 0.5!
+        Me.matlop.Dpi = 254.0!
+        Me.matlop.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.matlop.KeepTogether = True
+        Me.matlop.LocationFloat = New DevExpress.Utils.PointFloat(3.500371!, 0.0!)
+        Me.matlop.Multiline = True
+        Me.matlop.Name = "matlop"
+        Me.matlop.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.matlop.SizeF = New System.Drawing.SizeF(187.2143!, 71.00001!)
+        Me.matlop.StylePriority.UseBorders = False
+        Me.matlop.StylePriority.UseBorderWidth = False
+        Me.matlop.StylePriority.UseFont = False
+        Me.matlop.StylePriority.UsePadding = False
+        Me.matlop.StylePriority.UseTextAlignment = False
+        Me.matlop.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'sf_k_unit_name
+        '
+        Me.sf_k_unit_name.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.sf_k_unit_name.BorderWidth = 0.5!
+        Me.sf_k_unit_name.CanGrow = False
+        Me.sf_k_unit_name.Dpi = 254.0!
+        Me.sf_k_unit_name.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.sf_k_unit_name.KeepTogether = True
+        Me.sf_k_unit_name.LocationFloat = New DevExpress.Utils.PointFloat(190.7147!, 0.0!)
+        Me.sf_k_unit_name.Name = "sf_k_unit_name"
+        Me.sf_k_unit_name.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.sf_k_unit_name.SizeF = New System.Drawing.SizeF(250.8224!, 71.00001!)
+        Me.sf_k_unit_name.StylePriority.UseBorders = False
+        Me.sf_k_unit_name.StylePriority.UseBorderWidth = False
+        Me.sf_k_unit_name.StylePriority.UseFont = False
+        Me.sf_k_unit_name.StylePriority.UsePadding = False
+        Me.sf_k_unit_name.StylePriority.UseTextAlignment = False
+        Me.sf_k_unit_name.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.sf_k_unit_name.WordWrap = False
+        '
+        'sf_k_name
+        '
+        Me.sf_k_name.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.sf_k_name.BorderWidth = 0.5!
+        Me.sf_k_name.Dpi = 254.0!
+        Me.sf_k_name.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.sf_k_name.KeepTogether = True
+        Me.sf_k_name.LocationFloat = New DevExpress.Utils.PointFloat(441.537!, 0.0!)
+        Me.sf_k_name.Multiline = True
+        Me.sf_k_name.Name = "sf_k_name"
+        Me.sf_k_name.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 10, 0, 0, 254.0!)
+        Me.sf_k_name.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.sf_k_name.SizeF = New System.Drawing.SizeF(1380.444!, 71.0!)
+        Me.sf_k_name.StylePriority.UseBorders = False
+        Me.sf_k_name.StylePriority.UseBorderWidth = False
+        Me.sf_k_name.StylePriority.UseFont = False
+        Me.sf_k_name.StylePriority.UsePadding = False
+        Me.sf_k_name.StylePriority.UseTextAlignment = False
+        Me.sf_k_name.Text = "طابعة sa متنم"
+        Me.sf_k_name.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'm
+        '
+        Me.m.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.m.BorderWidth = 0.5!
+        Me.m.Dpi = 254.0!
+        Me.m.Font = New System.Drawing.Font("Times New Roman", 11.0!)
+        Me.m.KeepTogether = True
+        Me.m.LocationFloat = New DevExpress.Utils.PointFloat(1822.799!, 0.0!)
+        Me.m.Multiline = True
+        Me.m.Name = "m"
+        Me.m.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.m.SizeF = New System.Drawing.SizeF(67.00128!, 71.0!)
+        Me.m.StylePriority.UseBorders = False
+        Me.m.StylePriority.UseBorderWidth = False
+        Me.m.StylePriority.UseFont = False
+        Me.m.StylePriority.UsePadding = False
+        Me.m.StylePriority.UseTextAlignment = False
+        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
+        Me.m.Summary = XrSummary1
+        Me.m.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'TopMargin
+        '
+        Me.TopMargin.Dpi = 254.0!
+        Me.TopMargin.HeightF = 100.0!
+        Me.TopMargin.Name = "TopMargin"
+        Me.TopMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.TopMargin.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'BottomMargin
+        '
+        Me.BottomMargin.Dpi = 254.0!
+        Me.BottomMargin.HeightF = 100.0!
+        Me.BottomMargin.Name = "BottomMargin"
+        Me.BottomMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.BottomMargin.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel16, Me.XrLabel9, Me.stor_name, Me.XrLabel1, Me.fs_memo, Me.waset, Me.XrLabel35, Me.cost_center_w_s, Me.XrLabel31, Me.emplo_emplo_name, Me.XrLabel29, Me.sapap, Me.XrLabel27, Me.XrLabel14, Me.s_kind, Me.XrLabel3, Me.fs_date_h, Me.XrLabel20, Me.XrLabel6, Me.copmpany_e, Me.ete, Me.XrLabel7, Me.p_oto2, Me.XrLabel8, Me.fs_date, Me.fs_code, Me.eta, Me.copmpany_a, Me.xrLabel13, Me.xrLabel11, Me.xrLabel17, Me.Pic})
+        Me.ReportHeader.Dpi = 254.0!
+        Me.ReportHeader.HeightF = 1079.981!
+        Me.ReportHeader.Name = "ReportHeader"
+        Me.ReportHeader.SnapLinePadding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.ReportHeader.StylePriority.UseFont = False
+        '
+        'XrLabel16
+        '
+        Me.XrLabel16.BackColor = System.Drawing.Color.Gainsboro
+        Me.XrLabel16.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel16.BorderWidth = 0.5!
+        Me.XrLabel16.Dpi = 254.0!
+        Me.XrLabel16.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel16.LocationFloat = New DevExpress.Utils.PointFloat(3.500371!, 976.5811!)
+        Me.XrLabel16.Multiline = True
+        Me.XrLabel16.Name = "XrLabel16"
+        Me.XrLabel16.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel16.SizeF = New System.Drawing.SizeF(187.2143!, 103.3994!)
+        Me.XrLabel16.StylePriority.UseBackColor = False
+        Me.XrLabel16.StylePriority.UseBorders = False
+        Me.XrLabel16.StylePriority.UseBorderWidth = False
+        Me.XrLabel16.StylePriority.UseFont = False
+        Me.XrLabel16.StylePriority.UseForeColor = False
+        Me.XrLabel16.StylePriority.UsePadding = False
+        Me.XrLabel16.StylePriority.UseTextAlignment = False
+        Me.XrLabel16.Text = "المطلوب " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Required"
+        Me.XrLabel16.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'XrLabel9
+        '
+        Me.XrLabel9.Dpi = 254.0!
+        Me.XrLabel9.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel9.LocationFloat = New DevExpress.Utils.PointFloat(403.7665!, 583.4268!)
+        Me.XrLabel9.Name = "XrLabel9"
+        Me.XrLabel9.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel9.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel9.SizeF = New System.Drawing.SizeF(182.5624!, 68.55933!)
+        Me.XrLabel9.StylePriority.UseFont = False
+        Me.XrLabel9.StylePriority.UsePadding = False
+        Me.XrLabel9.StylePriority.UseTextAlignment = False
+        Me.XrLabel9.Text = "المخزن :"
+        Me.XrLabel9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'stor_name
+        '
+        Me.stor_name.CanGrow = False
+        Me.stor_name.Dpi = 254.0!
+        Me.stor_name.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.stor_name.LocationFloat = New DevExpress.Utils.PointFloat(7.000743!, 583.5847!)
+        Me.stor_name.Name = "stor_name"
+        Me.stor_name.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.stor_name.SizeF = New System.Drawing.SizeF(380.8908!, 69.00323!)
+        Me.stor_name.StylePriority.UseFont = False
+        Me.stor_name.StylePriority.UsePadding = False
+        Me.stor_name.StylePriority.UseTextAlignment = False
+        Me.stor_name.Text = "-"
+        Me.stor_name.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel1
+        '
+        Me.XrLabel1.Dpi = 254.0!
+        Me.XrLabel1.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel1.LocationFloat = New DevExpress.Utils.PointFloat(1603.835!, 897.7929!)
+        Me.XrLabel1.Name = "XrLabel1"
+        Me.XrLabel1.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel1.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel1.SizeF = New System.Drawing.SizeF(290.1344!, 68.55933!)
+        Me.XrLabel1.StylePriority.UseFont = False
+        Me.XrLabel1.StylePriority.UsePadding = False
+        Me.XrLabel1.StylePriority.UseTextAlignment = False
+        Me.XrLabel1.Text = "ملاحظات :"
+        Me.XrLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'fs_memo
+        '
+        Me.fs_memo.CanShrink = True
+        Me.fs_memo.Dpi = 254.0!
+        Me.fs_memo.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.fs_memo.LocationFloat = New DevExpress.Utils.PointFloat(7.000743!, 897.349!)
+        Me.fs_memo.Multiline = True
+        Me.fs_memo.Name = "fs_memo"
+        Me.fs_memo.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.fs_memo.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.fs_memo.SizeF = New System.Drawing.SizeF(1572.96!, 69.0033!)
+        Me.fs_memo.StylePriority.UseFont = False
+        Me.fs_memo.StylePriority.UsePadding = False
+        Me.fs_memo.StylePriority.UseTextAlignment = False
+        Me.fs_memo.Text = "ز"
+        Me.fs_memo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'waset
+        '
+        Me.waset.CanShrink = True
+        Me.waset.Dpi = 254.0!
+        Me.waset.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.waset.LocationFloat = New DevExpress.Utils.PointFloat(908.8107!, 827.895!)
+        Me.waset.Multiline = True
+        Me.waset.Name = "waset"
+        Me.waset.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.waset.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.waset.SizeF = New System.Drawing.SizeF(671.15!, 69.0033!)
+        Me.waset.StylePriority.UseFont = False
+        Me.waset.StylePriority.UsePadding = False
+        Me.waset.StylePriority.UseTextAlignment = False
+        Me.waset.Text = "ز"
+        Me.waset.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'XrLabel35
+        '
+        Me.XrLabel35.Dpi = 254.0!
+        Me.XrLabel35.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel35.LocationFloat = New DevExpress.Utils.PointFloat(1603.835!, 828.3389!)
+        Me.XrLabel35.Name = "XrLabel35"
+        Me.XrLabel35.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel35.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel35.SizeF = New System.Drawing.SizeF(290.1344!, 68.55933!)
+        Me.XrLabel35.StylePriority.UseFont = False
+        Me.XrLabel35.StylePriority.UsePadding = False
+        Me.XrLabel35.StylePriority.UseTextAlignment = False
+        Me.XrLabel35.Text = "وسيط :"
+        Me.XrLabel35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'cost_center_w_s
+        '
+        Me.cost_center_w_s.CanShrink = True
+        Me.cost_center_w_s.Dpi = 254.0!
+        Me.cost_center_w_s.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.cost_center_w_s.LocationFloat = New DevExpress.Utils.PointFloat(910.8109!, 758.8917!)
+        Me.cost_center_w_s.Multiline = True
+        Me.cost_center_w_s.Name = "cost_center_w_s"
+        Me.cost_center_w_s.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.cost_center_w_s.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.cost_center_w_s.SizeF = New System.Drawing.SizeF(671.1501!, 69.0033!)
+        Me.cost_center_w_s.StylePriority.UseFont = False
+        Me.cost_center_w_s.StylePriority.UsePadding = False
+        Me.cost_center_w_s.StylePriority.UseTextAlignment = False
+        Me.cost_center_w_s.Text = "ز"
+        Me.cost_center_w_s.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'XrLabel31
+        '
+        Me.XrLabel31.Dpi = 254.0!
+        Me.XrLabel31.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel31.LocationFloat = New DevExpress.Utils.PointFloat(1604.836!, 759.3356!)
+        Me.XrLabel31.Name = "XrLabel31"
+        Me.XrLabel31.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel31.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel31.SizeF = New System.Drawing.SizeF(290.1344!, 68.55933!)
+        Me.XrLabel31.StylePriority.UseFont = False
+        Me.XrLabel31.StylePriority.UsePadding = False
+        Me.XrLabel31.StylePriority.UseTextAlignment = False
+        Me.XrLabel31.Text = "مركز تكلفة/مشروع :"
+        Me.XrLabel31.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'emplo_emplo_name
+        '
+        Me.emplo_emplo_name.CanShrink = True
+        Me.emplo_emplo_name.Dpi = 254.0!
+        Me.emplo_emplo_name.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.emplo_emplo_name.LocationFloat = New DevExpress.Utils.PointFloat(910.811!, 689.8884!)
+        Me.emplo_emplo_name.Multiline = True
+        Me.emplo_emplo_name.Name = "emplo_emplo_name"
+        Me.emplo_emplo_name.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.emplo_emplo_name.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.emplo_emplo_name.SizeF = New System.Drawing.SizeF(671.15!, 69.0033!)
+        Me.emplo_emplo_name.StylePriority.UseFont = False
+        Me.emplo_emplo_name.StylePriority.UsePadding = False
+        Me.emplo_emplo_name.StylePriority.UseTextAlignment = False
+        Me.emplo_emplo_name.Text = "ز"
+        Me.emplo_emplo_name.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'XrLabel29
+        '
+        Me.XrLabel29.Dpi = 254.0!
+        Me.XrLabel29.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel29.LocationFloat = New DevExpress.Utils.PointFloat(1604.836!, 690.3323!)
+        Me.XrLabel29.Name = "XrLabel29"
+        Me.XrLabel29.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel29.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel29.SizeF = New System.Drawing.SizeF(290.1344!, 68.55933!)
+        Me.XrLabel29.StylePriority.UseFont = False
+        Me.XrLabel29.StylePriority.UsePadding = False
+        Me.XrLabel29.StylePriority.UseTextAlignment = False
+        Me.XrLabel29.Text = "اسم الموظف :"
+        Me.XrLabel29.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'sapap
+        '
+        Me.sapap.CanShrink = True
+        Me.sapap.Dpi = 254.0!
+        Me.sapap.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.sapap.LocationFloat = New DevExpress.Utils.PointFloat(910.811!, 620.8851!)
+        Me.sapap.Multiline = True
+        Me.sapap.Name = "sapap"
+        Me.sapap.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.sapap.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.sapap.SizeF = New System.Drawing.SizeF(671.15!, 69.0033!)
+        Me.sapap.StylePriority.UseFont = False
+        Me.sapap.StylePriority.UsePadding = False
+        Me.sapap.StylePriority.UseTextAlignment = False
+        Me.sapap.Text = "ز"
+        Me.sapap.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'XrLabel27
+        '
+        Me.XrLabel27.Dpi = 254.0!
+        Me.XrLabel27.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel27.LocationFloat = New DevExpress.Utils.PointFloat(1604.836!, 621.329!)
+        Me.XrLabel27.Name = "XrLabel27"
+        Me.XrLabel27.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel27.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel27.SizeF = New System.Drawing.SizeF(290.1344!, 68.55933!)
+        Me.XrLabel27.StylePriority.UseFont = False
+        Me.XrLabel27.StylePriority.UsePadding = False
+        Me.XrLabel27.StylePriority.UseTextAlignment = False
+        Me.XrLabel27.Text = "نوع فرعي :"
+        Me.XrLabel27.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel14
+        '
+        Me.XrLabel14.Dpi = 254.0!
+        Me.XrLabel14.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel14.LocationFloat = New DevExpress.Utils.PointFloat(1604.836!, 552.3257!)
+        Me.XrLabel14.Name = "XrLabel14"
+        Me.XrLabel14.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel14.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel14.SizeF = New System.Drawing.SizeF(290.1344!, 68.55933!)
+        Me.XrLabel14.StylePriority.UseFont = False
+        Me.XrLabel14.StylePriority.UsePadding = False
+        Me.XrLabel14.StylePriority.UseTextAlignment = False
+        Me.XrLabel14.Text = "نوع الصرف :"
+        Me.XrLabel14.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        's_kind
+        '
+        Me.s_kind.CanShrink = True
+        Me.s_kind.Dpi = 254.0!
+        Me.s_kind.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.s_kind.LocationFloat = New DevExpress.Utils.PointFloat(910.811!, 551.8818!)
+        Me.s_kind.Multiline = True
+        Me.s_kind.Name = "s_kind"
+        Me.s_kind.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.s_kind.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.s_kind.SizeF = New System.Drawing.SizeF(671.15!, 69.0033!)
+        Me.s_kind.StylePriority.UseFont = False
+        Me.s_kind.StylePriority.UsePadding = False
+        Me.s_kind.StylePriority.UseTextAlignment = False
+        Me.s_kind.Text = "ز"
+        Me.s_kind.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'XrLabel3
+        '
+        Me.XrLabel3.Dpi = 254.0!
+        Me.XrLabel3.Font = New System.Drawing.Font("Traditional Arabic", 13.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
+        Me.XrLabel3.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 515.0253!)
+        Me.XrLabel3.Name = "XrLabel3"
+        Me.XrLabel3.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel3.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.No
+        Me.XrLabel3.SizeF = New System.Drawing.SizeF(129.6457!, 68.55936!)
+        Me.XrLabel3.StylePriority.UseFont = False
+        Me.XrLabel3.StylePriority.UsePadding = False
+        Me.XrLabel3.StylePriority.UseTextAlignment = False
+        Me.XrLabel3.Text = "Hijri :"
+        Me.XrLabel3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'fs_date_h
+        '
+        Me.fs_date_h.CanGrow = False
+        Me.fs_date_h.Dpi = 254.0!
+        Me.fs_date_h.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.fs_date_h.LocationFloat = New DevExpress.Utils.PointFloat(143.9969!, 514.5814!)
+        Me.fs_date_h.Name = "fs_date_h"
+        Me.fs_date_h.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.fs_date_h.SizeF = New System.Drawing.SizeF(243.8946!, 69.0033!)
+        Me.fs_date_h.StylePriority.UseFont = False
+        Me.fs_date_h.StylePriority.UsePadding = False
+        Me.fs_date_h.StylePriority.UseTextAlignment = False
+        Me.fs_date_h.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel20
+        '
+        Me.XrLabel20.Dpi = 254.0!
+        Me.XrLabel20.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel20.LocationFloat = New DevExpress.Utils.PointFloat(403.7665!, 514.4235!)
+        Me.XrLabel20.Name = "XrLabel20"
+        Me.XrLabel20.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel20.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel20.SizeF = New System.Drawing.SizeF(182.5624!, 68.55933!)
+        Me.XrLabel20.StylePriority.UseFont = False
+        Me.XrLabel20.StylePriority.UsePadding = False
+        Me.XrLabel20.StylePriority.UseTextAlignment = False
+        Me.XrLabel20.Text = "الموافق :"
+        Me.XrLabel20.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel6
+        '
+        Me.XrLabel6.Dpi = 254.0!
+        Me.XrLabel6.Font = New System.Drawing.Font("Traditional Arabic", 13.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle))
+        Me.XrLabel6.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 446.022!)
+        Me.XrLabel6.Name = "XrLabel6"
+        Me.XrLabel6.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel6.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.No
+        Me.XrLabel6.SizeF = New System.Drawing.SizeF(129.6457!, 68.55936!)
+        Me.XrLabel6.StylePriority.UseFont = False
+        Me.XrLabel6.StylePriority.UsePadding = False
+        Me.XrLabel6.StylePriority.UseTextAlignment = False
+        Me.XrLabel6.Text = "Date :"
+        Me.XrLabel6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'copmpany_e
+        '
+        Me.copmpany_e.CanGrow = False
+        Me.copmpany_e.Dpi = 254.0!
+        Me.copmpany_e.Font = New System.Drawing.Font("Times New Roman", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.copmpany_e.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 17.18419!)
+        Me.copmpany_e.Name = "copmpany_e"
+        Me.copmpany_e.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.copmpany_e.SizeF = New System.Drawing.SizeF(717.0205!, 74.29497!)
+        Me.copmpany_e.StylePriority.UseFont = False
+        Me.copmpany_e.StylePriority.UseTextAlignment = False
+        Me.copmpany_e.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'ete
+        '
+        Me.ete.CanGrow = False
+        Me.ete.Dpi = 254.0!
+        Me.ete.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.ete.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 91.47916!)
+        Me.ete.Multiline = True
+        Me.ete.Name = "ete"
+        Me.ete.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.ete.SizeF = New System.Drawing.SizeF(717.0205!, 232.6249!)
+        Me.ete.StylePriority.UseFont = False
+        Me.ete.StylePriority.UsePadding = False
+        Me.ete.StylePriority.UseTextAlignment = False
+        Me.ete.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'XrLabel7
+        '
+        Me.XrLabel7.BackColor = System.Drawing.Color.Gainsboro
+        Me.XrLabel7.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel7.BorderWidth = 0.5!
+        Me.XrLabel7.Dpi = 254.0!
+        Me.XrLabel7.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel7.LocationFloat = New DevExpress.Utils.PointFloat(190.7147!, 976.5813!)
+        Me.XrLabel7.Multiline = True
+        Me.XrLabel7.Name = "XrLabel7"
+        Me.XrLabel7.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel7.SizeF = New System.Drawing.SizeF(250.8224!, 103.3992!)
+        Me.XrLabel7.StylePriority.UseBackColor = False
+        Me.XrLabel7.StylePriority.UseBorders = False
+        Me.XrLabel7.StylePriority.UseBorderWidth = False
+        Me.XrLabel7.StylePriority.UseFont = False
+        Me.XrLabel7.StylePriority.UseForeColor = False
+        Me.XrLabel7.StylePriority.UsePadding = False
+        Me.XrLabel7.StylePriority.UseTextAlignment = False
+        Me.XrLabel7.Text = "الوحده" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Unit"
+        Me.XrLabel7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'p_oto2
+        '
+        Me.p_oto2.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.p_oto2.BorderWidth = 0.5!
+        Me.p_oto2.Dpi = 254.0!
+        Me.p_oto2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.p_oto2.KeepTogether = True
+        Me.p_oto2.LocationFloat = New DevExpress.Utils.PointFloat(684.7703!, 503.8401!)
+        Me.p_oto2.Name = "p_oto2"
+        Me.p_oto2.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.p_oto2.SizeF = New System.Drawing.SizeF(499.6036!, 37.04169!)
+        Me.p_oto2.StylePriority.UseBorders = False
+        Me.p_oto2.StylePriority.UseBorderWidth = False
+        Me.p_oto2.StylePriority.UseFont = False
+        Me.p_oto2.StylePriority.UsePadding = False
+        Me.p_oto2.StylePriority.UseTextAlignment = False
+        Me.p_oto2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomCenter
+        '
+        'XrLabel8
+        '
+        Me.XrLabel8.Dpi = 254.0!
+        Me.XrLabel8.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel8.LocationFloat = New DevExpress.Utils.PointFloat(403.7665!, 445.4201!)
+        Me.XrLabel8.Name = "XrLabel8"
+        Me.XrLabel8.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel8.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel8.SizeF = New System.Drawing.SizeF(182.5624!, 68.55933!)
+        Me.XrLabel8.StylePriority.UseFont = False
+        Me.XrLabel8.StylePriority.UsePadding = False
+        Me.XrLabel8.StylePriority.UseTextAlignment = False
+        Me.XrLabel8.Text = "التاريخ :"
+        Me.XrLabel8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'fs_date
+        '
+        Me.fs_date.CanGrow = False
+        Me.fs_date.Dpi = 254.0!
+        Me.fs_date.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.fs_date.LocationFloat = New DevExpress.Utils.PointFloat(143.9969!, 445.5781!)
+        Me.fs_date.Name = "fs_date"
+        Me.fs_date.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.fs_date.SizeF = New System.Drawing.SizeF(243.8946!, 69.0033!)
+        Me.fs_date.StylePriority.UseFont = False
+        Me.fs_date.StylePriority.UsePadding = False
+        Me.fs_date.StylePriority.UseTextAlignment = False
+        Me.fs_date.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'fs_code
+        '
+        Me.fs_code.CanGrow = False
+        Me.fs_code.Dpi = 254.0!
+        Me.fs_code.Font = New System.Drawing.Font("Times New Roman", 14.0!, System.Drawing.FontStyle.Bold)
+        Me.fs_code.LocationFloat = New DevExpress.Utils.PointFloat(728.0406!, 442.92!)
+        Me.fs_code.Name = "fs_code"
+        Me.fs_code.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.fs_code.SizeF = New System.Drawing.SizeF(429.3333!, 58.41998!)
+        Me.fs_code.StylePriority.UseFont = False
+        Me.fs_code.StylePriority.UsePadding = False
+        Me.fs_code.StylePriority.UseTextAlignment = False
+        Me.fs_code.Text = "Lbl2"
+        Me.fs_code.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomCenter
+        '
+        'eta
+        '
+        Me.eta.CanGrow = False
+        Me.eta.Dpi = 254.0!
+        Me.eta.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.eta.LocationFloat = New DevExpress.Utils.PointFloat(1178.979!, 91.47916!)
+        Me.eta.Multiline = True
+        Me.eta.Name = "eta"
+        Me.eta.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.eta.SizeF = New System.Drawing.SizeF(717.0205!, 232.6249!)
+        Me.eta.StylePriority.UseFont = False
+        Me.eta.StylePriority.UsePadding = False
+        Me.eta.StylePriority.UseTextAlignment = False
+        Me.eta.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'copmpany_a
+        '
+        Me.copmpany_a.CanGrow = False
+        Me.copmpany_a.Dpi = 254.0!
+        Me.copmpany_a.Font = New System.Drawing.Font("Times New Roman", 14.0!, System.Drawing.FontStyle.Bold)
+        Me.copmpany_a.LocationFloat = New DevExpress.Utils.PointFloat(1178.979!, 17.18419!)
+        Me.copmpany_a.Name = "copmpany_a"
+        Me.copmpany_a.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.copmpany_a.SizeF = New System.Drawing.SizeF(717.0205!, 74.29497!)
+        Me.copmpany_a.StylePriority.UseFont = False
+        Me.copmpany_a.StylePriority.UseTextAlignment = False
+        Me.copmpany_a.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'xrLabel13
+        '
+        Me.xrLabel13.BackColor = System.Drawing.Color.Gainsboro
+        Me.xrLabel13.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.xrLabel13.BorderWidth = 0.5!
+        Me.xrLabel13.Dpi = 254.0!
+        Me.xrLabel13.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.xrLabel13.LocationFloat = New DevExpress.Utils.PointFloat(1822.799!, 976.5815!)
+        Me.xrLabel13.Multiline = True
+        Me.xrLabel13.Name = "xrLabel13"
+        Me.xrLabel13.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.xrLabel13.SizeF = New System.Drawing.SizeF(67.00134!, 103.399!)
+        Me.xrLabel13.StylePriority.UseBackColor = False
+        Me.xrLabel13.StylePriority.UseBorders = False
+        Me.xrLabel13.StylePriority.UseBorderWidth = False
+        Me.xrLabel13.StylePriority.UseFont = False
+        Me.xrLabel13.StylePriority.UseForeColor = False
+        Me.xrLabel13.StylePriority.UsePadding = False
+        Me.xrLabel13.StylePriority.UseTextAlignment = False
+        Me.xrLabel13.Text = "م No"
+        Me.xrLabel13.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'xrLabel11
+        '
+        Me.xrLabel11.BackColor = System.Drawing.Color.Gainsboro
+        Me.xrLabel11.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.xrLabel11.BorderWidth = 0.5!
+        Me.xrLabel11.Dpi = 254.0!
+        Me.xrLabel11.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.xrLabel11.LocationFloat = New DevExpress.Utils.PointFloat(441.537!, 976.5815!)
+        Me.xrLabel11.Multiline = True
+        Me.xrLabel11.Name = "xrLabel11"
+        Me.xrLabel11.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.xrLabel11.SizeF = New System.Drawing.SizeF(1380.444!, 103.3991!)
+        Me.xrLabel11.StylePriority.UseBackColor = False
+        Me.xrLabel11.StylePriority.UseBorders = False
+        Me.xrLabel11.StylePriority.UseBorderWidth = False
+        Me.xrLabel11.StylePriority.UseFont = False
+        Me.xrLabel11.StylePriority.UseForeColor = False
+        Me.xrLabel11.StylePriority.UsePadding = False
+        Me.xrLabel11.StylePriority.UseTextAlignment = False
+        Me.xrLabel11.Text = "Descripption                       البيــــــــان"
+        Me.xrLabel11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'xrLabel17
+        '
+        Me.xrLabel17.Dpi = 254.0!
+        Me.xrLabel17.Font = New System.Drawing.Font("Monotype Koufi", 13.0!)
+        Me.xrLabel17.LocationFloat = New DevExpress.Utils.PointFloat(728.0405!, 366.125!)
+        Me.xrLabel17.Name = "xrLabel17"
+        Me.xrLabel17.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.xrLabel17.SizeF = New System.Drawing.SizeF(429.333!, 74.29498!)
+        Me.xrLabel17.StylePriority.UseFont = False
+        Me.xrLabel17.StylePriority.UsePadding = False
+        Me.xrLabel17.StylePriority.UseTextAlignment = False
+        Me.xrLabel17.Text = "طـلـب صرف مواد"
+        Me.xrLabel17.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'Pic
+        '
+        Me.Pic.Dpi = 254.0!
+        Me.Pic.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 17.18419!)
+        Me.Pic.Name = "Pic"
+        Me.Pic.SizeF = New System.Drawing.SizeF(1896.0!, 306.9199!)
+        Me.Pic.Sizing = DevExpress.XtraPrinting.ImageSizeMode.ZoomImage
+        '
+        'GroupFooter1
+        '
+        Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel24, Me.XrLabel25, Me.XrLabel19, Me.XrLabel21, Me.XrLabel23, Me.XrLabel18, Me.XrLabel15, Me.sf_count_sum, Me.XrLabel4, Me.XrLabel33, Me.user_name, Me.XrLabel32})
+        Me.GroupFooter1.Dpi = 254.0!
+        Me.GroupFooter1.HeightF = 484.6343!
+        Me.GroupFooter1.Name = "GroupFooter1"
+        Me.GroupFooter1.SnapLinePadding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        '
+        'XrLabel24
+        '
+        Me.XrLabel24.Dpi = 254.0!
+        Me.XrLabel24.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel24.LocationFloat = New DevExpress.Utils.PointFloat(1707.238!, 408.5356!)
+        Me.XrLabel24.Name = "XrLabel24"
+        Me.XrLabel24.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel24.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel24.SizeF = New System.Drawing.SizeF(182.5624!, 68.55933!)
+        Me.XrLabel24.StylePriority.UseFont = False
+        Me.XrLabel24.StylePriority.UsePadding = False
+        Me.XrLabel24.StylePriority.UseTextAlignment = False
+        Me.XrLabel24.Text = "التوقيع /"
+        Me.XrLabel24.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel25
+        '
+        Me.XrLabel25.Dpi = 254.0!
+        Me.XrLabel25.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel25.LocationFloat = New DevExpress.Utils.PointFloat(1127.214!, 408.5357!)
+        Me.XrLabel25.Name = "XrLabel25"
+        Me.XrLabel25.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel25.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel25.SizeF = New System.Drawing.SizeF(182.5624!, 68.55933!)
+        Me.XrLabel25.StylePriority.UseFont = False
+        Me.XrLabel25.StylePriority.UsePadding = False
+        Me.XrLabel25.StylePriority.UseTextAlignment = False
+        Me.XrLabel25.Text = "التوقيع /"
+        Me.XrLabel25.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel19
+        '
+        Me.XrLabel19.Dpi = 254.0!
+        Me.XrLabel19.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel19.LocationFloat = New DevExpress.Utils.PointFloat(1132.383!, 256.417!)
+        Me.XrLabel19.Name = "XrLabel19"
+        Me.XrLabel19.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel19.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel19.SizeF = New System.Drawing.SizeF(182.5624!, 68.55933!)
+        Me.XrLabel19.StylePriority.UseFont = False
+        Me.XrLabel19.StylePriority.UsePadding = False
+        Me.XrLabel19.StylePriority.UseTextAlignment = False
+        Me.XrLabel19.Text = "الوظيفة /"
+        Me.XrLabel19.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel21
+        '
+        Me.XrLabel21.Dpi = 254.0!
+        Me.XrLabel21.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel21.LocationFloat = New DevExpress.Utils.PointFloat(1127.214!, 330.9764!)
+        Me.XrLabel21.Name = "XrLabel21"
+        Me.XrLabel21.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel21.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel21.SizeF = New System.Drawing.SizeF(182.5624!, 68.55933!)
+        Me.XrLabel21.StylePriority.UseFont = False
+        Me.XrLabel21.StylePriority.UsePadding = False
+        Me.XrLabel21.StylePriority.UseTextAlignment = False
+        Me.XrLabel21.Text = "التوقيع /"
+        Me.XrLabel21.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel23
+        '
+        Me.XrLabel23.CanGrow = False
+        Me.XrLabel23.Dpi = 254.0!
+        Me.XrLabel23.Font = New System.Drawing.Font("ae_AlMateen", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrLabel23.LocationFloat = New DevExpress.Utils.PointFloat(951.4711!, 176.2875!)
+        Me.XrLabel23.Name = "XrLabel23"
+        Me.XrLabel23.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel23.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel23.SizeF = New System.Drawing.SizeF(358.3055!, 68.55931!)
+        Me.XrLabel23.StylePriority.UseFont = False
+        Me.XrLabel23.StylePriority.UsePadding = False
+        Me.XrLabel23.StylePriority.UseTextAlignment = False
+        Me.XrLabel23.Text = "يعتمـد :"
+        Me.XrLabel23.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'XrLabel18
+        '
+        Me.XrLabel18.CanGrow = False
+        Me.XrLabel18.Dpi = 254.0!
+        Me.XrLabel18.Font = New System.Drawing.Font("ae_AlMateen", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrLabel18.LocationFloat = New DevExpress.Utils.PointFloat(1531.495!, 176.2875!)
+        Me.XrLabel18.Name = "XrLabel18"
+        Me.XrLabel18.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel18.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel18.SizeF = New System.Drawing.SizeF(358.3055!, 68.55931!)
+        Me.XrLabel18.StylePriority.UseFont = False
+        Me.XrLabel18.StylePriority.UsePadding = False
+        Me.XrLabel18.StylePriority.UseTextAlignment = False
+        Me.XrLabel18.Text = "يعتمــد :"
+        Me.XrLabel18.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'XrLabel15
+        '
+        Me.XrLabel15.CanGrow = False
+        Me.XrLabel15.Dpi = 254.0!
+        Me.XrLabel15.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel15.LocationFloat = New DevExpress.Utils.PointFloat(190.7147!, 2.440823!)
+        Me.XrLabel15.Name = "XrLabel15"
+        Me.XrLabel15.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel15.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel15.SizeF = New System.Drawing.SizeF(294.8056!, 68.55932!)
+        Me.XrLabel15.StylePriority.UseFont = False
+        Me.XrLabel15.StylePriority.UsePadding = False
+        Me.XrLabel15.StylePriority.UseTextAlignment = False
+        Me.XrLabel15.Text = "عدد الوحدات :"
+        Me.XrLabel15.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'sf_count_sum
+        '
+        Me.sf_count_sum.BackColor = System.Drawing.Color.Gainsboro
+        Me.sf_count_sum.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.sf_count_sum.BorderWidth = 0.5!
+        Me.sf_count_sum.CanGrow = False
+        Me.sf_count_sum.Dpi = 254.0!
+        Me.sf_count_sum.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.sf_count_sum.LocationFloat = New DevExpress.Utils.PointFloat(3.500366!, 0.0!)
+        Me.sf_count_sum.Name = "sf_count_sum"
+        Me.sf_count_sum.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.sf_count_sum.SizeF = New System.Drawing.SizeF(187.2143!, 71.00011!)
+        Me.sf_count_sum.StylePriority.UseBackColor = False
+        Me.sf_count_sum.StylePriority.UseBorderColor = False
+        Me.sf_count_sum.StylePriority.UseBorders = False
+        Me.sf_count_sum.StylePriority.UseBorderWidth = False
+        Me.sf_count_sum.StylePriority.UseFont = False
+        Me.sf_count_sum.StylePriority.UseTextAlignment = False
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
+        Me.sf_count_sum.Summary = XrSummary2
+        Me.sf_count_sum.Text = "0"
+        Me.sf_count_sum.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'XrLabel4
+        '
+        Me.XrLabel4.Dpi = 254.0!
+        Me.XrLabel4.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel4.LocationFloat = New DevExpress.Utils.PointFloat(1707.238!, 330.9763!)
+        Me.XrLabel4.Name = "XrLabel4"
+        Me.XrLabel4.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel4.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel4.SizeF = New System.Drawing.SizeF(182.5624!, 68.55933!)
+        Me.XrLabel4.StylePriority.UseFont = False
+        Me.XrLabel4.StylePriority.UsePadding = False
+        Me.XrLabel4.StylePriority.UseTextAlignment = False
+        Me.XrLabel4.Text = "التوقيع /"
+        Me.XrLabel4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel33
+        '
+        Me.XrLabel33.Dpi = 254.0!
+        Me.XrLabel33.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel33.LocationFloat = New DevExpress.Utils.PointFloat(1712.407!, 256.417!)
+        Me.XrLabel33.Name = "XrLabel33"
+        Me.XrLabel33.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel33.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel33.SizeF = New System.Drawing.SizeF(182.5624!, 68.55933!)
+        Me.XrLabel33.StylePriority.UseFont = False
+        Me.XrLabel33.StylePriority.UsePadding = False
+        Me.XrLabel33.StylePriority.UseTextAlignment = False
+        Me.XrLabel33.Text = "الوظيفة /"
+        Me.XrLabel33.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'user_name
+        '
+        Me.user_name.CanGrow = False
+        Me.user_name.Dpi = 254.0!
+        Me.user_name.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.user_name.LocationFloat = New DevExpress.Utils.PointFloat(7.000743!, 415.631!)
+        Me.user_name.Name = "user_name"
+        Me.user_name.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.user_name.SizeF = New System.Drawing.SizeF(434.3949!, 69.0033!)
+        Me.user_name.StylePriority.UseFont = False
+        Me.user_name.StylePriority.UsePadding = False
+        Me.user_name.StylePriority.UseTextAlignment = False
+        Me.user_name.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XrLabel32
+        '
+        Me.XrLabel32.Dpi = 254.0!
+        Me.XrLabel32.Font = New System.Drawing.Font("Traditional Arabic", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel32.LocationFloat = New DevExpress.Utils.PointFloat(441.3959!, 414.0751!)
+        Me.XrLabel32.Name = "XrLabel32"
+        Me.XrLabel32.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel32.RightToLeft = DevExpress.XtraReports.UI.RightToLeft.Yes
+        Me.XrLabel32.SizeF = New System.Drawing.SizeF(100.5415!, 68.55933!)
+        Me.XrLabel32.StylePriority.UseFont = False
+        Me.XrLabel32.StylePriority.UsePadding = False
+        Me.XrLabel32.StylePriority.UseTextAlignment = False
+        Me.XrLabel32.Text = "أعده /"
+        Me.XrLabel32.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'SqlDataSource1
+        '
+        Me.SqlDataSource1.ConnectionName = "AQEELPC\SQLEXPRESS_stor1Connection"
+        Me.SqlDataSource1.Name = "SqlDataSource1"
+        ColumnExpression1.ColumnName = "oto"
+        Table1.Name = "sf_sale"
+        ColumnExpression1.Table = Table1
+        Column1.Expression = ColumnExpression1
+        ColumnExpression2.ColumnName = "fs_code"
+        ColumnExpression2.Table = Table1
+        Column2.Expression = ColumnExpression2
+        ColumnExpression3.ColumnName = "sf_k_code"
+        ColumnExpression3.Table = Table1
+        Column3.Expression = ColumnExpression3
+        ColumnExpression4.ColumnName = "sf_k_name"
+        ColumnExpression4.Table = Table1
+        Column4.Expression = ColumnExpression4
+        ColumnExpression5.ColumnName = "sf_k_unit_name"
+        ColumnExpression5.Table = Table1
+        Column5.Expression = ColumnExpression5
+        ColumnExpression6.ColumnName = "sf_raseed"
+        ColumnExpression6.Table = Table1
+        Column6.Expression = ColumnExpression6
+        ColumnExpression7.ColumnName = "sf_count"
+        ColumnExpression7.Table = Table1
+        Column7.Expression = ColumnExpression7
+        ColumnExpression8.ColumnName = "sf_sale"
+        ColumnExpression8.Table = Table1
+        Column8.Expression = ColumnExpression8
+        ColumnExpression9.ColumnName = "sf_khasm_p"
+        ColumnExpression9.Table = Table1
+        Column9.Expression = ColumnExpression9
+        ColumnExpression10.ColumnName = "sf_khasm_c"
+        ColumnExpression10.Table = Table1
+        Column10.Expression = ColumnExpression10
+        ColumnExpression11.ColumnName = "sf_total"
+        ColumnExpression11.Table = Table1
+        Column11.Expression = ColumnExpression11
+        ColumnExpression12.ColumnName = "sf_cost"
+        ColumnExpression12.Table = Table1
+        Column12.Expression = ColumnExpression12
+        ColumnExpression13.ColumnName = "sf_reph"
+        ColumnExpression13.Table = Table1
+        Column13.Expression = ColumnExpression13
+        ColumnExpression14.ColumnName = "serials"
+        ColumnExpression14.Table = Table1
+        Column14.Expression = ColumnExpression14
+        ColumnExpression15.ColumnName = "shohna"
+        ColumnExpression15.Table = Table1
+        Column15.Expression = ColumnExpression15
+        ColumnExpression16.ColumnName = "tot"
+        ColumnExpression16.Table = Table1
+        Column16.Expression = ColumnExpression16
+        ColumnExpression17.ColumnName = "wasf"
+        ColumnExpression17.Table = Table1
+        Column17.Expression = ColumnExpression17
+        ColumnExpression18.ColumnName = "dateTimeIn"
+        ColumnExpression18.Table = Table1
+        Column18.Expression = ColumnExpression18
+        SelectQuery1.Columns.Add(Column1)
+        SelectQuery1.Columns.Add(Column2)
+        SelectQuery1.Columns.Add(Column3)
+        SelectQuery1.Columns.Add(Column4)
+        SelectQuery1.Columns.Add(Column5)
+        SelectQuery1.Columns.Add(Column6)
+        SelectQuery1.Columns.Add(Column7)
+        SelectQuery1.Columns.Add(Column8)
+        SelectQuery1.Columns.Add(Column9)
+        SelectQuery1.Columns.Add(Column10)
+        SelectQuery1.Columns.Add(Column11)
+        SelectQuery1.Columns.Add(Column12)
+        SelectQuery1.Columns.Add(Column13)
+        SelectQuery1.Columns.Add(Column14)
+        SelectQuery1.Columns.Add(Column15)
+        SelectQuery1.Columns.Add(Column16)
+        SelectQuery1.Columns.Add(Column17)
+        SelectQuery1.Columns.Add(Column18)
+        SelectQuery1.Name = "sf_sale"
+        SelectQuery1.Tables.Add(Table1)
+        Me.SqlDataSource1.Queries.AddRange(New DevExpress.DataAccess.Sql.SqlQuery() {SelectQuery1})
+        Me.SqlDataSource1.ResultSchemaSerializable = Resources.GetString("SqlDataSource1.ResultSchemaSerializable")
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPageInfo2, Me.XrPageInfo1, Me.taz})
+        Me.PageFooter.Dpi = 254.0!
+        Me.PageFooter.HeightF = 124.5657!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'XrPageInfo2
+        '
+        Me.XrPageInfo2.Dpi = 254.0!
+        Me.XrPageInfo2.Font = New System.Drawing.Font("Times New Roman", 8.0!)
+        Me.XrPageInfo2.Format = "Page {0} of {1}"
+        Me.XrPageInfo2.LocationFloat = New DevExpress.Utils.PointFloat(1097.48!, 14.14241!)
+        Me.XrPageInfo2.Name = "XrPageInfo2"
+        Me.XrPageInfo2.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrPageInfo2.SizeF = New System.Drawing.SizeF(795.02!, 41.42001!)
+        Me.XrPageInfo2.StylePriority.UseFont = False
+        Me.XrPageInfo2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        '
+        'XrPageInfo1
+        '
+        Me.XrPageInfo1.Dpi = 254.0!
+        Me.XrPageInfo1.Font = New System.Drawing.Font("Times New Roman", 8.0!)
+        Me.XrPageInfo1.Format = "{0:dd/MM/yyyy}"
+        Me.XrPageInfo1.LocationFloat = New DevExpress.Utils.PointFloat(3.500366!, 14.14241!)
+        Me.XrPageInfo1.Name = "XrPageInfo1"
+        Me.XrPageInfo1.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrPageInfo1.PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime
+        Me.XrPageInfo1.SizeF = New System.Drawing.SizeF(795.02!, 41.42001!)
+        Me.XrPageInfo1.StylePriority.UseFont = False
+        '
+        'taz
+        '
+        Me.taz.Dpi = 254.0!
+        Me.taz.Font = New System.Drawing.Font("Traditional Arabic", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.taz.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 55.56242!)
+        Me.taz.Multiline = True
+        Me.taz.Name = "taz"
+        Me.taz.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.taz.SizeF = New System.Drawing.SizeF(1896.0!, 69.0033!)
+        Me.taz.StylePriority.UseFont = False
+        Me.taz.StylePriority.UsePadding = False
+        Me.taz.StylePriority.UseTextAlignment = False
+        Me.taz.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'inv_netaq_t
+        '
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMargin, Me.BottomMargin, Me.ReportHeader, Me.GroupFooter1, Me.PageFooter})
+        Me.ComponentStorage.AddRange(New System.ComponentModel.IComponent() {Me.SqlDataSource1})
+        Me.Dpi = 254.0!
+        Me.Margins = New System.Drawing.Printing.Margins(100, 100, 100, 100)
+        Me.PageHeight = 2969
+        Me.PageWidth = 2096
+        Me.PaperKind = System.Drawing.Printing.PaperKind.Custom
+        Me.ReportUnit = DevExpress.XtraReports.UI.ReportUnit.TenthsOfAMillimeter
+        Me.ScriptLanguage = DevExpress.XtraReports.ScriptLanguage.VisualBasic
+        Me.SnapGridSize = 25.0!
+        Me.Version = "16.2"
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Private WithEvents m As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
+    Private WithEvents xrLabel13 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents GroupFooter1 As DevExpress.XtraReports.UI.GroupFooterBand
+    Public WithEvents Pic As DevExpress.XtraReports.UI.XRPictureBox
+    Public WithEvents sf_k_name As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents xrLabel11 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents xrLabel17 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents SqlDataSource1 As DevExpress.DataAccess.Sql.SqlDataSource
+    Public WithEvents eta As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents copmpany_a As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents fs_code As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel8 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents fs_date As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel33 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents user_name As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel32 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents p_oto2 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents sf_k_unit_name As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel7 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents copmpany_e As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents ete As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel6 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents fs_date_h As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel20 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel14 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents s_kind As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents waset As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel35 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents cost_center_w_s As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel31 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents emplo_emplo_name As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel29 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents sapap As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel27 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents fs_memo As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel15 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sf_count_sum As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel9 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents stor_name As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand
+    Public WithEvents taz As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrPageInfo2 As DevExpress.XtraReports.UI.XRPageInfo
+    Friend WithEvents XrPageInfo1 As DevExpress.XtraReports.UI.XRPageInfo
+    Public WithEvents matlop As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel16 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel18 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel19 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel21 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel23 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel24 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel25 As DevExpress.XtraReports.UI.XRLabel
+End Class
