@@ -6,7 +6,7 @@ Partial Public Class all_edahat
     ''' edahat_40, edahat_5 feeds edahat_50, and so on up to edahat_17 and edahat_170. The fields
     ''' tak, tak2, g_purch3 and g_purch4 get no name label here.
     ''' </summary>
-    Private Sub NavigationPane2_SelectedPageIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NavigationPane2_SelectedPageIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavigationPane1.SelectedPageIndexChanged
         ' Any error skips to the next statement. A failing lookup leaves that label with its old
         ' text, and the remaining labels are still filled.
         On Error Resume Next
@@ -154,7 +154,7 @@ Partial Public Class all_edahat
     ''' <summary>
     ''' Same as Button26, for edahat_10 and edahat_100.
     ''' </summary>
-    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         Dim F As New acount_in()
         F.s1.Focus()
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -164,7 +164,7 @@ Partial Public Class all_edahat
         End If
     End Sub
 
-    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
         Dim F As New acount_in()
         F.s1.Focus()
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -174,7 +174,7 @@ Partial Public Class all_edahat
         End If
     End Sub
 
-    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
         Dim F As New acount_in()
         F.s1.Focus()
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -184,7 +184,7 @@ Partial Public Class all_edahat
         End If
     End Sub
 
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         Dim F As New acount_in()
         F.s1.Focus()
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -194,7 +194,7 @@ Partial Public Class all_edahat
         End If
     End Sub
 
-    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
         Dim F As New acount_in()
         F.s1.Focus()
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -204,7 +204,7 @@ Partial Public Class all_edahat
         End If
     End Sub
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         Dim F As New acount_in()
         F.s1.Focus()
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -214,7 +214,7 @@ Partial Public Class all_edahat
         End If
     End Sub
 
-    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         Dim F As New acount_in()
         F.s1.Focus()
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -224,7 +224,7 @@ Partial Public Class all_edahat
         End If
     End Sub
 
-    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         Dim F As New acount_in()
         F.s1.Focus()
         If F.ShowDialog = Windows.Forms.DialogResult.OK Then

@@ -1177,8 +1177,8 @@ Public Class all_f_ohd
             msgbox_f0("يجب اختيار موظف لعرض التقرير ")
             Exit Sub
         End If
-        ' The issue voucher uses a new f_sale on each click, so several can be open at once.
-        Dim f_sales As New f_sale
+        ' The issue voucher is the default f_sale, the one the item picker (kind_in) writes into.
+        Dim f_sales As f_sale = f_sale
 
         f_sales.s_date.Text = System.DateTime.Today
         f_sales.s_date_h.Text = DateConvert(CStr(System.DateTime.Today))

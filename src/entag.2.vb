@@ -25,7 +25,7 @@ Partial Public Class entag
             ' The key is built after maxid_entag from fs_code.Text as it stands then. For example,
             ' fs_code 15 and branch 2 give "15-2-", then the Gregorian year of s_date, "-", and
             ' the last four characters of s_date_h.
-            id_ky.Text = fs_code.Text & "-" & GlobalVariables.c_Branch_Id & "-" & Year(s_date.Text) & "-" & Right(s_date_h.Text, 4)
+            id_ky.Text = fs_code.Text & "-" & GlobalVariables.c_Branch_Id & "-" & Year(s_date.Text) & "-" & Strings.Right(s_date_h.Text, 4)
             Try
 
                 Dim query_i As String = "INSERT INTO entag (fs_code,fs_date,fs_time,stor_name,fs_ref,fs_total,fs_total_ent,fs_tak,fs_reph,fs_memo,user_add,date_add,to_stor,yr,branch_id,id_ky,gor_id,gor_id_ky,lok,fs_safi,entag_kind,fs_code_sale,fs_date_sale,stor_name_ent,ac_code,ac_name,fs_date_h,stor_id,stor_id_to,yr_h)values (@fs_code,@fs_date,@fs_time,@stor_name,@fs_ref,@fs_total,@fs_total_ent,@fs_tak,@fs_reph,@fs_memo,@user_add,@date_add,@to_stor,@yr,@branch_id,@id_ky,@gor_id,@gor_id_ky,@lok,@fs_safi,@entag_kind,@fs_code_sale,@fs_date_sale,@stor_name_ent,@ac_code,@ac_name,@fs_date_h,@stor_id,@stor_id_to,@yr_h)"
@@ -39,7 +39,7 @@ Partial Public Class entag
                 cmd0.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = ac_code0.Text
                 cmd0.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = ac_name0.Text
                 cmd0.Parameters.Add("@fs_time", SqlDbType.Time).Value = DateTime.Now.TimeOfDay
-                cmd0.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name_ent.Text
+                cmd0.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name.Text
                 cmd0.Parameters.Add("@fs_ref", SqlDbType.NVarChar).Value = fs_ref.Text
                 cmd0.Parameters.Add("@to_stor", SqlDbType.NVarChar).Value = stor_name_ent.Text
                 cmd0.Parameters.Add("@fs_total", SqlDbType.Decimal).Value = fs_total.Text
@@ -67,7 +67,7 @@ Partial Public Class entag
                 cmd0.Parameters.Add("@stor_id", SqlDbType.NVarChar).Value = stor_id.Text
                 cmd0.Parameters.Add("@stor_id_to", SqlDbType.NVarChar).Value = stor_id_to.Text
                 ' yr_h takes the same last four characters of s_date_h that end id_ky.
-                cmd0.Parameters.Add("@yr_h", SqlDbType.NVarChar).Value = Right(s_date_h.Text, 4)
+                cmd0.Parameters.Add("@yr_h", SqlDbType.NVarChar).Value = Strings.Right(s_date_h.Text, 4)
 
 
                 ' ExecuteNonQuery returns the affected row count. Any non-zero count counts as
@@ -103,7 +103,7 @@ Partial Public Class entag
                 ' The row is found by oto.Text. Values go as NVarChar and SQL Server converts them
                 ' to the column types, so non-numeric text in a total field fails the update.
                 Comm.CommandText = "UPDATE entag SET stor_name=@stor_name,fs_ref=@fs_ref,fs_total=@fs_total,fs_khasm_p=@fs_khasm_p,fs_tak=@fs_tak,entag_kind=@entag_kind,fs_safi=@fs_safi,fs_reph=@fs_reph,fs_memo=@fs_memo,user_mod=@user_mod,fs_code_sale=@fs_code_sale,fs_date_sale=@fs_date_sale,stor_name_ent=@stor_name_ent,ac_code=@ac_code,ac_name=@ac_name,fs_date_h=@fs_date_h,fs_date=@fs_date,stor_id=@stor_id,stor_id_to=@stor_id_to,yr_h=@yr_h WHERE oto=@oto"
-                Comm.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name_ent.Text
+                Comm.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name.Text
                 Comm.Parameters.Add("@fs_ref", SqlDbType.NVarChar).Value = fs_ref.Text
                 Comm.Parameters.Add("@fs_total", SqlDbType.NVarChar).Value = fs_total.Text
                 Comm.Parameters.Add("@fs_khasm_p", SqlDbType.NVarChar).Value = fs_khasm_p.Text
@@ -123,7 +123,7 @@ Partial Public Class entag
                 Comm.Parameters.Add("@fs_date", SqlDbType.NVarChar).Value = s_date.Text
                 Comm.Parameters.Add("@stor_id", SqlDbType.NVarChar).Value = stor_id.Text
                 Comm.Parameters.Add("@stor_id_to", SqlDbType.NVarChar).Value = stor_id_to.Text
-                Comm.Parameters.Add("@yr_h", SqlDbType.NVarChar).Value = Right(s_date_h.Text, 4)
+                Comm.Parameters.Add("@yr_h", SqlDbType.NVarChar).Value = Strings.Right(s_date_h.Text, 4)
                 Comm.Parameters.Add("@oto", SqlDbType.NVarChar).Value = oto.Text
                 Conn.Open()
                 Comm.ExecuteNonQuery()
@@ -228,7 +228,7 @@ Partial Public Class entag
     ''' Validation runs before sav. The kind, the target store and the source store must all be
     ''' filled in.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If String.IsNullOrEmpty(entag_kind.Text) Or String.IsNullOrEmpty(stor_name_ent.Text) Or String.IsNullOrEmpty(stor_name.Text) Then
             msgbox_f0("يجب اختيار اسم المخزن ونوع امر الإنتاج قبل الحفظ")
         Else

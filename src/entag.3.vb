@@ -68,7 +68,7 @@ Partial Public Class entag
         My.Forms.f_sumery.fs_total.Text = fs_total.Text
         My.Forms.f_sumery.ShowDialog()
     End Sub
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Both the count type and the store name are required before anything is written.
         If String.IsNullOrEmpty(entag_kind.Text) Or String.IsNullOrEmpty(stor_name_ent.Text) Then
             msgbox_f0("يجب اختيار اسم المخزن ونوع الجرد قبل الحفظ")
@@ -111,7 +111,7 @@ Partial Public Class entag
         rpt.fs_memo.Text = fs_memo.Text
         Dim sql As String = ""
         Dim ds As New DataSet
-        sql = "SELECT * from sub_gard  "
+        sql = "SELECT * from sub_entag1  "
         sql = sql & " WHERE id_ky = @id_ky"
         Dim da As New SqlClient.SqlDataAdapter(sql, Conn)
         ' The report lines are selected by the loaded record's id_ky.
@@ -315,7 +315,7 @@ Partial Public Class entag
     ''' This is the same reset as saving with F12, but without the store and count-type check, and
     ''' it also resets the account to the default one.
     ''' </summary>
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         sav()
         s_date.Text = Date.Today
         s_date_h.Text = DateConvert(Date.Today)
@@ -361,7 +361,7 @@ Partial Public Class entag
             But7.PerformClick()
         End If
     End Sub
-    Private Sub k_n_nom_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub k_n_nom_KeyDown(sender As Object, e As KeyEventArgs) Handles k_n_nom.KeyDown
         If e.KeyCode = Keys.Down Then
             If k_n_nom.Text.Length > 0 Then
                 But7.PerformClick()
@@ -375,7 +375,7 @@ Partial Public Class entag
         End If
 
     End Sub
-    Private Sub dg_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub dg_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dg.CellContentClick
 
         On Error Resume Next
         If dg.SelectedRows.Count > 0 Then
@@ -417,7 +417,7 @@ Partial Public Class entag
             End If
         End If
     End Sub
-    Private Sub But7_Click(sender As Object, e As EventArgs)
+    Private Sub But7_Click(sender As Object, e As EventArgs) Handles But7.Click
         ' The lookup's right edge lines up with the search box, and its top sits 3 box heights
         ' plus 5 below the box's top: a 20-pixel box gives 65.
         My.Forms.kind_in.Left = k_n_nom.Left + k_n_nom.Width - My.Forms.kind_in.Width
@@ -431,12 +431,12 @@ Partial Public Class entag
         My.Forms.kind_in.Show()
         k_n_nom.Focus()
     End Sub
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         c_print = CInt(u_print_count)
         print_invoice2()
 
     End Sub
-    Private Sub But7_ent_Click(sender As Object, e As EventArgs)
+    Private Sub But7_ent_Click(sender As Object, e As EventArgs) Handles But7_ent.Click
         My.Forms.kind_in.Left = k_n_nom_ent.Left + k_n_nom_ent.Width - My.Forms.kind_in.Width
         My.Forms.kind_in.Top = k_n_nom_ent.Top + 3 * k_n_nom_ent.Height + 5
         My.Forms.kind_in.s1.Text = k_n_nom_ent.Text

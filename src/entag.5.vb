@@ -4,7 +4,8 @@ Partial Public Class entag
     ''' <summary>
     ''' Holds the sub_gard_ent table that receives rows in edit mode.
     ''' </summary>
-    Dim DSet2 As DataSet
+    Dim DSet2 As New DataSet
+    Dim DSet22 As New DataSet
 
     Friend WithEvents fs_memo As System.Windows.Forms.TextBox
     Friend WithEvents fs_code As DevExpress.XtraEditors.TextEdit
@@ -201,8 +202,8 @@ Partial Public Class entag
                 End If
                 If rw0 = -1 Then
                     Dim r As DataRow
-                    r = DSet2.Tables("sub_gard_ent").NewRow
-                    ' In edit mode rows go into the sub_gard_ent table of DSet2 rather than
+                    r = DSet22.Tables("sub_entag2").NewRow
+                    ' In edit mode rows go into the sub_entag2 table of DSet22 rather than
                     ' straight into the grid. All serials are rewritten by the loop below.
                     dg_ent.Rows(dg_ent.RowCount - 1).Cells("s_ent").Value = dg_ent.RowCount
                     r("id_ky_ent") = id_ky.Text
@@ -220,7 +221,7 @@ Partial Public Class entag
                     r("tot_ent") = tot0_ent.Text
                     r("fs_code_ent") = fs_code.Text
                     r("wasf_ent") = NZ(DLookup("wasf", "kinds", "k_code like '%" & SqlText(k_n_nom0_ent.Text) & "%'"))
-                    DSet2.Tables("sub_gard_ent").Rows.Add(r)
+                    DSet22.Tables("sub_entag2").Rows.Add(r)
                     ' Serials are renumbered from 1 after the table row is added, so the numbering
                     ' matches the grid order.
                     For i As Integer = 0 To dg_ent.RowCount - 1
@@ -247,7 +248,7 @@ Partial Public Class entag
     Private Sub k_n_nom_ent_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles k_n_nom_ent.Leave
         Call leave_code_ent()
     End Sub
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         f_memo.memo.Text = fs_memo.Text
         If f_memo.ShowDialog = Windows.Forms.DialogResult.OK Then
             fs_memo.Text = f_memo.memo.Text
@@ -293,7 +294,7 @@ Partial Public Class entag
             End If
         End If
     End Sub
-    Private Sub s_date_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub s_date_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles s_date.Leave
         If hala.Text = "edit" Then
             ' When editing, the date must stay in the year stored with the record. New records are
             ' checked against curnt_year instead.
@@ -313,7 +314,7 @@ Partial Public Class entag
         End If
 
     End Sub
-    Private Sub s_date_Leave_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub s_date_Leave_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles s_date.Leave
         ' If the date text does not convert, the failing statement is skipped and the Hijri field
         ' and key keep their previous values.
         On Error Resume Next
@@ -326,7 +327,7 @@ Partial Public Class entag
             id_ky.Text = fs_code.Text & "-" & c_Branch_Id & "-" & Year(CDate(s_date.Text)) & "-" & Strings.Right(s_date_h.Text, 4)
         End If
     End Sub
-    Private Sub s_date_h_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub s_date_h_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles s_date_h.Leave
         ' Same rule in the other direction: an unconvertible Hijri text leaves the Gregorian date
         ' and key as they were.
         On Error Resume Next
@@ -341,18 +342,10 @@ Partial Public Class entag
         ' code. On a failed lookup the old store id is kept.
         stor_id_to.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & SqlText(stor_name.Text) & "'"))
     End Sub
-    Private Sub stor_name_ent_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stor_name_ent_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stor_name_ent.SelectionChangeCommitted
         On Error Resume Next
         stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & SqlText(stor_name.Text) & "'"))
     End Sub
 
-    ''' <summary>
-    ''' Doubles single quotes so the value can sit inside a quoted SQL literal. Nothing becomes an
-    ''' empty string.
-    ''' </summary>
-    Private Shared Function SqlText(ByVal value As String) As String
-        If value Is Nothing Then Return ""
-        Return value.Replace("'", "''")
-    End Function
 
 End Class

@@ -2446,4 +2446,56 @@ Partial Class entag
         Me.ResumeLayout(False)
 
     End Sub
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents countt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents fs_ref As System.Windows.Forms.TextBox
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents TextEdit7 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit8 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DateEdit2 As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents entag_kind As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents fs_khasm_p As System.Windows.Forms.TextBox
+    Friend WithEvents oto_sf_ent As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents id_ky1_ent As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents fs_date_sale As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents fs_code_sale As System.Windows.Forms.TextBox
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ac_code0 As System.Windows.Forms.TextBox
+    Friend WithEvents ac_name0 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents But7 As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents date_mod As System.Windows.Forms.TextBox
+    Friend WithEvents user_mod As System.Windows.Forms.TextBox
+    Friend WithEvents date_add As System.Windows.Forms.TextBox
+    Friend WithEvents user_add As System.Windows.Forms.TextBox
+    Friend WithEvents hala2 As System.Windows.Forms.Label
+    Friend WithEvents k_khasm0_c As System.Windows.Forms.TextBox
+    Friend WithEvents k_khasm0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Split1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents fs_tak As System.Windows.Forms.TextBox
+    Friend WithEvents fs_reph As System.Windows.Forms.TextBox
 End Class

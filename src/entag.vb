@@ -18,6 +18,10 @@ Partial Public Class entag
     Friend WithEvents ssm As System.Windows.Forms.TextBox
     Friend WithEvents chk_raseed As System.Windows.Forms.TextBox
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Public Sub leave_code()
         ' Closes any picker left open from typing before the entry is resolved.
         kind_in.Close()
@@ -201,9 +205,9 @@ Partial Public Class entag
 
                 Dim x As String = 0, y As Integer = 0
                 For y = 0 To dg_ent.RowCount - 1
-                    If (dg_ent.Rows(y).Cells("sf_k_code").Value = k_n_nom0_ent.Text _
-                        And dg_ent.Rows(y).Cells("sf_k_unit_name").Value = k_unit_name0_ent.Text) Then
-                        x = x + Val(dg_ent.Rows(y).Cells("sf_count").Value)
+                    If (dg_ent.Rows(y).Cells("sf_k_code_ent").Value = k_n_nom0_ent.Text _
+                        And dg_ent.Rows(y).Cells("sf_k_unit_name_ent").Value = k_unit_name0_ent.Text) Then
+                        x = x + Val(dg_ent.Rows(y).Cells("sf_count_ent").Value)
 
                     End If
                 Next
@@ -316,7 +320,7 @@ Partial Public Class entag
         kind_in.Top = k_n_nom.Top + 3 * k_n_nom.Height + 5
 
     End Sub
-    Private Sub k_n_nom_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub k_n_nom_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles k_n_nom.KeyUp
         Dim formCount As Boolean
         ' Refreshes the picker only when one is already open and the field is not empty. Typing
         ' never opens a picker here.
@@ -336,7 +340,7 @@ Partial Public Class entag
             End If
         End If
     End Sub
-    Private Sub k_n_nom_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub k_n_nom_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles k_n_nom.KeyPress
         If e.KeyChar = ChrW(13) Then
             If k_n_nom.Text.Length = 0 Then
                 k_n_nom.Focus()
@@ -350,7 +354,7 @@ Partial Public Class entag
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         With acount_in
             .frms.Text = "entag"
 
@@ -376,6 +380,174 @@ Partial Public Class entag
             msgbox_f0("اختر صنف لحذفه")
             Exit Sub
         End If
+    End Sub
+
+    Public Shared Function gerTotal(ByVal dg As DataGridView, ByVal c As Integer) As Decimal
+        gerTotal = 0.0
+        For i As Short = 0 To dg.RowCount - 1
+            gerTotal = gerTotal + Val(dg.Item(c, i).Value)
+        Next
+        Return gerTotal
+    End Function
+    Public Shared Function checkGrid(ByVal s As String, ByVal dg As DataGridView, ByVal c As Short) As Integer
+        checkGrid = -1
+        For i As Short = 0 To dg.RowCount - 1
+            If s.ToUpper = dg.Item(c, i).Value.ToString.ToUpper Then
+                checkGrid = i
+                Exit Function
+            End If
+        Next
+        Return checkGrid
+    End Function
+    Sub lok_b()
+        fs_memo.Enabled = False
+        fs_ref.Enabled = False
+        Button1.Enabled = False
+        Button1_ent.Enabled = False
+        dg.Enabled = False
+        dg_ent.Enabled = False
+        stor_name.Enabled = False
+        stor_name_ent.Enabled = False
+        entag_kind.Enabled = False
+        Button3.Enabled = False
+        Button6.Enabled = True
+        Button5.Enabled = True
+        ChkB1.Enabled = False
+        ChkB1_ent.Enabled = False
+        But7.Enabled = False
+        But7_ent.Enabled = False
+    End Sub
+    Sub unlok_b()
+        fs_memo.Enabled = True
+        fs_ref.Enabled = True
+        Button1.Enabled = True
+        Button1_ent.Enabled = True
+        dg.Enabled = True
+        dg_ent.Enabled = True
+        stor_name.Enabled = True
+        stor_name_ent.Enabled = True
+        entag_kind.Enabled = True
+        Button3.Enabled = True
+        Button6.Enabled = False
+        Button5.Enabled = False
+        ChkB1.Enabled = True
+        ChkB1_ent.Enabled = True
+        But7.Enabled = True
+        But7_ent.Enabled = True
+    End Sub
+    Sub cleartxt_ent()
+        k_n_nom_ent.Text = ""
+        k_n_nom0_ent.Text = ""
+        countt_ent.Text = "1"
+        sale_p_ent.Text = "0"
+        s_raseed_ent.Text = "0"
+        k_name0_ent.Text = ""
+        k_khasm0_ent.Text = "0"
+        k_khasm0_c_ent.Text = "0"
+        k_unit_name0_ent.Text = ""
+        k_n_nom_ent.Focus()
+    End Sub
+    Sub cleartxt()
+        k_n_nom.Text = ""
+        k_n_nom0.Text = ""
+        countt.Text = "1"
+        sale_p.Text = "0"
+        s_raseed.Text = "0"
+        k_name0.Text = ""
+        k_khasm0.Text = "0"
+        k_khasm0_c.Text = "0"
+        k_unit_name0.Text = ""
+        k_n_nom.Focus()
+    End Sub
+    Sub cleartxt2()
+        cleartxt_ent()
+        cleartxt()
+        s_date.Text = Date.Today
+        s_date_h.Text = DateConvert(Date.Today)
+        s_time.EditValue = DateTime.Now
+        fs_ref.Text = ""
+        fs_memo.Text = ""
+        fs_total.Text = 0
+        fs_total_ent.Text = 0
+        fs_safi.Text = 0
+        fs_safi_ent.Text = 0
+        fs_khasm_p.Text = 0
+        fs_tak.Text = 0
+        fs_reph.Text = 0
+        TotalAmount.Text = 0.0
+        TotalAmount_ent.Text = 0.0
+    End Sub
+    Private Sub entag_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ComboBoxData(stor_name, "stors", "stor_name", "stor_name like'%%'", "stor_name")
+        ComboBoxData(stor_name_ent, "stors", "stor_name", "stor_name like'%%'", "stor_name")
+        If hala.Text = "new" Then
+            ac_code0.Text = nakd
+            ac_name0.Text = nakd_t
+            maxid_entag()
+            cleartxt2()
+        End If
+        On Error Resume Next
+        Pic1.Image = Image.FromFile(DLookup2("logo", "prop"))
+        ChkB1.Checked = (v_chk8 = "True")
+        ChkB1_ent.Checked = (v_chk8 = "True")
+    End Sub
+    ''' <summary>
+    ''' Adds a product line to dg (the "المنتج" grid); Button1_ent adds the component lines to dg_ent
+    ''' and sets the product's cost from their total.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If k_n_nom0.Text.Length = 0 Then
+            msgbox_f0("  يرجى اختيار الصنف من قائمةالأصناف عن طريق  الضغط من لوحة المفاتيح على سهم لأسفل أو علامة المنظار على الشاشة")
+            k_n_nom.Focus()
+            Exit Sub
+        End If
+        Dim rowInd As Integer = checkGrid(tot0.Text, dg, 11)
+        If repet = False Then rowInd = -1
+        If rowInd <> -1 Then
+            Dim r As DataGridViewRow = dg.Rows(rowInd)
+            r.Cells("sf_count").Value = CDbl(countt.Text) + CDbl(r.Cells("sf_count").Value)
+            r.Cells("added").Value = CDbl(r.Cells("sf_count").Value) - CDbl(r.Cells("sf_raseed").Value)
+        ElseIf hala.Text = "new" Then
+            dg.Rows.Add()
+            With dg.Rows(dg.RowCount - 1)
+                .Cells("s").Value = dg.RowCount
+                .Cells("sf_k_code").Value = k_n_nom0.Text
+                .Cells("sf_k_name").Value = k_name0.Text
+                .Cells("sf_k_unit_name").Value = k_unit_name0.Text
+                .Cells("sf_raseed").Value = s_raseed.Text
+                .Cells("sf_count").Value = countt.Text
+                .Cells("added").Value = countt.Text - s_raseed.Text
+                .Cells("sf_cost").Value = sale_p.Text
+                .Cells("sf_total").Value = (Val(countt.Text - s_raseed.Text) * Val(sale_p.Text)).ToString("#.00")
+                .Cells("sf_total_rel").Value = (Val(countt.Text) * Val(sale_p.Text)).ToString("#.00")
+                .Cells("serials").Value = ""
+                .Cells("shohna").Value = ""
+                .Cells("tot").Value = tot0.Text
+                .Cells("fs_code1").Value = fs_code.Text
+                .Cells("setu").Value = "new"
+                .Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code like '%" & SqlText(k_n_nom0.Text) & "%'"))
+                .Cells("model").Value = NZ(DLookup("model", "kinds", "k_code like '%" & SqlText(k_n_nom0.Text) & "%'"))
+            End With
+        ElseIf hala.Text = "edit" Then
+            Dim row As DataRow = DSet2.Tables("sub_entag1").NewRow
+            row("id_ky") = id_ky.Text
+            row("fs_code") = fs_code.Text
+            row("sf_k_code") = k_n_nom0.Text
+            row("sf_k_name") = k_name0.Text
+            row("sf_k_unit_name") = k_unit_name0.Text
+            row("sf_raseed") = Val(s_raseed.Text)
+            row("sf_count") = Val(countt.Text)
+            row("added") = Val(countt.Text) - Val(s_raseed.Text)
+            row("sf_cost") = Val(sale_p.Text)
+            row("sf_total") = (Val(countt.Text) - Val(s_raseed.Text)) * Val(sale_p.Text)
+            row("sf_total_rel") = Val(countt.Text) * Val(sale_p.Text)
+            row("tot") = tot0.Text
+            DSet2.Tables("sub_entag1").Rows.Add(row)
+        End If
+        cleartxt()
+        re_sum_gard()
+        kind_in.Close()
+        dg.ClearSelection()
     End Sub
 
 End Class

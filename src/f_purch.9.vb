@@ -361,7 +361,7 @@ Partial Public Class f_purch
         End If
     End Sub
 
-    Private Sub s_date_Leave(sender As Object, e As EventArgs)
+    Private Sub s_date_Leave(sender As Object, e As EventArgs) Handles s_date.Leave
         If hala.Text = "edit" Then
             ' When editing, the date's year must match the year stored for this invoice; otherwise
             ' focus returns to the date.
@@ -442,7 +442,7 @@ Partial Public Class f_purch
         If hala.Text = "new" Then
             ' The key is fs_code, branch, year and the last four characters of s_date_h joined by
             ' "-". It is set only for new invoices, so edits keep their key.
-            id_ky.Text = fs_code.Text & "-" & c_Branch_Id & "-" & Year(CDate(s_date.Text)) & "-" & Right(s_date_h.Text, 4)
+            id_ky.Text = fs_code.Text & "-" & c_Branch_Id & "-" & Year(CDate(s_date.Text)) & "-" & Strings.Right(s_date_h.Text, 4)
         End If
 
     End Sub

@@ -112,7 +112,7 @@ Partial Public Class f_sale
         s_date.Text = Date.Today
         s_date_h.Text = DateConvert(Date.Today)
         s_time.EditValue = Date.Now
-        hala.Text = "New"
+        hala.Text = "new"
         hala2.Text = "جديد"
         maxid_sales()
         cleartxt2()

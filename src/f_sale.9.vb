@@ -82,7 +82,7 @@ Partial Public Class f_sale
     ''' Checks that the date belongs to the fiscal year. When editing, the year must match the yr
     ''' stored with this invoice. A new invoice must fall in the year the session was opened with.
     ''' </summary>
-    Private Sub s_date_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub s_date_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles s_date.Leave
         If Me.hala.Text = "edit" Then
             If Year(CDate(s_date.Text)) <> DLookup("yr", "f_sale", "id_ky ='" & SqlLiteral(id_ky.Text) & "'").ToString Then
                 msgbox_f0("التاريخ المعدل ليس للعام الحالي")

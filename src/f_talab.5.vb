@@ -337,7 +337,7 @@ Partial Public Class f_talab
         s_date.Text = CStr(Date.Today)
         s_date_h.Text = DateConvert(CStr(Date.Today))
         Me.s_time.EditValue = DateTime.Now
-        hala.Text = "New"
+        hala.Text = "new"
         hala2.Text = "جديد"
         maxid_talab()
         cleartxt2()
@@ -395,7 +395,7 @@ Partial Public Class f_talab
                 ' With an empty list, Items(0) throws. Resume Next skips those lines and still
                 ' runs But7.
                 On Error Resume Next
-                Me.kind_in.Focus()
+                kind_in.Focus()
                 kind_in.ListView1.Items(0).Selected = True
                 kind_in.ListView1.Items(0).Focused = True
                 But7.PerformClick()

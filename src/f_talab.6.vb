@@ -253,7 +253,7 @@ Partial Public Class f_talab
         End If
     End Sub
 
-    Private Sub s_date_Leave(sender As Object, e As EventArgs)
+    Private Sub s_date_Leave(sender As Object, e As EventArgs) Handles s_date.Leave
         If hala.Text = "edit" Then
             ' When editing, the date must stay in the year stored with the record. For a new order
             ' it must match the fiscal year the user logged in with.

@@ -26,7 +26,7 @@ Partial Public Class gard
             ' The key is code-branch-year-last four characters of s_date_h. For example, code 17
             ' in branch 3 gives "17-3-<year of s_date>-<last four of s_date_h>". The item lines
             ' are saved with this same key.
-            id_ky.Text = fs_code.Text & "-" & c_Branch_Id & "-" & Year(CDate(s_date.Text)) & "-" & Right(s_date_h.Text, 4)
+            id_ky.Text = fs_code.Text & "-" & c_Branch_Id & "-" & Year(CDate(s_date.Text)) & "-" & Strings.Right(s_date_h.Text, 4)
             Try
                 ' علشان اعرف أخزن البيانات هخزنها الأول في جدول الجرد الأساسي ومنه يخزن الجرد الفرعي
                 Dim sSQL As String = "INSERT INTO gard " _
@@ -65,7 +65,7 @@ Partial Public Class gard
                     .Parameters.Add("@stor_id", SqlDbType.NVarChar).Value = stor_id.Text
                     .Parameters.Add("@stor_id_to", SqlDbType.NVarChar).Value = ""
 
-                    .Parameters.Add("@yr_h", SqlDbType.NVarChar).Value = Right(s_date_h.Text, 4)
+                    .Parameters.Add("@yr_h", SqlDbType.NVarChar).Value = Strings.Right(s_date_h.Text, 4)
                 End With
                 ' The item lines are written only when the header insert reports an affected row.
                 If cmdinsert.ExecuteNonQuery Then
@@ -98,7 +98,7 @@ Partial Public Class gard
                 cmd2.Parameters.AddWithValue("@user_mod", My.Settings.user_in & "")
                 cmd2.Parameters.AddWithValue("@fs_date_h", s_date_h.Text)
                 cmd2.Parameters.AddWithValue("@stor_id", stor_id.Text)
-                cmd2.Parameters.AddWithValue("@yr_h", Right(s_date_h.Text, 4))
+                cmd2.Parameters.AddWithValue("@yr_h", Strings.Right(s_date_h.Text, 4))
                 cmd2.Parameters.AddWithValue("@oto", oto.Text)
                 Conn.Open()
                 cmd2.ExecuteNonQuery()
@@ -170,7 +170,7 @@ Partial Public Class gard
     ''' <summary>
     ''' Both the store and the count kind are required before saving.
     ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If String.IsNullOrEmpty(gard_kind.Text) Or String.IsNullOrEmpty(stor_name.Text) Then
             msgbox_f0("يجب اختيار اسم المخزن ونوع الجرد قبل الحفظ")
             Exit Sub
@@ -253,7 +253,7 @@ Partial Public Class gard
         f_sumery.Show()
     End Sub
 
-    Private Sub Button15_Click(sender As Object, e As EventArgs)
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
 
         ' With On Error Resume Next, a failing assignment is skipped and the remaining lines still
         ' run.
@@ -288,7 +288,7 @@ Partial Public Class gard
     ''' <summary>
     ''' Changing the counted quantity recomputes the row's difference and values.
     ''' </summary>
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         If dg.SelectedRows.Count > 0 Then
 
             edit_count.Lbl1.Text = dg.SelectedRows.Item(0).Cells("sf_k_name").Value
@@ -355,7 +355,7 @@ Partial Public Class gard
     ''' <summary>
     ''' This saves the current count, then resets the form to a blank new count with the next code.
     ''' </summary>
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If String.IsNullOrEmpty(gard_kind.Text) Or String.IsNullOrEmpty(stor_name.Text) Then
             msgbox_f0("يجب اختيار اسم المخزن ونوع الجرد قبل الحفظ")
             Exit Sub

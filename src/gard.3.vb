@@ -192,7 +192,7 @@ Partial Public Class gard
         End If
 
     End Sub
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' The current record is saved before the form is reset for a new one.
         sav()
         s_date.Text = Date.Today
@@ -229,7 +229,7 @@ Partial Public Class gard
 
     End Sub
 
-    Private Sub k_n_nom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub k_n_nom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles k_n_nom.KeyDown
         If e.KeyCode = Keys.Down Then
             ' Down arrow opens the search only when some text is typed. It then moves to the first
             ' result, and an empty list raises no error here.
@@ -242,7 +242,7 @@ Partial Public Class gard
         End If
     End Sub
 
-    Private Sub dg_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dg_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg.CellContentClick
 
         On Error Resume Next
         If dg.SelectedRows.Count > 0 Then
@@ -279,7 +279,7 @@ Partial Public Class gard
 
     End Sub
 
-    Private Sub But7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub But7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But7.Click
         ' Places the search window right-aligned with k_n_nom and three box heights plus 5 below
         ' its top. For example, Top 40 and Height 20 give 105.
         kind_in.Left = Me.k_n_nom.Left + Me.k_n_nom.Width - kind_in.Width
@@ -292,7 +292,7 @@ Partial Public Class gard
         Me.k_n_nom.Focus()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' The print count is set before printing so print_invoice2 picks it up.
         c_print = CInt(u_print_count)
         print_invoice2()
@@ -306,7 +306,7 @@ Partial Public Class gard
         user21.Show()
         user21.t_Open_user21()
     End Sub
-    Private Sub s_date_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub s_date_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles s_date.Leave
 
         If hala.Text = "edit" Then
             ' An edited record must stay in the year stored in its own yr column. A new record
@@ -325,7 +325,7 @@ Partial Public Class gard
             End If
         End If
     End Sub
-    Private Sub s_date_Leave_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub s_date_Leave_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles s_date.Leave
         On Error Resume Next
         s_date_h.Text = DateConvert(CDate(s_date.Text))
         If hala.Text = "new" Then
@@ -338,7 +338,7 @@ Partial Public Class gard
         On Error GoTo 0
     End Sub
 
-    Private Sub s_date_h_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub s_date_h_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles s_date_h.Leave
         On Error Resume Next
         s_date.Text = DateConvert(s_date_h.Text)
         If hala.Text = "new" Then
@@ -349,7 +349,7 @@ Partial Public Class gard
         On Error GoTo 0
     End Sub
 
-    Private Sub DTP1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DTP1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTP1.ValueChanged
         s_date.Text = CDate(DTP1.Text)
         s_date_h.Text = DateConvert(CDate(s_date.Text))
         If hala.Text = "new" Then
@@ -359,7 +359,7 @@ Partial Public Class gard
         End If
 
     End Sub
-    Private Sub stor_name_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stor_name_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stor_name.SelectionChangeCommitted
         On Error Resume Next
         ' The store id is looked up by the chosen name; NZ covers a name with no match.
         stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & Replace(stor_name.Text, "'", "''") & "'"))

@@ -43,7 +43,7 @@ Partial Public Class gard
     Friend WithEvents oto As System.Windows.Forms.TextBox
     Friend WithEvents id_ky As System.Windows.Forms.TextBox
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' k_n_nom0 is filled only by a successful lookup in leave_code, so a typed but unresolved
         ' entry is refused here.
         If k_n_nom0.Text.Length = 0 Then
@@ -216,7 +216,7 @@ Partial Public Class gard
     Private Shared Function SqlText(ByVal value As String) As String
         Return value.Replace("'", "''")
     End Function
-    Private Sub k_n_nom_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub k_n_nom_Leave(sender As System.Object, e As System.EventArgs) Handles k_n_nom.Leave
         Me.leave_code()
     End Sub
     Sub leave_code()
@@ -350,7 +350,7 @@ Partial Public Class gard
         kind_in.Left = k_n_nom.Left + k_n_nom.Width - kind_in.Width
         kind_in.Top = k_n_nom.Top + 3 * k_n_nom.Height + 5
     End Sub
-    Private Sub k_n_nom_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub k_n_nom_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles k_n_nom.KeyUp
         ' The picker is refreshed only while it is already open. Typing never opens it.
         If System.Windows.Forms.Application.OpenForms().OfType(Of kind_in).Any Then
             If k_n_nom.Text.Length > 0 Then
@@ -366,7 +366,7 @@ Partial Public Class gard
         End If
     End Sub
 
-    Private Sub k_n_nom_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub k_n_nom_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles k_n_nom.KeyPress
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then
             If k_n_nom.Text.Length = 0 Then
                 k_n_nom.Focus()
@@ -385,7 +385,7 @@ Partial Public Class gard
     End Sub
 
 
-    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
         If dg.SelectedRows.Count > 0 Then
 
             ' Only the first selected row is removed. Totals are then recomputed from column 8
@@ -401,4 +401,78 @@ Partial Public Class gard
         End If
     End Sub
 
+    Sub lok_b()
+        fs_memo.Enabled = False
+        fs_ref.Enabled = False
+        Button1.Enabled = False
+        dg.Enabled = False
+        stor_name.Enabled = False
+        gard_kind.Enabled = False
+        Button12.Enabled = False
+        Button14.Enabled = False
+        Button15.Enabled = False
+        Button3.Enabled = False
+        Button6.Enabled = True
+        Button5.Enabled = True
+        ChkB1.Enabled = False
+        But7.Enabled = False
+    End Sub
+    Sub unlok_b()
+        fs_memo.Enabled = True
+        fs_ref.Enabled = True
+        Button1.Enabled = True
+        dg.Enabled = True
+        stor_name.Enabled = True
+        gard_kind.Enabled = True
+        Button12.Enabled = True
+        Button14.Enabled = True
+        Button15.Enabled = True
+        Button3.Enabled = True
+        Button6.Enabled = False
+        Button5.Enabled = False
+        ChkB1.Enabled = True
+        But7.Enabled = True
+    End Sub
+    Sub cleartxt()
+        k_n_nom.Text = ""
+        k_n_nom0.Text = ""
+        countt.Text = "1"
+        sale_p.Text = "0"
+        s_raseed.Text = "0"
+        k_name0.Text = ""
+        k_khasm0.Text = "0"
+        k_khasm0_c.Text = "0"
+        k_unit_name0.Text = ""
+        k_n_nom.Focus()
+    End Sub
+    Sub cleartxt2()
+        cleartxt()
+        s_date.Text = Date.Today
+        s_date_h.Text = DateConvert(Date.Today)
+        s_time.EditValue = DateTime.Now
+        fs_ref.Text = ""
+        fs_memo.Text = ""
+        fs_total.Text = 0
+        fs_safi.Text = 0
+        fs_khasm_p.Text = 0
+        fs_tak.Text = 0
+        fs_reph.Text = 0
+        cash.Text = 0
+        net.Text = 0
+        resale.Text = 0
+        pcash.Text = 0
+        back.Text = 0
+        TotalAmount.Text = 0.0
+    End Sub
+
+    Private Sub gard_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ComboBoxData(stor_name, "stors", "stor_name", "stor_name like'%%'", "stor_name")
+        If hala.Text = "new" Then
+            maxid_gard()
+            cleartxt2()
+        End If
+        On Error Resume Next
+        Pic1.Image = Image.FromFile(DLookup2("logo", "prop"))
+        ChkB1.Checked = (v_chk8 = "True")
+    End Sub
 End Class

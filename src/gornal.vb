@@ -46,7 +46,8 @@ Public Class gornal
    Private Sub f_sale_Load(sender As Object, e As EventArgs) Handles MyBase.Load
       k_n_nom.Focus()
       On Error Resume Next
-
+      ' A new entry starts dated today with the next number (sanad_gor opens entries in "view").
+      If hala.Text = "new" Then cleartxt2() : maxid_gornal()
    End Sub
    ''' <summary>
    ''' Clears only the single-line entry fields. Header, grid and totals stay, so several lines can

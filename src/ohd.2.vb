@@ -263,8 +263,8 @@ Partial Public Class ohd
             row("shamel") = NZ(DLookup("shamel", "kinds", "k_code like '%" & SqlLiteral(k_n_nom0.Text) & "%'"))
             DSet2.Tables("sf_ohd").Rows.Add(row)
             ' Renumbers column 0 after every add so the serials stay 1..n.
-            For int = 0 To dg.RowCount - 1
-                dg.Rows(int).Cells(0).Value = int + 1
+            For i = 0 To dg.RowCount - 1
+                dg.Rows(i).Cells(0).Value = i + 1
             Next
         Else
             Dim row As DataGridViewRow = New DataGridViewRow

@@ -256,7 +256,7 @@ Partial Public Class ohd
     End Sub
     Sub fill_rassed()
         Try
-            Me.memo.List1.Items.Clear()
+            memo.List1.Items.Clear()
             ' Opening a connection that is already open throws, so it is closed first.
             If Conn.State = ConnectionState.Open Then Conn.Close()
             Conn.Open()
@@ -287,7 +287,7 @@ Partial Public Class ohd
                     array1(1) = "صنف خدمي"
                 End If
                 Dim lvi As ListViewItem = New ListViewItem(array1)
-                Me.memo.List1.Items.Add(lvi)
+                memo.List1.Items.Add(lvi)
             Next
             Conn.Close()
         Catch ex As Exception

@@ -282,5 +282,100 @@ Partial Public Class props
 
     End Sub
 
+    Public Sub aksam_list_fill()
+
+        aksam_list.Items.Clear()
+
+        Conn.Open()
+
+        Dim sql As String = String.Empty
+
+        sql = "SELECT * from aksam"
+
+
+        Dim Com As SqlCommand = New SqlCommand(sql, Conn)
+
+
+        Dim DAP As New SqlDataAdapter(Com)
+
+
+        Dim Ds As New DataSet
+
+        DAP.Fill(Ds, "Table")
+
+
+        Dim i As Integer = 0
+
+        For i = 0 To Ds.Tables(0).Rows.Count - 1 Step 1
+
+
+            Dim _arr(1) As String
+
+            _arr(0) = Ds.Tables(0).Rows(i).Item("k_oto").ToString()
+            _arr(1) = Ds.Tables(0).Rows(i).Item("k_name").ToString()
+
+
+            Dim _itm As New ListViewItem(_arr)
+
+
+            aksam_list.Items.Add(_itm)
+
+
+        Next
+
+
+        Conn.Close()
+
+
+    End Sub
+
+
+    Public Sub edarat_list_fill()
+
+        edarat_list.Items.Clear()
+
+        Conn.Open()
+
+        Dim sql As String = String.Empty
+
+        sql = "SELECT * from edarat"
+
+
+        Dim Com As SqlCommand = New SqlCommand(sql, Conn)
+
+
+        Dim DAP As New SqlDataAdapter(Com)
+
+
+        Dim Ds As New DataSet
+
+        DAP.Fill(Ds, "Table")
+
+
+        Dim i As Integer = 0
+
+        For i = 0 To Ds.Tables(0).Rows.Count - 1 Step 1
+
+
+            Dim _arr(1) As String
+
+            _arr(0) = Ds.Tables(0).Rows(i).Item("e_oto").ToString()
+            _arr(1) = Ds.Tables(0).Rows(i).Item("e_name").ToString()
+
+
+            Dim _itm As New ListViewItem(_arr)
+
+
+            edarat_list.Items.Add(_itm)
+
+
+        Next
+
+
+        Conn.Close()
+
+
+    End Sub
+
 
 End Class

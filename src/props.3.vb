@@ -111,7 +111,7 @@ Partial Public Class props
     End Sub
 
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         ' Accounts at the plain user level need u_a09 to manage users; every other level passes
         ' without a flag check.
         If u_level = "مستخدم" And Not u_a09 Then
@@ -163,7 +163,7 @@ Partial Public Class props
         End If
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         ' The dialog opens at the application folder. On cancel, img_path keeps its previous
         ' value.
         Dim drt As New FolderBrowserDialog With _
@@ -177,7 +177,7 @@ Partial Public Class props
         End If
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Dim drt As New FolderBrowserDialog With _
         {
             .RootFolder = Environment.SpecialFolder.Desktop,

@@ -23,7 +23,7 @@ Partial Public Class stor_trans
         If value Is Nothing Then Return ""
         Return value.Replace("'", "''")
     End Function
-    Private Sub k_n_nom_Leave(sender As Object, e As EventArgs)
+    Private Sub k_n_nom_Leave(sender As Object, e As EventArgs) Handles k_n_nom.Leave
         leave_code()
     End Sub
     Sub leave_code()
@@ -113,7 +113,7 @@ Partial Public Class stor_trans
         kind_in.Top = k_n_nom.Top + (3 * k_n_nom.Height) + 5
     End Sub
 
-    Private Sub k_n_nom_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub k_n_nom_KeyUp(sender As Object, e As KeyEventArgs) Handles k_n_nom.KeyUp
         ' The open popup is refreshed only if it is already showing. Typing never opens it.
         If Application.OpenForms().OfType(Of kind_in).Any Then
             If k_n_nom.Text.Length > 0 Then
@@ -129,7 +129,7 @@ Partial Public Class stor_trans
         End If
     End Sub
 
-    Private Sub k_n_nom_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub k_n_nom_KeyPress(sender As Object, e As KeyPressEventArgs) Handles k_n_nom.KeyPress
         If e.KeyChar = CType(ChrW(13), Char) Then
             If k_n_nom.Text.Length = 0 Then
                 k_n_nom.Focus()
@@ -145,7 +145,7 @@ Partial Public Class stor_trans
         acount_in.s1.Focus()
     End Sub
 
-    Private Sub Button14_Click(sender As Object, e As EventArgs)
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         If dg.SelectedRows.Count > 0 Then
             dg.Rows.Remove(dg.SelectedRows(0))
             ' After a row is removed, the totals are recomputed from column 7 (line totals) and
@@ -160,7 +160,7 @@ Partial Public Class stor_trans
         End If
     End Sub
    
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
        
     End Sub
     Sub sav()
@@ -288,7 +288,7 @@ Partial Public Class stor_trans
             msgbox_save2n("تم حفظ التحويل بنجاح ")
         End If
     End Sub
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If dg.RowCount > 0 Then
             If String.IsNullOrEmpty(stor_name.Text) Or String.IsNullOrEmpty(to_stor.Text) Then
                 msgbox_f0("لا يمكن حفظ تحويل لا تحتوي على المخزن المحول منه والمحول إليه")
@@ -363,7 +363,7 @@ Partial Public Class stor_trans
         f_sumery.fs_total.Text = Val(fs_total.Text)
         f_sumery.Show()
     End Sub
-    Private Sub Button15_Click(sender As Object, e As EventArgs)
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         ' With this in place, any failing cell read or assignment below is skipped and the next
         ' line runs.
         On Error Resume Next

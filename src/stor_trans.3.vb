@@ -43,14 +43,14 @@ Partial Public Class stor_trans
     Friend WithEvents sf_k_unit_name As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents sf_raseed As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Dim DSet2 As DataSet
+    Dim DSet2 As New DataSet
 
     ''' <summary>
     ''' Copies the selected row into the count dialog. On OK it writes the new count back and
     ''' refreshes the row total, fs_total, TotalAmount and unit_count. Nothing changes when no row
     ''' is selected.
     ''' </summary>
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         If dg.SelectedRows.Count > 0 Then
             edit_count.Lbl1.Text = CStr(dg.SelectedRows(0).Cells("sf_k_name").Value)
             edit_count.sf_count.Text = CStr(dg.SelectedRows(0).Cells("sf_count").Value)
@@ -100,7 +100,7 @@ Partial Public Class stor_trans
     ''' Saves the current transfer first, then resets the form for a new one with today's dates and
     ''' the next transfer number.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         sav()
         s_date.Text = Date.Today
         s_date_h.Text = DateConvert(Date.Today)
@@ -341,7 +341,7 @@ Partial Public Class stor_trans
             back.Text = F.back.Text
         End If
     End Sub
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         sav()
         s_date.Text = Date.Today
         s_date_h.Text = DateConvert(Date.Today)
@@ -396,7 +396,7 @@ Partial Public Class stor_trans
         End If
 
     End Sub
-    Private Sub k_n_nom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub k_n_nom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles k_n_nom.KeyDown
         ' Down arrow opens the item list only when there is search text, then moves focus to its
         ' first item.
         If e.KeyCode = Keys.Down Then
@@ -411,7 +411,7 @@ Partial Public Class stor_trans
             kind_in.ListView1.Items(0).Focused = True
         End If
     End Sub
-    Private Sub dg_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dg_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg.CellContentClick
         On Error Resume Next
 
         If dg.SelectedRows.Count > 0 Then
@@ -453,7 +453,7 @@ Partial Public Class stor_trans
         k_n_nom.Focus()
 
     End Sub
-    Private Sub But7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub But7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But7.Click
         kind_in.Left = k_n_nom.Left + k_n_nom.Width - kind_in.Width  ' x window Location
         kind_in.Top = k_n_nom.Top + 3 * k_n_nom.Height + 5
         kind_in.s1.Text = k_n_nom.Text
@@ -464,14 +464,14 @@ Partial Public Class stor_trans
         kind_in.Show()
         k_n_nom.Focus()
     End Sub
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' ReportOnStartPrint reads c_print when printing starts, so the copy count is set before
         ' the report is built.
         c_print = u_print_count
         print_invoice2()
     End Sub
 
-    Private Sub Button7_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         user21.uu.Text = My.Settings.user_in
         uu_ss = My.Settings.user_in
 
@@ -517,14 +517,14 @@ Partial Public Class stor_trans
             id_ky.Text = fs_code.Text & "-" & c_Branch_Id & "-" & Year(CDate(s_date.Text)) & "-" & Strings.Right(s_date_h.Text, 4)
         End If
     End Sub
-    Private Sub stor_name_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub stor_name_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles stor_name.SelectionChangeCommitted
         On Error Resume Next
         ' Quotes are doubled so that store names containing an apostrophe still match. A name with
         ' no match goes through NZ.
         stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & Replace(stor_name.Text, "'", "''") & "'"))
 
     End Sub
-    Private Sub to_stor_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub to_stor_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles to_stor.SelectionChangeCommitted
         On Error Resume Next
         ' The destination store id is resolved the same way as the source store id.
         stor_id_to.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & Replace(to_stor.Text, "'", "''") & "'"))

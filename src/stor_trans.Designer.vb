@@ -1513,4 +1513,42 @@ Partial Class stor_trans
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ChkB1 As DevExpress.XtraEditors.CheckButton
+    Friend WithEvents countt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents sale_p As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents k_n_nom0 As System.Windows.Forms.TextBox
+    Friend WithEvents k_unit_name0 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents tot0 As System.Windows.Forms.TextBox
+    Friend WithEvents k_khasm0_c As System.Windows.Forms.TextBox
+    Friend WithEvents k_khasm0 As System.Windows.Forms.TextBox
+    Friend WithEvents k_name0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextEdit9 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents s_raseed As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Split1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents s As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Pic1 As System.Windows.Forms.PictureBox
 End Class

@@ -60,6 +60,10 @@ Partial Public Class stor_trans
     Friend WithEvents t_hala As System.Windows.Forms.ComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Private Sub CheckButton1_CheckedChanged(sender As Object, e As EventArgs)
         If ChkB1.Checked = True Then
             ChkB1.ImageIndex = 0
@@ -111,7 +115,7 @@ Partial Public Class stor_trans
         But7.enabled = True
 
     End Sub
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Me.Close()
         Me.Dispose()
         ' Comes after Close and Dispose, so only a failure in kind_in.Close is ignored.
@@ -127,6 +131,10 @@ Partial Public Class stor_trans
         ComboBoxData(stor_name, "stors", "stor_name", "stor_name like'%%'", "stor_name")
         ComboBoxData(to_stor, "stors", "stor_name", "stor_name like'%%'", "stor_name")
         to_stor.SelectedIndex = -1
+        If hala.Text = "new" Then
+            maxid_stor_trans()
+            cleartxt2()
+        End If
         k_n_nom.Focus()
 
         ' From here to the end of Load, any failure is skipped and the next line still runs,
@@ -242,7 +250,7 @@ Partial Public Class stor_trans
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' An item must be picked from the list, which fills k_n_nom0. Typed text in k_n_nom alone
         ' is rejected here.
         If k_n_nom0.Text.Length = 0 Then

@@ -37,7 +37,7 @@ Partial Public Class tas
     Friend WithEvents edit As System.Windows.Forms.DataGridViewButtonColumn
     Friend WithEvents wasf As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim roww As Integer
         If k_n_nom0.Text.Length = 0 Then
             Call msgbox_f0("  يرجى اختيار الصنف من قائمةالأصناف عن طريق  الضغط من لوحة المفاتيح على سهم لأسفل أو علامة المنظار على الشاشة")
@@ -212,7 +212,7 @@ Partial Public Class tas
         Return sum
     End Function
 
-    Private Sub k_n_nom_Leave(sender As Object, e As System.EventArgs)
+    Private Sub k_n_nom_Leave(sender As Object, e As System.EventArgs) Handles k_n_nom.Leave
 
         Call leave_code()
     End Sub
@@ -310,7 +310,7 @@ Partial Public Class tas
 
     End Sub
 
-    Private Sub k_n_nom_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub k_n_nom_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles k_n_nom.KeyUp
 
         ' The open-forms check avoids creating kind_in just by typing. The list is only refreshed
         ' while it is already open.
@@ -330,7 +330,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub k_n_nom_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub k_n_nom_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles k_n_nom.KeyPress
         If e.KeyChar = Chr(Keys.Enter) Then
 
             If (k_n_nom.Text).Length = 0 Then

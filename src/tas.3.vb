@@ -35,7 +35,7 @@ Partial Public Class tas
     Friend WithEvents date_add As System.Windows.Forms.TextBox
     Friend WithEvents user_add As System.Windows.Forms.TextBox
 
-    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
         ' Each click toggles the quick-pick panel. The splitter is set to 145 below the container
         ' height both when opening and when closing.
         If Split1.Panel2Collapsed Then
@@ -135,7 +135,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
         ' Nothing is removed without a selected row. Only the first selected row is removed per
         ' click.
         If dg.SelectedRows.Count > 0 Then
@@ -153,7 +153,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
 
     End Sub
     Sub sav()
@@ -297,7 +297,7 @@ Partial Public Class tas
     ''' This repeats the item-line check from sav so an empty slip is rejected before sav and lok_b
     ''' run.
     ''' </summary>
-    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         If dg.RowCount > 0 Then
         Else
             msgbox_f0("لا يمكن حفظ كشف لا تحتوي على أصناف")

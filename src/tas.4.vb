@@ -88,7 +88,7 @@ Partial Public Class tas
         f_sumery.Show()
     End Sub
 
-    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs) Handles Button15.Click
         On Error Resume Next
         If dg.SelectedRows.Count > 0 Then
             kind_prop.Lbl1.Text = dg.SelectedRows(0).Cells("sf_k_name").Value
@@ -119,7 +119,7 @@ Partial Public Class tas
     End Sub
 
 
-    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
 
         If dg.SelectedRows.Count > 0 Then
             edit_count.Lbl1.Text = dg.SelectedRows(0).Cells("sf_k_name").Value
@@ -171,7 +171,7 @@ Partial Public Class tas
 
 
 
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         '--------- new 
         sav()
         s_date.EditValue = Date.Today()
@@ -406,7 +406,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
         ' These steps match the F12 new-voucher button. Saving comes first, then the number, then
         ' clearing.
         sav()
@@ -439,7 +439,7 @@ Partial Public Class tas
         If e.KeyCode = Keys.F2 Then But7.PerformClick()
     End Sub
 
-    Private Sub k_n_nom_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub k_n_nom_KeyDown(sender As Object, e As KeyEventArgs) Handles k_n_nom.KeyDown
         If e.KeyCode = Keys.Down Then
             ' Down arrow runs the search only when a code has been typed, then moves focus to the
             ' first item of the list. Errors from an empty list are ignored.
@@ -452,7 +452,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub dg_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dg_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dg.CellContentClick
         On Error Resume Next
         If dg.SelectedRows.Count > 0 Then
             If dg.Columns(e.ColumnIndex).Index = -1 Then
@@ -477,7 +477,7 @@ Partial Public Class tas
     End Sub
 
 
-    Private Sub btuch1_Click(sender As Object, e As EventArgs)
+    Private Sub btuch1_Click(sender As Object, e As EventArgs) Handles btuch1.Click
         ' A Tag of "0" marks a shortcut button with no barcode assigned. Any other Tag is used as
         ' the item code, as if it had been typed, and then leave_code runs.
         If btuch1.Tag = "0" Then
@@ -489,7 +489,7 @@ Partial Public Class tas
         Call leave_code()
     End Sub
 
-    Private Sub btuch2_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch2_Click(sender As Object, e As System.EventArgs) Handles btuch2.Click
         ' This is the same rule as btuch1, applied to the second shortcut button.
         If btuch2.Tag = "0" Then
             Mod2.msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
@@ -499,7 +499,7 @@ Partial Public Class tas
         Call k_n_nom.Focus()
         Call leave_code()
     End Sub
-    Private Sub btuch3_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch3_Click(sender As Object, e As System.EventArgs) Handles btuch3.Click
         ' This is the same rule as btuch1, applied to the third shortcut button.
         If btuch3.Tag = "0" Then
             Mod2.msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")

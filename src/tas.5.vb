@@ -4,7 +4,7 @@ Partial Public Class tas
     ''' <summary>
     ''' Every btuchN click handler follows this same pattern. Change them all together.
     ''' </summary>
-    Private Sub btuch4_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch4_Click(sender As Object, e As System.EventArgs) Handles btuch4.Click
         ' A Tag of "0" marks a button with no barcode. Any other Tag is taken as the barcode
         ' itself.
         If btuch4.Tag = "0" Then
@@ -18,7 +18,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch5_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch5_Click(sender As Object, e As System.EventArgs) Handles btuch5.Click
         If btuch5.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -28,7 +28,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch6_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch6_Click(sender As Object, e As System.EventArgs) Handles btuch6.Click
         If btuch6.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -39,7 +39,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch7_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch7_Click(sender As Object, e As System.EventArgs) Handles btuch7.Click
         If btuch7.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -49,7 +49,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch8_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch8_Click(sender As Object, e As System.EventArgs) Handles btuch8.Click
         If btuch8.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -59,7 +59,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch9_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch9_Click(sender As Object, e As System.EventArgs) Handles btuch9.Click
         If btuch9.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -69,7 +69,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch10_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch10_Click(sender As Object, e As System.EventArgs) Handles btuch10.Click
         If btuch10.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -78,7 +78,7 @@ Partial Public Class tas
             leave_code()
         End If
     End Sub
-    Private Sub btuch11_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch11_Click(sender As Object, e As System.EventArgs) Handles btuch11.Click
         If btuch11.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -88,7 +88,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch12_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch12_Click(sender As Object, e As System.EventArgs) Handles btuch12.Click
         If btuch12.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -98,7 +98,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch13_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch13_Click(sender As Object, e As System.EventArgs) Handles btuch13.Click
         If btuch13.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -108,7 +108,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch14_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch14_Click(sender As Object, e As System.EventArgs) Handles btuch14.Click
         If btuch14.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -118,7 +118,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch15_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch15_Click(sender As Object, e As System.EventArgs) Handles btuch15.Click
         If btuch15.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -128,7 +128,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch16_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch16_Click(sender As Object, e As System.EventArgs) Handles btuch16.Click
         If btuch16.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -138,7 +138,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch17_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch17_Click(sender As Object, e As System.EventArgs) Handles btuch17.Click
         If btuch17.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -148,7 +148,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch18_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch18_Click(sender As Object, e As System.EventArgs) Handles btuch18.Click
         If btuch18.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -158,7 +158,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch19_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch19_Click(sender As Object, e As System.EventArgs) Handles btuch19.Click
         If btuch19.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -168,7 +168,7 @@ Partial Public Class tas
         End If
     End Sub
 
-    Private Sub btuch20_Click(sender As Object, e As System.EventArgs)
+    Private Sub btuch20_Click(sender As Object, e As System.EventArgs) Handles btuch20.Click
         If btuch20.Tag = "0" Then
             msgbox_f0("لم يتم تعريف رقم باركود لهذا الصنف")
         Else
@@ -200,7 +200,7 @@ Partial Public Class tas
     ''' <summary>
     ''' Same steps as CheckButton1_CheckedChanged_2. Keep the two in sync.
     ''' </summary>
-    Private Sub But7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub But7_Click(sender As System.Object, e As System.EventArgs) Handles But7.Click
         kind_in.Left = k_n_nom.Left + k_n_nom.Width - kind_in.Width
         kind_in.Top = k_n_nom.Top + 3 * k_n_nom.Height + 5
         kind_in.s1.Text = k_n_nom.Text
@@ -211,13 +211,13 @@ Partial Public Class tas
         Me.k_n_nom.Focus()
     End Sub
 
-    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         ' c_print is reset from the global print count before every reprint.
         c_print = GlobalVariables.u_print_count
         Call print_invoice2()
     End Sub
 
-    Private Sub Button7_Click_3(sender As System.Object, e As System.EventArgs)
+    Private Sub Button7_Click_3(sender As System.Object, e As System.EventArgs) Handles Button7.Click
         ' user21's field and the global user value both take the same logged-in user name.
         user21.uu.Text = My.Settings.user_in
         GlobalVariables.uu_ss = My.Settings.user_in

@@ -1,0 +1,187 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class emplo_in
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.s1 = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.frms = New System.Windows.Forms.TextBox()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.ListView1 = New System.Windows.Forms.ListView()
+        Me.oto0 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.c_u_nom = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.c_emplo_name = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.c_edara = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.Panel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Button5
+        '
+        Me.Button5.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
+        Me.Button5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button5.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Button5.FlatAppearance.BorderColor = System.Drawing.Color.Gray
+        Me.Button5.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(210, Byte), Integer), CType(CType(68, Byte), Integer))
+        Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button5.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!)
+        Me.Button5.Location = New System.Drawing.Point(12, 244)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(106, 29)
+        Me.Button5.TabIndex = 8
+        Me.Button5.TabStop = False
+        Me.Button5.Text = "إخفاء"
+        Me.Button5.UseVisualStyleBackColor = False
+        '
+        's1
+        '
+        Me.s1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.s1.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.s1.Location = New System.Drawing.Point(187, 19)
+        Me.s1.Name = "s1"
+        Me.s1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.s1.Size = New System.Drawing.Size(210, 24)
+        Me.s1.TabIndex = 0
+        '
+        'Label4
+        '
+        Me.Label4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.Label4.Location = New System.Drawing.Point(400, 24)
+        Me.Label4.Name = "Label4"
+        Me.Label4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Label4.Size = New System.Drawing.Size(85, 17)
+        Me.Label4.TabIndex = 162
+        Me.Label4.Text = "ابحث بالاسم"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'frms
+        '
+        Me.frms.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.frms.Enabled = False
+        Me.frms.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.frms.Location = New System.Drawing.Point(299, 240)
+        Me.frms.Name = "frms"
+        Me.frms.ReadOnly = True
+        Me.frms.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.frms.Size = New System.Drawing.Size(59, 24)
+        Me.frms.TabIndex = 1
+        Me.frms.TabStop = False
+        Me.frms.Visible = False
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.s1)
+        Me.Panel1.Controls.Add(Me.Label4)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(500, 58)
+        Me.Panel1.TabIndex = 171
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.ListView1)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Location = New System.Drawing.Point(0, 58)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(500, 176)
+        Me.Panel2.TabIndex = 172
+        '
+        'ListView1
+        '
+        Me.ListView1.BackColor = System.Drawing.SystemColors.Window
+        Me.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.oto0, Me.c_u_nom, Me.c_emplo_name, Me.c_edara})
+        Me.ListView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ListView1.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.ListView1.ForeColor = System.Drawing.SystemColors.WindowFrame
+        Me.ListView1.FullRowSelect = True
+        Me.ListView1.GridLines = True
+        Me.ListView1.HideSelection = False
+        Me.ListView1.Location = New System.Drawing.Point(0, 0)
+        Me.ListView1.MultiSelect = False
+        Me.ListView1.Name = "ListView1"
+        Me.ListView1.RightToLeftLayout = True
+        Me.ListView1.Size = New System.Drawing.Size(500, 176)
+        Me.ListView1.TabIndex = 13
+        Me.ListView1.UseCompatibleStateImageBehavior = False
+        Me.ListView1.View = System.Windows.Forms.View.Details
+        '
+        'oto0
+        '
+        Me.oto0.Text = ""
+        Me.oto0.Width = 0
+        '
+        'c_u_nom
+        '
+        Me.c_u_nom.Text = "رقم الموظف"
+        Me.c_u_nom.Width = 90
+        '
+        'c_emplo_name
+        '
+        Me.c_emplo_name.Text = "اسم الموظف"
+        Me.c_emplo_name.Width = 230
+        '
+        'c_edara
+        '
+        Me.c_edara.Text = "الإدارة"
+        Me.c_edara.Width = 153
+        '
+        'emplo_in
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.CancelButton = Me.Button5
+        Me.ClientSize = New System.Drawing.Size(500, 278)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.frms)
+        Me.Controls.Add(Me.Button5)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "emplo_in"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "الموظفين"
+        Me.TopMost = True
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents s1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents frms As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents oto0 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents c_u_nom As System.Windows.Forms.ColumnHeader
+    Friend WithEvents c_emplo_name As System.Windows.Forms.ColumnHeader
+    Friend WithEvents c_edara As System.Windows.Forms.ColumnHeader
+End Class

@@ -1,0 +1,283 @@
+''' <summary>
+''' Accounts and general ledger: posting vouchers to the journal (sanad_gor), the journal entry (gornal), the
+''' journal settings (all_edahat), and the statements built from the journal.
+''' </summary>
+Public Class AccountsTests
+
+    Private Shared main As mainform
+
+    ''' <summary>Signs in and opens a screen from the main menu, as a person does; returns its form.</summary>
+    Private Shared Function Open(item As String) As Form
+        Session.SignIn()
+        Return Ui.Run(Function()
+                          If main Is Nothing OrElse main.IsDisposed Then
+                              main = New mainform
+                              GlobalVariables.g_mainform = main
+                              main.Show()
+                          End If
+                          Find(main.MenuStrip1.Items, item).PerformClick()
+                          Return main.ActiveMdiChild
+                      End Function)
+    End Function
+
+    Private Shared Function Find(items As ToolStripItemCollection, name As String) As ToolStripItem
+        For Each i As ToolStripItem In items
+            If i.Name = name Then Return i
+            If TypeOf i Is ToolStripMenuItem Then
+                Dim c As ToolStripItem = Find(CType(i, ToolStripMenuItem).DropDownItems, name)
+                If c IsNot Nothing Then Return c
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function Sql(text As String, ParamArray values() As Object) As Object
+        Using cn As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand(text, cn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Key() As String
+        Return Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    ''' <summary>An account of its own: a postable account under the chart's general expenses.</summary>
+    Private Shared Function NewAccount(name As String) As String
+        Dim code As String = "9" & (CLng(Math.Abs(CLng(Guid.NewGuid().GetHashCode()))) Mod 1000000000L).ToString().PadLeft(9, "0"c)
+        Sql("INSERT INTO acounts (ac_kind,ac_code,ac_name,AccID,ParAcc,Final,AccLevel,Acctype,Branch_Id) VALUES (N'حساب عام',@p0,@p1,@p0,'42',2,3,2,1)", code, name)
+        Return code
+    End Function
+
+    ''' <summary>Clicks the cell of column col in the row whose id_ky is key, as the mouse does.</summary>
+    Private Shared Sub ClickCell(dg As DataGridView, col As String, key As String)
+        Dim row As DataGridViewRow = dg.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("id_ky").Value) = key)
+        dg.ClearSelection()
+        row.Selected = True
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(dg, {New DataGridViewCellEventArgs(dg.Columns(col).Index, row.Index)})
+    End Sub
+
+    Private Shared Function ShowVouchers(f As sanad_gor, kind As String, ac_code As String) As DataGridView
+        f.g_kind0.EditValue = kind
+        f.ac_code0.Text = ac_code
+        f.Button9.PerformClick()
+        Return f.dg
+    End Function
+
+    <Fact>
+    Public Sub SanadGor_posts_a_payment_voucher_and_opens_its_entry()
+        Dim k As String = "s" & Key()
+        Dim ac As String = NewAccount("مصروف " & k)
+        Sql("INSERT INTO sarf (id_ky,s_code,s_date,s_time,amount,befor_tax,tax,box_name,ac_code,ac_name,memo,Branch_Id,lok,user_add,yr) " &
+            "VALUES (@p0,@p1,@p2,'10:00',115,100,15,N'الصندوق الرئيسي',@p3,@p4,N'نثريات',1,0,'admin',@p5)", k, k, Date.Today, ac, "مصروف " & k, Date.Today.Year)
+        Dim f As sanad_gor = CType(Open("m_sanad_gor"), sanad_gor)
+        Ui.Run(Sub()
+                   Dim dg As DataGridView = ShowVouchers(f, "سندات الصرف", ac)
+                   Assert.True(f.coo.Text = "1", f.coo.Text & Ui.TakeShown())
+                   Ui.TakeShown()
+                   ClickCell(dg, "tar", k)
+               End Sub)
+        Assert.Contains("تم ترحيل القيد بنجاح", Ui.TakeShown())
+        Dim gor_id_ky As String = CStr(Sql("SELECT gor_id_ky FROM sarf WHERE id_ky=@p0", k))
+        Assert.False(String.IsNullOrEmpty(gor_id_ky))
+        Assert.Equal(115D, CDec(Sql("SELECT total_ac_maden FROM gornal WHERE id_ky=@p0", gor_id_ky)))
+        Assert.Equal(100D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", gor_id_ky, ac)))
+        Assert.Equal(115D, CDec(Sql("SELECT SUM(ac_dayen) FROM sub_gornal WHERE id_ky=@p0", gor_id_ky)))
+        Ui.Run(Sub()
+                   ' The voucher has left the list of unposted ones; among the posted ones a second posting is
+                   ' refused, and its entry opens.
+                   Assert.Equal(0, f.dg.RowCount)
+                   f.lok0.EditValue = True
+                   f.Button9.PerformClick()
+                   Assert.Equal(gor_id_ky, CStr(f.dg.Rows(0).Cells("gor_id_ky").Value))
+                   ClickCell(f.dg, "tar", k)
+                   Assert.Contains("هذا السند مرحل من قبل", Ui.TakeShown())
+                   ClickCell(f.dg, "opn", k)
+                   Dim g As gornal = LorbeVik.My.MyProject.Forms.gornal
+                   Assert.Equal("view", g.hala.Text)
+                   Assert.Equal(3, g.dg.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+                   g.Close()
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ''' <summary>Points the journal settings (edahat) that the postings below read at accounts of the chart.</summary>
+    Private Shared Sub SetPostingAccounts()
+        Sql("UPDATE edahat SET a03='31', a08='42', tax_sale='221', g_purch='112', tax_purch='221', kh_in='31', re_s_g_hesb='31', " &
+            "re_p_g_hesb='112', edahat_4='112', edahat_5='211', edahat_6='112', edahat_7='211', edahat_8='112', edahat_9='211', " &
+            "edahat_10='112', edahat_11='41', edahat_12='211', edahat_13='112', edahat_14='41', edahat_15='112', edahat_16='112', edahat_17='31'")
+    End Sub
+
+    ''' <summary>Posts the row of kind whose grid key is key through its "tar" button; returns its journal key.</summary>
+    Private Shared Function Post(f As sanad_gor, kind As String, key As String, table As String, keycol As String) As String
+        Ui.Run(Sub()
+                   ShowVouchers(f, kind, "")
+                   ClickCell(f.dg, "tar", key)
+               End Sub)
+        Assert.Contains("تم ترحيل القيد بنجاح", Ui.TakeShown())
+        Return CStr(Sql("SELECT gor_id_ky FROM " & table & " WHERE " & keycol & "=@p0 AND lok=1", key))
+    End Function
+
+    ''' <summary>The header total, the debit sum and the credit sum of the entry.</summary>
+    Private Shared Function Totals(gor_id_ky As String) As Decimal()
+        Return {CDec(Sql("SELECT total_ac_maden FROM gornal WHERE id_ky=@p0", gor_id_ky)),
+                CDec(Sql("SELECT SUM(ac_maden) FROM sub_gornal WHERE id_ky=@p0", gor_id_ky)),
+                CDec(Sql("SELECT SUM(ac_dayen) FROM sub_gornal WHERE id_ky=@p0", gor_id_ky))}
+    End Function
+
+    <Fact>
+    Public Sub SanadGor_posts_a_stock_adjustment_both_ways_and_refuses_an_empty_one()
+        SetPostingAccounts()
+        Dim k As String = "g" & Key()
+        For Each t In {New Object() {k & "a", 250}, New Object() {k & "b", -80}, New Object() {k & "c", 0}}
+            Sql("INSERT INTO gard (id_ky,fs_code,fs_date,fs_time,fs_total,gard_kind,stor_name,branch_id,yr,lok,user_add) " &
+                "VALUES (@p0,7,@p1,'09:00',@p2,N'تسوية بضاعة',N'المستودع الرئيسي',1,@p3,0,'admin')", t(0), Date.Today, t(1), Date.Today.Year)
+        Next
+        Dim f As sanad_gor = CType(Open("m_sanad_gor"), sanad_gor)
+        Dim gain As String = Post(f, "تسوية بضاعة", k & "a", "gard", "id_ky")
+        Assert.Equal({250D, 250D, 250D}, Totals(gain))
+        Assert.Equal(250D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code='112'", gain)))
+        Dim loss As String = Post(f, "تسوية بضاعة", k & "b", "gard", "id_ky")
+        Assert.Equal({80D, 80D, 80D}, Totals(loss))
+        Assert.Equal(80D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code='41'", loss)))
+        Ui.Run(Sub()
+                   ClickCell(f.dg, "tar", k & "c")
+                   Assert.Contains("هذا السند لا يحتوي على قيمة", Ui.TakeShown())
+                   ' Ignoring it locks it without an entry: it leaves the unposted list.
+                   ClickCell(f.dg, "des", k & "c")
+                   Assert.DoesNotContain(f.dg.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("id_ky").Value) = k & "c")
+                   f.Close()
+               End Sub)
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM gard WHERE id_ky=@p0 AND lok=1 AND gor_id_ky IS NULL", k & "c")))
+    End Sub
+
+    <Fact>
+    Public Sub SanadGor_posts_receipts_invoices_returns_and_stock_counts_as_balanced_entries()
+        SetPostingAccounts()
+        Dim k As String = "v" & Key()
+        Dim cust As String = NewAccount("عميل " & k)
+        Dim y As Integer = Date.Today.Year
+        Sql("INSERT INTO kabd (id_ky,s_code,s_date,s_time,amount,box_name,ac_code,ac_name,memo,Branch_Id,lok,user_add,yr) " &
+            "VALUES (@p0,'1',@p1,'10:00',70,N'الصندوق الرئيسي',@p2,N'عميل',N'دفعة',1,0,'admin',@p3)", k, Date.Today, cust, y)
+        Sql("INSERT INTO f_sale (id_ky,fs_code,fs_date,fs_time,stor_name,ac_code,ac_name,fs_total,fs_khasm_c,f_tax,fs_madfo,box_name,branch_id,yr,lok,user_add) " &
+            "VALUES (@p0,1,@p1,'10:00',N'المستودع الرئيسي',@p2,N'عميل',1000,100,135,500,N'الصندوق الرئيسي',1,@p3,0,'admin')", k, Date.Today, cust, y)
+        Sql("INSERT INTO f_purch (id_ky,fs_code,fs_date,fs_time,stor_name,ac_code,ac_name,fs_total,fs_khasm_c,f_tax,fs_madfo,box_name,branch_id,yr,lok,user_add) " &
+            "VALUES (@p0,1,@p1,'10:00',N'المستودع الرئيسي',@p2,N'مورد',800,50,120,0,N'الصندوق الرئيسي',1,@p3,0,'admin')", k, Date.Today, cust, y)
+        Sql("INSERT INTO re_sale (id_ky,fs_code,fs_date,fs_time,ac_code,ac_name,fs_safi_a,branch_id,yr,lok,user_add) VALUES (@p0,1,@p1,'10:00',@p2,N'عميل',60,1,@p3,0,'admin')", k, Date.Today, cust, y)
+        Sql("INSERT INTO f_re_purch (id_ky,fs_code,fs_date,fs_time,ac_code,ac_name,fs_safi_a,branch_id,yr,lok,user_add) VALUES (@p0,1,@p1,'10:00',@p2,N'مورد',40,1,@p3,0,'admin')", k, Date.Today, cust, y)
+        Sql("INSERT INTO gard (id_ky,fs_code,fs_date,fs_time,fs_total,gard_kind,stor_name,branch_id,yr,lok,user_add) VALUES (@p0,8,@p1,'09:00',300,N'جرد إغلاق السنة المالية',N'المستودع الرئيسي',1,@p2,0,'admin')", k, Date.Today, y)
+        Sql("INSERT INTO kinds_frist_r (k_code,k_unit_name,stor_name,first_count,unit_cost,raseed_date,branch_id,yr,lok) VALUES (@p0,N'حبة',N'المستودع الرئيسي',10,2.5,@p1,1,@p2,0)", k, Date.Today, y)
+        Dim oto As String = CStr(Sql("SELECT oto FROM kinds_frist_r WHERE k_code=@p0", k))
+        Dim f As sanad_gor = CType(Open("m_sanad_gor"), sanad_gor)
+        Assert.Equal({70D, 70D, 70D}, Totals(Post(f, "سندات القبض", k, "kabd", "id_ky")))
+        ' Sale: customer 1035 and discount 100 against sales 1000 and tax 135, then the 500 paid from the box.
+        Dim sale As String = Post(f, "فواتير المبيعات", k, "f_sale", "id_ky")
+        Assert.Equal({1635D, 1635D, 1635D}, Totals(sale))
+        Assert.Equal(1035D, CDec(Sql("SELECT SUM(ac_maden) FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", sale, cust)))
+        Assert.Equal({920D, 920D, 920D}, Totals(Post(f, "فواتير المشتريات", k, "f_purch", "id_ky")))
+        Assert.Equal({60D, 60D, 60D}, Totals(Post(f, "مردودات المبيعات", k, "re_sale", "id_ky")))
+        Assert.Equal({40D, 40D, 40D}, Totals(Post(f, "مردودات المشتريات", k, "f_re_purch", "id_ky")))
+        Assert.Equal({25D, 25D, 25D}, Totals(Post(f, "ترصيد افتتاحي بضاعة", oto, "kinds_frist_r", "oto")))
+        Assert.Equal({600D, 600D, 600D}, Totals(Post(f, "جرد إغلاق السنة المالية", k, "gard", "id_ky")))
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    Private Shared Sub AddLine(g As gornal, ac_code As String, maden As Decimal, dayen As Decimal)
+        g.ac_code0.Text = ac_code
+        g.ac_name0.Text = "حساب " & ac_code
+        g.gor_m.Text = CStr(maden)
+        g.gor_d.Text = CStr(dayen)
+        g.Button1.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Gornal_saves_a_balanced_entry_of_several_lines()
+        Dim a1 As String = NewAccount("أ"), a2 As String = NewAccount("ب"), a3 As String = NewAccount("ج")
+        Dim g As gornal = CType(Open("m_gornal"), gornal)
+        Dim id_ky As String = Ui.Run(Function()
+                                         AddLine(g, a1, 100, 0)
+                                         AddLine(g, a2, 50, 0)
+                                         AddLine(g, a3, 0, 150)
+                                         Assert.Equal("قيد متوازن", g.taz.Text)
+                                         g.gor_kind.Text = "قيد عام"
+                                         g.aprove.Text = "قيد معتمد"
+                                         g.gor_memo.Text = "قيد اختبار"
+                                         Ui.TakeShown()
+                                         g.Button4.PerformClick()
+                                         Assert.Equal("edit", g.hala.Text)
+                                         Return g.gor_id0.Text & "-" & GlobalVariables.c_Branch_Id & "-" & Date.Today.Year
+                                     End Function)
+        Assert.Contains("تم حفظ القيد بنجاح", Ui.TakeShown())
+        Assert.Equal(150D, CDec(Sql("SELECT total_ac_dayen FROM gornal WHERE id_ky=@p0 AND aprove=N'قيد معتمد' AND lok=1", id_ky)))
+        Assert.Equal(3, CInt(Sql("SELECT COUNT(*) FROM sub_gornal WHERE id_ky=@p0", id_ky)))
+        Assert.Equal(50D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", id_ky, a2)))
+        Ui.Run(Sub() g.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Gornal_refuses_to_approve_an_unbalanced_entry()
+        Dim a1 As String = NewAccount("د"), a2 As String = NewAccount("هـ")
+        Dim g As gornal = CType(Open("m_gornal"), gornal)
+        Dim id_ky As String = Ui.Run(Function()
+                                         AddLine(g, a1, 100, 0)
+                                         AddLine(g, a2, 0, 90)
+                                         Assert.Equal("قيد غير متوازن", g.taz.Text)
+                                         Ui.TakeShown()
+                                         g.aprove.SelectedIndex = 1
+                                         Assert.Contains("لا يمكن اعتماد قيد غير متوازن", Ui.TakeShown())
+                                         Assert.Equal("قيد مبدئي", g.aprove.Text)
+                                         g.gor_kind.Text = "قيد عام"
+                                         g.Button4.PerformClick()
+                                         Return g.gor_id0.Text & "-" & GlobalVariables.c_Branch_Id & "-" & Date.Today.Year
+                                     End Function)
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM gornal WHERE id_ky=@p0 AND lok=1", id_ky)))
+        Assert.Equal("قيد مبدئي", CStr(Sql("SELECT aprove FROM gornal WHERE id_ky=@p0", id_ky)))
+        Ui.Run(Sub() g.Close())
+    End Sub
+
+    ''' <summary>A journal entry of its own dated d: each pair is an account code and its debit (+) or credit (-).</summary>
+    Private Shared Sub NewEntry(d As Date, ParamArray lines() As Object)
+        Dim id_ky As String = "t" & Key() & "-1-" & d.Year
+        Dim total As Decimal = 0
+        For i As Integer = 0 To lines.Length - 1 Step 2
+            Dim v As Decimal = CDec(lines(i + 1))
+            If v > 0 Then total += v
+            Sql("INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky) VALUES (0,@p0,@p0,@p1,@p2,'',@p3)", lines(i), Math.Max(v, 0), Math.Max(-v, 0), id_ky)
+        Next
+        Sql("INSERT INTO gornal (gor_id,gor_date,gor_kind,total_ac_maden,total_ac_dayen,aprove,Branch_Id,id_ky,yr,lok) VALUES (0,@p0,N'قيد عام',@p1,@p1,N'قيد معتمد',1,@p2,@p3,1)", d, total, id_ky, d.Year)
+    End Sub
+
+    ''' <summary>The texts of the newest preview of a report of type T.</summary>
+    Private Shared Function Preview(Of T)() As String
+        Return Ui.Run(Function()
+                          Dim p = Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Last(Function(x) TypeOf x.Report Is T)
+                          Dim s As String = String.Join(" | ", p.DrawnText)
+                          p.Close()
+                          Return s
+                      End Function)
+    End Function
+
+    <Fact>
+    Public Sub Mezan_previews_the_trial_balance_with_the_period_figures()
+        Dim k As String = Key()
+        Dim a1 As String = NewAccount("ميزان أ " & k), a2 As String = NewAccount("ميزان ب " & k)
+        NewEntry(Date.Today, a1, 300, a2, -300)
+        Dim f As mezan = CType(Open("m_mezan"), mezan)
+        Ui.Run(Sub()
+                   f.CheckedListBox1.SetItemChecked(2, True)
+                   f.Button9.PerformClick()
+               End Sub)
+        Assert.Equal(300D, CDec(Sql("SELECT end_maden FROM dakhl WHERE ac_code=@p0", a1)))
+        Assert.Equal(300D, CDec(Sql("SELECT end_dayen FROM dakhl WHERE ac_code=@p0", a2)))
+        Dim text As String = Preview(Of mezan01)()
+        Assert.Contains("ميزان أ " & k, text)
+        Assert.Contains("300", text)
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+End Class

@@ -1,0 +1,367 @@
+''' <summary>Items and stock master data: item card, units, barcodes, opening quantities, components, the item
+''' picker, barcode labels and the item reports, through the screens as the main menu opens them.</summary>
+Public Class ItemsTests
+
+    Private Shared ReadOnly rnd As New Random()
+
+    ''' <summary>The program's default form instances (My.Forms).</summary>
+    Private Shared ReadOnly Property F As LorbeVik.My.MyProject.MyForms
+        Get
+            Return LorbeVik.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>A unique name without digits (the item searches match codes inside names).</summary>
+    Private Shared Function Uniq(prefix As String) As String
+        Dim s As String = prefix & " "
+        For i As Integer = 1 To 8
+            s &= ChrW(AscW("a"c) + rnd.Next(26))
+        Next
+        Return s
+    End Function
+
+    Private Shared Function NewBarcode() As String
+        Return CStr(rnd.Next(10000000, 99999999)) & CStr(rnd.Next(1000, 9999))
+    End Function
+
+    ''' <summary>The report previews open now.</summary>
+    Private Shared Function Previews() As List(Of DevExpress.XtraReports.UI.ReportPreviewForm)
+        Return Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().ToList()
+    End Function
+
+    Private Shared Sub ClosePreviews()
+        For Each p In Previews()
+            p.Close()
+        Next
+    End Sub
+
+    ''' <summary>Searches all_kinds by name and selects the first row.</summary>
+    Private Shared Function FindInList(name As String) As all_kinds
+        Main().m_all_kinds.PerformClick()
+        Dim a As all_kinds = F.all_kinds
+        a.s1.Text = name
+        a.Button9.PerformClick()
+        If a.ListView1.Items.Count > 0 Then a.ListView1.Items(0).Selected = True
+        Return a
+    End Function
+
+    ''' <summary>An addition voucher line for the item (a movement), written as the voucher writes its rows.</summary>
+    Private Shared Sub AddMovement(code As String, unit As String, count As Decimal, cost As Decimal, day As Date)
+        Dim ky As String = "it" & rnd.Next(100000000)
+        Q("INSERT INTO f_purch (fs_code, fs_date, fs_date_h, stor_name, stor_id, yr, branch_id, id_ky) VALUES (@p0, @p1, '', (SELECT TOP 1 stor_name FROM stors ORDER BY stor_id), 1, @p2, @p3, @p4)",
+          rnd.Next(100000, 999999), day, day.Year, GlobalVariables.c_Branch_Id, ky)
+        Q("INSERT INTO sub_purch (sf_k_code, sf_k_name, sf_k_unit_name, sf_count, sf_cost, id_ky) VALUES (@p0, '', @p1, @p2, @p3, @p4)",
+          code, unit, count, cost, ky)
+    End Sub
+
+    Private Shared Function MainStore() As String
+        Return CStr(Q("SELECT TOP 1 stor_name FROM stors ORDER BY stor_id"))
+    End Function
+
+    ''' <summary>First value of a query on the test's own connection.</summary>
+    Private Shared Function Q(sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+            Dim cmd As New SqlCommand(sql, c)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            c.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Main() As mainform
+        ' The user's default store (the defaults screen, default_s_b, sets it); the item list reads it.
+        If LorbeVik.My.MySettings.Default.stor_id = "" Then
+            LorbeVik.My.MySettings.Default.stor_id = CStr(Q("SELECT TOP 1 stor_id FROM stors ORDER BY stor_id"))
+            LorbeVik.My.MySettings.Default.default_stor = MainStore()
+        End If
+        Dim m As mainform = Nothing
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is mainform Then m = f
+        Next
+        If m Is Nothing Then
+            m = New mainform
+            m.Show()
+        End If
+        GlobalVariables.g_mainform = m
+        Return m
+    End Function
+
+    ''' <summary>Adds a unit through the item card's "new unit" button and the unit dialog.</summary>
+    Private Shared Sub AddUnit(unit As String, shad As String, barcode As String, price As String, cost As String)
+        F.kinds.Button13.PerformClick()
+        Dim u As n_units = F.n_units
+        u.k_unit_name.Text = unit
+        u.k_unit_shad.Text = shad
+        u.k_unit_barcode.Text = barcode
+        u.k_unit_price1.Text = price
+        u.k_uint_puy.Text = cost
+        u.Button2.PerformClick()
+    End Sub
+
+    ''' <summary>Creates an item through all_kinds "new" and the item card; returns its code.</summary>
+    Private Shared Function NewItem(name As String, barcode As String, Optional firstCount As String = Nothing) As String
+        Main().m_all_kinds.PerformClick()
+        F.all_kinds.Button3.PerformClick()
+        Dim k As kinds = F.kinds
+        ' The next code is the largest numeric code plus one; when rows with other codes make that
+        ' query fail, the user types a code, as the card allows.
+        If k.k_code.Text = "" Then k.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+        k.k_name.Text = name
+        AddUnit("حبة", "1", barcode, "5", "4")
+        AddUnit("كرتون", "12", barcode & "9", "55", "45")
+        If firstCount IsNot Nothing Then k.dg.Rows(0).Cells("first_count_dg").Value = firstCount
+        k.Button2.PerformClick()
+        Dim code As String = k.k_code.Text
+        k.Close()
+        Return code
+    End Function
+
+    <Fact>
+    Public Sub Item_card_adds_an_item_with_two_units_prices_and_a_barcode()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف اختبار")
+        Dim bar As String = NewBarcode()
+        Dim code As String = Ui.Run(Function() NewItem(name, bar))
+        Assert.Contains("تم حفظ الصنف بنجاح", Ui.TakeShown())
+        Assert.Equal(name, Q("SELECT k_name FROM kinds WHERE k_code=@p0", code))
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0", code)))
+        Assert.Equal(55D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'كرتون'", code)))
+        Assert.Equal(bar, Q("SELECT k_unit_barcode FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
+    End Sub
+
+
+    <Fact>
+    Public Sub Item_card_edits_an_item()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف تعديل")
+        Dim code As String = Ui.Run(Function() NewItem(name, NewBarcode()))
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   FindInList(name).Button2.PerformClick()
+                   Dim k As kinds = F.kinds
+                   Assert.Equal("edit", k.hala.Text)
+                   Assert.Equal(code, k.k_code.Text)
+                   Assert.Equal(2, k.dg1.RowCount)
+                   k.k_name.Text = name & " معدل"
+                   k.Button2.PerformClick()
+               End Sub)
+        Assert.Contains("تم التعديل على الصنف بنجاح", Ui.TakeShown())
+        Assert.Equal(name & " معدل", Q("SELECT k_name FROM kinds WHERE k_code=@p0", code))
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0", code)))
+    End Sub
+
+    <Fact>
+    Public Sub Delete_is_refused_for_an_item_with_movements_and_done_for_one_without()
+        Session.SignIn()
+        Dim moved As String = Uniq("صنف متحرك")
+        Dim idle As String = Uniq("صنف ساكن")
+        Dim movedCode As String = Ui.Run(Function() NewItem(moved, NewBarcode()))
+        Dim idleCode As String = Ui.Run(Function() NewItem(idle, NewBarcode()))
+        AddMovement(movedCode, "حبة", 3, 4, Date.Today)
+        Ui.TakeShown()
+        Ui.Run(Sub() FindInList(moved).Button1.PerformClick())
+        Assert.Contains("لا يمكن حذف صنف تم عليه حركات", Ui.TakeShown())
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM kinds WHERE k_code=@p0", movedCode)))
+        Ui.Answer = DialogResult.Yes
+        Try
+            Ui.Run(Sub() FindInList(idle).Button1.PerformClick())
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
+        Assert.Contains("تم حذف الصنف الذي اخترته", Ui.TakeShown())
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM kinds WHERE k_code=@p0", idleCode)))
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0", idleCode)))
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM kinds_frist_r WHERE k_code=@p0", idleCode)))
+    End Sub
+
+    <Fact>
+    Public Sub Opening_quantities_show_in_the_items_store_balance()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف افتتاحي")
+        Dim code As String = Ui.Run(Function() NewItem(name, NewBarcode(), "7"))
+        Assert.Equal(7D, CDec(Q("SELECT SUM(first_count) FROM kinds_frist_r WHERE k_code=@p0", code)))
+        Dim rows As String = Ui.Run(Function()
+                                        Dim a As all_kinds = FindInList(name)
+                                        Dim s As String = ""
+                                        For Each it As ListViewItem In a.List2.Items
+                                            s &= it.SubItems(0).Text & "=" & Val(it.SubItems(1).Text) & ";"
+                                        Next
+                                        Return s
+                                    End Function)
+        Assert.Contains(MainStore() & "=7;", rows)
+    End Sub
+
+    <Fact>
+    Public Sub Store_contents_preview_lists_the_item_balance()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف محتويات")
+        Dim code As String = Ui.Run(Function() NewItem(name, NewBarcode(), "9"))
+        Dim store As String = MainStore()
+        Dim text As String = Ui.Run(Function()
+                                        ClosePreviews()
+                                        Main().m_stor_balanc.PerformClick()
+                                        Dim b As stor_balanc = F.stor_balanc
+                                        b.stor_name0.Text = store
+                                        b.k_code0.Text = code
+                                        b.k_name0.Text = name
+                                        b.k_unit_name0.Text = "حبة"
+                                        b.Button9.PerformClick()
+                                        Dim s As String = String.Join("|", Previews().Single().DrawnText)
+                                        ClosePreviews()
+                                        b.Close()
+                                        Return s
+                                    End Function)
+        Assert.Contains(name, text)
+        Assert.Contains(store, text)
+        Assert.Matches("(^|\|)9(\.0+)?(\||$)", text)
+    End Sub
+
+    <Fact>
+    Public Sub Components_of_a_produced_item_are_saved()
+        Session.SignIn()
+        Dim part As String = Uniq("خامة")
+        Dim product As String = Uniq("منتج")
+        Ui.Run(Function() NewItem(part, NewBarcode()))
+        Dim code As String = Ui.Run(Function() NewItem(product, NewBarcode()))
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   FindInList(product).Button2.PerformClick()
+                   Dim k As kinds = F.kinds
+                   k.kham01.Text = "صنف منتج"
+                   k.dg1.ClearSelection()
+                   k.dg1.Rows(0).Selected = True
+                   k.Button8.PerformClick()
+                   Dim kh As khamat = F.khamat
+                   kh.k_n_nom.Text = part
+                   kh.But7.PerformClick()
+                   kh.countt.Text = "2"
+                   kh.Button9.PerformClick()
+                   kh.Button2.PerformClick()
+                   k.Close()
+               End Sub)
+        Assert.Contains("تم حفظ الصنف بنجاح", Ui.TakeShown())
+        Assert.Equal(part, Q("SELECT kh_name FROM khamat WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
+        Assert.Equal(2D, CDec(Q("SELECT kh_count FROM khamat WHERE k_code=@p0", code)))
+        Assert.Equal(8D, CDec(Q("SELECT k_uint_puy FROM khamat WHERE k_code=@p0", code)))
+    End Sub
+
+    <Fact>
+    Public Sub Picker_puts_an_item_into_the_issue_voucher_by_barcode_code_and_name()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف صرف")
+        Dim bar As String = NewBarcode()
+        Dim code As String = Ui.Run(Function() NewItem(name, bar))
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Main().m_f_sale.PerformClick()
+                   Dim v As f_sale = F.f_sale
+                   ' By barcode: the box is left with the unit's barcode in it.
+                   v.k_n_nom0.Text = ""
+                   v.k_n_nom.Text = bar
+                   v.leave_code()
+                   Assert.Equal(code, v.k_n_nom0.Text)
+                   Assert.Equal("حبة", v.k_unit_name0.Text)
+                   Assert.Equal(5D, CDec(v.sale_p.Text))
+                   ' By code: F2 opens the picker on the typed code and takes its first row.
+                   v.k_n_nom0.Text = ""
+                   v.k_unit_name0.Text = ""
+                   v.k_n_nom.Text = code
+                   v.But7.PerformClick()
+                   Assert.Equal(code, v.k_n_nom0.Text)
+                   Assert.Equal(name, v.k_n_nom.Text)
+                   ' By name: a row chosen in the picker's list is written into the voucher.
+                   v.k_n_nom0.Text = ""
+                   v.k_name0.Text = ""
+                   Dim p As kind_in = F.kind_in
+                   p.f.Text = "f_sale"
+                   p.stor_name0.Text = v.stor_name.Text
+                   p.s1.Text = name
+                   p.Show()
+                   p.Button9.PerformClick()
+                   Dim row As ListViewItem = p.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text = "كرتون")
+                   row.Selected = True
+                   p.kind_in_in()
+                   Assert.Equal(code, v.k_n_nom0.Text)
+                   Assert.Equal(name, v.k_name0.Text)
+                   Assert.Equal("كرتون", v.k_unit_name0.Text)
+                   Assert.Equal(55D, CDec(v.sale_p.Text))
+                   v.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Barcode_labels_are_printed_for_two_items()
+        Session.SignIn()
+        Dim n1 As String = Uniq("ملصق")
+        Dim n2 As String = Uniq("ملصق")
+        Dim b1 As String = NewBarcode()
+        Dim b2 As String = NewBarcode()
+        Ui.Run(Function() NewItem(n1, b1))
+        Ui.Run(Function() NewItem(n2, b2))
+        Dim text As String = Ui.Run(Function()
+                                        ClosePreviews()
+                                        For Each n As String In {n1, n2}
+                                            FindInList(n).Button4.PerformClick()
+                                            F.p_parcode.Button15.PerformClick()
+                                        Next
+                                        Dim s As String = String.Join("|", Previews().SelectMany(Function(p) p.DrawnText))
+                                        Assert.Equal(4, Previews().Count)
+                                        ClosePreviews()
+                                        F.p_parcode.Close()
+                                        Return s
+                                    End Function)
+        Assert.Contains(b1, text)
+        Assert.Contains(b2, text)
+        Assert.Contains(n1, text)
+        Assert.Contains(n2, text)
+    End Sub
+
+    <Fact>
+    Public Sub Item_summary_preview_lists_the_shown_items()
+        Session.SignIn()
+        Dim stem As String = Uniq("ملخص")
+        Ui.Run(Function() NewItem(stem & " اول", NewBarcode()))
+        Ui.Run(Function() NewItem(stem & " ثان", NewBarcode()))
+        Dim text As String = Ui.Run(Function()
+                                        ClosePreviews()
+                                        Dim a As all_kinds = FindInList(stem)
+                                        Assert.Equal(4, a.ListView1.Items.Count)
+                                        a.Button6.PerformClick()
+                                        Dim s As String = String.Join("|", Previews().Single().DrawnText)
+                                        ClosePreviews()
+                                        Return s
+                                    End Function)
+        Assert.Contains(stem & " اول", text)
+        Assert.Contains(stem & " ثان", text)
+        Assert.Contains("كرتون", text)
+    End Sub
+
+    <Fact>
+    Public Sub Item_movement_preview_shows_the_movements_between_two_dates()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف حركة")
+        Dim code As String = Ui.Run(Function() NewItem(name, NewBarcode(), "10"))
+        AddMovement(code, "حبة", 6, 4, Date.Today)
+        AddMovement(code, "حبة", 11, 4, Date.Today.AddYears(-2))
+        Dim text As String = Ui.Run(Function()
+                                        ClosePreviews()
+                                        FindInList(name).Button7.PerformClick()
+                                        Dim m As movment = Application.OpenForms.OfType(Of movment)().Last()
+                                        Assert.Equal(code, m.k_code0.Text)
+                                        m.Button9.PerformClick()
+                                        Dim s As String = String.Join("|", Previews().Single().DrawnText)
+                                        ClosePreviews()
+                                        m.Close()
+                                        Return s
+                                    End Function)
+        Assert.Contains(name, text)
+        Assert.Contains("رصيد سابق", text)
+        Assert.Contains("افتتاحي", text)
+        Assert.Contains("إضافة", text)
+        ' 11 before the period, then 10 and 6 in it: the running balance ends at 27.
+        Assert.Contains("27", text)
+    End Sub
+
+End Class

@@ -1,0 +1,340 @@
+''' <summary>Program settings and users: props (settings, stores, units, users, departments, sections, cost
+''' centres, issue and addition types), user21, user_edit, default_s_b and aspap, as the main menu opens them.</summary>
+Public Class SettingsTests
+
+    Private Shared ReadOnly rnd As New Random()
+
+    Private Shared Function Uniq(prefix As String) As String
+        Return prefix & " " & DateTime.Now.ToString("HHmmss") & rnd.Next(1000, 9999)
+    End Function
+
+    ''' <summary>First value of a query on the test's own connection.</summary>
+    Private Shared Function Q(sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+            Dim cmd As New SqlCommand(sql, c)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            c.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Main() As mainform
+        Dim m As mainform = Nothing
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is mainform Then m = f
+        Next
+        If m Is Nothing Then
+            m = New mainform
+            m.Show()
+        End If
+        GlobalVariables.g_mainform = m
+        Return m
+    End Function
+
+    ''' <summary>Opens props from the main menu on one of its pages.</summary>
+    Private Shared Function OpenProps(page As Func(Of props, DevExpress.XtraBars.Navigation.NavigationPage)) As props
+        Main().m_props.PerformClick()
+        Dim p As props = LorbeVik.My.MyProject.Forms.props
+        p.NavigationPane1.SelectedPage = page(p)
+        Return p
+    End Function
+
+    ''' <summary>Selects the row of a list whose column col reads text.</summary>
+    Private Shared Sub Pick(list As ListView, col As Integer, text As String)
+        list.SelectedItems.Clear()
+        Dim item As ListViewItem = list.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(col).Text = text)
+        item.Selected = True
+    End Sub
+
+    ''' <summary>Adds a user through props "new" and userscontrol; flags are the permission checks to tick.</summary>
+    Private Shared Sub AddUser(name As String, password As String, level As String, ParamArray flags() As String)
+        Dim p As props = OpenProps(Function(x) x.NavigationPage5)
+        Dim uc As userscontrol = LorbeVik.My.MyProject.Forms.userscontrol
+        uc.U_username.Text = name
+        uc.U_password.Text = password
+        uc.u_level.Text = level
+        For Each f As String In flags
+            uc.flag_check(f).Checked = True
+        Next
+        Dim save As EventHandler = Sub() uc.Button17.PerformClick()
+        AddHandler uc.Shown, save
+        p.Button11.PerformClick()
+        RemoveHandler uc.Shown, save
+    End Sub
+
+    <Fact>
+    Public Sub Settings_saved_in_props_are_read_by_the_next_sign_in()
+        Session.SignIn()
+        Dim name As String = Uniq("مؤسسة اختبار")
+        Dim old As String = Q("SELECT copmpany_a FROM prop").ToString
+        Try
+            Ui.Run(Sub()
+                       Dim p As props = OpenProps(Function(x) x.NavigationPage1)
+                       p.copmpany_a.Text = name
+                       p.ValidateChildren()
+                       p.Button1.PerformClick()
+                   End Sub)
+            Assert.Contains("تم الحفظ", Ui.TakeShown())
+            Assert.Equal(name, Q("SELECT copmpany_a FROM prop"))
+            Session.SignIn()
+            Assert.Equal(name, GlobalVariables.copmpany_a_t)
+            ' The next opening shows the saved value.
+            Assert.Equal(name, Ui.Run(Function() OpenProps(Function(x) x.NavigationPage1).copmpany_a.Text))
+        Finally
+            Q("UPDATE prop SET copmpany_a=@p0", old)
+            Ui.Run(Sub() LorbeVik.My.MyProject.Forms.props.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_store_is_added_edited_and_deleted_from_props()
+        Session.SignIn()
+        Dim name As String = Uniq("مستودع اختبار")
+        Dim id As String = Ui.Run(Function()
+                                      Dim p As props = OpenProps(Function(x) x.NavigationPage4)
+                                      p.Button4.PerformClick()
+                                      Dim s As ad_stors = LorbeVik.My.MyProject.Forms.ad_stors
+                                      Dim n As String = s.stor_id.Text
+                                      s.stor_name.Text = name
+                                      s.Button3.PerformClick()
+                                      Return n
+                                  End Function)
+        Assert.Contains("تم الحفظ", Ui.TakeShown())
+        Dim oto As Integer = CInt(Q("SELECT oto FROM stors WHERE stor_name=@p0", name))
+        Assert.Equal(CInt(id), CInt(Q("SELECT stor_id FROM stors WHERE oto=@p0", oto)))
+        ' Every item unit gets its opening row in the new store.
+        Assert.Equal(CInt(Q("SELECT COUNT(*) FROM kinds_units")), CInt(Q("SELECT COUNT(*) FROM kinds_frist_r WHERE stor_name=@p0", name)))
+        Ui.Run(Sub()
+                   Dim p As props = LorbeVik.My.MyProject.Forms.props
+                   Pick(p.stors_list, 2, name)
+                   p.Button5.PerformClick()
+                   Dim s As ad_stors = LorbeVik.My.MyProject.Forms.ad_stors
+                   Assert.Equal(name, s.stor_name.Text)
+                   s.stor_name.Text = name & " 2"
+                   s.Button3.PerformClick()
+               End Sub)
+        Assert.Equal(name & " 2", Q("SELECT stor_name FROM stors WHERE oto=@p0", oto))
+        Ui.Answer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Dim p As props = LorbeVik.My.MyProject.Forms.props
+                       Pick(p.stors_list, 2, name & " 2")
+                       p.Button6.PerformClick()
+                       Assert.False(p.stors_list.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(2).Text = name & " 2"))
+                   End Sub)
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM stors WHERE oto=@p0", oto)))
+        Ui.Run(Sub() LorbeVik.My.MyProject.Forms.props.Close())
+    End Sub
+
+    <Fact>
+    Public Sub A_unit_is_added_edited_and_deleted_from_props()
+        Session.SignIn()
+        Dim name As String = Uniq("وحدة")
+        Ui.Run(Sub()
+                   Dim p As props = OpenProps(Function(x) x.NavigationPage4)
+                   p.Button2.PerformClick()
+                   LorbeVik.My.MyProject.Forms.ad_units.unit_name.Text = name
+                   LorbeVik.My.MyProject.Forms.ad_units.Button3.PerformClick()
+                   Assert.True(p.units_list.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(1).Text = name))
+                   Pick(p.units_list, 1, name)
+                   p.Button3.PerformClick()
+                   Assert.Equal(name, LorbeVik.My.MyProject.Forms.ad_units.unit_name.Text)
+                   LorbeVik.My.MyProject.Forms.ad_units.unit_name.Text = name & " 2"
+                   LorbeVik.My.MyProject.Forms.ad_units.Button3.PerformClick()
+               End Sub)
+        Dim oto As Integer = CInt(Q("SELECT oto FROM units WHERE unit_name=@p0", name & " 2"))
+        Ui.Answer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Dim p As props = LorbeVik.My.MyProject.Forms.props
+                       Pick(p.units_list, 1, name & " 2")
+                       p.Button7.PerformClick()
+                   End Sub)
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM units WHERE oto=@p0", oto)))
+        Ui.Run(Sub() LorbeVik.My.MyProject.Forms.props.Close())
+    End Sub
+
+    <Fact>
+    Public Sub A_new_user_is_refused_a_screen_whose_flag_is_off_and_admitted_to_one_whose_flag_is_on()
+        Session.SignIn()
+        Dim name As String = Uniq("user")
+        Ui.Run(Sub() AddUser(name, "pw1", "مستخدم", "u_a06"))
+        Assert.Contains("تم الحفظ", Ui.TakeShown())
+        Assert.True(CBool(Q("SELECT u_a06 FROM users WHERE U_username=@p0", name)))
+        Assert.False(CBool(Q("SELECT u_a09 FROM users WHERE U_username=@p0", name)))
+        Assert.True(Ui.Run(Function() LorbeVik.My.MyProject.Forms.props.users_list.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(1).Text = name)))
+        Ui.Run(Sub() LorbeVik.My.MyProject.Forms.props.Close())
+
+        Dim f As sign_in = Session.TrySignIn(name, "pw1")
+        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Ui.TakeShown()
+        Try
+            Ui.Run(Sub()
+                       Dim p As props = OpenProps(Function(x) x.NavigationPage5)
+                       ' Users (u_a09 off): refused.
+                       p.Button11.PerformClick()
+                       Assert.Contains("ليس لديك صلاحية", Ui.TakeShown())
+                       ' Barcode label design (u_a06 on): admitted.
+                       p.Button35.PerformClick()
+                       Assert.True(LorbeVik.My.MyProject.Forms.barcode_disin.Visible)
+                       LorbeVik.My.MyProject.Forms.barcode_disin.Close()
+                       p.Close()
+                   End Sub)
+        Finally
+            Session.SignIn()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_user_is_deleted_from_props()
+        Session.SignIn()
+        Dim name As String = Uniq("user")
+        Ui.Run(Sub() AddUser(name, "pw1", "مستخدم"))
+        Ui.Answer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Dim p As props = LorbeVik.My.MyProject.Forms.props
+                       Pick(p.users_list, 1, name)
+                       p.Button13.PerformClick()
+                       p.Close()
+                   End Sub)
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM users WHERE U_username=@p0", name)))
+    End Sub
+
+    <Fact>
+    Public Sub A_password_changed_through_user_edit_is_accepted_at_sign_in()
+        Session.SignIn()
+        Dim name As String = Uniq("user")
+        Ui.Run(Sub()
+                   AddUser(name, "old1", "مستخدم")
+                   LorbeVik.My.MyProject.Forms.props.Close()
+               End Sub)
+        Assert.Equal(DialogResult.OK, Session.TrySignIn(name, "old1").DialogResult)
+        Try
+            Ui.Run(Sub()
+                       Dim u As user_edit = LorbeVik.My.MyProject.Forms.user_edit
+                       u.user_d.Text = LorbeVik.My.MySettings.Default.user_in
+                       u.Show()
+                       ' A wrong current password changes nothing.
+                       u.old_p.Text = "bad"
+                       u.new_p.Text = "new2"
+                       u.new_p2.Text = "new2"
+                       u.Button2.PerformClick()
+                       Assert.Contains("كلمة المرور الحالية غير صحيحة", Ui.TakeShown())
+                       u.old_p.Text = "old1"
+                       u.Button2.PerformClick()
+                   End Sub)
+            Assert.Contains("تم تعديل كلمة المرور", Ui.TakeShown())
+            Assert.NotEqual(DialogResult.OK, Session.TrySignIn(name, "old1").DialogResult)
+            Assert.Equal(DialogResult.OK, Session.TrySignIn(name, "new2").DialogResult)
+        Finally
+            Ui.TakeShown()
+            Session.SignIn()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub User21_saves_the_voucher_settings_of_the_signed_in_user()
+        Session.SignIn()
+        Dim name As String = Uniq("user")
+        Ui.Run(Sub()
+                   AddUser(name, "pw1", "مستخدم")
+                   LorbeVik.My.MyProject.Forms.props.Close()
+               End Sub)
+        Assert.Equal(DialogResult.OK, Session.TrySignIn(name, "pw1").DialogResult)
+        Try
+            Ui.Run(Sub()
+                       Dim u As user21 = LorbeVik.My.MyProject.Forms.user21
+                       u.uu.Text = LorbeVik.My.MySettings.Default.user_in
+                       uu_ss = LorbeVik.My.MySettings.Default.user_in
+                       u.Show()
+                       u.t_Open_user21()
+                       u.chk6.Checked = True
+                       u.print_count.Text = "3"
+                       u.Button1.PerformClick()
+                   End Sub)
+            Assert.True(CBool(Q("SELECT chk6 FROM users WHERE U_username=@p0", name)))
+            Assert.Equal(3, CInt(Q("SELECT print_count FROM users WHERE U_username=@p0", name)))
+            Assert.True(GlobalVariables.v_chk6)
+        Finally
+            Session.SignIn()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_workstations_default_store_is_kept_for_the_next_start()
+        Session.SignIn()
+        Dim old As String = LorbeVik.My.MySettings.Default.default_stor
+        Dim stor As String = Q("SELECT TOP 1 stor_name FROM stors ORDER BY oto").ToString
+        Try
+            Ui.Run(Sub()
+                       Main().m_default_s_b.PerformClick()
+                       LorbeVik.My.MyProject.Forms.default_s_b.stor_name.Text = stor
+                       LorbeVik.My.MyProject.Forms.default_s_b.Button10.PerformClick()
+                   End Sub)
+            LorbeVik.My.MySettings.Default.Reload()
+            Assert.Equal(stor, LorbeVik.My.MySettings.Default.default_stor)
+            Assert.Equal(stor, Ui.Run(Function()
+                                          Main().m_default_s_b.PerformClick()
+                                          Dim s As String = LorbeVik.My.MyProject.Forms.default_s_b.stor_name.Text
+                                          LorbeVik.My.MyProject.Forms.default_s_b.Close()
+                                          Return s
+                                      End Function))
+        Finally
+            LorbeVik.My.MySettings.Default.default_stor = old
+            LorbeVik.My.MySettings.Default.Save()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub An_issue_type_with_a_main_and_a_sub_purpose_is_added_edited_and_deleted()
+        Session.SignIn()
+        Dim main_sap As String = Uniq("غرض")
+        Ui.Run(Sub()
+                   Dim p As props = OpenProps(Function(x) x.NavigationPage6)
+                   p.Button32.PerformClick()
+                   Dim a As aspap = LorbeVik.My.MyProject.Forms.aspap
+                   a.kind.Text = "صرف"
+                   a.main_sap.Text = main_sap
+                   a.sub_sap.Text = "فرعي"
+                   a.Button2.PerformClick()
+                   Dim kindNode As TreeNode = p.AspapTree.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = "صرف")
+                   Dim mainNode As TreeNode = kindNode.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = main_sap)
+                   Assert.Equal("فرعي", mainNode.Nodes(0).Text)
+               End Sub)
+        Assert.Contains("تم الحفظ", Ui.TakeShown())
+        Dim oto As Integer = CInt(Q("SELECT oto FROM aspap WHERE main_sap=@p0 AND kind=N'صرف' AND sub_sap=N'فرعي'", main_sap))
+        Ui.Run(Sub()
+                   Dim p As props = LorbeVik.My.MyProject.Forms.props
+                   Pick(p.ListAspap, 2, main_sap)
+                   p.Button25.PerformClick()
+                   LorbeVik.My.MyProject.Forms.aspap.sub_sap.Text = "فرعي 2"
+                   LorbeVik.My.MyProject.Forms.aspap.Button2.PerformClick()
+               End Sub)
+        Assert.Equal("فرعي 2", Q("SELECT sub_sap FROM aspap WHERE oto=@p0", oto))
+        Ui.Answer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Dim p As props = LorbeVik.My.MyProject.Forms.props
+                       Pick(p.ListAspap, 2, main_sap)
+                       p.Button24.PerformClick()
+                       p.Close()
+                   End Sub)
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM aspap WHERE oto=@p0", oto)))
+    End Sub
+
+End Class

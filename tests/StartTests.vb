@@ -1,0 +1,39 @@
+''' <summary>The start: the sign-in, then the main window and its menu.</summary>
+Public Class StartTests
+
+    <Fact>
+    Public Sub SignIn_admits_the_administrator_and_opens_the_session()
+        Dim f As sign_in = Session.TrySignIn("admin", "admin")
+        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Assert.Equal("admin", LorbeVik.My.MySettings.Default.user_in)
+        Assert.Equal("مدير", GlobalVariables.u_level)
+        Assert.True(GlobalVariables.u_c02)
+        Assert.Equal(Date.Today.Year, GlobalVariables.curnt_year)
+    End Sub
+
+    <Fact>
+    Public Sub SignIn_refuses_a_wrong_password_and_an_empty_name()
+        Ui.TakeShown()
+        Dim f As sign_in = Session.TrySignIn("admin", "wrong")
+        Assert.NotEqual(DialogResult.OK, f.DialogResult)
+        Assert.Contains("كلمة المرور غير صحيحة", Ui.TakeShown())
+        f = Session.TrySignIn("", "admin")
+        Assert.NotEqual(DialogResult.OK, f.DialogResult)
+        Assert.Contains("اسم المستخدم", Ui.TakeShown())
+    End Sub
+
+    <Fact>
+    Public Sub MainWindow_menu_opens_a_screen_as_its_child()
+        Session.SignIn()
+        Ui.Run(Sub()
+                   Dim main As New mainform
+                   GlobalVariables.g_mainform = main
+                   main.Show()
+                   Assert.True(main.IsMdiContainer)
+                   Assert.True(main.MenuStrip1.Items.Count > 5)
+                   main.m_levels.PerformClick()
+                   Assert.Contains(main.MdiChildren, Function(c) TypeOf c Is levels)
+                   main.Close()
+               End Sub)
+    End Sub
+End Class

@@ -1,0 +1,329 @@
+''' <summary>
+''' Store operations (issue #12): transfer (stor_trans), stock-take (gard), goods adjustment (tas) and production
+''' order (entag), each opened from the main menu, filled, saved, reopened and printed; the balances are read back
+''' from the f_in_2 view.
+''' </summary>
+Public Class StoresTests
+
+    Private Shared ReadOnly Rnd As New Random()
+    Private ReadOnly Tag As String = Rnd.Next(100000, 999999).ToString()
+
+    Private Shared Function Cn() As SqlConnection
+        Dim c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+        c.Open()
+        Return c
+    End Function
+
+    Private Shared Function Q(sql As String, ParamArray args() As Object) As Object
+        Using c = Cn(), cmd As New SqlCommand(sql, c)
+            For i As Integer = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>A store of the test's own.</summary>
+    Private Function NewStore(name As String) As String
+        Dim s As String = name & Tag
+        Q("INSERT INTO stors (stor_id, stor_name) VALUES (@p0, @p1)", CInt(Tag) Mod 100000 + name.Length, s)
+        Return s
+    End Function
+
+    ''' <summary>An item with one unit (purchase price 5) and an opening balance in a store; returns its barcode.</summary>
+    Private Function NewItem(code As String, store As String, opening As Decimal) As String
+        Dim barcode As String = "9" & code & Tag
+        Q("INSERT INTO kinds (k_code, k_name, k_nosale, stopk) VALUES (@p0, @p1, 0, 0)", code & Tag, "صنف " & code & Tag)
+        Q("INSERT INTO kinds_units (k_code, k_unit_nom, k_unit_name, k_unit_barcode, k_uint_puy, k_unit_price1) VALUES (@p0, 1, N'حبة', @p1, 5, 7)", code & Tag, barcode)
+        Q("INSERT INTO kinds_frist_r (k_code, k_unit_nom, k_unit_name, stor_name, first_count, raseed_date, yr, branch_id) VALUES (@p0, 1, N'حبة', @p1, @p2, @p3, @p4, @p5)",
+          code & Tag, store, opening, Date.Today, Date.Today.Year, GlobalVariables.c_Branch_Id)
+        Return barcode
+    End Function
+
+    Private Function Balance(code As String, store As String) As Decimal
+        Dim v = Q("SELECT SUM(raseed) FROM f_in_2 WHERE k_code = @p0 AND stor_name = @p1", code & Tag, store)
+        Return If(IsDBNull(v), 0D, CDec(v))
+    End Function
+
+    ''' <summary>Opens a screen from the main menu, as the user does.</summary>
+    Private Shared Function OpenFromMenu(Of T As Form)(item As Func(Of mainform, ToolStripMenuItem)) As T
+        Dim main As mainform = GlobalVariables.g_mainform
+        If main Is Nothing OrElse main.IsDisposed Then
+            main = New mainform
+            GlobalVariables.g_mainform = main
+            main.Show()
+        End If
+        For Each old In main.MdiChildren.OfType(Of T)().ToList()
+            old.Close()
+        Next
+        item(main).PerformClick()
+        Return main.MdiChildren.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>The texts drawn by the newest print preview of a report of type R.</summary>
+    Private Shared Function Printed(Of R)() As String
+        Dim p = Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Last(Function(f) TypeOf f.Report Is R)
+        Dim s As String = String.Join(" | ", p.DrawnText)
+        p.Close()
+        Return s
+    End Function
+
+    ''' <summary>Types a barcode into the item box and leaves it, then adds the line with the given count.</summary>
+    Private Shared Sub AddLine(box As Control, leave As Action, barcode As String, count As Control, quantity As String, add As Button)
+        box.Text = barcode
+        leave()
+        count.Text = quantity
+        add.PerformClick()
+    End Sub
+    ''' <summary>Reopens a saved voucher the way a list screen opens one (all_f_sale.2.vb): view mode, shown, then
+    ''' its queries set and its t_Open_* run.</summary>
+    Private Shared Function Reopen(Of T As Form)(f As T, queries As Action, open As Action) As T
+        f.Controls.Find("hala", True)(0).Text = "view"
+        f.Show()
+        queries()
+        open()
+        Return f
+    End Function
+
+    ' ---------------------------------------------------------------- transfer (stor_trans)
+
+    <Fact>
+    Public Sub StorTrans_transfer_moves_two_items_and_reopens_and_prints()
+        Session.SignIn()
+        Dim a As String = NewStore("نقل-أ"), b As String = NewStore("نقل-ب")
+        Dim bc1 As String = NewItem("71", a, 10), bc2 As String = NewItem("72", a, 8)
+        Dim idKy As String = Nothing, printout As String = Nothing
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Dim f = OpenFromMenu(Of stor_trans)(Function(m) m.m_stor_trans)
+                   f.ChkB1.Checked = False
+                   f.stor_name.Text = a
+                   f.to_stor.Text = b
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "3", f.Button1)
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, "2", f.Button1)
+                   f.Button4.PerformClick()
+                   idKy = f.id_ky.Text
+                   f.Button5.PerformClick()
+                   printout = Printed(Of stor_trans_a4)()
+                   f.Close()
+               End Sub)
+        Assert.Contains("تم حفظ التحويل بنجاح", Ui.TakeShown())
+        Assert.Equal(7D, Balance("71", a))
+        Assert.Equal(3D, Balance("71", b))
+        Assert.Equal(6D, Balance("72", a))
+        Assert.Equal(2D, Balance("72", b))
+        Assert.Contains("صنف 71" & Tag, printout)
+        Assert.Contains("صنف 72" & Tag, printout)
+
+        Ui.Run(Sub()
+                   Dim f = Reopen(LorbeVik.My.MyProject.Forms.stor_trans,
+                                  Sub()
+                                      GlobalVariables.SQLstr_stor_trans = "SELECT * FROM stor_trans WHERE id_ky = '" & idKy & "'"
+                                      GlobalVariables.SQLstr_sub_stor_trans = "SELECT * FROM sub_stor_trans WHERE id_ky = '" & idKy & "'"
+                                  End Sub, AddressOf LorbeVik.My.MyProject.Forms.stor_trans.t_Open_stor_trans)
+                   Assert.Equal(2, f.dg.RowCount)
+                   Assert.Equal(b, f.to_stor.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StorTrans_refuses_a_transfer_without_lines_or_target_store()
+        Session.SignIn()
+        Dim a As String = NewStore("نقل-ج")
+        Dim bc As String = NewItem("73", a, 5)
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Dim f = OpenFromMenu(Of stor_trans)(Function(m) m.m_stor_trans)
+                   f.ChkB1.Checked = False
+                   f.stor_name.Text = a
+                   f.Button4.PerformClick()
+                   Assert.Contains("لا يمكن حفظ تحويل لا تحتوي على أصناف", Ui.TakeShown())
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc, f.countt, "1", f.Button1)
+                   f.Button4.PerformClick()
+                   Assert.Contains("لا يمكن حفظ تحويل لا تحتوي على المخزن المحول منه والمحول إليه", Ui.TakeShown())
+                   Assert.Equal("new", f.hala.Text)
+                   f.Close()
+               End Sub)
+        Assert.Equal(5D, Balance("73", a))
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM sub_stor_trans WHERE sf_k_code = @p0", "73" & Tag)))
+    End Sub
+
+    ' ---------------------------------------------------------------- stock-take (gard)
+
+    <Fact>
+    Public Sub Gard_stock_take_books_the_differences_and_reopens_and_prints()
+        Session.SignIn()
+        Dim a As String = NewStore("جرد-أ")
+        Dim bc1 As String = NewItem("81", a, 10), bc2 As String = NewItem("82", a, 4)
+        Dim idKy As String = Nothing, printout As String = Nothing
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Dim f = OpenFromMenu(Of gard)(Function(m) m.m_gard)
+                   f.ChkB1.Checked = False
+                   f.stor_name.Text = a
+                   f.gard_kind.Text = "تسوية بضاعة"
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "7", f.Button1)
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, "6", f.Button1)
+                   Assert.Equal(-3D, CDec(f.dg.Rows(0).Cells("added").Value))
+                   Assert.Equal(2D, CDec(f.dg.Rows(1).Cells("added").Value))
+                   f.Button4.PerformClick()
+                   idKy = f.id_ky.Text
+                   Assert.Equal("edit", f.hala.Text)
+                   Assert.False(f.Button1.Enabled)
+                   f.Button5.PerformClick()
+                   printout = Printed(Of gard_a4)()
+                   f.Close()
+               End Sub)
+        Assert.Contains("تم حفظ الجرد بنجاح", Ui.TakeShown())
+        Assert.Equal(7D, Balance("81", a))
+        Assert.Equal(6D, Balance("82", a))
+        Assert.Contains("صنف 81" & Tag, printout)
+        Assert.Contains("صنف 82" & Tag, printout)
+
+        Ui.Run(Sub()
+                   Dim f = Reopen(LorbeVik.My.MyProject.Forms.gard,
+                                  Sub()
+                                      GlobalVariables.SQLstr_gard = "SELECT * FROM gard WHERE id_ky = '" & idKy & "'"
+                                      GlobalVariables.SQLstr_sub_gard = "SELECT * FROM sub_gard WHERE id_ky = '" & idKy & "'"
+                                  End Sub, AddressOf LorbeVik.My.MyProject.Forms.gard.t_Open_gard)
+                   Assert.Equal(2, f.dg.RowCount)
+                   Assert.Equal("تسوية بضاعة", f.gard_kind.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Gard_refuses_a_stock_take_without_kind_and_save_new_starts_a_blank_one()
+        Session.SignIn()
+        Dim a As String = NewStore("جرد-ب")
+        Dim bc As String = NewItem("83", a, 2)
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Dim f = OpenFromMenu(Of gard)(Function(m) m.m_gard)
+                   f.ChkB1.Checked = False
+                   f.stor_name.Text = a
+                   f.gard_kind.SelectedIndex = -1
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc, f.countt, "5", f.Button1)
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Assert.Contains("يجب اختيار اسم المخزن ونوع الجرد قبل الحفظ", Ui.TakeShown())
+                   f.gard_kind.Text = "جرد افتتاحي بضاعة"
+                   Dim code As Integer = CInt(f.fs_code.Text)
+                   f.Button3.PerformClick()
+                   Assert.Contains("تم حفظ الجرد بنجاح", Ui.TakeShown())
+                   Assert.Equal("new", f.hala.Text)
+                   Assert.Equal(0, f.dg.RowCount)
+                   Assert.True(CInt(f.fs_code.Text) > code)
+                   Assert.True(f.Button1.Enabled)
+                   f.Close()
+               End Sub)
+        Assert.Equal(5D, Balance("83", a))
+    End Sub
+
+    ' ---------------------------------------------------------------- goods adjustment (tas)
+
+    <Fact>
+    Public Sub Tas_adjustment_up_and_down_and_reopens_and_prints()
+        Session.SignIn()
+        Dim a As String = NewStore("تسوية-أ")
+        Dim bc1 As String = NewItem("91", a, 10), bc2 As String = NewItem("92", a, 10)
+        Dim idKy As String = Nothing, printout As String = Nothing
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Dim f = OpenFromMenu(Of tas)(Function(m) m.m_tas)
+                   f.ChkB1.Checked = False
+                   f.stor_name.Text = a
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "4", f.Button1)
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, "-3", f.Button1)
+                   f.Button4.PerformClick()
+                   idKy = f.id_ky.Text
+                   f.Button5.PerformClick()
+                   printout = Printed(Of tas_a4)()
+                   f.Close()
+               End Sub)
+        Assert.Contains("تم حفظ الكشف بنجاح", Ui.TakeShown())
+        Assert.Equal(14D, Balance("91", a))
+        Assert.Equal(7D, Balance("92", a))
+        Assert.Contains("صنف 91" & Tag, printout)
+        Assert.Contains("صنف 92" & Tag, printout)
+
+        Ui.Run(Sub()
+                   Dim f = Reopen(LorbeVik.My.MyProject.Forms.tas,
+                                  Sub()
+                                      GlobalVariables.SQLstr_tas = "SELECT * FROM tas WHERE id_ky = '" & idKy & "'"
+                                      GlobalVariables.SQLstr_sub_tas = "SELECT * FROM sub_tas WHERE id_ky = '" & idKy & "'"
+                                  End Sub, AddressOf LorbeVik.My.MyProject.Forms.tas.t_Open_tas)
+                   Assert.Equal(2, f.dg.RowCount)
+                   Assert.Equal(a, f.stor_name.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' ---------------------------------------------------------------- production order (entag)
+
+    <Fact>
+    Public Sub Entag_production_takes_components_out_and_puts_the_product_in_and_reopens_and_prints()
+        Session.SignIn()
+        Dim raw As String = NewStore("خامات-أ"), made As String = NewStore("إنتاج-ب")
+        Dim bcP As String = NewItem("61", made, 0), bcC As String = NewItem("62", raw, 20)
+        Dim idKy As String = Nothing, printout As String = Nothing
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Dim f = OpenFromMenu(Of entag)(Function(m) m.m_entag)
+                   f.ChkB1.Checked = False
+                   f.ChkB1_ent.Checked = False
+                   f.entag_kind.Text = "إنتاج عادي"
+                   f.stor_name.Text = made
+                   f.stor_name_ent.Text = raw
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bcP, f.countt, "2", f.Button1)
+                   AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC, f.countt_ent, "6", f.Button1_ent)
+                   Assert.Equal(1, f.dg.RowCount)
+                   Assert.Equal(1, f.dg_ent.RowCount)
+                   f.Button4.PerformClick()
+                   idKy = f.id_ky.Text
+                   f.Button5.PerformClick()
+                   printout = Printed(Of gard_a4)()
+                   f.Close()
+               End Sub)
+        Assert.Contains("تم حفظ الأمر بنجاح", Ui.TakeShown())
+        Assert.Equal(2D, Balance("61", made))
+        Assert.Equal(14D, Balance("62", raw))
+        Assert.Contains("صنف 61" & Tag, printout)
+
+        Ui.Run(Sub()
+                   Dim f = Reopen(LorbeVik.My.MyProject.Forms.entag,
+                                  Sub()
+                                      GlobalVariables.SQLstr_entag = "SELECT * FROM entag WHERE id_ky = '" & idKy & "'"
+                                      GlobalVariables.SQLstr_sub_entag1 = "SELECT * FROM sub_entag1 WHERE id_ky = '" & idKy & "'"
+                                      GlobalVariables.SQLstr_sub_entag2 = "SELECT * FROM sub_entag2 WHERE id_ky_ent = '" & idKy & "'"
+                                  End Sub, AddressOf LorbeVik.My.MyProject.Forms.entag.t_Open_entag)
+                   Assert.Equal(1, f.dg.RowCount)
+                   Assert.Equal(1, f.dg_ent.RowCount)
+                   Assert.Equal(made, f.stor_name.Text)
+                   Assert.Equal(raw, f.stor_name_ent.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Entag_refuses_a_component_count_above_its_balance()
+        Session.SignIn()
+        Dim raw As String = NewStore("خامات-ج")
+        Dim bcC As String = NewItem("63", raw, 3)
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Dim f = OpenFromMenu(Of entag)(Function(m) m.m_entag)
+                   f.ChkB1_ent.Checked = False
+                   f.stor_name_ent.Text = raw
+                   Dim old = GlobalVariables.p_rassed
+                   GlobalVariables.p_rassed = False
+                   AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC, f.countt_ent, "5", f.Button1_ent)
+                   GlobalVariables.p_rassed = old
+                   Assert.Contains("الرصيد المتوفر لا يكفي للكمية المدخله", Ui.TakeShown())
+                   Assert.Equal(0, f.dg_ent.RowCount)
+                   Assert.Equal(3D, Val(f.countt_ent.Text))
+                   f.Close()
+               End Sub)
+    End Sub
+End Class

@@ -1,0 +1,84 @@
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms on one UI thread with a message loop, as the program does, and closes the modal
+''' boxes they open (MsgBox, msgbox_f0, ShowDialog) so that no test waits on one: each box closed is recorded
+''' in Shown with its texts, and answered with Answer.
+''' </summary>
+Public Module Ui
+    Private host As Form
+    Public ReadOnly Shown As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+
+    Private Sub StartHost()
+        If host IsNot Nothing Then Exit Sub
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                ' The program's start sets this culture too: dates day first, Gregorian.
+                                Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                                host = New Form With {.ShowInTaskbar = False, .Opacity = 0}
+                                AddHandler host.Load, Sub() ready.Set()
+                                Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
+                                AddHandler closer.Tick, AddressOf CloseModals
+                                closer.Start()
+                                Application.Run(host)
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    Private Sub CloseModals(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.Visible Then
+                SyncLock Shown
+                    Shown.Add(Texts(f))
+                End SyncLock
+                f.DialogResult = Answer
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>The texts of a control and of all the controls inside it.</summary>
+    Public Function Texts(c As Control) As String
+        Dim s As String = c.Text
+        ' Mono's MsgBox draws its message instead of holding it in a child control.
+        Dim message = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If message IsNot Nothing Then s &= " | " & CStr(message.GetValue(c))
+        For Each child As Control In c.Controls
+            s &= " | " & Texts(child)
+        Next
+        Return s
+    End Function
+
+    ''' <summary>Runs work on the UI thread and waits for it.</summary>
+    Public Sub Run(work As Action)
+        StartHost()
+        Dim err As Exception = Nothing
+        host.Invoke(Sub()
+                        Try
+                            work()
+                        Catch ex As Exception
+                            err = ex
+                        End Try
+                    End Sub)
+        If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    Public Function Run(Of T)(work As Func(Of T)) As T
+        Dim result As T
+        Run(Sub() result = work())
+        Return result
+    End Function
+
+    ''' <summary>Texts of the boxes closed since the last call.</summary>
+    Public Function TakeShown() As String
+        SyncLock Shown
+            Dim s As String = String.Join(Environment.NewLine, Shown)
+            Shown.Clear()
+            Return s
+        End SyncLock
+    End Function
+End Module

@@ -1,0 +1,394 @@
+''' <summary>
+''' Material vouchers (issue #11): issue (f_sale), addition (f_purch) and request (f_talab), opened from the
+''' vouchers list (all_f_sale) as the menu opens it, filled, saved, reopened, edited and printed; balances are
+''' read back from the f_in_2 view.
+''' </summary>
+Public Class VouchersTests
+
+    Private Shared ReadOnly Rnd As New Random()
+    Private ReadOnly Tag As String = Rnd.Next(100000, 999999).ToString()
+
+    Private Shared Function Cn() As SqlConnection
+        Dim c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+        c.Open()
+        Return c
+    End Function
+
+    Private Shared Function Q(sql As String, ParamArray args() As Object) As Object
+        Using c = Cn(), cmd As New SqlCommand(sql, c)
+            For i As Integer = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Function NewStore() As String
+        Dim s As String = "مخزن سندات " & Tag
+        Q("INSERT INTO stors (stor_id, stor_name) VALUES (@p0, @p1)", 200000 + CInt(Tag), s)
+        Return s
+    End Function
+
+    ''' <summary>An item (code 7 n Tag, name "مادة n Tag", barcode 8n Tag) with an opening balance in the store.</summary>
+    Private Function NewItem(n As Integer, store As String, opening As Decimal) As String
+        Q("INSERT INTO kinds (k_code, k_name, k_nosale, stopk, kham02, tax, k_tax_valu, wasf, model, Txte_image) VALUES (@p0, @p1, 0, 0, 0, 0, 0, '', '', '')", "7" & n & Tag, "مادة " & n & Tag)
+        Q("INSERT INTO kinds_units (k_code, k_unit_nom, k_unit_name, k_unit_barcode, k_uint_puy, k_unit_price1, k_khasm) VALUES (@p0, 1, N'حبة', @p1, 5, 7, 0)", "7" & n & Tag, "8" & n & Tag)
+        If opening <> 0 Then
+            Q("INSERT INTO kinds_frist_r (k_code, k_unit_nom, k_unit_name, stor_name, first_count, raseed_date, yr, branch_id) VALUES (@p0, 1, N'حبة', @p1, @p2, @p3, @p4, @p5)",
+              "7" & n & Tag, store, opening, Date.Today, Date.Today.Year, GlobalVariables.c_Branch_Id)
+        End If
+        Return "8" & n & Tag
+    End Function
+
+    Private Function Balance(n As Integer) As Decimal
+        Dim v = Q("SELECT SUM(raseed) FROM f_in_2 WHERE k_code = @p0", "7" & n & Tag)
+        Return If(IsDBNull(v), 0D, CDec(v))
+    End Function
+
+    ''' <summary>The vouchers list, opened from the main menu, set to one kind.</summary>
+    Private Shared Function OpenList(kind As String) As all_f_sale
+        ' The program's start runs with this culture (start.vb); the UI thread here does not keep it under Mono.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Dim main As mainform = GlobalVariables.g_mainform
+        If main Is Nothing OrElse main.IsDisposed Then
+            main = New mainform
+            GlobalVariables.g_mainform = main
+            main.Show()
+        End If
+        main.m_all_f_sale.PerformClick()
+        Dim list = main.MdiChildren.OfType(Of all_f_sale)().Single()
+        list.g_kind0.EditValue = kind
+        Return list
+    End Function
+
+    Private Shared Sub CloseAll()
+        For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) TypeOf x Is f_sale OrElse TypeOf x Is f_purch OrElse TypeOf x Is f_talab OrElse TypeOf x Is all_f_sale OrElse TypeOf x Is DevExpress.XtraReports.UI.ReportPreviewForm).ToList()
+            f.Close()
+        Next
+    End Sub
+
+    Private Shared Function Printed(Of R)() As String
+        Dim p = Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Last(Function(f) TypeOf f.Report Is R)
+        Dim s As String = String.Join(" | ", p.DrawnText)
+        p.Close()
+        Return s
+    End Function
+
+    ''' <summary>Picks an item in the F2 picker of the issue or request voucher by the text in its item box.</summary>
+    Private Shared Sub PickF2(box As TextBox, f2 As Button, text As String, count As Control, quantity As String, add As Button)
+        box.Text = text
+        f2.PerformClick()
+        count.Text = quantity
+        add.PerformClick()
+    End Sub
+
+    ''' <summary>Edits the quantity of a line through edit_count (F5), typing the new count into the dialog.</summary>
+    Private Shared Sub EditCount(dg As DataGridView, row As Integer, edit As Button, quantity As String)
+        dg.ClearSelection()
+        dg.Rows(row).Selected = True
+        Dim dlg = LorbeVik.My.MyProject.Forms.edit_count
+        Dim typer As EventHandler = Sub() If dlg.Visible Then dlg.n_count.Text = quantity
+        AddHandler dlg.VisibleChanged, typer
+        edit.PerformClick()
+        RemoveHandler dlg.VisibleChanged, typer
+    End Sub
+
+    Private Shared Function NewIssue(list As all_f_sale, store As String) As f_sale
+        list.Button3.PerformClick()
+        Dim f = LorbeVik.My.MyProject.Forms.f_sale
+        f.stor_name.Text = store
+        f.stor_id.Text = DLookup("stor_id", "stors", "stor_name='" & store & "'").ToString
+        f.s_kind.Text = "عهده"
+        f.emplo_u_nom.Text = "E1"
+        f.emplo_emplo_name.Text = "موظف اختبار"
+        f.ChkB1.Checked = False
+        Return f
+    End Function
+
+    ' ---------------------------------------------------------------- issue voucher (f_sale)
+
+    <Fact>
+    Public Sub Issue_voucher_takes_items_by_code_barcode_and_name_refuses_more_than_the_balance_and_saves()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10) : Dim b2 = NewItem(2, store, 10) : NewItem(3, store, 10)
+        Dim code As String = Nothing
+        Ui.Run(Sub()
+                   Dim list = OpenList("صرف مواد")
+                   Dim f = NewIssue(list, store)
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "4", f.Button1)
+                   f.k_n_nom.Text = b2
+                   f.leave_code()
+                   Assert.Equal("72" & Tag, f.k_n_nom0.Text)
+                   f.countt.Text = "2"
+                   f.Button1.PerformClick()
+                   Ui.TakeShown()
+                   PickF2(f.k_n_nom, f.But7, "مادة 3" & Tag, f.countt, "11", f.Button1)
+                   Assert.Contains("الرصيد المتوفر لا يكفي الكمية المصروفه", Ui.TakeShown())
+                   Assert.Equal(2, f.dg.RowCount)
+                   Assert.Equal("10", f.countt.Text)
+                   f.countt.Text = "3"
+                   f.Button1.PerformClick()
+                   Assert.Equal(3, f.dg.RowCount)
+                   EditCount(f.dg, 0, f.Button12, "5")
+                   Assert.Equal("5", f.dg.Rows(0).Cells("sf_count").Value.ToString)
+                   f.dg.ClearSelection()
+                   f.dg.Rows(1).Selected = True
+                   f.Button14.PerformClick()
+                   Assert.Equal(2, f.dg.RowCount)
+                   f.Button4.PerformClick()
+                   Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
+                   code = f.fs_code.Text
+                   CloseAll()
+               End Sub)
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM sf_sale s JOIN f_sale h ON h.id_ky = s.id_ky WHERE h.fs_code = @p0", CInt(code))))
+        Assert.Equal(5D, Balance(1))
+        Assert.Equal(10D, Balance(2))
+        Assert.Equal(7D, Balance(3))
+    End Sub
+
+    <Fact>
+    Public Sub Issue_voucher_save_is_refused_without_lines_or_without_a_kind()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10)
+        Ui.Run(Sub()
+                   Dim f = NewIssue(OpenList("صرف مواد"), store)
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Assert.Contains("لا يمكن حفظ سند لا يحتوي على أصناف", Ui.TakeShown())
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "1", f.Button1)
+                   f.s_kind.SelectedItem = Nothing
+                   f.s_kind.Text = ""
+                   f.Button4.PerformClick()
+                   Assert.Contains("لا يمكن الحفظ بدون نوع السند", Ui.TakeShown())
+                   CloseAll()
+               End Sub)
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM sf_sale WHERE sf_k_code = @p0", "71" & Tag)))
+    End Sub
+
+    ' ---------------------------------------------------------------- addition voucher (f_purch)
+
+    <Fact>
+    Public Sub Addition_voucher_with_cost_discount_and_tax_raises_the_balance()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 2)
+        Dim code As String = Nothing
+        Ui.Run(Sub()
+                   Dim list = OpenList("إضافة مواد")
+                   list.Button3.PerformClick()
+                   Dim f = LorbeVik.My.MyProject.Forms.f_purch
+                   f.stor_name.Text = store
+                   f.s_kind.Text = "إرجاع عهده"
+                   f.emplo_u_nom.Text = "E1"
+                   f.emplo_emplo_name.Text = "موظف اختبار"
+                   f.k_n_nom.Text = "71" & Tag
+                   f.But7.PerformClick()
+                   Dim picker = LorbeVik.My.MyProject.Forms.kind_in
+                   picker.ListView1.Items(0).Selected = True
+                   picker.kind_in_in()
+                   Assert.Equal("71" & Tag, f.k_n_nom0.Text)
+                   f.countt.Text = "6"
+                   f.sale_p.Text = "10"
+                   f.pu_k.Text = "1"
+                   f.pu_tax.Text = "9"
+                   f.Button1.PerformClick()
+                   Assert.Equal(1, f.dg.RowCount)
+                   Assert.Equal(63D, CDec(f.dg.Rows(0).Cells("sf_total").Value))
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Assert.Contains("تم حفظ سند الإضافة بنجاح", Ui.TakeShown())
+                   code = f.fs_code.Text
+                   CloseAll()
+               End Sub)
+        Assert.Equal(63D, CDec(Q("SELECT s.sf_total FROM sub_purch s JOIN f_purch h ON h.id_ky = s.id_ky WHERE h.fs_code = @p0", CInt(code))))
+        Assert.Equal(8D, Balance(1))
+    End Sub
+
+    ' ---------------------------------------------------------------- request (f_talab) copied into an issue
+
+    <Fact>
+    Public Sub Request_is_saved_and_copied_into_an_issue_voucher()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10) : NewItem(2, store, 10)
+        Dim request As String = Nothing
+        Ui.Run(Sub()
+                   Dim list = OpenList("طلب صرف")
+                   list.Button3.PerformClick()
+                   Dim t = LorbeVik.My.MyProject.Forms.f_talab
+                   t.stor_name.Text = store
+                   t.stor_id.Text = DLookup("stor_id", "stors", "stor_name='" & store & "'").ToString
+                   t.s_kind.Text = "عهده"
+                   t.emplo_u_nom.Text = "E1"
+                   t.emplo_emplo_name.Text = "موظف اختبار"
+                   t.ChkB1.Checked = False
+                   PickF2(t.k_n_nom, t.But7, "71" & Tag, t.countt, "3", t.Button1)
+                   PickF2(t.k_n_nom, t.But7, "72" & Tag, t.countt, "2", t.Button1)
+                   Ui.TakeShown()
+                   t.Button4.PerformClick()
+                   Assert.Contains("تم حفظ الطلب بنجاح", Ui.TakeShown())
+                   request = t.fs_code.Text
+                   CloseAll()
+
+                   Dim f = NewIssue(OpenList("صرف مواد"), store)
+                   f.talap_id_ky.Text = request
+                   f.Button17.PerformClick()
+                   Console.WriteLine("DBG " & Ui.TakeShown())
+                   Assert.Equal(2, f.dg.RowCount)
+                   Assert.Equal("3", f.dg.Rows(0).Cells("sf_count").Value.ToString)
+                   Assert.Equal("72" & Tag, f.dg.Rows(1).Cells("sf_k_code").Value.ToString)
+                   f.Button4.PerformClick()
+                   Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
+                   CloseAll()
+               End Sub)
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM sf_talab s JOIN f_talab h ON h.id_ky = s.id_ky WHERE h.fs_code = @p0", CInt(request))))
+        Assert.Equal(7D, Balance(1))
+        Assert.Equal(8D, Balance(2))
+    End Sub
+
+    ' ---------------------------------------------------------------- the list (all_f_sale)
+
+    <Fact>
+    Public Sub Voucher_is_listed_reopened_from_the_list_edited_and_saved_again()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10) : NewItem(2, store, 10)
+        Ui.Run(Sub()
+                   Dim f = NewIssue(OpenList("صرف مواد"), store)
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "4", f.Button1)
+                   f.Button4.PerformClick()
+                   Dim code = f.fs_code.Text
+                   CloseAll()
+                   Ui.TakeShown()
+
+                   Dim list = OpenList("صرف مواد")
+                   list.fs_code_0.Text = code
+                   list.Button9.PerformClick()
+                   Assert.True(1 = list.ListView1.Items.Count, Ui.TakeShown())
+                   list.ListView1.Items(0).Selected = True
+                   Assert.Equal(1, list.List2.Items.Count)
+                   Assert.Equal("71" & Tag, list.List2.Items(0).SubItems(3).Text)
+                   list.Button2.PerformClick()
+                   Dim e = LorbeVik.My.MyProject.Forms.f_sale
+                   Assert.Equal("edit", e.hala.Text)
+                   Assert.Equal(code, e.fs_code.Text)
+                   Assert.Equal(1, e.dg.RowCount)
+                   EditCount(e.dg, 0, e.Button12, "6")
+                   PickF2(e.k_n_nom, e.But7, "72" & Tag, e.countt, "1", e.Button1)
+                   e.Button4.PerformClick()
+                   Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
+                   CloseAll()
+               End Sub)
+        Assert.Equal(4D, Balance(1))
+        Assert.Equal(9D, Balance(2))
+    End Sub
+
+    <Fact>
+    Public Sub List_is_filtered_by_date_range_and_kind_and_deletes_and_prints_the_summary()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10)
+        Ui.Run(Sub()
+                   Dim f = NewIssue(OpenList("صرف مواد"), store)
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "1", f.Button1)
+                   f.Button4.PerformClick()
+                   CloseAll()
+                   Ui.TakeShown()
+
+                   Dim list = OpenList("صرف مواد")
+                   list.stor_name0.Text = store
+                   list.stor_id0.Text = DLookup("stor_id", "stors", "stor_name='" & store & "'").ToString
+                   list.Button9.PerformClick()
+                   Assert.True(1 = list.ListView1.Items.Count, Ui.TakeShown())
+                   Assert.Equal("صرف مواد", list.ListView1.Items(0).SubItems(2).Text)
+                   list.date_from.Text = Format(Date.Today.AddDays(1), "dd/MM/yyyy")
+                   list.date_to.Text = Format(Date.Today.AddDays(3), "dd/MM/yyyy")
+                   list.Button9.PerformClick()
+                   Assert.Equal(0, list.ListView1.Items.Count)
+                   list.reng.Text = "اليوم"
+                   list.g_kind0.EditValue = "إضافة مواد"
+                   list.Button9.PerformClick()
+                   Assert.Equal(0, list.ListView1.Items.Count)
+                   list.g_kind0.EditValue = "صرف مواد"
+                   list.Button9.PerformClick()
+                   Assert.True(1 = list.ListView1.Items.Count, Ui.TakeShown())
+
+                   list.Button6.PerformClick()
+                   Dim summary = Printed(Of report_01)()
+                   Console.WriteLine("DBG " & summary)
+                   Assert.Contains(store, summary)
+
+                   list.ListView1.Items(0).Selected = True
+                   Ui.Answer = DialogResult.Yes
+                   Try
+                       list.Button1.PerformClick()
+                   Finally
+                       Ui.Answer = DialogResult.OK
+                   End Try
+                   Assert.Equal(0, list.ListView1.Items.Count)
+                   CloseAll()
+               End Sub)
+        Assert.Equal(10D, Balance(1))
+    End Sub
+
+    ' ---------------------------------------------------------------- printing
+
+    <Fact>
+    Public Sub Each_voucher_prints_its_lines_and_total()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10)
+        Ui.Run(Sub()
+                   Dim f = NewIssue(OpenList("صرف مواد"), store)
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "3", f.Button1)
+                   f.Button4.PerformClick()
+                   f.Button5.PerformClick()
+                   Dim issue = Printed(Of inv_netaq)()
+                   Assert.Contains("مادة 1" & Tag, issue)
+                   Assert.Contains(store, issue)
+                   Assert.Contains("21", issue)
+                   CloseAll()
+
+                   Dim list = OpenList("طلب صرف")
+                   list.Button3.PerformClick()
+                   Dim t = LorbeVik.My.MyProject.Forms.f_talab
+                   t.stor_name.Text = store
+                   t.s_kind.Text = "عهده"
+                   t.emplo_u_nom.Text = "E1"
+                   t.emplo_emplo_name.Text = "موظف اختبار"
+                   t.ChkB1.Checked = False
+                   PickF2(t.k_n_nom, t.But7, "71" & Tag, t.countt, "2", t.Button1)
+                   t.Button4.PerformClick()
+                   t.Button5.PerformClick()
+                   Dim req = Printed(Of inv_netaq_t)()
+                   Console.WriteLine("DBG " & req)
+                   Assert.Contains("مادة 1" & Tag, req)
+                   CloseAll()
+
+                   list = OpenList("إضافة مواد")
+                   list.Button3.PerformClick()
+                   Dim p = LorbeVik.My.MyProject.Forms.f_purch
+                   p.stor_name.Text = store
+                   p.s_kind.Text = "إرجاع عهده"
+                   p.emplo_u_nom.Text = "E1"
+                   p.emplo_emplo_name.Text = "موظف اختبار"
+                   p.k_n_nom.Text = "71" & Tag
+                   p.But7.PerformClick()
+                   LorbeVik.My.MyProject.Forms.kind_in.ListView1.Items(0).Selected = True
+                   LorbeVik.My.MyProject.Forms.kind_in.kind_in_in()
+                   p.countt.Text = "4"
+                   p.sale_p.Text = "5"
+                   p.Button1.PerformClick()
+                   p.Button4.PerformClick()
+                   p.Button5.Enabled = True
+                   p.Button5.PerformClick()
+                   Dim add = Printed(Of inv_netaq_ed)()
+                   Assert.Contains("مادة 1" & Tag, add)
+                   Assert.Contains("20", add)
+                   CloseAll()
+                   Ui.TakeShown()
+               End Sub)
+    End Sub
+End Class
