@@ -84,6 +84,19 @@ Public Class levels
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Writes the edited lengths back to levels through DA1 before closing.
+        Try
+            Dim CBuilder As New SqlClient.SqlCommandBuilder(DA1)
+            For Each b As Binding In Me.BindingContext(DSet1, "levels").Bindings
+                b.WriteValue()
+            Next
+            Me.BindingContext(DSet1, "levels").EndCurrentEdit()
+            DA1.Update(DSet1, "levels")
+        Catch ex As Exception
+            Mod2.msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+            Conn.Close()
+            Exit Sub
+        End Try
         Me.Close()
     End Sub
 

@@ -32,6 +32,9 @@ Partial Public Class all_edahat
         Try
             Dim DAdapter1 As New SqlClient.SqlDataAdapter(SQLstr_edahat, Conn)
             Dim CBuilder As New SqlClient.SqlCommandBuilder(DAdapter1)
+            For Each b As Binding In Me.BindingContext(DSet1, "edahat").Bindings
+                b.WriteValue()
+            Next
             Me.BindingContext(DSet1, "edahat").EndCurrentEdit()
             If DSet1.HasChanges Then
                 DAdapter1.Update(DSet1.GetChanges(DataRowState.Modified).Tables(0))

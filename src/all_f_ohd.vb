@@ -1193,8 +1193,7 @@ Public Class all_f_ohd
         f_sales.Show()
         f_sales.s_kind.Text = "عهده"
 
-        ' Same numbering as maxid_f_sale, but written to this new instance. maxid_f_sale writes to
-        ' the default f_sale instance.
+        ' Same numbering as maxid_f_sale, written to the voucher opened above.
         Try
             Dim comand_f6 As String
             If u_separeat = True Then

@@ -349,7 +349,6 @@ Partial Public Class all_f_sale
             Next
             Conn.Close()
         Catch ex As Exception
-            Console.WriteLine("DBG " & ex.ToString)
             msgbox_f0("حدث خطأ غير معروف أثناء تحميل البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try

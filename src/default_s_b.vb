@@ -21,6 +21,16 @@ Public Class default_s_b
         My.Settings.default_stor = stor_name.Text
         My.Settings.default_box = box_name.Text
         My.Settings.default_sale = sale_price.Text
+        ' The vouchers take the default store's number from stor_id beside its name.
+        Try
+            Dim cmd As New SqlClient.SqlCommand("SELECT stor_id FROM stors WHERE stor_name=@stor_name", Conn)
+            cmd.Parameters.AddWithValue("@stor_name", stor_name.Text)
+            Conn.Open()
+            My.Settings.stor_id = NZ(cmd.ExecuteScalar()).ToString
+            Conn.Close()
+        Catch ex As Exception
+            Conn.Close()
+        End Try
         ' Without Save the three values last only for this run and are gone at the next Load.
         My.Settings.Save()
         Me.Close()

@@ -123,7 +123,6 @@ Partial Public Class f_purch
                 ' close above.
                 Conn.Close()
             Catch ex As Exception
-                Console.WriteLine("DBG " & ex.ToString)
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
             End Try

@@ -96,12 +96,6 @@ Partial Public Class f_sale
                 End If
                 mizan_vr = False
 
-                ' Button1's click runs right after the lookup, so every line field has to be
-                ' filled before this point.
-                If (ChkB1.Checked) Then
-                    Button1.PerformClick()
-                End If
-
                 ' Stock reads 0 unless the sum below runs. "#.00" formats zero as ".00".
                 chk_raseed.Text = 0
 
@@ -113,6 +107,12 @@ Partial Public Class f_sale
                     Else
                         chk_raseed.Text = Val(Dsum("raseed", "f_in_2", "k_code='" & SqlLiteralText(k_n_nom0.Text) & "' and k_unit_name='" & SqlLiteralText(k_unit_name0.Text) & "' and branch_id = '" & c_Branch_Id & "'")).ToString("#.00")
                     End If
+                End If
+
+                ' Button1's click runs right after the lookup, so every line field has to be
+                ' filled before this point.
+                If (ChkB1.Checked) Then
+                    Button1.PerformClick()
                 End If
             ElseIf NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")) = 0 Then
 

@@ -304,6 +304,7 @@ Partial Public Class f_sale
                     k_tax.Checked = True
                     k_tax_valu.Text = 5
                     k_nosale.Checked = False
+                    chk_raseed.Text = Val(Dsum("raseed", "f_in_2", "k_code='" & SqlLiteral(k_code) & "' and k_unit_name='" & SqlLiteral(k_unit_name) & "' and branch_id = '" & c_Branch_Id & "'")).ToString("#.00")
                     Button1.PerformClick()
 
                 Next

@@ -490,6 +490,7 @@ Public Class gornal
 
       End With
 
+      AddHandler r.PrintingSystem.StartPrint, AddressOf ReportOnStartPrint
       r.ShowPreview()
    End Sub
    Private Sub ReportOnStartPrint(sender As Object, e As PrintDocumentEventArgs)

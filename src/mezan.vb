@@ -443,6 +443,7 @@ Public Class mezan
             report.tend_maden.Text = DLookup("end_maden", "dakhl", "AccLevel='1'")
             report.tend_dayen.Text = DLookup("end_dayen", "dakhl", "AccLevel='1'")
             report.traseed.Text = DLookup("raseed", "dakhl", "AccLevel='1'")
+            AddHandler report.PrintingSystem.StartPrint, AddressOf ReportOnStartPrint
             report.ShowPreview()
 
         Catch ex As Exception

@@ -193,6 +193,22 @@ Public Class re_sl
             fil_sf_sale()
         End If
     End Sub
+    Private Sub ListView1_DoubleClick(sender As Object, e As System.EventArgs) Handles ListView1.DoubleClick
+        If Application.OpenForms().OfType(Of res).Any Then
+            msgbox_f0(" مفتوح مسبقا  ... يرجى الإغلاق لفتح نسخة جديدة")
+            res.Focus()
+            Exit Sub
+        End If
+        If String.IsNullOrEmpty(oto00.Text) Then
+            msgbox_f0("يرجى اختيار فاتورة لعرضها ")
+            Exit Sub
+        End If
+        res.MdiParent = g_mainform
+        res.Show()
+        SQLstr_f_sale = "SELECT * FROM f_sale WHERE oto=" & CInt(oto00.Text)
+        SQLstr_sf_sale = "SELECT * FROM sf_sale WHERE id_ky = (SELECT id_ky FROM f_sale WHERE oto=" & CInt(oto00.Text) & ")"
+        res.t_Open_f_sale()
+    End Sub
     Private Function LookupAccountCode(ByVal accountName As String) As String
         Using lookupCmd As New SqlCommand("SELECT ac_code FROM acounts WHERE ac_name = @ac_name", Conn)
             lookupCmd.Parameters.AddWithValue("@ac_name", accountName)

@@ -67,6 +67,9 @@ Public Class res
     Private Sub f_sale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Split1.Panel2Collapsed = True
+        ComboBoxData(stor_name, "stors", "stor_name", "stor_name like'%%'", "stor_name")
+        ComboBoxData_non(box_name, "acounts", "ac_name", "ac_kind='صندوق'", "ac_name")
+        ComboBoxData_non(mandop, "acounts", "ac_name", "ac_kind like'%مندوب مبيعات%'", "ac_name")
         stor_name.Text = My.Settings.default_stor
         box_name.Text = def_box
 

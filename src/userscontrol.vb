@@ -84,7 +84,8 @@ Public Class userscontrol
             Next
             sql &= " WHERE oto=@oto"
         Else
-            sql = "INSERT INTO users (U_username,U_password,u_level,yr_list," & String.Join(",", flags) & ") values (@U_username,@U_password,@u_level,@yr_list,@" & String.Join(",@", flags) & ")"
+            ' A new user starts with the voucher settings of user21 off: its check boxes bind to them.
+            sql = "INSERT INTO users (U_username,U_password,u_level,yr_list," & String.Join(",", flags) & ",chk6,chk7,chk8,v_f1,v_f2,v_f6,v_f7,v_takdery,p_v,v_image,v_matlop) values (@U_username,@U_password,@u_level,@yr_list,@" & String.Join(",@", flags) & ",'False','False','False','False','False','False','False','False','False','False','False')"
         End If
         Try
             Dim cmd As New SqlClient.SqlCommand(sql, Conn)

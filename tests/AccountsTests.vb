@@ -8,6 +8,8 @@ Public Class AccountsTests
 
     ''' <summary>Signs in and opens a screen from the main menu, as a person does; returns its form.</summary>
     Private Shared Function Open(item As String) As Form
+        ' The program runs day first (start.vb); under Mono the UI work may run on a thread that Ui did not set.
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("en-GB")
         Session.SignIn()
         Return Ui.Run(Function()
                           If main Is Nothing OrElse main.IsDisposed Then
@@ -46,10 +48,10 @@ Public Class AccountsTests
         Return Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
-    ''' <summary>An account of its own: a postable account under the chart's general expenses.</summary>
-    Private Shared Function NewAccount(name As String) As String
+    ''' <summary>An account of its own: postable, at level 3, by default under the general expenses (income statement).</summary>
+    Private Shared Function NewAccount(name As String, Optional parent As String = "42", Optional final As Integer = 2) As String
         Dim code As String = "9" & (CLng(Math.Abs(CLng(Guid.NewGuid().GetHashCode()))) Mod 1000000000L).ToString().PadLeft(9, "0"c)
-        Sql("INSERT INTO acounts (ac_kind,ac_code,ac_name,AccID,ParAcc,Final,AccLevel,Acctype,Branch_Id) VALUES (N'حساب عام',@p0,@p1,@p0,'42',2,3,2,1)", code, name)
+        Sql("INSERT INTO acounts (ac_kind,ac_code,ac_name,AccID,ParAcc,Final,AccLevel,Acctype,Branch_Id) VALUES (N'حساب عام',@p0,@p1,@p0,@p2,@p3,3,2,1)", code, name, parent, final)
         Return code
     End Function
 
@@ -196,7 +198,7 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
-    Public Sub Gornal_saves_a_balanced_entry_of_several_lines()
+    Public Sub Gornal_saves_a_balanced_entry_of_several_lines_and_prints_it()
         Dim a1 As String = NewAccount("أ"), a2 As String = NewAccount("ب"), a3 As String = NewAccount("ج")
         Dim g As gornal = CType(Open("m_gornal"), gornal)
         Dim id_ky As String = Ui.Run(Function()
@@ -216,6 +218,10 @@ Public Class AccountsTests
         Assert.Equal(150D, CDec(Sql("SELECT total_ac_dayen FROM gornal WHERE id_ky=@p0 AND aprove=N'قيد معتمد' AND lok=1", id_ky)))
         Assert.Equal(3, CInt(Sql("SELECT COUNT(*) FROM sub_gornal WHERE id_ky=@p0", id_ky)))
         Assert.Equal(50D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", id_ky, a2)))
+        Ui.Run(Sub() g.Button5.PerformClick())
+        Dim text As String = Preview(Of p_gornal)()
+        Assert.Contains("حساب " & a3, text)
+        Assert.Contains("قيد اختبار", text)
         Ui.Run(Sub() g.Close())
     End Sub
 
@@ -255,7 +261,8 @@ Public Class AccountsTests
     ''' <summary>The texts of the newest preview of a report of type T.</summary>
     Private Shared Function Preview(Of T)() As String
         Return Ui.Run(Function()
-                          Dim p = Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Last(Function(x) TypeOf x.Report Is T)
+                          Dim p = Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().LastOrDefault(Function(x) TypeOf x.Report Is T)
+                          If p Is Nothing Then Throw New Exception("no preview of " & GetType(T).Name & ": " & Ui.TakeShown())
                           Dim s As String = String.Join(" | ", p.DrawnText)
                           p.Close()
                           Return s
@@ -278,6 +285,208 @@ Public Class AccountsTests
         Assert.Contains("ميزان أ " & k, text)
         Assert.Contains("300", text)
         Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Dakhl_previews_the_income_statement_and_the_explanation_of_expenses()
+        Dim k As String = Key()
+        Dim rev As String = NewAccount("إيراد " & k, "31"), exp As String = NewAccount("مصروف " & k)
+        NewEntry(Date.Today, exp, 120, rev, -120)
+        Dim f As dakhl = CType(Open("m_dakhl"), dakhl)
+        Ui.Run(Sub()
+                   f.CheckedListBox1.SetItemChecked(2, True)
+                   f.Button9.PerformClick()
+               End Sub)
+        Assert.Equal(120D, CDec(Sql("SELECT end_dayen FROM dakhl WHERE ac_code=@p0", rev)))
+        Dim text As String = Preview(Of p_dakhl)()
+        Assert.Contains("إيراد " & k, text)
+        Assert.Contains("مصروف " & k, text)
+        ' The explanation of the general expenses lists the accounts under them with the same figures.
+        Ui.Run(Sub() f.Button2.PerformClick())
+        text = Preview(Of p_edah_2)()
+        Assert.Contains("مصروف " & k, text)
+        Assert.DoesNotContain("إيراد " & k, text)
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub MezaniaO_previews_the_balance_sheet_and_the_explanation_of_cash_and_refuses_no_level()
+        Dim k As String = Key()
+        Dim cash As String = NewAccount("بنك " & k, "111", 1), owner As String = NewAccount("جاري الشريك " & k, "221", 1)
+        Dim exp As String = NewAccount("مصروف " & k)
+        NewEntry(Date.Today, cash, 640, owner, -640)
+        NewEntry(Date.Today, exp, 10, cash, -10)
+        Dim f As mezania_o = CType(Open("m_mezania_o"), mezania_o)
+        Ui.Run(Sub()
+                   Ui.TakeShown()
+                   f.Button9.PerformClick()
+                   Assert.Contains("يجب اختيار مستوى واحد على الأقل", Ui.TakeShown())
+                   f.CheckedListBox1.SetItemChecked(2, True)
+                   f.Button9.PerformClick()
+               End Sub)
+        Assert.Equal(630D, CDec(Sql("SELECT raseed FROM dakhl WHERE ac_code=@p0", cash)))
+        Dim text As String = Preview(Of p_mezania)()
+        Assert.Contains("بنك " & k, text)
+        Assert.DoesNotContain("مصروف " & k, text)
+        Ui.Run(Sub() f.Button2.PerformClick())
+        text = Preview(Of p_edah_1)()
+        Assert.Contains("بنك " & k, text)
+        Assert.DoesNotContain("جاري الشريك " & k, text)
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub KashfHAc_previews_a_statement_with_its_opening_balance_and_one_without_movements()
+        Dim k As String = Key()
+        Dim ac As String = NewAccount("كشف " & k), other As String = NewAccount("مقابل " & k)
+        Dim y As Integer = Date.Today.Year
+        NewEntry(New Date(y, 1, 5), ac, 400, other, -400)
+        NewEntry(New Date(y, 2, 10), ac, 75, other, -75)
+        NewEntry(New Date(y, 2, 20), other, 30, ac, -30)
+        Dim f As kashf_h_ac = CType(Open("m_kashf_h_ac"), kashf_h_ac)
+        Dim text As String = Ui.Run(Function()
+                                        f.ac_code.Text = ac
+                                        f.ac_name.Text = "كشف " & k
+                                        f.from_date.Text = "01/02/" & y
+                                        f.to_date.Text = "28/02/" & y
+                                        f.Button9.PerformClick()
+                                        Return ""
+                                    End Function) & Preview(Of kashf)()
+        ' Opening debit 400; in the range 75 debit and 30 credit; the net balance 445.
+        Assert.Contains("الرصيد السابق | 400.000", text)
+        Assert.Contains("| 75.000 |", text)
+        Assert.Contains("الرصيد | 445.000", text)
+        text = Ui.Run(Function()
+                          f.from_date.Text = "01/03/" & y
+                          f.to_date.Text = "31/03/" & y
+                          f.Button9.PerformClick()
+                          Return ""
+                      End Function) & Preview(Of kashf)()
+        Assert.Contains("الرصيد السابق | 475.000 | 30.000", text)
+        Assert.Contains("مجموع الحركة خلال الفترة | 0 | 0", text)
+        Assert.Contains("الرصيد | 445.000", text)
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub SanadGor_posts_every_ticked_voucher_at_once()
+        SetPostingAccounts()
+        Dim k As String = "r" & Key()
+        Dim ac As String = NewAccount("عميل " & k)
+        For Each n In {"1", "2"}
+            Sql("INSERT INTO kabd (id_ky,s_code,s_date,s_time,amount,box_name,ac_code,ac_name,memo,Branch_Id,lok,user_add,yr) " &
+                "VALUES (@p0,@p1,@p2,'10:00',20,N'الصندوق الرئيسي',@p3,N'عميل',N'دفعة',1,0,'admin',@p4)", k & n, n, Date.Today, ac, Date.Today.Year)
+        Next
+        Dim f As sanad_gor = CType(Open("m_sanad_gor"), sanad_gor)
+        Ui.Run(Sub()
+                   ShowVouchers(f, "سندات القبض", ac)
+                   Assert.Equal(2, f.dg.RowCount)
+                   f.Button1.PerformClick()
+                   f.Button2.PerformClick()
+                   Assert.Equal(0, f.dg.RowCount)
+                   f.Close()
+               End Sub)
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM kabd WHERE ac_code=@p0 AND lok=1 AND gor_id_ky IS NOT NULL", ac)))
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(DISTINCT gor_id) FROM gornal WHERE s_id_ky IN (@p0, @p1)", k & "1", k & "2")))
+    End Sub
+
+    <Fact>
+    Public Sub AllEdahat_loads_the_journal_settings_and_saves_a_change()
+        SetPostingAccounts()
+        Sql("UPDATE edahat SET tak2='41'")
+        Dim f As all_edahat = CType(Open("m_all_edahat"), all_edahat)
+        Ui.Run(Sub()
+                   Assert.Equal("41", f.tak2.Text)
+                   Assert.Equal("112", f.edahat_4.Text)
+                   Assert.Equal("المخزون", f.edahat_40.Text)
+                   ' The sales-return page is opened as a person does before editing its boxes.
+                   Dim page As Control = f.tak2
+                   While Not TypeOf page Is DevExpress.XtraBars.Navigation.NavigationPageBase
+                       page = page.Parent
+                   End While
+                   f.NavigationPane1.SelectedPage = CType(page, DevExpress.XtraBars.Navigation.NavigationPageBase)
+                   f.tak2.Text = "42"
+                   f.Button40.PerformClick()
+                   Assert.True(f.IsDisposed)
+               End Sub)
+        Assert.Equal("42", CStr(Sql("SELECT tak2 FROM edahat")))
+        Assert.Equal("112", CStr(Sql("SELECT edahat_4 FROM edahat")))
+    End Sub
+
+    <Fact>
+    Public Sub Levels_saves_the_edited_lengths_and_their_total()
+        Dim old As Integer = CInt(Sql("SELECT level5 FROM levels"))
+        Dim f As levels = CType(Open("m_levels"), levels)
+        Try
+            Ui.Run(Sub()
+                       f.level5.EditValue = old + 1
+                       f.Button2.PerformClick()
+                   End Sub)
+            Assert.Equal(old + 1, CInt(Sql("SELECT level5 FROM levels")))
+            Assert.Equal(CInt(Sql("SELECT level1+level2+level3+level4+level5 FROM levels")), CInt(Sql("SELECT total FROM levels")))
+        Finally
+            Sql("UPDATE levels SET level5=@p0, total=level1+level2+level3+level4+@p0", old)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AdBox_saves_a_new_cash_box_under_the_boxes_account_and_refuses_its_name_again()
+        Dim k As String = Key()
+        Dim code As String = NewAccount("x").Replace("9", "8")
+        Dim f As ad_box = CType(Open("m_ad_box"), ad_box)
+        Ui.Run(Sub()
+                   f.ac_code.Text = code
+                   f.box_name.Text = "صندوق " & k
+                   Ui.TakeShown()
+                   f.Button3.PerformClick()
+               End Sub)
+        Assert.Contains("تم الحفظ", Ui.TakeShown())
+        Assert.Equal("111", CStr(Sql("SELECT ParAcc FROM acounts WHERE ac_code=@p0 AND ac_kind=N'صندوق' AND ac_name=@p1", code, "صندوق " & k)))
+        f = CType(Open("m_ad_box"), ad_box)
+        Ui.Run(Sub()
+                   f.box_name.Text = "صندوق " & k
+                   f.Button3.PerformClick()
+                   f.Close()
+               End Sub)
+        Assert.Contains("هذا الصندوق مسجل من قبل", Ui.TakeShown())
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM acounts WHERE ac_name=@p0", "صندوق " & k)))
+    End Sub
+
+    <Fact>
+    Public Sub AcountIn_finds_an_account_by_name_and_returns_it_to_sanad_gor()
+        Dim k As String = Key()
+        Dim ac As String = NewAccount("بحث " & k)
+        Dim f As sanad_gor = CType(Open("m_sanad_gor"), sanad_gor)
+        Ui.Run(Sub()
+                   ' As btn_k opens it, but shown without a modal loop so that the test can pick a row.
+                   Dim p As acount_in = LorbeVik.My.MyProject.Forms.acount_in
+                   p.frms.Text = "sanad_gor"
+                   p.Show()
+                   p.s1.Text = "بحث " & k
+                   Assert.Equal(1, p.ListView1.Items.Count)
+                   p.ListView1.Items(0).Selected = True
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.ListView1, {EventArgs.Empty})
+                   Assert.Equal(ac, f.ac_code0.Text)
+                   Assert.Equal("بحث " & k, f.ac_name0.Text)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Edahat03_saves_the_statement_accounts()
+        Dim old As String = CStr(Sql("SELECT edahat_19 FROM edahat"))
+        Dim f As edahat03 = CType(Open("m_edahat03"), edahat03)
+        Try
+            Ui.Run(Sub()
+                       Assert.Equal(old, f.edahat_19.Text)
+                       f.edahat_19.Text = "4" & old
+                       f.edahat_19.DataBindings(0).WriteValue()
+                       f.Button9.PerformClick()
+                   End Sub)
+            Assert.Equal("4" & old, CStr(Sql("SELECT edahat_19 FROM edahat")))
+        Finally
+            Sql("UPDATE edahat SET edahat_19=@p0", old)
+        End Try
     End Sub
 
 End Class

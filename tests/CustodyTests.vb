@@ -21,6 +21,8 @@ Public Class CustodyTests
 
     ''' <summary>Opens a screen from the main menu, as a person does, and returns it.</summary>
     Private Shared Function Menu(Of T As Form)(item As String) As T
+        ' The program's start runs with this culture (start.vb); the UI thread here does not keep it under Mono.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Dim main As mainform = GlobalVariables.g_mainform
         If main Is Nothing OrElse main.IsDisposed Then
             main = New mainform
@@ -140,7 +142,8 @@ Public Class CustodyTests
 
     <Fact>
     Public Sub A_plain_user_without_the_employee_add_flag_is_refused()
-        Q("INSERT INTO users (U_username, U_password, u_level, u_oh_add, u_oh_edit, u_oh_rep) VALUES (@p0, 'p', N'مستخدم', 0, 1, 0)", "u" & Tag)
+        Q("INSERT INTO users (U_username, U_password, u_level, u_oh_add, u_oh_edit, u_oh_rep, yr_list) VALUES (@p0, 'p', N'مستخدم', 0, 1, 0, @p1)",
+          "u" & Tag, Date.Today.Year.ToString)
         Assert.Equal(DialogResult.OK, Session.TrySignIn("u" & Tag, "p").DialogResult)
         Try
             Ui.Run(Sub()
@@ -158,15 +161,15 @@ Public Class CustodyTests
 
     ' ---------------------------------------------------------------- opening custody (ohd)
 
-    ''' <summary>A store, two items with 10 in it (code C n Tag, barcode 8n Tag), and an employee (number
+    ''' <summary>A store, two items with 10 in it (code 7n Tag, barcode 8n Tag), and an employee (number
     ''' 9 Tag, id_ky the number as emplo writes it); returns the employee's number.</summary>
     Private Function Setup() As String
         Q("INSERT INTO stors (stor_id, stor_name) VALUES (@p0, @p1)", 300000 + CInt(Tag), "مخزن العهد " & Tag)
         For n = 1 To 2
-            Q("INSERT INTO kinds (k_code, k_name, k_nosale, stopk, kham02) VALUES (@p0, @p1, 0, 0, 0)", "C" & n & Tag, "عهدة " & n & Tag)
-            Q("INSERT INTO kinds_units (k_code, k_unit_nom, k_unit_name, k_unit_barcode, k_uint_puy, k_unit_price1) VALUES (@p0, 1, N'حبة', @p1, 5, 7)", "C" & n & Tag, "8" & n & Tag)
+            Q("INSERT INTO kinds (k_code, k_name, k_nosale, stopk, kham02, tax, k_tax_valu, Txte_image) VALUES (@p0, @p1, 0, 0, 0, 0, 0, '')", "7" & n & Tag, "عهدة " & n & Tag)
+            Q("INSERT INTO kinds_units (k_code, k_unit_nom, k_unit_name, k_unit_barcode, k_uint_puy, k_unit_price1, k_khasm) VALUES (@p0, 1, N'حبة', @p1, 5, 7, 0)", "7" & n & Tag, "8" & n & Tag)
             Q("INSERT INTO kinds_frist_r (k_code, k_unit_nom, k_unit_name, stor_name, first_count, raseed_date, yr, branch_id) VALUES (@p0, 1, N'حبة', @p1, 10, @p2, @p3, @p4)",
-              "C" & n & Tag, "مخزن العهد " & Tag, Date.Today.AddDays(-3), Date.Today.Year, GlobalVariables.c_Branch_Id)
+              "7" & n & Tag, "مخزن العهد " & Tag, Date.Today.AddDays(-3), Date.Today.Year, GlobalVariables.c_Branch_Id)
         Next
         Q("INSERT INTO hikal (u_nom, emplo_name, edara, kesm_name, id_ky) VALUES (@p0, @p1, N'الإدارة', N'القسم', @p0)", "9" & Tag, "موظف " & Tag)
         Return "9" & Tag
@@ -178,6 +181,9 @@ Public Class CustodyTests
         Dim nom = Setup()
         Ui.Run(Sub()
                    Dim p = Employees()
+                   Ui.TakeShown()
+                   p.Button33.PerformClick()
+                   Assert.Contains("يرجى اختيار موظف", Ui.TakeShown())
                    p.emplo_list_fill()
                    p.emplo_list.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = nom).Selected = True
                    p.Button33.PerformClick()
@@ -190,7 +196,7 @@ Public Class CustodyTests
                    f.ChkB1.Checked = False
                    f.k_n_nom.Text = "81" & Tag
                    f.leave_code()
-                   Assert.Equal("C1" & Tag, f.k_n_nom0.Text)
+                   Assert.Equal("71" & Tag, f.k_n_nom0.Text)
                    f.countt.Text = "3"
                    f.Button1.PerformClick()
                    f.k_n_nom.Text = "82" & Tag
@@ -207,6 +213,192 @@ Public Class CustodyTests
         Assert.Equal(5D, CDec(Q("SELECT SUM(sf_count) FROM sf_ohd WHERE id_ky = @p0 AND fs_code = @p0", nom)))
         Assert.Equal(35D, CDec(Q("SELECT fs_total FROM hikal WHERE u_nom = @p0", nom)))
         Assert.Equal("افتتاحي", Q("SELECT sx FROM all_emplo_main WHERE emplo_u_nom = @p0", nom))
+    End Sub
+
+    ' ---------------------------------------------------------------- custody movements (all_f_ohd)
+
+    ''' <summary>Chooses the employee as the picker (emplo_in, btn_k) writes it into the custody screen: its
+    ''' dialog is made inside the handler, out of a test's reach before Ui closes it.</summary>
+    Private Shared Sub PickEmployee(f As all_f_ohd, nom As String, name As String)
+        f.emplo_u_nom0.Text = nom
+        f.emplo_emplo_name0.Text = name
+    End Sub
+
+    ''' <summary>From the custody screen: 4 of item 1 issued to the employee (the item picked in the item
+    ''' list that the issue voucher opens for an unknown code), then 1 of it returned; the screen is left open.</summary>
+    Private Function IssueAndReturn(nom As String) As all_f_ohd
+        Dim store = "مخزن العهد " & Tag
+        Dim f = Menu(Of all_f_ohd)("m_all_f_ohd")
+        PickEmployee(f, nom, "موظف " & Tag)
+
+        f.Button15.PerformClick()
+        Dim v = LorbeVik.My.MyProject.Forms.f_sale
+        Assert.True(v.Visible)
+        Assert.Equal("عهده", v.s_kind.Text)
+        Assert.Equal(nom, v.emplo_u_nom.Text)
+        v.stor_name.Text = store
+        v.stor_id.Text = (300000 + CInt(Tag)).ToString
+        v.ChkB1.Checked = False
+        Ui.Answer = DialogResult.Yes
+        v.k_n_nom.Text = "99" & Tag
+        v.leave_code()
+        Ui.Answer = DialogResult.OK
+        Dim picker = LorbeVik.My.MyProject.Forms.kind_in
+        Assert.True(picker.Visible)
+        picker.s1.Text = "عهدة 1" & Tag
+        picker.fill_all_kinds()
+        picker.ListView1.Items(0).Selected = True
+        picker.kind_in_in()
+        Assert.Equal("71" & Tag, v.k_n_nom0.Text)
+        Assert.Equal("عهدة 1" & Tag, v.k_name0.Text)
+        ' The picker fills no balance (chk_raseed); the item's barcode does, before the line is added.
+        v.k_n_nom.Text = "81" & Tag
+        v.leave_code()
+        v.countt.Text = "4"
+        v.Button1.PerformClick()
+        Assert.Equal(1, v.dg.RowCount)
+        Ui.TakeShown()
+        v.Button4.PerformClick()
+        Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
+        v.Close()
+
+        f.Button16.PerformClick()
+        Dim r = LorbeVik.My.MyProject.Forms.f_purch
+        Assert.True(r.Visible)
+        Assert.Equal("إرجاع عهده", r.s_kind.Text)
+        Assert.Equal(nom, r.emplo_u_nom.Text)
+        r.stor_name.Text = store
+        r.stor_id.Text = (300000 + CInt(Tag)).ToString
+        r.k_n_nom.Text = "71" & Tag
+        r.But7.PerformClick()
+        picker = LorbeVik.My.MyProject.Forms.kind_in
+        picker.ListView1.Items(0).Selected = True
+        picker.kind_in_in()
+        r.countt.Text = "1"
+        r.sale_p.Text = "5"
+        r.Button1.PerformClick()
+        Assert.Equal(1, r.dg.RowCount)
+        Ui.TakeShown()
+        r.Button4.PerformClick()
+        Assert.Contains("تم حفظ سند الإضافة بنجاح", Ui.TakeShown())
+        r.Close()
+        f.date_from.Text = Format(Date.Today.AddDays(-1), "dd/MM/yyyy")
+        f.date_to.Text = Format(Date.Today, "dd/MM/yyyy")
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Custody_is_issued_to_the_employee_and_part_of_it_returned()
+        Session.SignIn()
+        Dim nom = Setup()
+        Ui.Run(Sub()
+                   IssueAndReturn(nom)
+                   CloseAll()
+               End Sub)
+        Assert.Equal(4D, CDec(Q("SELECT SUM(s.sf_count) FROM sf_sale s JOIN f_sale h ON h.id_ky = s.id_ky WHERE h.emplo_u_nom = @p0 AND h.s_kind = N'عهده'", nom)))
+        Assert.Equal(1D, CDec(Q("SELECT SUM(s.sf_count) FROM sub_purch s JOIN f_purch h ON h.id_ky = s.id_ky WHERE h.emplo_u_nom = @p0 AND h.s_kind = N'إرجاع عهده'", nom)))
+        Assert.Equal(3D, CDec(Q("SELECT hesab FROM all_emplo_safi WHERE emplo_u_nom = @p0 AND sf_k_code = @p1", nom, "71" & Tag)))
+        Assert.Equal(7D, CDec(Q("SELECT SUM(raseed) FROM f_in_2 WHERE k_code = @p0", "71" & Tag)))
+    End Sub
+
+    <Fact>
+    Public Sub The_employees_movements_are_listed_for_a_date_range_with_their_lines()
+        Session.SignIn()
+        Dim nom = Setup()
+        Ui.Run(Sub()
+                   Dim f = IssueAndReturn(nom)
+                   f.Button9.PerformClick()
+                   Assert.Equal("2", f.coo.Text)
+                   Dim rows = f.ListView1.Items.Cast(Of ListViewItem)().ToList()
+                   Assert.Equal({"اضافة", "خصم"}, rows.Select(Function(i) i.SubItems(2).Text).OrderBy(Function(x) x).ToArray())
+                   rows.Single(Function(i) i.SubItems(2).Text = "اضافة").Selected = True
+                   Assert.Equal("عهدة 1" & Tag, f.List2.Items(0).SubItems(4).Text)
+                   Assert.Equal(4D, CDec(f.List2.Items(0).SubItems(6).Text))
+                   ' A range that ends before the movements lists nothing.
+                   f.date_to.Text = Format(Date.Today.AddDays(-1), "dd/MM/yyyy")
+                   f.Button9.PerformClick()
+                   Assert.Equal("0", f.coo.Text)
+                   ' Without an employee nothing is listed.
+                   f.Button12.PerformClick()
+                   Ui.TakeShown()
+                   f.Button9.PerformClick()
+                   Assert.Contains("يجب اختيار موظف لعرض البيانات", Ui.TakeShown())
+                   CloseAll()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub The_movement_net_balance_and_summary_reports_preview_the_figures()
+        Session.SignIn()
+        Dim nom = Setup()
+        Ui.Run(Sub()
+                   Dim f = IssueAndReturn(nom)
+                   f.Button7.PerformClick()
+                   Assert.Contains("يجب عرض الحركات أولا قبل الطباعة", Ui.TakeShown())
+                   f.Button9.PerformClick()
+                   f.Button7.PerformClick()
+                   Dim move = Printed(Of emplo_move)()
+                   Assert.Contains("موظف " & Tag, move)
+                   Assert.Contains("عهدة 1" & Tag & " | حبة | 4.000 | 0.000 | 7.000 | 28.00", move)
+                   Assert.Contains("عهدة 1" & Tag & " | حبة | 0.000 | 1.000 | 7.000 | 7.00", move)
+                   f.Button17.PerformClick()
+                   Dim safi = Printed(Of emplo_safi)()
+                   ' Held: 4 issued less 1 returned, at cost 5 and estimate 7.
+                   Assert.Contains("عهدة 1" & Tag & " | حبة | 3.000 | 15.000000 | 21.000000", safi)
+                   f.Button6.PerformClick()
+                   Dim summary = Printed(Of report_01_oh)()
+                   Assert.Contains("| عهده | موظف " & Tag, summary)
+                   Assert.Contains("| إرجاع عهده | موظف " & Tag, summary)
+                   CloseAll()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Custody_screen_refuses_a_user_without_its_flags_and_work_without_an_employee()
+        Dim year = Date.Today.Year.ToString
+        Q("INSERT INTO users (U_username, U_password, u_level, u_s01, u_s05, u_s17, yr_list) VALUES (@p0, 'p', N'مستخدم', 0, 0, 0, @p1)", "n" & Tag, year)
+        Q("INSERT INTO users (U_username, U_password, u_level, u_s01, u_s02, u_s10, u_oh_rep, yr_list) VALUES (@p0, 'p', N'مستخدم', 1, 0, 0, 0, @p1)", "s" & Tag, year)
+        Try
+            Assert.Equal(DialogResult.OK, Session.TrySignIn("n" & Tag, "p").DialogResult)
+            Dim screen = Ui.Run(Function()
+                                    Ui.TakeShown()
+                                    Return Menu(Of all_f_ohd)("m_all_f_ohd")
+                                End Function)
+            Assert.Contains("ليس لديك صلاحية", Ui.TakeShown())
+            Assert.True(Ui.Run(Function() screen.IsDisposed OrElse Not screen.Visible))
+
+            Assert.Equal(DialogResult.OK, Session.TrySignIn("s" & Tag, "p").DialogResult)
+            Ui.Run(Sub()
+                       Ui.TakeShown()
+                       Dim f = Menu(Of all_f_ohd)("m_all_f_ohd")
+                       PickEmployee(f, "1", "موظف")
+                       For Each b In {f.Button15, f.Button16, f.Button7, f.Button17}
+                           b.PerformClick()
+                           Assert.Contains("ليس لديك صلاحية", Ui.TakeShown())
+                       Next
+                       Assert.DoesNotContain(Application.OpenForms.OfType(Of Form)(), Function(x) (TypeOf x Is f_sale OrElse TypeOf x Is f_purch) AndAlso x.Visible)
+                       CloseAll()
+                   End Sub)
+        Finally
+            Session.SignIn()
+        End Try
+        Ui.Run(Sub()
+                   Dim f = Menu(Of all_f_ohd)("m_all_f_ohd")
+                   Ui.TakeShown()
+                   f.Button15.PerformClick()
+                   Assert.Contains("يجب اختيار موظف", Ui.TakeShown())
+                   f.Button16.PerformClick()
+                   Assert.Contains("يجب اختيار موظف", Ui.TakeShown())
+                   f.Button17.PerformClick()
+                   Assert.Contains("يجب اختيار موظف لعرض التقرير", Ui.TakeShown())
+                   ' One return voucher at a time: a second one is refused while the first is open.
+                   PickEmployee(f, "1", "موظف")
+                   f.Button16.PerformClick()
+                   Assert.True(LorbeVik.My.MyProject.Forms.f_purch.Visible)
+                   f.Button16.PerformClick()
+                   Assert.Contains("مفتوح مسبقا", Ui.TakeShown())
+                   CloseAll()
+               End Sub)
     End Sub
 
 End Class

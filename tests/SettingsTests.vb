@@ -58,10 +58,13 @@ Public Class SettingsTests
         For Each f As String In flags
             uc.flag_check(f).Checked = True
         Next
-        Dim save As EventHandler = Sub() uc.Button17.PerformClick()
-        AddHandler uc.Shown, save
+        ' The dialog is modal: its save button is pressed once it shows.
+        Dim save As EventHandler = Sub() If uc.Visible Then uc.BeginInvoke(Sub() uc.Button17.PerformClick())
+        AddHandler uc.VisibleChanged, save
         p.Button11.PerformClick()
-        RemoveHandler uc.Shown, save
+        RemoveHandler uc.VisibleChanged, save
+        ' A closed dialog stays undisposed; left to the finalizer, Mono's Form.Dispose fails at unload.
+        uc.Dispose()
     End Sub
 
     <Fact>
@@ -72,6 +75,7 @@ Public Class SettingsTests
         Try
             Ui.Run(Sub()
                        Dim p As props = OpenProps(Function(x) x.NavigationPage1)
+                       Assert.Equal("", Ui.TakeShown())
                        p.copmpany_a.Text = name
                        p.ValidateChildren()
                        p.Button1.PerformClick()
@@ -92,6 +96,7 @@ Public Class SettingsTests
     Public Sub A_store_is_added_edited_and_deleted_from_props()
         Session.SignIn()
         Dim name As String = Uniq("مستودع اختبار")
+        Dim lastUnit As Integer = CInt(Q("SELECT COALESCE(MAX(oto), 0) FROM kinds_units"))
         Dim id As String = Ui.Run(Function()
                                       Dim p As props = OpenProps(Function(x) x.NavigationPage4)
                                       p.Button4.PerformClick()
@@ -105,7 +110,8 @@ Public Class SettingsTests
         Dim oto As Integer = CInt(Q("SELECT oto FROM stors WHERE stor_name=@p0", name))
         Assert.Equal(CInt(id), CInt(Q("SELECT stor_id FROM stors WHERE oto=@p0", oto)))
         ' Every item unit gets its opening row in the new store.
-        Assert.Equal(CInt(Q("SELECT COUNT(*) FROM kinds_units")), CInt(Q("SELECT COUNT(*) FROM kinds_frist_r WHERE stor_name=@p0", name)))
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM kinds_units u WHERE u.oto <= @p1 AND NOT EXISTS (SELECT 1 FROM kinds_frist_r r " &
+                                "WHERE r.stor_name=@p0 AND r.k_code=u.k_code AND r.k_unit_name=u.k_unit_name)", name, lastUnit)))
         Ui.Run(Sub()
                    Dim p As props = LorbeVik.My.MyProject.Forms.props
                    Pick(p.stors_list, 2, name)
@@ -194,10 +200,21 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub A_user_is_deleted_from_props()
+    Public Sub A_user_is_edited_and_deleted_from_props()
         Session.SignIn()
         Dim name As String = Uniq("user")
         Ui.Run(Sub() AddUser(name, "pw1", "مستخدم"))
+        Ui.Run(Sub()
+                   Dim p As props = LorbeVik.My.MyProject.Forms.props
+                   Pick(p.users_list, 1, name)
+                   p.Button12.PerformClick()
+                   Dim uc As userscontrol = LorbeVik.My.MyProject.Forms.userscontrol
+                   Assert.Equal(name, uc.U_username.Text)
+                   uc.flag_check("u_a09").Checked = True
+                   uc.Button17.PerformClick()
+               End Sub)
+        Assert.Contains("تم التعديل", Ui.TakeShown())
+        Assert.True(CBool(Q("SELECT u_a09 FROM users WHERE U_username=@p0", name)))
         Ui.Answer = DialogResult.Yes
         Try
             Ui.Run(Sub()
@@ -262,6 +279,7 @@ Public Class SettingsTests
                        u.t_Open_user21()
                        u.chk6.Checked = True
                        u.print_count.Text = "3"
+                       u.ValidateChildren()
                        u.Button1.PerformClick()
                    End Sub)
             Assert.True(CBool(Q("SELECT chk6 FROM users WHERE U_username=@p0", name)))
@@ -276,7 +294,9 @@ Public Class SettingsTests
     Public Sub The_workstations_default_store_is_kept_for_the_next_start()
         Session.SignIn()
         Dim old As String = LorbeVik.My.MySettings.Default.default_stor
+        Dim oldId As String = LorbeVik.My.MySettings.Default.stor_id
         Dim stor As String = Q("SELECT TOP 1 stor_name FROM stors ORDER BY oto").ToString
+        Dim storId As String = Q("SELECT TOP 1 stor_id FROM stors ORDER BY oto").ToString
         Try
             Ui.Run(Sub()
                        Main().m_default_s_b.PerformClick()
@@ -285,6 +305,7 @@ Public Class SettingsTests
                    End Sub)
             LorbeVik.My.MySettings.Default.Reload()
             Assert.Equal(stor, LorbeVik.My.MySettings.Default.default_stor)
+            Assert.Equal(storId, LorbeVik.My.MySettings.Default.stor_id)
             Assert.Equal(stor, Ui.Run(Function()
                                           Main().m_default_s_b.PerformClick()
                                           Dim s As String = LorbeVik.My.MyProject.Forms.default_s_b.stor_name.Text
@@ -293,6 +314,7 @@ Public Class SettingsTests
                                       End Function))
         Finally
             LorbeVik.My.MySettings.Default.default_stor = old
+            LorbeVik.My.MySettings.Default.stor_id = oldId
             LorbeVik.My.MySettings.Default.Save()
         End Try
     End Sub
@@ -335,6 +357,129 @@ Public Class SettingsTests
             Ui.Answer = DialogResult.OK
         End Try
         Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM aspap WHERE oto=@p0", oto)))
+    End Sub
+
+    <Fact>
+    Public Sub A_cost_centre_and_its_sub_centre_are_added_and_the_sub_centre_deleted()
+        Session.SignIn()
+        Dim main_ws As String = Uniq("مشروع")
+        Dim sub_ws As String = Uniq("موقع")
+        Ui.Answer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Dim p As props = OpenProps(Function(x) x.NavigationPage2)
+                       Dim tree As TreeView = p.TreeList1.Controls.OfType(Of TreeView)().Single()
+                       p.toolStripMenuItem0.PerformClick()
+                       p.w_s.Text = main_ws
+                       p.Button20.PerformClick()
+                       tree.SelectedNode = tree.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = main_ws)
+                       p.ToolStripMenuItem1.PerformClick()
+                       p.w_s.Text = sub_ws
+                       Assert.Equal(main_ws & " / " & sub_ws, p.full_path.Text)
+                       p.Button20.PerformClick()
+                       Dim mainNode As TreeNode = tree.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = main_ws)
+                       Assert.Equal(sub_ws, mainNode.Nodes(0).Text)
+                       ' Choosing the sub centre and deleting it takes it off the tree.
+                       tree.SelectedNode = mainNode.Nodes(0)
+                       p.اختيارالمجلدToolStripMenuItem.PerformClick()
+                       Assert.Equal(sub_ws, p.w_s.Text)
+                       p.Button19.PerformClick()
+                       Assert.Equal(0, tree.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = main_ws).Nodes.Count)
+                       p.Close()
+                   End Sub)
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
+        Dim mainId As Integer = CInt(Q("SELECT id FROM w_s_kind WHERE w_s=@p0", main_ws))
+        Assert.Equal(mainId, CInt(Q("SELECT p_id FROM w_s_kind WHERE w_s=@p0", sub_ws)))
+        Assert.Equal(main_ws & " / " & sub_ws, Q("SELECT full_path FROM w_s_kind WHERE w_s=@p0", sub_ws))
+        Assert.True(CBool(Q("SELECT dell FROM w_s_kind WHERE w_s=@p0", sub_ws)))
+    End Sub
+
+    <Fact>
+    Public Sub A_print_layout_added_in_inv_kind_f_is_offered_by_user21()
+        Session.SignIn()
+        Dim name As String = Uniq("نموذج صرف")
+        Dim offered As Boolean = Ui.Run(Function()
+                                            Dim u As user21 = LorbeVik.My.MyProject.Forms.user21
+                                            u.Show()
+                                            u.Button4.PerformClick()
+                                            Dim f As inv_kind_f = LorbeVik.My.MyProject.Forms.inv_kind_f
+                                            f.Button3.PerformClick()
+                                            f.kind.Text = "سند صرف مواد"
+                                            f.k_name.Text = name
+                                            f.Button2.PerformClick()
+                                            f.Close()
+                                            u.Close()
+                                            u = LorbeVik.My.MyProject.Forms.user21
+                                            u.Show()
+                                            Dim r As Boolean = u.inv_s_kind.Items.Cast(Of Object)().Any(Function(i) u.inv_s_kind.GetItemText(i) = name)
+                                            u.Close()
+                                            Return r
+                                        End Function)
+        Assert.Contains("تم الحفظ", Ui.TakeShown())
+        Assert.Equal("سند صرف مواد", Q("SELECT kind FROM inv_kind WHERE k_name=@p0", name))
+        Assert.True(offered)
+        Ui.Answer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Dim f As inv_kind_f = LorbeVik.My.MyProject.Forms.inv_kind_f
+                       f.Show()
+                       Pick(f.ListView1, 2, name)
+                       f.Button4.PerformClick()
+                       f.Close()
+                   End Sub)
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM inv_kind WHERE k_name=@p0", name)))
+    End Sub
+
+    <Fact>
+    Public Sub The_folder_buttons_fill_the_item_image_and_backup_paths()
+        Session.SignIn()
+        Ui.Run(Sub()
+                   Dim p As props = OpenProps(Function(x) x.NavigationPage3)
+                   p.img_path.Text = ""
+                   p.bak.Text = ""
+                   p.Button16.PerformClick()
+                   p.Button18.PerformClick()
+                   ' The folder the dialog closes on (under Mono, the desktop root's).
+                   Assert.True(IO.Directory.Exists(p.img_path.Text))
+                   Assert.True(IO.Directory.Exists(p.bak.Text))
+                   p.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_new_user_opens_only_the_current_year_and_a_taken_name_is_refused()
+        Session.SignIn()
+        Dim name As String = Uniq("user")
+        Ui.Run(Sub() AddUser(name, "pw1", "مستخدم"))
+        Assert.Equal(CStr(Year(Date.Today)), Q("SELECT yr_list FROM users WHERE U_username=@p0", name))
+        ' The same name again is refused and nothing is written.
+        Ui.Run(Sub() AddUser(name, "pw2", "مستخدم"))
+        Assert.Contains("اسم المستخدم موجود مسبقا", Ui.TakeShown())
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM users WHERE U_username=@p0", name)))
+        Ui.Run(Sub() LorbeVik.My.MyProject.Forms.props.Close())
+        ' Last year is refused at sign-in, this year admitted.
+        Dim lastYear As sign_in = Ui.Run(Function()
+                                             Dim f As New sign_in
+                                             f.Show()
+                                             f.u_name.Text = name
+                                             f.u_pass.Text = "pw1"
+                                             f.yr.Text = CStr(Year(Date.Today) - 1)
+                                             f.Button1.PerformClick()
+                                             Return f
+                                         End Function)
+        Assert.NotEqual(DialogResult.OK, lastYear.DialogResult)
+        Assert.Contains("ليس لديك صلاحية لفتح العام", Ui.TakeShown())
+        Ui.Run(Sub() lastYear.Close())
+        Try
+            Assert.Equal(DialogResult.OK, Session.TrySignIn(name, "pw1").DialogResult)
+        Finally
+            Session.SignIn()
+        End Try
     End Sub
 
 End Class

@@ -23,17 +23,26 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub MainWindow_menu_opens_a_screen_as_its_child()
+    Public Sub MainWindow_menu_opens_each_screen_as_its_child()
         Session.SignIn()
+        Dim failed As New List(Of String)
         Ui.Run(Sub()
                    Dim main As New mainform
                    GlobalVariables.g_mainform = main
                    main.Show()
                    Assert.True(main.IsMdiContainer)
-                   Assert.True(main.MenuStrip1.Items.Count > 5)
-                   main.m_levels.PerformClick()
-                   Assert.Contains(main.MdiChildren, Function(c) TypeOf c Is levels)
-                   main.Close()
+                   Dim entries = main.MenuStrip1.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(g) g.DropDownItems.OfType(Of ToolStripMenuItem)()).ToList()
+                   For Each entry As ToolStripMenuItem In entries
+                           Try
+                               entry.PerformClick()
+                               Dim opened As Form = main.ActiveMdiChild
+                               If opened Is Nothing OrElse opened.IsDisposed Then failed.Add(entry.Name) Else opened.Dispose()
+                           Catch ex As Exception
+                               failed.Add(entry.Name & ": " & ex.Message)
+                           End Try
+                   Next
+                   main.Dispose()
                End Sub)
+        Assert.Empty(failed)
     End Sub
 End Class

@@ -75,8 +75,10 @@ Public Class StoresTests
         count.Text = quantity
         add.PerformClick()
     End Sub
+
     ''' <summary>Reopens a saved voucher the way a list screen opens one (all_f_sale.2.vb): view mode, shown, then
-    ''' its queries set and its t_Open_* run.</summary>
+    ''' its queries set and its t_Open_* run. Under Mono a bound voucher's Close is cancelled by its bindings'
+    ''' validation (a NULL decimal, the date written invariant into the masked date box), so the tests dispose it.</summary>
     Private Shared Function Reopen(Of T As Form)(f As T, queries As Action, open As Action) As T
         f.Controls.Find("hala", True)(0).Text = "view"
         f.Show()
@@ -123,7 +125,7 @@ Public Class StoresTests
                                   End Sub, AddressOf LorbeVik.My.MyProject.Forms.stor_trans.t_Open_stor_trans)
                    Assert.Equal(2, f.dg.RowCount)
                    Assert.Equal(b, f.to_stor.Text)
-                   f.Close()
+                   f.Dispose()
                End Sub)
     End Sub
 
@@ -189,7 +191,7 @@ Public Class StoresTests
                                   End Sub, AddressOf LorbeVik.My.MyProject.Forms.gard.t_Open_gard)
                    Assert.Equal(2, f.dg.RowCount)
                    Assert.Equal("تسوية بضاعة", f.gard_kind.Text)
-                   f.Close()
+                   f.Dispose()
                End Sub)
     End Sub
 
@@ -256,6 +258,31 @@ Public Class StoresTests
                                   End Sub, AddressOf LorbeVik.My.MyProject.Forms.tas.t_Open_tas)
                    Assert.Equal(2, f.dg.RowCount)
                    Assert.Equal(a, f.stor_name.Text)
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Tas_deletes_the_selected_line_and_recounts_the_totals()
+        Session.SignIn()
+        Dim a As String = NewStore("تسوية-ب")
+        Dim bc1 As String = NewItem("93", a, 1), bc2 As String = NewItem("94", a, 1)
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Dim f = OpenFromMenu(Of tas)(Function(m) m.m_tas)
+                   f.ChkB1.Checked = False
+                   f.stor_name.Text = a
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "4", f.Button1)
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, "2", f.Button1)
+                   Ui.TakeShown()
+                   f.Button14.PerformClick()
+                   Assert.Contains("اختر صنف لحذفه", Ui.TakeShown())
+                   f.dg.Rows(0).Selected = True
+                   f.Button14.PerformClick()
+                   Assert.Equal(1, f.dg.RowCount)
+                   Assert.Equal("صنف 94" & Tag, f.dg.Rows(0).Cells("sf_k_name").Value)
+                   Assert.Equal("2", f.unit_count.Text)
+                   Assert.Equal(Val(f.dg.Rows(0).Cells("sf_total").Value), Val(f.fs_total.Text))
                    f.Close()
                End Sub)
     End Sub
@@ -302,7 +329,7 @@ Public Class StoresTests
                    Assert.Equal(1, f.dg_ent.RowCount)
                    Assert.Equal(made, f.stor_name.Text)
                    Assert.Equal(raw, f.stor_name_ent.Text)
-                   f.Close()
+                   f.Dispose()
                End Sub)
     End Sub
 

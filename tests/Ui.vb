@@ -11,13 +11,14 @@ Public Module Ui
     Public Answer As DialogResult = DialogResult.OK
 
     Private Sub StartHost()
-        If host IsNot Nothing Then Exit Sub
+        ' A screen that ends the program (Application.Exit) also ends the host: start a new one.
+        If host IsNot Nothing AndAlso Not host.IsDisposed AndAlso host.IsHandleCreated Then Exit Sub
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
-                                ' The program's start sets this culture too: dates day first, Gregorian.
-                                Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
                                 host = New Form With {.ShowInTaskbar = False, .Opacity = 0}
                                 AddHandler host.Load, Sub() ready.Set()
+                                ' Tests that close every open form leave the host standing.
+                                AddHandler host.FormClosing, Sub(o, e) e.Cancel = (e.CloseReason <> CloseReason.ApplicationExitCall)
                                 Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
                                 AddHandler closer.Tick, AddressOf CloseModals
                                 closer.Start()
@@ -59,6 +60,8 @@ Public Module Ui
         Dim err As Exception = Nothing
         host.Invoke(Sub()
                         Try
+                            ' The program's start sets this culture too: dates day first, Gregorian.
+                            Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
                             work()
                         Catch ex As Exception
                             err = ex

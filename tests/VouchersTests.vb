@@ -93,11 +93,17 @@ Public Class VouchersTests
         RemoveHandler dlg.VisibleChanged, typer
     End Sub
 
+    ''' <summary>Picks the store in a voucher's store box, as stor_name's SelectionChangeCommitted does.</summary>
+    Private Shared Sub PickStore(box As ComboBox, id As TextBox, store As String)
+        box.SelectedItem = store
+        Assert.True(store = box.Text, "store not picked: " & box.Items.Count & " items, index " & box.SelectedIndex & ", text " & box.Text)
+        id.Text = DLookup("stor_id", "stors", "stor_name='" & store & "'").ToString
+    End Sub
+
     Private Shared Function NewIssue(list As all_f_sale, store As String) As f_sale
         list.Button3.PerformClick()
         Dim f = LorbeVik.My.MyProject.Forms.f_sale
-        f.stor_name.Text = store
-        f.stor_id.Text = DLookup("stor_id", "stors", "stor_name='" & store & "'").ToString
+        PickStore(f.stor_name, f.stor_id, store)
         f.s_kind.Text = "عهده"
         f.emplo_u_nom.Text = "E1"
         f.emplo_emplo_name.Text = "موظف اختبار"
@@ -116,12 +122,13 @@ Public Class VouchersTests
         Ui.Run(Sub()
                    Dim list = OpenList("صرف مواد")
                    Dim f = NewIssue(list, store)
-                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "4", f.Button1)
+                   f.ChkB1.Checked = True
                    f.k_n_nom.Text = b2
                    f.leave_code()
-                   Assert.Equal("72" & Tag, f.k_n_nom0.Text)
-                   f.countt.Text = "2"
-                   f.Button1.PerformClick()
+                   Assert.Equal(1, f.dg.RowCount)
+                   Assert.Equal("72" & Tag, f.dg.Rows(0).Cells("sf_k_code").Value.ToString)
+                   f.ChkB1.Checked = False
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "4", f.Button1)
                    Ui.TakeShown()
                    PickF2(f.k_n_nom, f.But7, "مادة 3" & Tag, f.countt, "11", f.Button1)
                    Assert.Contains("الرصيد المتوفر لا يكفي الكمية المصروفه", Ui.TakeShown())
@@ -130,10 +137,10 @@ Public Class VouchersTests
                    f.countt.Text = "3"
                    f.Button1.PerformClick()
                    Assert.Equal(3, f.dg.RowCount)
-                   EditCount(f.dg, 0, f.Button12, "5")
-                   Assert.Equal("5", f.dg.Rows(0).Cells("sf_count").Value.ToString)
+                   EditCount(f.dg, 1, f.Button12, "5")
+                   Assert.Equal(5D, CDec(f.dg.Rows(1).Cells("sf_count").Value))
                    f.dg.ClearSelection()
-                   f.dg.Rows(1).Selected = True
+                   f.dg.Rows(0).Selected = True
                    f.Button14.PerformClick()
                    Assert.Equal(2, f.dg.RowCount)
                    f.Button4.PerformClick()
@@ -179,7 +186,7 @@ Public Class VouchersTests
                    Dim list = OpenList("إضافة مواد")
                    list.Button3.PerformClick()
                    Dim f = LorbeVik.My.MyProject.Forms.f_purch
-                   f.stor_name.Text = store
+                   PickStore(f.stor_name, f.stor_id, store)
                    f.s_kind.Text = "إرجاع عهده"
                    f.emplo_u_nom.Text = "E1"
                    f.emplo_emplo_name.Text = "موظف اختبار"
@@ -218,8 +225,7 @@ Public Class VouchersTests
                    Dim list = OpenList("طلب صرف")
                    list.Button3.PerformClick()
                    Dim t = LorbeVik.My.MyProject.Forms.f_talab
-                   t.stor_name.Text = store
-                   t.stor_id.Text = DLookup("stor_id", "stors", "stor_name='" & store & "'").ToString
+                   PickStore(t.stor_name, t.stor_id, store)
                    t.s_kind.Text = "عهده"
                    t.emplo_u_nom.Text = "E1"
                    t.emplo_emplo_name.Text = "موظف اختبار"
@@ -235,9 +241,8 @@ Public Class VouchersTests
                    Dim f = NewIssue(OpenList("صرف مواد"), store)
                    f.talap_id_ky.Text = request
                    f.Button17.PerformClick()
-                   Console.WriteLine("DBG " & Ui.TakeShown())
                    Assert.Equal(2, f.dg.RowCount)
-                   Assert.Equal("3", f.dg.Rows(0).Cells("sf_count").Value.ToString)
+                   Assert.Equal(3D, CDec(f.dg.Rows(0).Cells("sf_count").Value))
                    Assert.Equal("72" & Tag, f.dg.Rows(1).Cells("sf_k_code").Value.ToString)
                    f.Button4.PerformClick()
                    Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
@@ -317,7 +322,6 @@ Public Class VouchersTests
 
                    list.Button6.PerformClick()
                    Dim summary = Printed(Of report_01)()
-                   Console.WriteLine("DBG " & summary)
                    Assert.Contains(store, summary)
 
                    list.ListView1.Items(0).Selected = True
@@ -354,7 +358,7 @@ Public Class VouchersTests
                    Dim list = OpenList("طلب صرف")
                    list.Button3.PerformClick()
                    Dim t = LorbeVik.My.MyProject.Forms.f_talab
-                   t.stor_name.Text = store
+                   PickStore(t.stor_name, t.stor_id, store)
                    t.s_kind.Text = "عهده"
                    t.emplo_u_nom.Text = "E1"
                    t.emplo_emplo_name.Text = "موظف اختبار"
@@ -363,14 +367,13 @@ Public Class VouchersTests
                    t.Button4.PerformClick()
                    t.Button5.PerformClick()
                    Dim req = Printed(Of inv_netaq_t)()
-                   Console.WriteLine("DBG " & req)
                    Assert.Contains("مادة 1" & Tag, req)
                    CloseAll()
 
                    list = OpenList("إضافة مواد")
                    list.Button3.PerformClick()
                    Dim p = LorbeVik.My.MyProject.Forms.f_purch
-                   p.stor_name.Text = store
+                   PickStore(p.stor_name, p.stor_id, store)
                    p.s_kind.Text = "إرجاع عهده"
                    p.emplo_u_nom.Text = "E1"
                    p.emplo_emplo_name.Text = "موظف اختبار"

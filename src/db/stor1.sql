@@ -1254,11 +1254,11 @@ SELECT s.sf_k_code, s.sf_k_unit_name, h.stor_name, s.sf_count, 0, h.yr, h.branch
        CONVERT(nvarchar(50), h.fs_code), h.fs_date, NULL, s.shohna
 FROM sub_tas s INNER JOIN tas h ON h.id_ky = s.id_ky
 UNION ALL
-SELECT s.sf_k_code, s.sf_k_unit_name, h.stor_name, -s.sf_count, 0, h.yr, h.branch_id, N'خامات إنتاج',
+SELECT s.sf_k_code, s.sf_k_unit_name, h.stor_name, s.sf_count, 0, h.yr, h.branch_id, N'إنتاج',
        CONVERT(nvarchar(50), h.fs_code), h.fs_date, h.fs_date_h, s.shohna
 FROM sub_entag1 s INNER JOIN entag h ON h.id_ky = s.id_ky
 UNION ALL
-SELECT s.sf_k_code_ent, s.sf_k_unit_name_ent, h.stor_name_ent, s.sf_count_ent, 0, h.yr, h.branch_id, N'إنتاج',
+SELECT s.sf_k_code_ent, s.sf_k_unit_name_ent, h.stor_name_ent, -s.sf_count_ent, 0, h.yr, h.branch_id, N'خامات إنتاج',
        CONVERT(nvarchar(50), h.fs_code), h.fs_date, h.fs_date_h, s.shohna_ent
 FROM sub_entag2 s INNER JOIN entag h ON h.id_ky = s.id_ky_ent
 UNION ALL
