@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Adds or edits a store (table stors) for props' stores page, in the way ad_units does for a
 ''' unit. A new store also gets its opening rows through props.add_s_to_k.
@@ -8,9 +7,9 @@ Public Class ad_stors
     Sub maxid_id()
         Try
             Dim sql As String = "SELECT max(stor_id) as id FROM stors"
-            Dim sqlCmd As New SqlCommand(sql, Conn)
+            Dim sqlCmd As New SqlClient.SqlCommand(sql, Conn)
             Conn.Open()
-            Dim reader As SqlDataReader = sqlCmd.ExecuteReader
+            Dim reader As SqlClient.SqlDataReader = sqlCmd.ExecuteReader
             reader.Read()
             stor_id.Text = NZ(reader("id")) + 1
             reader.Close()
@@ -26,7 +25,7 @@ Public Class ad_stors
         Else
             If hala.Text = "new" Then
                 Try
-                    Dim sqlcmd As New SqlCommand("INSERT INTO stors (stor_id,stor_name)values (@stor_id,@stor_name)", Conn)
+                    Dim sqlcmd As New SqlClient.SqlCommand("INSERT INTO stors (stor_id,stor_name)values (@stor_id,@stor_name)", Conn)
                     sqlcmd.Parameters.Add("@stor_id", SqlDbType.Int).Value = Val(stor_id.Text)
                     sqlcmd.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name.Text
                     Conn.Open()
@@ -42,7 +41,7 @@ Public Class ad_stors
                 End Try
             ElseIf hala.Text = "edit" Then
                 Try
-                    Dim command As New SqlCommand("UPDATE stors SET stor_id=@stor_id,stor_name=@stor_name WHERE oto=@oto", Conn)
+                    Dim command As New SqlClient.SqlCommand("UPDATE stors SET stor_id=@stor_id,stor_name=@stor_name WHERE oto=@oto", Conn)
                     command.Parameters.Add("@stor_id", SqlDbType.Int).Value = Val(stor_id.Text)
                     command.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name.Text
                     command.Parameters.AddWithValue("@oto", oto.Text)

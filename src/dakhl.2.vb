@@ -37,7 +37,6 @@ Partial Public Class dakhl
             report1.ac_name.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", ds, "sql_dakhl.ac_name"))
             report1.ac_maden.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", ds, "sql_dakhl.end_maden"))
             report1.ac_dayen.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", ds, "sql_dakhl.end_dayen"))
-            report1.Notes.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", ds, "sql_dakhl.Notes"))
             report1.raseed.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", ds, "sql_dakhl.raseed"))
 
             Dim am As Decimal = NZ(ds.Tables(0).Compute("SUM(end_maden)", ""))

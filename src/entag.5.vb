@@ -72,7 +72,7 @@ Partial Public Class entag
         Select Case k2
             Case "new"
                 ' قسم الاضافة
-                Dim rw0 As Integer = checkGrid(tot0_ent.Text, dg_ent, 10)
+                Dim rw0 As Integer = checkGrid(tot0_ent.Text, dg_ent, 11)
                 Dim rw2 As Integer = checkGrid(k_unit_name0_ent.Text, dg_ent, 3)
                 If repet = False Then
                     rw0 = -1
@@ -195,7 +195,7 @@ Partial Public Class entag
 
             Case "edit"
                 'قسم التعديل
-                Dim rw0 As Integer = checkGrid(tot0_ent.Text, dg_ent, 10)
+                Dim rw0 As Integer = checkGrid(tot0_ent.Text, dg_ent, 11)
                 Dim rw2 As Integer = checkGrid(k_unit_name0_ent.Text, dg_ent, 3)
                 If repet = False Then
                     rw0 = -1

@@ -150,7 +150,9 @@ Partial Public Class f_purch
         If dg.SelectedRows.Count > 0 Then
             ' Only the first selected row is removed. Totals are then recalculated and the
             ' selection cleared, so the next delete needs a new pick.
-            dg.Rows.Remove(dg.SelectedRows(0))
+            ' Mono's grid leaves a bound row in its table on Rows.Remove, so a loaded line is deleted
+            ' through its DataRowView.
+            If dg.SelectedRows(0).DataBoundItem Is Nothing Then dg.Rows.Remove(dg.SelectedRows(0)) Else CType(dg.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             resun_count()
             dg.ClearSelection()
         Else

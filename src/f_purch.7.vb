@@ -390,6 +390,8 @@ Partial Public Class f_purch
     ''' </summary>
     Private Shared Sub CreateControl(ByVal control As Control)
         Dim createControlMethod As MethodInfo = control.[GetType]().GetMethod("CreateControl", BindingFlags.NonPublic Or BindingFlags.Instance)
+        ' Mono's Control has no such overload: its public CreateControl creates the handle.
+        If createControlMethod Is Nothing Then control.CreateControl() : Exit Sub
         Dim parameters As ParameterInfo() = createControlMethod.GetParameters()
         Debug.Assert(parameters.Length = 1, "Looking only for the method with a single parameter")
         Debug.Assert(parameters(0).ParameterType = GetType(Boolean), "Single parameter is not of type boolean")

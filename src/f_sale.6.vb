@@ -197,7 +197,9 @@ Partial Public Class f_sale
         If Me.dg.SelectedRows.Count > 0 Then
             ' Only the first selected row is removed, and then totals are rebuilt from what
             ' remains.
-            Me.dg.Rows.Remove(Me.dg.SelectedRows(0))
+            ' Mono's grid leaves a bound row in its table on Rows.Remove, so a loaded line is deleted
+            ' through its DataRowView.
+            If dg.SelectedRows(0).DataBoundItem Is Nothing Then dg.Rows.Remove(dg.SelectedRows(0)) Else CType(dg.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             resum_count()
             dg.ClearSelection()
         Else

@@ -76,11 +76,10 @@ Partial Public Class f_talab
     Friend WithEvents Button8 As System.Windows.Forms.Button
 
     ''' <summary>
-    ''' In VB.NET both names take the trailing type, so DSet1 and DSet2 are both DataSet. Each stays
-    ''' Nothing until it is assigned, and reading tables from it before that throws
-    ''' NullReferenceException.
+    ''' In VB.NET both names take the trailing type, so DSet1 and DSet2 are both a new DataSet, as in
+    ''' f_sale; t_Open_f_talab fills DSet2 with the request's lines.
     ''' </summary>
-    Dim DSet1, DSet2 As DataSet
+    Dim DSet1, DSet2 As New DataSet
     ''' <summary>
     ''' The adapter is Nothing until it is created. Code that calls Fill or Update on it has to run
     ''' after that point.

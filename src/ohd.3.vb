@@ -324,9 +324,9 @@ Partial Public Class ohd
         Dim Dap_rep As New SqlClient.SqlDataAdapter(SQLstrsf_ohd4, Conn)
         Dap_rep.SelectCommand.Parameters.AddWithValue("@id_ky", id_ky.Text)
         ds.Clear()
-        Dap_rep.Fill(ds, "sf_ohd")
+        Dap_rep.Fill(ds, "sub_invoice")
         rpt_ok.DataAdapter = Dap_rep
-        rpt_ok.DataMember = "sf_ohd"
+        rpt_ok.DataMember = "sub_invoice"
         rpt_ok.DataSource = ds
         Dim bindToDesc As New DevExpress.XtraReports.UI.XRBinding("Text", ds, "sub_invoice.disk")
         rpt_ok.sf_k_name.DataBindings.Add(bindToDesc)

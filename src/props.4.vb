@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Partial Public Class props
 
     Dim SQLstr_prop As String = ""
@@ -24,7 +22,7 @@ Partial Public Class props
     Sub p_Open()
         Try
             SQLstr_prop = "SELECT * FROM prop"
-            Dim da As New SqlDataAdapter(SQLstr_prop, Conn)
+            Dim da As New SqlClient.SqlDataAdapter(SQLstr_prop, Conn)
             DataSet1.Clear()
             da.Fill(DataSet1, "prop")
 
@@ -72,8 +70,8 @@ Partial Public Class props
         Try
             Dim ds As New DataSet
             Dim dss As New DataSet
-            Dim da As New SqlDataAdapter(SQLstr_prop, Conn)
-            Dim cb As SqlCommandBuilder = New SqlCommandBuilder(da)
+            Dim da As New SqlClient.SqlDataAdapter(SQLstr_prop, Conn)
+            Dim cb As SqlClient.SqlCommandBuilder = New SqlClient.SqlCommandBuilder(da)
             Me.BindingContext(DataSet1, "prop").EndCurrentEdit()
             If DataSet1.HasChanges Then
                 ds = DataSet1.GetChanges
@@ -137,10 +135,10 @@ Partial Public Class props
             ad_stors.oto.Text = a1.Text
             Try
                 If Conn.State = ConnectionState.Open Then Conn.Close()
-                Dim cmd_s As SqlCommand = New SqlCommand("SELECT * from stors where oto=@oto", Conn)
+                Dim cmd_s As SqlClient.SqlCommand = New SqlClient.SqlCommand("SELECT * from stors where oto=@oto", Conn)
                 cmd_s.Parameters.AddWithValue("@oto", a1.Text)
                 Conn.Open()
-                Dim reader_s As SqlDataReader = cmd_s.ExecuteReader()
+                Dim reader_s As SqlClient.SqlDataReader = cmd_s.ExecuteReader()
                 reader_s.Read()
                 ad_stors.stor_id.Text = reader_s("stor_id").ToString
                 ad_stors.stor_name.Text = reader_s("stor_name").ToString
@@ -159,7 +157,7 @@ Partial Public Class props
             msgbox_30("هل أنت متأكد من هذا الإجراء")
             If msgbox_3.DialogResult = DialogResult.Yes Then
                 Try
-                    Dim SqlCom_s As SqlCommand = New SqlCommand("DELETE FROM stors WHERE oto=@oto", Conn)
+                    Dim SqlCom_s As SqlClient.SqlCommand = New SqlClient.SqlCommand("DELETE FROM stors WHERE oto=@oto", Conn)
                     SqlCom_s.Parameters.AddWithValue("@oto", a1.Text)
                     Conn.Open()
                     SqlCom_s.ExecuteNonQuery()
@@ -201,7 +199,7 @@ Partial Public Class props
             msgbox_30("هل أنت متأكد من هذا الإجراء")
             If msgbox_3.DialogResult = DialogResult.Yes Then
                 Try
-                    Dim SqlCom_u As SqlCommand = New SqlCommand("DELETE FROM units WHERE oto=@oto", Conn)
+                    Dim SqlCom_u As SqlClient.SqlCommand = New SqlClient.SqlCommand("DELETE FROM units WHERE oto=@oto", Conn)
                     SqlCom_u.Parameters.AddWithValue("@oto", a4.Text)
                     Conn.Open()
                     SqlCom_u.ExecuteNonQuery()
@@ -228,7 +226,7 @@ Partial Public Class props
             msgbox_30("هل أنت متأكد من هذا الإجراء")
             If msgbox_3.DialogResult = DialogResult.Yes Then
                 Try
-                    Dim SqlCom_us As SqlCommand = New SqlCommand("DELETE FROM users WHERE oto=@oto", Conn)
+                    Dim SqlCom_us As SqlClient.SqlCommand = New SqlClient.SqlCommand("DELETE FROM users WHERE oto=@oto", Conn)
                     SqlCom_us.Parameters.AddWithValue("@oto", a3.Text)
                     Conn.Open()
                     SqlCom_us.ExecuteNonQuery()
@@ -254,10 +252,10 @@ Partial Public Class props
         ohd.Show()
         Try
             If Conn.State = ConnectionState.Open Then Conn.Close()
-            Dim cmd_u As SqlCommand = New SqlCommand("SELECT * from hikal where k_oto=@k_oto", Conn)
+            Dim cmd_u As SqlClient.SqlCommand = New SqlClient.SqlCommand("SELECT * from hikal where k_oto=@k_oto", Conn)
             cmd_u.Parameters.AddWithValue("@k_oto", a2.Text)
             Conn.Open()
-            Dim reader_u As SqlDataReader = cmd_u.ExecuteReader()
+            Dim reader_u As SqlClient.SqlDataReader = cmd_u.ExecuteReader()
             reader_u.Read()
             ohd.u_nom.Text = reader_u("u_nom").ToString
             ohd.emplo_name.Text = reader_u("emplo_name").ToString
@@ -301,7 +299,7 @@ Partial Public Class props
             msgbox_30("هل أنت متأكد من هذا الإجراء")
             If msgbox_3.DialogResult = DialogResult.Yes Then
                 Try
-                    Dim SqlCom_a As SqlCommand = New SqlCommand("DELETE FROM aspap WHERE oto=@oto", Conn)
+                    Dim SqlCom_a As SqlClient.SqlCommand = New SqlClient.SqlCommand("DELETE FROM aspap WHERE oto=@oto", Conn)
                     SqlCom_a.Parameters.AddWithValue("@oto", sa_e.Text)
                     Conn.Open()
                     SqlCom_a.ExecuteNonQuery()
@@ -400,12 +398,12 @@ Partial Public Class props
             Exit Sub
         End If
         Try
-            Dim cmd As SqlCommand
+            Dim cmd As SqlClient.SqlCommand
             If hala.Text = "edit" Then
-                cmd = New SqlCommand("UPDATE w_s_kind SET w_s=@w_s,full_path=@full_path WHERE id=@id", Conn)
+                cmd = New SqlClient.SqlCommand("UPDATE w_s_kind SET w_s=@w_s,full_path=@full_path WHERE id=@id", Conn)
                 cmd.Parameters.Add("@id", SqlDbType.Int).Value = Val(id.Text)
             Else
-                cmd = New SqlCommand("INSERT INTO w_s_kind (p_id,w_s,full_path,dell)values (@p_id,@w_s,@full_path,@dell)", Conn)
+                cmd = New SqlClient.SqlCommand("INSERT INTO w_s_kind (p_id,w_s,full_path,dell)values (@p_id,@w_s,@full_path,@dell)", Conn)
                 cmd.Parameters.Add("@p_id", SqlDbType.Int).Value = Val(p_id.Text)
                 cmd.Parameters.Add("@dell", SqlDbType.Bit).Value = False
             End If
@@ -433,7 +431,7 @@ Partial Public Class props
         msgbox_30("هل أنت متأكد من هذا الإجراء")
         If msgbox_3.DialogResult = DialogResult.Yes Then
             Try
-                Dim cmd As New SqlCommand("UPDATE w_s_kind SET dell=@dell WHERE id=@id", Conn)
+                Dim cmd As New SqlClient.SqlCommand("UPDATE w_s_kind SET dell=@dell WHERE id=@id", Conn)
                 cmd.Parameters.Add("@dell", SqlDbType.Bit).Value = True
                 cmd.Parameters.Add("@id", SqlDbType.Int).Value = Val(id.Text)
                 Conn.Open()

@@ -468,4 +468,45 @@ Partial Public Class sanad_gor
                 d2.Text = New Date(Date.Today.Year, 12, 31)
         End Select
     End Sub
+
+    ''' <summary>
+    ''' Prints f_rep01, the list of the journal entries of the vouchers shown in the grid.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Try
+            Dim r As New f_rep01
+            If System.IO.File.Exists(logopath) Then r.Pic.Image = Image.FromFile(logopath)
+            r.Branch_Head1_Ar.Text = copmpany_a_t
+            r.Branch_Head2_Ar.Text = eta_t
+            r.Branch_Head1_En.Text = copmpany_e_t
+            r.Branch_Head2_En.Text = ete_t
+            r.user_name.Text = My.Settings.user_in
+            Dim da_r As New SqlClient.SqlDataAdapter("SELECT * FROM gornal WHERE id_ky IN (''", Conn)
+            For Each row As DataGridViewRow In dg.Rows
+                If Not String.IsNullOrEmpty(row.Cells("gor_id_ky").Value) Then
+                    da_r.SelectCommand.CommandText &= ",@k" & row.Index
+                    da_r.SelectCommand.Parameters.AddWithValue("@k" & row.Index, row.Cells("gor_id_ky").Value)
+                End If
+            Next
+            da_r.SelectCommand.CommandText &= ") ORDER BY gor_id"
+            Dim ds_r As New DataSet
+            da_r.Fill(ds_r, "gornal")
+            r.DataAdapter = da_r
+            r.DataMember = "gornal"
+            r.DataSource = ds_r
+            r.gor_id.DataBindings.Add(New XRBinding("Text", ds_r, "gornal.gor_id"))
+            r.gor_kind.DataBindings.Add(New XRBinding("Text", ds_r, "gornal.gor_kind"))
+            r.aprove.DataBindings.Add(New XRBinding("Text", ds_r, "gornal.aprove"))
+            r.total_ac_maden.DataBindings.Add(New XRBinding("Text", ds_r, "gornal.total_ac_maden"))
+            r.total_ac_dayen.DataBindings.Add(New XRBinding("Text", ds_r, "gornal.total_ac_dayen"))
+            r.gor_memo.DataBindings.Add(New XRBinding("Text", ds_r, "gornal.gor_memo"))
+            r.user_add.DataBindings.Add(New XRBinding("Text", ds_r, "gornal.user_add"))
+            r.gor_date.DataBindings.Add(New XRBinding("Text", ds_r, "gornal.gor_date", "{0:dd'/'MM'/'yyyy}"))
+            r.total_ac_maden_s.Text = NZ(ds_r.Tables(0).Compute("SUM(total_ac_maden)", ""))
+            r.total_ac_dayen_s.Text = NZ(ds_r.Tables(0).Compute("SUM(total_ac_dayen)", ""))
+            r.ShowPreview()
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+    End Sub
 End Class

@@ -263,9 +263,9 @@ Partial Public Class stor_trans
             Case "new"
                 Dim find As Integer
                 Dim find2 As Integer
-                ' Repeats are merged on the tot column (index 9), matched against tot0. The
+                ' Repeats are merged on the tot column (index 10), matched against tot0. The
                 ' unit-name match in find2 does not decide whether rows merge.
-                find = checkGrid(tot0.Text, dg, 9)
+                find = checkGrid(tot0.Text, dg, 10)
                 find2 = checkGrid(k_unit_name0.Text, dg, 3)
                 ' When repet is False, every add creates a new row even if the same item is
                 ' already in the grid.
@@ -336,7 +336,7 @@ Partial Public Class stor_trans
 
                 Dim find As Integer
                 Dim find2 As Integer
-                find = checkGrid(tot0.Text, dg, 9)
+                find = checkGrid(tot0.Text, dg, 10)
                 find2 = checkGrid(k_unit_name0.Text, dg, 3)
 
                 If repet = False Then find = -1

@@ -54,7 +54,7 @@ Partial Public Class tas
                 Case "new"
                     ' tot0 holds the code-unit key set in leave_code. The same code in a different
                     ' unit therefore gets its own line.
-                    roww = Me.checkGrid(tot0.Text, Me.dg, 9)
+                    roww = Me.checkGrid(tot0.Text, Me.dg, 10)
                     Dim roww1 = checkGrid(k_unit_name0.Text, dg, 3)
                     ' Lines merge only when repet is True. Otherwise every add makes a new grid
                     ' line, even for an item already listed.
@@ -123,7 +123,7 @@ Partial Public Class tas
 
                     End If
                 Case "edit"
-                    Dim roww1 = checkGrid(tot0.Text, Me.dg, 9)
+                    Dim roww1 = checkGrid(tot0.Text, Me.dg, 10)
                     Dim roww11 = checkGrid(k_unit_name0.Text, dg, 3)
                     If Not GlobalVariables.repet Then
                         roww1 = -1

@@ -50,7 +50,7 @@ Public Class AccountsTests
 
     ''' <summary>An account of its own: postable, at level 3, by default under the general expenses (income statement).</summary>
     Private Shared Function NewAccount(name As String, Optional parent As String = "42", Optional final As Integer = 2) As String
-        Dim code As String = "9" & (CLng(Math.Abs(CLng(Guid.NewGuid().GetHashCode()))) Mod 1000000000L).ToString().PadLeft(9, "0"c)
+        Dim code As String = "9" & (CLng(Math.Abs(CLng(Guid.NewGuid().GetHashCode()))) Mod 100000000L).ToString().PadLeft(8, "0"c)
         Sql("INSERT INTO acounts (ac_kind,ac_code,ac_name,AccID,ParAcc,Final,AccLevel,Acctype,Branch_Id) VALUES (N'حساب عام',@p0,@p1,@p0,@p2,@p3,3,2,1)", code, name, parent, final)
         Return code
     End Function
@@ -79,7 +79,13 @@ Public Class AccountsTests
             "VALUES (@p0,@p1,@p2,'10:00',115,100,15,N'الصندوق الرئيسي',@p3,@p4,N'نثريات',1,0,'admin',@p5)", k, k, Date.Today, ac, "مصروف " & k, Date.Today.Year)
         Dim f As sanad_gor = CType(Open("m_sanad_gor"), sanad_gor)
         Ui.Run(Sub()
+                   ' A voucher dated today is outside a range that ends yesterday, and inside one that ends today.
+                   f.date_from.Text = Date.Today.AddDays(-10).ToString("dd/MM/yyyy")
+                   f.date_to.Text = Date.Today.AddDays(-1).ToString("dd/MM/yyyy")
                    Dim dg As DataGridView = ShowVouchers(f, "سندات الصرف", ac)
+                   Assert.Equal("0", f.coo.Text)
+                   f.date_to.Text = Date.Today.ToString("dd/MM/yyyy")
+                   f.Button9.PerformClick()
                    Assert.True(f.coo.Text = "1", f.coo.Text & Ui.TakeShown())
                    Ui.TakeShown()
                    ClickCell(dg, "tar", k)
@@ -110,9 +116,12 @@ Public Class AccountsTests
 
     ''' <summary>Points the journal settings (edahat) that the postings below read at accounts of the chart.</summary>
     Private Shared Sub SetPostingAccounts()
-        Sql("UPDATE edahat SET a03='31', a08='42', tax_sale='221', g_purch='112', tax_purch='221', kh_in='31', re_s_g_hesb='31', " &
-            "re_p_g_hesb='112', edahat_4='112', edahat_5='211', edahat_6='112', edahat_7='211', edahat_8='112', edahat_9='211', " &
-            "edahat_10='112', edahat_11='41', edahat_12='211', edahat_13='112', edahat_14='41', edahat_15='112', edahat_16='112', edahat_17='31'")
+        ' Settings another test may have made are kept; only the stock-adjustment accounts are fixed.
+        Sql("UPDATE edahat SET edahat_14='41', edahat_15='112', edahat_16='112', edahat_17='31', tax_sale=COALESCE(NULLIF(tax_sale,''),'221'), " &
+            "tax_purch=COALESCE(NULLIF(tax_purch,''),'221'), kh_in=COALESCE(NULLIF(kh_in,''),'31'), re_s_g_hesb=COALESCE(NULLIF(re_s_g_hesb,''),'31'), re_p_g_hesb=COALESCE(NULLIF(re_p_g_hesb,''),'112'), " &
+            "edahat_4=COALESCE(NULLIF(edahat_4,''),'112'), edahat_5=COALESCE(NULLIF(edahat_5,''),'211'), edahat_6=COALESCE(NULLIF(edahat_6,''),'112'), edahat_7=COALESCE(NULLIF(edahat_7,''),'211'), " &
+            "edahat_8=COALESCE(NULLIF(edahat_8,''),'112'), edahat_9=COALESCE(NULLIF(edahat_9,''),'211'), edahat_10=COALESCE(NULLIF(edahat_10,''),'112'), edahat_11=COALESCE(NULLIF(edahat_11,''),'41'), " &
+            "edahat_12=COALESCE(NULLIF(edahat_12,''),'211'), edahat_13=COALESCE(NULLIF(edahat_13,''),'112'), om_tar=COALESCE(NULLIF(om_tar,''),'211'), mor_tar=COALESCE(NULLIF(mor_tar,''),'211')")
     End Sub
 
     ''' <summary>Posts the row of kind whose grid key is key through its "tar" button; returns its journal key.</summary>
@@ -159,7 +168,7 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
-    Public Sub SanadGor_posts_receipts_invoices_returns_and_stock_counts_as_balanced_entries()
+    Public Sub SanadGor_posts_receipts_opening_balances_invoices_returns_and_stock_counts_as_balanced_entries()
         SetPostingAccounts()
         Dim k As String = "v" & Key()
         Dim cust As String = NewAccount("عميل " & k)
@@ -175,8 +184,13 @@ Public Class AccountsTests
         Sql("INSERT INTO gard (id_ky,fs_code,fs_date,fs_time,fs_total,gard_kind,stor_name,branch_id,yr,lok,user_add) VALUES (@p0,8,@p1,'09:00',300,N'جرد إغلاق السنة المالية',N'المستودع الرئيسي',1,@p2,0,'admin')", k, Date.Today, y)
         Sql("INSERT INTO kinds_frist_r (k_code,k_unit_name,stor_name,first_count,unit_cost,raseed_date,branch_id,yr,lok) VALUES (@p0,N'حبة',N'المستودع الرئيسي',10,2.5,@p1,1,@p2,0)", k, Date.Today, y)
         Dim oto As String = CStr(Sql("SELECT oto FROM kinds_frist_r WHERE k_code=@p0", k))
+        Sql("INSERT INTO sub_acounts (ac_code,yr,branch_id,ac_maden,ac_dayen,ac_r_date,lok) VALUES (@p0,@p1,1,500,0,@p2,0)", cust, y, Date.Today)
         Dim f As sanad_gor = CType(Open("m_sanad_gor"), sanad_gor)
         Assert.Equal({70D, 70D, 70D}, Totals(Post(f, "سندات القبض", k, "kabd", "id_ky")))
+        ' An opening debit balance: the account against the customers' opening account (om_tar).
+        Dim eftt As String = Post(f, "ترصيد إفتتاحي", cust, "sub_acounts", "ac_code")
+        Assert.Equal({500D, 500D, 500D}, Totals(eftt))
+        Assert.Equal(500D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", eftt, cust)))
         ' Sale: customer 1035 and discount 100 against sales 1000 and tax 135, then the 500 paid from the box.
         Dim sale As String = Post(f, "فواتير المبيعات", k, "f_sale", "id_ky")
         Assert.Equal({1635D, 1635D, 1635D}, Totals(sale))
@@ -369,7 +383,7 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
-    Public Sub SanadGor_posts_every_ticked_voucher_at_once()
+    Public Sub SanadGor_posts_every_ticked_voucher_at_once_and_lists_the_entries()
         SetPostingAccounts()
         Dim k As String = "r" & Key()
         Dim ac As String = NewAccount("عميل " & k)
@@ -384,10 +398,21 @@ Public Class AccountsTests
                    f.Button1.PerformClick()
                    f.Button2.PerformClick()
                    Assert.Equal(0, f.dg.RowCount)
-                   f.Close()
+                   ' The entries made are listed and printed, and the journal screen opens from here.
+                   f.lok0.EditValue = True
+                   f.Button9.PerformClick()
+                   f.Button6.PerformClick()
                End Sub)
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM kabd WHERE ac_code=@p0 AND lok=1 AND gor_id_ky IS NOT NULL", ac)))
         Assert.Equal(2, CInt(Sql("SELECT COUNT(DISTINCT gor_id) FROM gornal WHERE s_id_ky IN (@p0, @p1)", k & "1", k & "2")))
+        Dim text As String = Preview(Of f_rep01)()
+        Assert.Contains("| 40.000", text)
+        Ui.Run(Sub()
+                   f.Button3.PerformClick()
+                   Assert.True(TypeOf main.ActiveMdiChild Is gornal)
+                   main.ActiveMdiChild.Close()
+                   f.Close()
+               End Sub)
     End Sub
 
     <Fact>
@@ -397,8 +422,8 @@ Public Class AccountsTests
         Dim f As all_edahat = CType(Open("m_all_edahat"), all_edahat)
         Ui.Run(Sub()
                    Assert.Equal("41", f.tak2.Text)
-                   Assert.Equal("112", f.edahat_4.Text)
-                   Assert.Equal("المخزون", f.edahat_40.Text)
+                   Assert.Equal(CStr(Sql("SELECT edahat_16 FROM edahat")), f.edahat_16.Text)
+                   Assert.Equal("المخزون", f.edahat_160.Text)
                    ' The sales-return page is opened as a person does before editing its boxes.
                    Dim page As Control = f.tak2
                    While Not TypeOf page Is DevExpress.XtraBars.Navigation.NavigationPageBase
@@ -410,7 +435,7 @@ Public Class AccountsTests
                    Assert.True(f.IsDisposed)
                End Sub)
         Assert.Equal("42", CStr(Sql("SELECT tak2 FROM edahat")))
-        Assert.Equal("112", CStr(Sql("SELECT edahat_4 FROM edahat")))
+        Assert.Equal("112", CStr(Sql("SELECT edahat_16 FROM edahat")))
     End Sub
 
     <Fact>
@@ -487,6 +512,74 @@ Public Class AccountsTests
         Finally
             Sql("UPDATE edahat SET edahat_19=@p0", old)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Gornal_finds_an_account_while_typing_and_takes_it_into_the_line()
+        Dim k As String = Key()
+        Dim ac As String = NewAccount("صيانة " & k)
+        Dim g As gornal = CType(Open("m_gornal"), gornal)
+        Ui.Run(Sub()
+                   g.k_n_nom.Text = "صيانة " & k
+                   g.But7.PerformClick()
+                   Dim p As ac_in = LorbeVik.My.MyProject.Forms.ac_in
+                   Assert.Equal(1, p.ListView1.Items.Count)
+                   p.ListView1.Items(0).Selected = True
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.ListView1, {EventArgs.Empty})
+                   Assert.Equal(ac, g.ac_code0.Text)
+                   g.gor_m.Text = "25"
+                   g.Button1.PerformClick()
+                   Assert.Equal(ac, CStr(g.dg.Rows(0).Cells("ac_code").Value))
+                   Assert.Equal("25", g.total_ac_maden.Text)
+                   g.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Acounts_creates_a_customer_a_supplier_and_a_sales_representative_and_refuses_a_name_twice()
+        Dim k As String = Key()
+        Dim f As acounts = CType(Open("m_acounts"), acounts)
+        For Each kind In {"عميل", "مورد", "مندوب مبيعات"}
+            Dim code As String = Ui.Run(Function()
+                                            f.ac_kind.EditValue = kind
+                                            f.ac_name.Text = kind & " " & k
+                                            Dim c As String = f.ac_code.Text
+                                            Ui.TakeShown()
+                                            f.Button3.PerformClick()
+                                            Return c
+                                        End Function)
+            Assert.Contains("تم الحفظ", Ui.TakeShown())
+            Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM acounts WHERE ac_code=@p0 AND ac_kind=@p1 AND ac_name=@p2 AND Acctype=2", code, kind, kind & " " & k)))
+        Next
+        ' The same name again is refused.
+        Ui.Run(Sub()
+                   f.ac_name.Text = "مورد " & k
+                   f.Button3.PerformClick()
+                   f.Close()
+               End Sub)
+        Assert.Contains("هذا الحساب مسجل من قبل", Ui.TakeShown())
+    End Sub
+
+    <Fact>
+    Public Sub KashfH_previews_a_customer_statement_and_asks_for_the_account_first()
+        Dim k As String = Key()
+        Dim cust As String = NewAccount("زبون " & k, "113", 1), sales As String = NewAccount("مبيعات " & k, "31")
+        NewEntry(Date.Today, cust, 210, sales, -210)
+        NewEntry(Date.Today, sales, 10, cust, -10)
+        Dim f As kashf_h = CType(Open("m_kashf_h"), kashf_h)
+        Ui.Run(Sub()
+                   Ui.TakeShown()
+                   f.Button9.PerformClick()
+                   Assert.Contains("يجب كتابة معايير كشف الحساب", Ui.TakeShown())
+                   f.ac_code.Text = cust
+                   f.ac_name.Text = "زبون " & k
+                   f.Button9.PerformClick()
+               End Sub)
+        Dim text As String = Preview(Of kashf)()
+        Assert.Contains("زبون " & k, text)
+        Assert.Contains("| 210.000 |", text)
+        Assert.Contains("الرصيد | 200.000", text)
+        Ui.Run(Sub() f.Close())
     End Sub
 
 End Class

@@ -51,7 +51,14 @@ Public Class CustodyTests
 
     ''' <summary>props, opened from the menu, on its page of departments, sections and employees.</summary>
     Private Shared Function Employees() As props
-        Dim p = Menu(Of props)("m_props")
+        Dim p As props
+        Try
+            p = Menu(Of props)("m_props")
+        Catch ex As ObjectDisposedException
+            ' Under Mono a props closed by an earlier test can be left half disposed: the menu gets a new one.
+            LorbeVik.My.MyProject.Forms.m_props = Nothing
+            p = Menu(Of props)("m_props")
+        End Try
         p.NavigationPane1.SelectedPage = p.NavigationPage8
         Return p
     End Function
@@ -208,6 +215,10 @@ Public Class CustodyTests
                    f.Button4.PerformClick()
                    Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
                    Assert.Equal("view", f.hala.Text)
+                   f.Button5.PerformClick()
+                   Dim voucher = Printed(Of inv_netaq)()
+                   Assert.Contains("حبة | 3.000 | 21.000 | 2 | حبة | 2.000 | 14.000", voucher)
+                   Assert.Contains("المجموع : | 35.000", voucher)
                    CloseAll()
                End Sub)
         Assert.Equal(5D, CDec(Q("SELECT SUM(sf_count) FROM sf_ohd WHERE id_ky = @p0 AND fs_code = @p0", nom)))
@@ -239,10 +250,14 @@ Public Class CustodyTests
         v.stor_name.Text = store
         v.stor_id.Text = (300000 + CInt(Tag)).ToString
         v.ChkB1.Checked = False
+        ' An unknown code: "new item?" answered Yes opens the item list (kind_in) for this voucher.
         Ui.Answer = DialogResult.Yes
-        v.k_n_nom.Text = "99" & Tag
-        v.leave_code()
-        Ui.Answer = DialogResult.OK
+        Try
+            v.k_n_nom.Text = "99" & Tag
+            v.leave_code()
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
         Dim picker = LorbeVik.My.MyProject.Forms.kind_in
         Assert.True(picker.Visible)
         picker.s1.Text = "عهدة 1" & Tag

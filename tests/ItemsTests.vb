@@ -204,9 +204,14 @@ Public Class ItemsTests
                                         Main().m_stor_balanc.PerformClick()
                                         Dim b As stor_balanc = F.stor_balanc
                                         b.stor_name0.Text = store
-                                        b.k_code0.Text = code
-                                        b.k_name0.Text = name
-                                        b.k_unit_name0.Text = "حبة"
+                                        ' The item comes from the report picker, which writes into the screen named in frms.
+                                        Dim p As kind_in_2 = F.kind_in_2
+                                        p.frms.Text = "stor_balanc"
+                                        p.Show()
+                                        p.s1.Text = name
+                                        p.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text = "حبة").Selected = True
+                                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.ListView1, {New KeyPressEventArgs(ChrW(13))})
+                                        Assert.Equal(code, b.k_code0.Text)
                                         b.Button9.PerformClick()
                                         Dim s As String = String.Join("|", Previews().Single().DrawnText)
                                         ClosePreviews()
@@ -257,29 +262,24 @@ Public Class ItemsTests
         Ui.Run(Sub()
                    Main().m_f_sale.PerformClick()
                    Dim v As f_sale = F.f_sale
-                   ' By barcode: the box is left with the unit's barcode in it.
+                   v.stor_name.Text = MainStore()
+                   ' Lines are added by hand here, not as soon as an item is chosen.
+                   v.ChkB1.Checked = False
+                   ' By name: F2 opens the picker on the typed name and takes its first row.
                    v.k_n_nom0.Text = ""
-                   v.k_n_nom.Text = bar
-                   v.leave_code()
-                   Assert.Equal(code, v.k_n_nom0.Text)
-                   Assert.Equal("حبة", v.k_unit_name0.Text)
-                   Assert.Equal(5D, CDec(v.sale_p.Text))
-                   ' By code: F2 opens the picker on the typed code and takes its first row.
-                   v.k_n_nom0.Text = ""
-                   v.k_unit_name0.Text = ""
-                   v.k_n_nom.Text = code
+                   v.k_n_nom.Text = name
                    v.But7.PerformClick()
                    Assert.Equal(code, v.k_n_nom0.Text)
+                   Assert.Equal(name, v.k_name0.Text)
                    Assert.Equal(name, v.k_n_nom.Text)
-                   ' By name: a row chosen in the picker's list is written into the voucher.
+                   ' By code: with the picker's list open, typing in the box lists the matching items;
+                   ' the row chosen there is written into the voucher.
+                   Dim p As kind_in = F.kind_in
+                   p.Show()
                    v.k_n_nom0.Text = ""
                    v.k_name0.Text = ""
-                   Dim p As kind_in = F.kind_in
-                   p.f.Text = "f_sale"
-                   p.stor_name0.Text = v.stor_name.Text
-                   p.s1.Text = name
-                   p.Show()
-                   p.Button9.PerformClick()
+                   v.k_n_nom.Text = code
+                   GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.k_n_nom, {New KeyEventArgs(Keys.D0)})
                    Dim row As ListViewItem = p.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text = "كرتون")
                    row.Selected = True
                    p.kind_in_in()
@@ -287,6 +287,13 @@ Public Class ItemsTests
                    Assert.Equal(name, v.k_name0.Text)
                    Assert.Equal("كرتون", v.k_unit_name0.Text)
                    Assert.Equal(55D, CDec(v.sale_p.Text))
+                   ' By barcode: the box is left with the unit's barcode in it.
+                   v.k_n_nom0.Text = ""
+                   v.k_n_nom.Text = bar
+                   v.leave_code()
+                   Assert.Equal(code, v.k_n_nom0.Text)
+                   Assert.Equal("حبة", v.k_unit_name0.Text)
+                   Assert.Equal(5D, CDec(v.sale_p.Text))
                    v.Close()
                End Sub)
     End Sub
@@ -362,6 +369,218 @@ Public Class ItemsTests
         Assert.Contains("إضافة", text)
         ' 11 before the period, then 10 and 6 in it: the running balance ends at 27.
         Assert.Contains("27", text)
+    End Sub
+
+    <Fact>
+    Public Sub Quick_add_saves_an_item_with_its_unit_and_a_zero_opening_row_per_store()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف سريع")
+        Dim bar As String = NewBarcode()
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Main().m_sim_kind.PerformClick()
+                   Dim s As sim_kind = F.sim_kind
+                   s.maxid_kinds()
+                   If s.k_code.Text = "" Then s.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+                   s.k_name.Text = name
+                   s.k_unit_barcode.Text = bar
+                   s.k_uint_puy.Text = "3"
+                   s.k_unit_price1.Text = "4"
+                   s.Button2.PerformClick()
+               End Sub)
+        Assert.Contains("تم حفظ الصنف بنجاح", Ui.TakeShown())
+        Dim code As String = CStr(Q("SELECT k_code FROM kinds WHERE k_name=@p0", name))
+        Assert.Equal(bar, Q("SELECT k_unit_barcode FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
+        Assert.Equal(4D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0", code)))
+        Assert.Equal(CInt(Q("SELECT COUNT(*) FROM stors")), CInt(Q("SELECT COUNT(*) FROM kinds_frist_r WHERE k_code=@p0", code)))
+    End Sub
+
+    <Fact>
+    Public Sub New_item_from_the_picker_opens_the_quick_add_with_the_searched_name()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف من البحث")
+        Ui.Run(Sub()
+                   Dim p As kind_in = F.kind_in
+                   p.f.Text = "f_sale"
+                   p.s1.Text = name
+                   p.Show()
+                   p.Button1.PerformClick()
+                   Dim n As new_kind = F.new_kind
+                   Assert.Equal(name, n.s1.Text)
+                   n.Button1.PerformClick()
+                   Assert.Equal(name, F.sim_kind.k_name.Text)
+                   F.sim_kind.Close()
+                   n.Close()
+                   p.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Several_barcodes_are_given_to_one_unit()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف باركودات")
+        Dim b1 As String = NewBarcode()
+        Dim b2 As String = NewBarcode()
+        Dim code As String = Ui.Run(Function()
+                                        Main().m_all_kinds.PerformClick()
+                                        F.all_kinds.Button3.PerformClick()
+                                        Dim k As kinds = F.kinds
+                                        If k.k_code.Text = "" Then k.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+                                        k.k_name.Text = name
+                                        k.Button13.PerformClick()
+                                        Dim u As n_units = F.n_units
+                                        u.k_unit_name.Text = "حبة"
+                                        u.k_unit_shad.Text = "1"
+                                        u.Button13.PerformClick()
+                                        Dim a As ad_parcode = F.ad_parcode
+                                        a.p.Text = b1
+                                        a.Button3.PerformClick()
+                                        a.p.Text = b2
+                                        a.Button3.PerformClick()
+                                        a.Button2.PerformClick()
+                                        u.Button2.PerformClick()
+                                        k.Button2.PerformClick()
+                                        Dim c As String = k.k_code.Text
+                                        k.Close()
+                                        Return c
+                                    End Function)
+        Assert.Equal(b1 & "-" & b2, Q("SELECT k_unit_barcode FROM kinds_units WHERE k_code=@p0", code))
+    End Sub
+
+    <Fact>
+    Public Sub Touch_group_takes_an_item_and_saves_its_order()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف لمس")
+        Dim code As String = Ui.Run(Function() NewItem(name, NewBarcode()))
+        Dim gnom As String = "g" & rnd.Next(1000000)
+        Dim gname As String = Uniq("مجموعة")
+        Q("INSERT INTO t_group (g_nom, g_name, g_desc, g_on_of, g_Txte_image) VALUES (@p0, @p1, '', 0, '')", gnom, gname)
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Main().m_all_groups.PerformClick()
+                   Dim a As all_groups = F.all_groups
+                   a.Button9.PerformClick()
+                   a.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = gnom).Selected = True
+                   a.Button2.PerformClick()
+                   Dim t As t_group = F.t_group
+                   Assert.Equal(gname, t.g_name.Text)
+                   t.k_n_nom.Text = name
+                   t.But7.PerformClick()
+                   t.Button9.PerformClick()
+                   t.units_list.Items(0).Selected = True
+                   t.Button10.PerformClick()
+                   t.g_desc.Text = "وصف"
+                   t.Button2.PerformClick()
+               End Sub)
+        Assert.Contains("تم التعديل على المجموعة بنجاح", Ui.TakeShown())
+        Assert.Equal("وصف", Q("SELECT g_desc FROM t_group WHERE g_nom=@p0", gnom))
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0 AND touch_gr=@p1", code, gnom)))
+        Assert.Equal(1, CInt(Q("SELECT touch FROM kinds_units WHERE k_code=@p0 AND touch_gr=@p1", code, gnom)))
+    End Sub
+
+    <Fact>
+    Public Sub Label_design_is_saved_and_a_test_label_previewed()
+        Session.SignIn()
+        Dim address As String = Uniq("عنوان")
+        Dim text As String = Ui.Run(Function()
+                                        ClosePreviews()
+                                        Main().m_barcode_disin.PerformClick()
+                                        Dim d As barcode_disin = F.barcode_disin
+                                        d.b_adress.Text = address
+                                        ' Leaving the box hands its text to the layout row, as focus moving to the button does.
+                                        d.ValidateChildren()
+                                        d.Button15.PerformClick()
+                                        Dim s As String = String.Join("|", Previews().Single().DrawnText)
+                                        ClosePreviews()
+                                        d.Close()
+                                        Return s
+                                    End Function)
+        Assert.Contains(address, text)
+        Assert.Equal(address, Q("SELECT TOP 1 b_adress FROM barcode ORDER BY oto"))
+    End Sub
+
+    <Fact>
+    Public Sub Estimated_prices_are_edited_in_bulk()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف تقدير")
+        Dim code As String = Ui.Run(Function() NewItem(name, NewBarcode()))
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Main().m_edit_salePrice.PerformClick()
+                   Dim ed As edit_salePrice = F.edit_salePrice
+                   ed.s1.Text = name
+                   ed.Button9.PerformClick()
+                   Assert.Equal(2, ed.dg.RowCount)
+                   ed.nesba.Text = "25"
+                   ed.Button3.PerformClick()
+                   ed.Button2.PerformClick()
+                   ed.Close()
+               End Sub)
+        Assert.Contains("تم التعديل بنجاح", Ui.TakeShown())
+        ' Purchase prices 4 and 45 plus 25 %.
+        Assert.Equal(5D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'حبة'", code)))
+        Assert.Equal(56.25D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'كرتون'", code)))
+        Assert.Equal(Date.Today, CDate(Q("SELECT tak_date FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'كرتون'", code)))
+    End Sub
+
+    <Fact>
+    Public Sub Reorder_list_shows_items_at_or_below_their_minimum()
+        Session.SignIn()
+        Dim stem As String = Uniq("صنف حد")
+        Dim low As String = Ui.Run(Function()
+                                       Main().m_all_kinds.PerformClick()
+                                       F.all_kinds.Button3.PerformClick()
+                                       Dim k As kinds = F.kinds
+                                       If k.k_code.Text = "" Then k.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+                                       k.k_name.Text = stem & " ناقص"
+                                       AddUnit("حبة", "1", NewBarcode(), "5", "4")
+                                       k.dg.Rows(0).Cells("first_count_dg").Value = "2"
+                                       k.dg.Rows(0).Cells("les_count_dg").Value = "5"
+                                       k.Button2.PerformClick()
+                                       Dim c As String = k.k_code.Text
+                                       k.Close()
+                                       Return c
+                                   End Function)
+        Ui.Run(Function() NewItem(stem & " كاف", NewBarcode(), "50"))
+        Dim shown As String = Ui.Run(Function()
+                                         Dim a As all_kinds = FindInList(stem)
+                                         a.Button12.PerformClick()
+                                         Return String.Join("|", a.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text & "/" & i.SubItems(3).Text))
+                                     End Function)
+        Assert.Contains(stem & " ناقص/حبة", shown)
+        ' 50 in store against a minimum of 0; its carton unit, with nothing in store, is listed.
+        Assert.DoesNotContain(stem & " كاف/حبة", shown)
+        Assert.Contains(stem & " كاف/كرتون", shown)
+    End Sub
+
+    <Fact>
+    Public Sub Item_units_are_edited_and_an_unused_one_deleted_but_a_used_one_kept()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف وحدات")
+        Dim code As String = Ui.Run(Function() NewItem(name, NewBarcode()))
+        AddMovement(code, "حبة", 2, 4, Date.Today)
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   FindInList(name).Button2.PerformClick()
+                   Dim k As kinds = F.kinds
+                   Dim unitRow = Function(u As String) k.dg1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("k_unit_name0").Value) = u)
+                   k.dg1.ClearSelection()
+                   unitRow("حبة").Selected = True
+                   k.Button15.PerformClick()
+                   k.Button14.PerformClick()
+                   Dim n As n_units = F.n_units
+                   Assert.False(n.k_unit_name.Enabled)
+                   n.k_unit_price1.Text = "6.5"
+                   n.Button2.PerformClick()
+                   k.dg1.ClearSelection()
+                   unitRow("كرتون").Selected = True
+                   k.Button15.PerformClick()
+                   k.Button2.PerformClick()
+               End Sub)
+        Assert.Contains("لا يمكن حذف هذه الوحدة لأنه تم عليه حركات", Ui.TakeShown())
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0", code)))
+        Assert.Equal(6.5D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'حبة'", code)))
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM kinds_frist_r WHERE k_code=@p0 AND k_unit_name=N'كرتون'", code)))
     End Sub
 
 End Class

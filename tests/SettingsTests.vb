@@ -72,6 +72,7 @@ Public Class SettingsTests
         Session.SignIn()
         Dim name As String = Uniq("مؤسسة اختبار")
         Dim old As String = Q("SELECT copmpany_a FROM prop").ToString
+        Ui.TakeShown()
         Try
             Ui.Run(Sub()
                        Dim p As props = OpenProps(Function(x) x.NavigationPage1)

@@ -23,6 +23,29 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub SignIn_holds_a_user_to_the_years_of_his_list()
+        Dim name As String = "yr" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand("INSERT INTO users (U_username, U_password, u_level) VALUES (@n, 'pw', N'مستخدم')", c)
+            cmd.Parameters.AddWithValue("@n", name)
+            cmd.ExecuteNonQuery()
+        End Using
+        Ui.TakeShown()
+        Assert.Equal(DialogResult.OK, Session.TrySignIn(name, "pw").DialogResult)
+        Assert.Equal("مستخدم", GlobalVariables.u_level)
+        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand("UPDATE users SET yr_list = @y WHERE U_username = @n", c)
+            cmd.Parameters.AddWithValue("@y", (Date.Today.Year - 1).ToString)
+            cmd.Parameters.AddWithValue("@n", name)
+            cmd.ExecuteNonQuery()
+        End Using
+        Assert.NotEqual(DialogResult.OK, Session.TrySignIn(name, "pw").DialogResult)
+        Assert.Contains("ليس لديك صلاحية لفتح العام", Ui.TakeShown())
+    End Sub
+
+    <Fact>
     Public Sub MainWindow_menu_opens_each_screen_as_its_child()
         Session.SignIn()
         Dim failed As New List(Of String)
@@ -42,6 +65,22 @@ Public Class StartTests
                            End Try
                    Next
                    main.Dispose()
+               End Sub)
+        Assert.Empty(failed)
+    End Sub
+    <Fact>
+    Public Sub Every_form_and_report_constructs_with_its_resources()
+        Dim failed As New List(Of String)
+        Ui.Run(Sub()
+                   For Each t As Type In GetType(mainform).Assembly.GetTypes()
+                       If t.IsAbstract OrElse t.GetConstructor(Type.EmptyTypes) Is Nothing Then Continue For
+                       If Not GetType(Form).IsAssignableFrom(t) AndAlso Not GetType(DevExpress.XtraReports.UI.XtraReport).IsAssignableFrom(t) Then Continue For
+                       Try
+                           CType(Activator.CreateInstance(t), IDisposable).Dispose()
+                       Catch ex As Exception
+                           failed.Add(t.Name & ": " & If(ex.InnerException, ex).Message)
+                       End Try
+                   Next
                End Sub)
         Assert.Empty(failed)
     End Sub

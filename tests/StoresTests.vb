@@ -76,11 +76,12 @@ Public Class StoresTests
         add.PerformClick()
     End Sub
 
-    ''' <summary>Reopens a saved voucher the way a list screen opens one (all_f_sale.2.vb): view mode, shown, then
-    ''' its queries set and its t_Open_* run. Under Mono a bound voucher's Close is cancelled by its bindings'
-    ''' validation (a NULL decimal, the date written invariant into the masked date box), so the tests dispose it.</summary>
+    ''' <summary>Reopens a saved voucher the way a list screen opens one (all_f_sale.2.vb): view mode, in the main
+    ''' window, shown, then its queries set and its t_Open_* run. Closing it validates every bound box, so a value
+    ''' that cannot go back into its column (e.g. a NULL decimal) keeps it open.</summary>
     Private Shared Function Reopen(Of T As Form)(f As T, queries As Action, open As Action) As T
         f.Controls.Find("hala", True)(0).Text = "view"
+        f.MdiParent = GlobalVariables.g_mainform
         f.Show()
         queries()
         open()
@@ -125,7 +126,8 @@ Public Class StoresTests
                                   End Sub, AddressOf LorbeVik.My.MyProject.Forms.stor_trans.t_Open_stor_trans)
                    Assert.Equal(2, f.dg.RowCount)
                    Assert.Equal(b, f.to_stor.Text)
-                   f.Dispose()
+                   f.Close()
+                   Assert.True(f.IsDisposed)
                End Sub)
     End Sub
 
@@ -149,6 +151,46 @@ Public Class StoresTests
                End Sub)
         Assert.Equal(5D, Balance("73", a))
         Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM sub_stor_trans WHERE sf_k_code = @p0", "73" & Tag)))
+    End Sub
+
+    <Fact>
+    Public Sub StorTrans_and_Tas_merge_a_repeated_item_and_unit_into_one_line()
+        Session.SignIn()
+        Dim a As String = NewStore("دمج-أ"), b As String = NewStore("دمج-ب")
+        Dim bc1 As String = NewItem("75", a, 10), bc2 As String = NewItem("96", a, 10)
+        Dim old As Boolean = GlobalVariables.repet
+        GlobalVariables.repet = True
+        Try
+            Ui.Run(Sub()
+                       Dim f = OpenFromMenu(Of stor_trans)(Function(m) m.m_stor_trans)
+                       f.ChkB1.Checked = False
+                       f.stor_name.Text = a
+                       f.to_stor.Text = b
+                       AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "3", f.Button1)
+                       AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "2", f.Button1)
+                       Assert.Equal(1, f.dg.RowCount)
+                       Assert.Equal(5D, CDec(f.dg.Rows(0).Cells("sf_count").Value))
+                       Assert.Equal(25D, Val(f.fs_total.Text))
+                       f.Button4.PerformClick()
+                       f.Close()
+
+                       Dim t = OpenFromMenu(Of tas)(Function(m) m.m_tas)
+                       t.ChkB1.Checked = False
+                       t.stor_name.Text = a
+                       AddLine(t.k_n_nom, AddressOf t.leave_code, bc2, t.countt, "4", t.Button1)
+                       AddLine(t.k_n_nom, AddressOf t.leave_code, bc2, t.countt, "2", t.Button1)
+                       Assert.Equal(1, t.dg.RowCount)
+                       Assert.Equal(6D, CDec(t.dg.Rows(0).Cells("sf_count").Value))
+                       Assert.Equal("6", t.unit_count.Text)
+                       t.Button4.PerformClick()
+                       t.Close()
+                   End Sub)
+        Finally
+            GlobalVariables.repet = old
+        End Try
+        Assert.Equal(5D, Balance("75", a))
+        Assert.Equal(5D, Balance("75", b))
+        Assert.Equal(16D, Balance("96", a))
     End Sub
 
     ' ---------------------------------------------------------------- stock-take (gard)
@@ -191,7 +233,8 @@ Public Class StoresTests
                                   End Sub, AddressOf LorbeVik.My.MyProject.Forms.gard.t_Open_gard)
                    Assert.Equal(2, f.dg.RowCount)
                    Assert.Equal("تسوية بضاعة", f.gard_kind.Text)
-                   f.Dispose()
+                   f.Close()
+                   Assert.True(f.IsDisposed)
                End Sub)
     End Sub
 
@@ -258,7 +301,8 @@ Public Class StoresTests
                                   End Sub, AddressOf LorbeVik.My.MyProject.Forms.tas.t_Open_tas)
                    Assert.Equal(2, f.dg.RowCount)
                    Assert.Equal(a, f.stor_name.Text)
-                   f.Dispose()
+                   f.Close()
+                   Assert.True(f.IsDisposed)
                End Sub)
     End Sub
 
@@ -329,7 +373,8 @@ Public Class StoresTests
                    Assert.Equal(1, f.dg_ent.RowCount)
                    Assert.Equal(made, f.stor_name.Text)
                    Assert.Equal(raw, f.stor_name_ent.Text)
-                   f.Dispose()
+                   f.Close()
+                   Assert.True(f.IsDisposed)
                End Sub)
     End Sub
 

@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the program's forms on one UI thread with a message loop, as the program does, and closes the modal
 ''' boxes they open (MsgBox, msgbox_f0, ShowDialog) so that no test waits on one: each box closed is recorded
@@ -13,8 +11,8 @@ Public Module Ui
     Private Sub StartHost()
         ' A screen that ends the program (Application.Exit) also ends the host: start a new one.
         If host IsNot Nothing AndAlso Not host.IsDisposed AndAlso host.IsHandleCreated Then Exit Sub
-        Dim ready As New ManualResetEvent(False)
-        Dim t As New Thread(Sub()
+        Dim ready As New Threading.ManualResetEvent(False)
+        Dim t As New Threading.Thread(Sub()
                                 host = New Form With {.ShowInTaskbar = False, .Opacity = 0}
                                 AddHandler host.Load, Sub() ready.Set()
                                 ' Tests that close every open form leave the host standing.
@@ -24,7 +22,7 @@ Public Module Ui
                                 closer.Start()
                                 Application.Run(host)
                             End Sub)
-        t.SetApartmentState(ApartmentState.STA)
+        t.SetApartmentState(Threading.ApartmentState.STA)
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
@@ -61,7 +59,7 @@ Public Module Ui
         host.Invoke(Sub()
                         Try
                             ' The program's start sets this culture too: dates day first, Gregorian.
-                            Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
                             work()
                         Catch ex As Exception
                             err = ex

@@ -100,6 +100,32 @@ Public Class VouchersTests
         id.Text = DLookup("stor_id", "stors", "stor_name='" & store & "'").ToString
     End Sub
 
+    ''' <summary>Opens a dialog the way its caller does and types into it while it is shown (default instance).</summary>
+    Private Shared Sub InDialog(dlg As Form, typing As Action, open As Button)
+        Dim typer As EventHandler = Sub() If dlg.Visible Then typing()
+        AddHandler dlg.VisibleChanged, typer
+        open.PerformClick()
+        RemoveHandler dlg.VisibleChanged, typer
+    End Sub
+
+    ''' <summary>A new addition voucher from the list with one line of the item, count and cost given.</summary>
+    Private Function NewAddition(store As String, n As Integer, count As String, cost As String) As f_purch
+        OpenList("إضافة مواد").Button3.PerformClick()
+        Dim p = LorbeVik.My.MyProject.Forms.f_purch
+        PickStore(p.stor_name, p.stor_id, store)
+        p.s_kind.Text = "إرجاع عهده"
+        p.emplo_u_nom.Text = "E1"
+        p.emplo_emplo_name.Text = "موظف اختبار"
+        p.k_n_nom.Text = "7" & n & Tag
+        p.But7.PerformClick()
+        LorbeVik.My.MyProject.Forms.kind_in.ListView1.Items(0).Selected = True
+        LorbeVik.My.MyProject.Forms.kind_in.kind_in_in()
+        p.countt.Text = count
+        p.sale_p.Text = cost
+        p.Button1.PerformClick()
+        Return p
+    End Function
+
     Private Shared Function NewIssue(list As all_f_sale, store As String) As f_sale
         list.Button3.PerformClick()
         Dim f = LorbeVik.My.MyProject.Forms.f_sale
@@ -172,6 +198,189 @@ Public Class VouchersTests
                    CloseAll()
                End Sub)
         Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM sf_sale WHERE sf_k_code = @p0", "71" & Tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Issue_voucher_F12_saves_prints_and_starts_the_next_and_F10_starts_a_new_one()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10)
+        Ui.Run(Sub()
+                   Dim f = NewIssue(OpenList("صرف مواد"), store)
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "2", f.Button1)
+                   f.cprint.Checked = True
+                   f.Button3.PerformClick()
+                   Assert.Contains("مادة 1" & Tag, Printed(Of inv_netaq)())
+                   Assert.Equal("new", f.hala.Text)
+                   Assert.Equal(0, f.dg.RowCount)
+                   f.s_kind.Text = "عهده"
+                   f.emplo_u_nom.Text = "E1"
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "3", f.Button1)
+                   f.Button4.PerformClick()
+                   f.Button6.PerformClick()
+                   Assert.Equal("new", f.hala.Text)
+                   f.s_kind.Text = "عهده"
+                   f.emplo_u_nom.Text = "E1"
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "4", f.Button1)
+                   Assert.Equal(1, f.dg.RowCount)
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
+                   CloseAll()
+               End Sub)
+        Assert.Equal(3, CInt(Q("SELECT COUNT(DISTINCT h.id_ky) FROM sf_sale s JOIN f_sale h ON h.id_ky = s.id_ky WHERE s.sf_k_code = @p0", "71" & Tag)))
+        For i As Integer = 2 To 4
+            Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM sf_sale WHERE sf_k_code = @p0 AND sf_count = @p1", "71" & Tag, i)))
+        Next
+        Assert.Equal(1D, Balance(1))
+    End Sub
+
+    <Fact>
+    Public Sub Addition_voucher_line_edit_additional_information_and_notes_are_saved()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 0)
+        Dim code As String = Nothing
+        Ui.Run(Sub()
+                   Dim p = NewAddition(store, 1, "4", "25")
+                   p.dg.ClearSelection()
+                   p.dg.Rows(0).Selected = True
+                   Dim ec = LorbeVik.My.MyProject.Forms.edit_count2
+                   InDialog(ec, Sub()
+                                    ec.n_count.Text = "6"
+                                    ec.n_price.Text = "20"
+                                    ec.k_khasm0.Text = "10"
+                                End Sub, p.Button12)
+                   Assert.Equal(108D, CDec(p.dg.Rows(0).Cells("sf_total").Value))
+                   Dim ed = LorbeVik.My.MyProject.Forms.f_edafi
+                   InDialog(ed, Sub() ed.amr_shera_nom.Text = "PO" & Tag, p.Button19)
+                   Assert.Equal("PO" & Tag, p.amr_shera_nom.Text)
+                   Dim fm = LorbeVik.My.MyProject.Forms.f_memo
+                   InDialog(fm, Sub() fm.memo.Text = "ملاحظة " & Tag, p.Button17)
+                   Ui.TakeShown()
+                   p.Button4.PerformClick()
+                   Assert.Contains("تم حفظ سند الإضافة بنجاح", Ui.TakeShown())
+                   code = p.fs_code.Text
+                   CloseAll()
+               End Sub)
+        Assert.Equal("PO" & Tag, Q("SELECT amr_shera_nom FROM f_purch WHERE fs_code = @p0", CInt(code)))
+        Assert.Equal("ملاحظة " & Tag, Q("SELECT fs_memo FROM f_purch WHERE fs_code = @p0", CInt(code)))
+        Assert.Equal(108D, CDec(Q("SELECT s.sf_total FROM sub_purch s JOIN f_purch h ON h.id_ky = s.id_ky WHERE h.fs_code = @p0", CInt(code))))
+        Assert.Equal(6D, Balance(1))
+    End Sub
+
+    <Fact>
+    Public Sub Request_and_addition_are_reopened_from_the_list_the_request_edited_and_saved_again()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10) : NewItem(2, store, 10) : NewItem(3, store, 10)
+        Dim request As String = Nothing
+        Ui.Run(Sub()
+                   OpenList("طلب صرف").Button3.PerformClick()
+                   Dim t = LorbeVik.My.MyProject.Forms.f_talab
+                   PickStore(t.stor_name, t.stor_id, store)
+                   t.s_kind.Text = "عهده"
+                   t.emplo_u_nom.Text = "E1"
+                   t.ChkB1.Checked = False
+                   PickF2(t.k_n_nom, t.But7, "71" & Tag, t.countt, "3", t.Button1)
+                   PickF2(t.k_n_nom, t.But7, "72" & Tag, t.countt, "2", t.Button1)
+                   Ui.TakeShown()
+                   t.Button4.PerformClick()
+                   Assert.Contains("تم حفظ الطلب بنجاح", Ui.TakeShown())
+                   request = t.fs_code.Text
+                   CloseAll()
+
+                   Dim list = OpenList("طلب صرف")
+                   list.fs_code_0.Text = request
+                   list.Button9.PerformClick()
+                   list.ListView1.Items(0).Selected = True
+                   Assert.Equal(2, list.List2.Items.Count)
+                   list.Button2.PerformClick()
+                   t = LorbeVik.My.MyProject.Forms.f_talab
+                   Assert.Equal("edit", t.hala.Text)
+                   Assert.Equal(2, t.dg.RowCount)
+                   t.ChkB1.Checked = False
+                   t.dg.ClearSelection()
+                   t.dg.Rows(0).Selected = True
+                   t.Button14.PerformClick()
+                   PickF2(t.k_n_nom, t.But7, "73" & Tag, t.countt, "5", t.Button1)
+                   Ui.TakeShown()
+                   t.Button4.PerformClick()
+                   Assert.Contains("تم حفظ", Ui.TakeShown())
+                   CloseAll()
+
+                   Dim p = NewAddition(store, 1, "4", "5")
+                   p.Button4.PerformClick()
+                   Dim code = p.fs_code.Text
+                   CloseAll()
+                   list = OpenList("إضافة مواد")
+                   list.fs_code_0.Text = code
+                   list.Button9.PerformClick()
+                   list.ListView1.Items(0).Selected = True
+                   Assert.Equal(20D, CDec(list.List2.Items(0).SubItems(8).Text))
+                   GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.ListView1, {EventArgs.Empty})
+                   p = LorbeVik.My.MyProject.Forms.f_purch
+                   Assert.Equal("view", p.hala.Text)
+                   Assert.Equal(code, p.fs_code.Text)
+                   Assert.Equal(1, p.dg.RowCount)
+                   p.Close()
+                   list.Button2.PerformClick()
+                   p = LorbeVik.My.MyProject.Forms.f_purch
+                   Assert.Equal("edit", p.hala.Text)
+                   p.dg.ClearSelection()
+                   p.dg.Rows(0).Selected = True
+                   Dim ec = LorbeVik.My.MyProject.Forms.edit_count2
+                   InDialog(ec, Sub() ec.n_count.Text = "7", p.Button12)
+                   Ui.TakeShown()
+                   p.Button4.PerformClick()
+                   Assert.Contains("تم حفظ", Ui.TakeShown())
+                   CloseAll()
+               End Sub)
+        Assert.Equal(17D, Balance(1))
+        Dim lines = "SELECT COUNT(*) FROM sf_talab s JOIN f_talab h ON h.id_ky = s.id_ky WHERE h.fs_code = @p0 AND s.sf_k_code = @p1"
+        Assert.Equal(0, CInt(Q(lines, CInt(request), "71" & Tag)))
+        Assert.Equal(1, CInt(Q(lines, CInt(request), "72" & Tag)))
+        Assert.Equal(1, CInt(Q(lines, CInt(request), "73" & Tag)))
+    End Sub
+
+    <Fact>
+    Public Sub Issue_voucher_line_options_item_information_purpose_and_notes_are_kept()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10)
+        Q("INSERT INTO aspap (kind, main_sap, sub_sap) VALUES (N'صرف', @p0, @p1)", "صرف " & Tag, "غرض " & Tag)
+        Dim code As String = Nothing
+        Ui.Run(Sub()
+                   Dim f = NewIssue(OpenList("صرف مواد"), store)
+                   f.s_kind.SelectedItem = "صرف " & Tag
+                   Assert.Contains("غرض " & Tag, f.sapap.Items.Cast(Of Object).Select(Function(x) x.ToString))
+                   f.sapap.SelectedItem = "غرض " & Tag
+                   f.k_n_nom.Text = "71" & Tag
+                   f.But7.PerformClick()
+                   f.Button13.PerformClick()
+                   Dim info = LorbeVik.My.MyProject.Forms.memo
+                   Assert.Contains(info.List1.Items.Cast(Of ListViewItem), Function(i) i.Text = store AndAlso Val(i.SubItems(1).Text) = 10)
+                   info.Close()
+                   f.countt.Text = "2"
+                   f.Button1.PerformClick()
+                   f.dg.ClearSelection()
+                   f.dg.Rows(0).Selected = True
+                   Dim kp = LorbeVik.My.MyProject.Forms.kind_prop
+                   InDialog(kp, Sub()
+                                    kp.serials.Text = "SN" & Tag
+                                    kp.wasf.Text = "وصف " & Tag
+                                End Sub, f.Button15)
+                   Assert.Equal("SN" & Tag, f.dg.Rows(0).Cells("serials").Value)
+                   Dim fm = LorbeVik.My.MyProject.Forms.f_memo
+                   InDialog(fm, Sub() fm.memo.Text = "ملاحظة " & Tag, f.Button11)
+                   Assert.Equal("ملاحظة " & Tag, f.fs_memo.Text)
+                   f.Button4.PerformClick()
+                   code = f.fs_code.Text
+                   CloseAll()
+               End Sub)
+        Assert.Equal("غرض " & Tag, Q("SELECT sapap FROM f_sale WHERE fs_code = @p0", CInt(code)))
+        Assert.Equal("ملاحظة " & Tag, Q("SELECT fs_memo FROM f_sale WHERE fs_code = @p0", CInt(code)))
+        Assert.Equal("SN" & Tag, Q("SELECT s.serials FROM sf_sale s JOIN f_sale h ON h.id_ky = s.id_ky WHERE h.fs_code = @p0", CInt(code)))
     End Sub
 
     ' ---------------------------------------------------------------- addition voucher (f_purch)
@@ -259,10 +468,11 @@ Public Class VouchersTests
     Public Sub Voucher_is_listed_reopened_from_the_list_edited_and_saved_again()
         Session.SignIn()
         Dim store = NewStore()
-        NewItem(1, store, 10) : NewItem(2, store, 10)
+        NewItem(1, store, 10) : NewItem(2, store, 10) : NewItem(3, store, 10)
         Ui.Run(Sub()
                    Dim f = NewIssue(OpenList("صرف مواد"), store)
                    PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "4", f.Button1)
+                   PickF2(f.k_n_nom, f.But7, "72" & Tag, f.countt, "2", f.Button1)
                    f.Button4.PerformClick()
                    Dim code = f.fs_code.Text
                    CloseAll()
@@ -273,21 +483,26 @@ Public Class VouchersTests
                    list.Button9.PerformClick()
                    Assert.True(1 = list.ListView1.Items.Count, Ui.TakeShown())
                    list.ListView1.Items(0).Selected = True
-                   Assert.Equal(1, list.List2.Items.Count)
+                   Assert.Equal(2, list.List2.Items.Count)
                    Assert.Equal("71" & Tag, list.List2.Items(0).SubItems(3).Text)
                    list.Button2.PerformClick()
                    Dim e = LorbeVik.My.MyProject.Forms.f_sale
                    Assert.Equal("edit", e.hala.Text)
                    Assert.Equal(code, e.fs_code.Text)
-                   Assert.Equal(1, e.dg.RowCount)
+                   Assert.Equal(2, e.dg.RowCount)
+                   e.ChkB1.Checked = False
                    EditCount(e.dg, 0, e.Button12, "6")
-                   PickF2(e.k_n_nom, e.But7, "72" & Tag, e.countt, "1", e.Button1)
+                   e.dg.ClearSelection()
+                   e.dg.Rows(1).Selected = True
+                   e.Button14.PerformClick()
+                   PickF2(e.k_n_nom, e.But7, "73" & Tag, e.countt, "1", e.Button1)
                    e.Button4.PerformClick()
                    Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
                    CloseAll()
                End Sub)
         Assert.Equal(4D, Balance(1))
-        Assert.Equal(9D, Balance(2))
+        Assert.Equal(10D, Balance(2))
+        Assert.Equal(9D, Balance(3))
     End Sub
 
     <Fact>

@@ -1,6 +1,5 @@
 ' Stands in for DevExpress.XtraBars and DevExpress.XtraBars.Navigation (DevExpress libraries): the bar
 ' manager with its dock areas, and the navigation pane with its pages, written on Windows Forms.
-Imports DevExpress.Utils
 
 Namespace DevExpress.XtraBars
 

@@ -1,8 +1,5 @@
 ' Stands in for DevExpress.XtraEditors (DevExpress libraries): the text, date, time and spin editors
 ' and their Properties, written on the Windows Forms TextBox from the program's callers.
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraEditors.Mask
 
 Namespace DevExpress.XtraEditors
 

@@ -1,7 +1,5 @@
 ' Stands in for DevExpress.XtraEditors (DevExpress libraries): label, check editors, toggle, radio
 ' group and the panel/group containers, written on Windows Forms controls from the program's callers.
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors.Controls
 
 Namespace DevExpress.XtraEditors
 

@@ -1,6 +1,5 @@
 ' Stands in for DevExpress.XtraTreeList and DevExpress.XtraTreeList.Columns (DevExpress libraries): a
 ' tree under its column captions, written on the Windows Forms TreeView.
-Imports DevExpress.Utils
 
 Namespace DevExpress.XtraTreeList
 
