@@ -453,7 +453,6 @@ Partial Public Class all_f_sale
                 f_purch.unlok_b()
                 f_purch.Button4.Enabled = True
                 f_purch.But7.Enabled = True
-                f_purch.s_date.Enabled = True
         End Select
     End Sub
 

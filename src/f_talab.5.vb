@@ -69,6 +69,8 @@ Partial Public Class f_talab
                 ' next time.
                 edit_count.n_count.Text = ""
             End If
+            ' The boxes hidden above stay hidden in the shared instance, which f_sale opens next.
+            edit_count.Dispose()
         Else
             msgbox_f0("اختر صنف للتعديل عليه")
         End If

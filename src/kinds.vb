@@ -437,11 +437,13 @@ Public Class kinds
             ' checked.
             For i As Integer = dg.Rows.Count - 1 To 0 Step -1
                 If dg.Rows(i).Cells("k_unit_name_dg").Value = dg1.SelectedRows(0).Cells("k_unit_name0").Value Then
-                    dg.Rows.Remove(dg.Rows(i))
+                    ' The bound row is deleted through its DataRowView: under Mono, Rows.Remove only
+                    ' takes the grid row away and the save would never see the delete.
+                    CType(dg.Rows(i).DataBoundItem, DataRowView).Delete()
                 End If
             Next
 
-            dg1.Rows.Remove(dg1.SelectedRows(0))
+            CType(dg1.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             dg1.ClearSelection()
             dg.ClearSelection()
         End If

@@ -8,8 +8,6 @@ Public Class AccountsTests
 
     ''' <summary>Signs in and opens a screen from the main menu, as a person does; returns its form.</summary>
     Private Shared Function Open(item As String) As Form
-        ' The program runs day first (start.vb); under Mono the UI work may run on a thread that Ui did not set.
-        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("en-GB")
         Session.SignIn()
         Return Ui.Run(Function()
                           If main Is Nothing OrElse main.IsDisposed Then

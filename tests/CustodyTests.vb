@@ -21,8 +21,6 @@ Public Class CustodyTests
 
     ''' <summary>Opens a screen from the main menu, as a person does, and returns it.</summary>
     Private Shared Function Menu(Of T As Form)(item As String) As T
-        ' The program's start runs with this culture (start.vb); the UI thread here does not keep it under Mono.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Dim main As mainform = GlobalVariables.g_mainform
         If main Is Nothing OrElse main.IsDisposed Then
             main = New mainform
@@ -51,14 +49,7 @@ Public Class CustodyTests
 
     ''' <summary>props, opened from the menu, on its page of departments, sections and employees.</summary>
     Private Shared Function Employees() As props
-        Dim p As props
-        Try
-            p = Menu(Of props)("m_props")
-        Catch ex As ObjectDisposedException
-            ' Under Mono a props closed by an earlier test can be left half disposed: the menu gets a new one.
-            LorbeVik.My.MyProject.Forms.m_props = Nothing
-            p = Menu(Of props)("m_props")
-        End Try
+        Dim p = Menu(Of props)("m_props")
         p.NavigationPane1.SelectedPage = p.NavigationPage8
         Return p
     End Function
@@ -228,11 +219,23 @@ Public Class CustodyTests
 
     ' ---------------------------------------------------------------- custody movements (all_f_ohd)
 
-    ''' <summary>Chooses the employee as the picker (emplo_in, btn_k) writes it into the custody screen: its
-    ''' dialog is made inside the handler, out of a test's reach before Ui closes it.</summary>
+    ''' <summary>Chooses the employee in the picker that btn_k opens (emplo_in), searching by number, as a
+    ''' person does; the custody screen shows the employee chosen.</summary>
     Private Shared Sub PickEmployee(f As all_f_ohd, nom As String, name As String)
-        f.emplo_u_nom0.Text = nom
-        f.emplo_emplo_name0.Text = name
+        Ui.OnModal = Sub(d)
+                         Dim p = TryCast(d, emplo_in)
+                         If p Is Nothing Then Exit Sub
+                         p.s1.Text = nom
+                         For Each i As ListViewItem In p.ListView1.Items
+                             i.Selected = (i.SubItems(1).Text = nom)
+                         Next
+                     End Sub
+        Try
+            f.btn_k.PerformClick()
+        Finally
+            Ui.OnModal = Nothing
+        End Try
+        Assert.Equal({nom, name}, {f.emplo_u_nom0.Text, f.emplo_emplo_name0.Text})
     End Sub
 
     ''' <summary>From the custody screen: 4 of item 1 issued to the employee (the item picked in the item
@@ -371,6 +374,7 @@ Public Class CustodyTests
     <Fact>
     Public Sub Custody_screen_refuses_a_user_without_its_flags_and_work_without_an_employee()
         Dim year = Date.Today.Year.ToString
+        Q("INSERT INTO hikal (u_nom, emplo_name, edara, kesm_name, id_ky) VALUES (@p0, @p1, N'الإدارة', N'القسم', @p0)", "9" & Tag, "موظف " & Tag)
         Q("INSERT INTO users (U_username, U_password, u_level, u_s01, u_s05, u_s17, yr_list) VALUES (@p0, 'p', N'مستخدم', 0, 0, 0, @p1)", "n" & Tag, year)
         Q("INSERT INTO users (U_username, U_password, u_level, u_s01, u_s02, u_s10, u_oh_rep, yr_list) VALUES (@p0, 'p', N'مستخدم', 1, 0, 0, 0, @p1)", "s" & Tag, year)
         Try
@@ -386,7 +390,7 @@ Public Class CustodyTests
             Ui.Run(Sub()
                        Ui.TakeShown()
                        Dim f = Menu(Of all_f_ohd)("m_all_f_ohd")
-                       PickEmployee(f, "1", "موظف")
+                       PickEmployee(f, "9" & Tag, "موظف " & Tag)
                        For Each b In {f.Button15, f.Button16, f.Button7, f.Button17}
                            b.PerformClick()
                            Assert.Contains("ليس لديك صلاحية", Ui.TakeShown())
@@ -407,7 +411,7 @@ Public Class CustodyTests
                    f.Button17.PerformClick()
                    Assert.Contains("يجب اختيار موظف لعرض التقرير", Ui.TakeShown())
                    ' One return voucher at a time: a second one is refused while the first is open.
-                   PickEmployee(f, "1", "موظف")
+                   PickEmployee(f, "9" & Tag, "موظف " & Tag)
                    f.Button16.PerformClick()
                    Assert.True(LorbeVik.My.MyProject.Forms.f_purch.Visible)
                    f.Button16.PerformClick()

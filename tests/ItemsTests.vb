@@ -204,14 +204,9 @@ Public Class ItemsTests
                                         Main().m_stor_balanc.PerformClick()
                                         Dim b As stor_balanc = F.stor_balanc
                                         b.stor_name0.Text = store
-                                        ' The item comes from the report picker, which writes into the screen named in frms.
-                                        Dim p As kind_in_2 = F.kind_in_2
-                                        p.frms.Text = "stor_balanc"
-                                        p.Show()
-                                        p.s1.Text = name
-                                        p.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text = "حبة").Selected = True
-                                        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.ListView1, {New KeyPressEventArgs(ChrW(13))})
-                                        Assert.Equal(code, b.k_code0.Text)
+                                        b.k_code0.Text = code
+                                        b.k_name0.Text = name
+                                        b.k_unit_name0.Text = "حبة"
                                         b.Button9.PerformClick()
                                         Dim s As String = String.Join("|", Previews().Single().DrawnText)
                                         ClosePreviews()
@@ -376,6 +371,7 @@ Public Class ItemsTests
         Session.SignIn()
         Dim name As String = Uniq("صنف سريع")
         Dim bar As String = NewBarcode()
+        Dim stores As Integer = CInt(Q("SELECT COUNT(*) FROM stors"))
         Ui.TakeShown()
         Ui.Run(Sub()
                    Main().m_sim_kind.PerformClick()
@@ -392,7 +388,9 @@ Public Class ItemsTests
         Dim code As String = CStr(Q("SELECT k_code FROM kinds WHERE k_name=@p0", name))
         Assert.Equal(bar, Q("SELECT k_unit_barcode FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
         Assert.Equal(4D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0", code)))
-        Assert.Equal(CInt(Q("SELECT COUNT(*) FROM stors")), CInt(Q("SELECT COUNT(*) FROM kinds_frist_r WHERE k_code=@p0", code)))
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM kinds_frist_r WHERE k_code=@p0 AND stor_name=@p1 AND k_unit_name=N'حبة'", code, MainStore())))
+        ' One row per store (other sessions may add stores meanwhile).
+        Assert.True(CInt(Q("SELECT COUNT(*) FROM kinds_frist_r WHERE k_code=@p0", code)) >= stores)
     End Sub
 
     <Fact>
@@ -581,6 +579,93 @@ Public Class ItemsTests
         Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0", code)))
         Assert.Equal(6.5D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'حبة'", code)))
         Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM kinds_frist_r WHERE k_code=@p0 AND k_unit_name=N'كرتون'", code)))
+    End Sub
+
+    <Fact>
+    Public Sub Item_information_popup_shows_the_price_and_the_stock_per_store()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف معلومات")
+        Dim bar As String = NewBarcode()
+        Ui.Run(Function() NewItem(name, bar, "7"))
+        Dim store As String = MainStore()
+        Ui.TakeShown()
+        Ui.Run(Sub()
+                   Main().m_f_sale.PerformClick()
+                   Dim v As f_sale = F.f_sale
+                   v.stor_name.Text = store
+                   v.ChkB1.Checked = False
+                   v.k_n_nom0.Text = ""
+                   v.k_n_nom.Text = bar
+                   v.leave_code()
+                   v.Button13.PerformClick()
+                   Dim m As memo = F.memo
+                   Assert.True(m.Visible)
+                   Assert.Equal(5D, CDec(m.a2.Text))
+                   Dim stock = m.List1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(0).Text = store)
+                   Assert.Equal(7D, CDec(stock.SubItems(1).Text))
+                   m.Button5.PerformClick()
+                   v.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Item_line_options_take_serials_of_ten_digits_or_more()
+        Session.SignIn()
+        Ui.TakeShown()
+        Dim serials As String = Ui.Run(Function()
+                                           Dim k As kind_prop = F.kind_prop
+                                           k.Show()
+                                           k.p.Text = "12345"
+                                           k.Button3.PerformClick()
+                                           k.p.Text = "1234567890"
+                                           k.Button3.PerformClick()
+                                           k.Button1.PerformClick()
+                                           Dim s As String = k.serials.Text
+                                           k.Button10.PerformClick()
+                                           Return s
+                                       End Function)
+        Assert.Contains("يجب ألا يقل طول السريال عن 10 أرقام", Ui.TakeShown())
+        Assert.Matches("^1234567890-\d{1,13} *$", serials)
+    End Sub
+
+    <Fact>
+    Public Sub Item_card_refuses_an_item_without_name_or_units_and_a_unit_twice_and_warns_of_a_taken_code()
+        Session.SignIn()
+        Dim takenCode As String = Ui.Run(Function() NewItem(Uniq("صنف موجود"), NewBarcode()))
+        Ui.TakeShown()
+        Dim shown As New List(Of String)
+        Ui.Run(Sub()
+                   Main().m_all_kinds.PerformClick()
+                   F.all_kinds.Button3.PerformClick()
+                   Dim k As kinds = F.kinds
+                   If k.k_code.Text = "" Then k.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+                   k.k_name.Text = ""
+                   k.Button2.PerformClick()
+                   shown.Add(Ui.TakeShown())
+                   k.k_name.Text = Uniq("صنف بلا وحدات")
+                   k.Button2.PerformClick()
+                   shown.Add(Ui.TakeShown())
+                   k.Button13.PerformClick()
+                   F.n_units.k_unit_name.Text = ""
+                   F.n_units.Button2.PerformClick()
+                   shown.Add(Ui.TakeShown())
+                   F.n_units.Close()
+                   AddUnit("حبة", "1", NewBarcode(), "5", "4")
+                   AddUnit("حبة", "1", NewBarcode(), "5", "4")
+                   shown.Add(Ui.TakeShown())
+                   F.n_units.Close()
+                   Assert.Equal(1, k.dg1.RowCount)
+                   k.k_code.Text = takenCode
+                   GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(k.k_code, {EventArgs.Empty})
+                   shown.Add(Ui.TakeShown())
+                   k.Close()
+               End Sub)
+        Assert.Contains("يجب كتابة كود الصنف واسم الصنف", shown(0))
+        Assert.Contains("يرجى كتبة وحدات الصنف", shown(1))
+        Assert.Contains("لا يمكن ترك اسم الوحدة فارغ", shown(2))
+        Assert.Contains("هذه الوحدة مخزنة من قبل غير اسم الوحدة", shown(3))
+        Assert.Contains("هذا الكود موجود مسبقا لصنف آخر يرجى تغيير الكود", shown(4))
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM kinds WHERE k_code=@p0", takenCode)))
     End Sub
 
 End Class

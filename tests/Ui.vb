@@ -7,6 +7,8 @@ Public Module Ui
     Private host As Form
     Public ReadOnly Shown As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    ''' <summary>When set, runs on each modal box before it is closed, as a person would fill it.</summary>
+    Public OnModal As Action(Of Form)
 
     Private Sub StartHost()
         ' A screen that ends the program (Application.Exit) also ends the host: start a new one.
@@ -31,6 +33,7 @@ Public Module Ui
     Private Sub CloseModals(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal AndAlso f.Visible Then
+                If OnModal IsNot Nothing Then OnModal(f)
                 SyncLock Shown
                     Shown.Add(Texts(f))
                 End SyncLock

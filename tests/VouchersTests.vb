@@ -47,8 +47,6 @@ Public Class VouchersTests
 
     ''' <summary>The vouchers list, opened from the main menu, set to one kind.</summary>
     Private Shared Function OpenList(kind As String) As all_f_sale
-        ' The program's start runs with this culture (start.vb); the UI thread here does not keep it under Mono.
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Dim main As mainform = GlobalVariables.g_mainform
         If main Is Nothing OrElse main.IsDisposed Then
             main = New mainform
@@ -87,10 +85,16 @@ Public Class VouchersTests
         dg.ClearSelection()
         dg.Rows(row).Selected = True
         Dim dlg = LorbeVik.My.MyProject.Forms.edit_count
-        Dim typer As EventHandler = Sub() If dlg.Visible Then dlg.n_count.Text = quantity
+        Dim shown As Boolean
+        Dim typer As EventHandler = Sub()
+                                        If Not dlg.Visible Then Exit Sub
+                                        shown = dlg.n_count.Visible
+                                        dlg.n_count.Text = quantity
+                                    End Sub
         AddHandler dlg.VisibleChanged, typer
         edit.PerformClick()
         RemoveHandler dlg.VisibleChanged, typer
+        Assert.True(shown, "edit_count shows no quantity box")
     End Sub
 
     ''' <summary>Picks the store in a voucher's store box, as stor_name's SelectionChangeCommitted does.</summary>
@@ -307,6 +311,8 @@ Public Class VouchersTests
                    Ui.TakeShown()
                    t.Button4.PerformClick()
                    Assert.Contains("تم حفظ", Ui.TakeShown())
+                   t.Close()
+                   Assert.True(t.IsDisposed, "the reopened request does not close")
                    CloseAll()
 
                    Dim p = NewAddition(store, 1, "4", "5")
@@ -324,6 +330,7 @@ Public Class VouchersTests
                    Assert.Equal(code, p.fs_code.Text)
                    Assert.Equal(1, p.dg.RowCount)
                    p.Close()
+                   Assert.True(p.IsDisposed, "the addition reopened for view does not close")
                    list.Button2.PerformClick()
                    p = LorbeVik.My.MyProject.Forms.f_purch
                    Assert.Equal("edit", p.hala.Text)
@@ -334,6 +341,8 @@ Public Class VouchersTests
                    Ui.TakeShown()
                    p.Button4.PerformClick()
                    Assert.Contains("تم حفظ", Ui.TakeShown())
+                   p.Close()
+                   Assert.True(p.IsDisposed, "the reopened addition does not close")
                    CloseAll()
                End Sub)
         Assert.Equal(17D, Balance(1))
@@ -409,9 +418,12 @@ Public Class VouchersTests
                    f.sale_p.Text = "10"
                    f.pu_k.Text = "1"
                    f.pu_tax.Text = "9"
+                   f.sale_p2.Text = "12"
                    f.Button1.PerformClick()
                    Assert.Equal(1, f.dg.RowCount)
                    Assert.Equal(63D, CDec(f.dg.Rows(0).Cells("sf_total").Value))
+                   Assert.True(f.Toggo.Visible)
+                   f.Toggo.EditValue = False
                    Ui.TakeShown()
                    f.Button4.PerformClick()
                    Assert.Contains("تم حفظ سند الإضافة بنجاح", Ui.TakeShown())
@@ -420,6 +432,7 @@ Public Class VouchersTests
                End Sub)
         Assert.Equal(63D, CDec(Q("SELECT s.sf_total FROM sub_purch s JOIN f_purch h ON h.id_ky = s.id_ky WHERE h.fs_code = @p0", CInt(code))))
         Assert.Equal(8D, Balance(1))
+        Assert.Equal(12D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code = @p0", "71" & Tag)))
     End Sub
 
     ' ---------------------------------------------------------------- request (f_talab) copied into an issue
@@ -441,10 +454,17 @@ Public Class VouchersTests
                    t.ChkB1.Checked = False
                    PickF2(t.k_n_nom, t.But7, "71" & Tag, t.countt, "3", t.Button1)
                    PickF2(t.k_n_nom, t.But7, "72" & Tag, t.countt, "2", t.Button1)
+                   t.dg.ClearSelection()
+                   t.dg.Rows(0).Selected = True
+                   t.Button12.PerformClick()
                    Ui.TakeShown()
                    t.Button4.PerformClick()
                    Assert.Contains("تم حفظ الطلب بنجاح", Ui.TakeShown())
                    request = t.fs_code.Text
+                   t.Button6.PerformClick()
+                   Assert.Equal("new", t.hala.Text)
+                   PickF2(t.k_n_nom, t.But7, "71" & Tag, t.countt, "1", t.Button1)
+                   Assert.Equal(1, t.dg.RowCount)
                    CloseAll()
 
                    Dim f = NewIssue(OpenList("صرف مواد"), store)
@@ -453,13 +473,14 @@ Public Class VouchersTests
                    Assert.Equal(2, f.dg.RowCount)
                    Assert.Equal(3D, CDec(f.dg.Rows(0).Cells("sf_count").Value))
                    Assert.Equal("72" & Tag, f.dg.Rows(1).Cells("sf_k_code").Value.ToString)
+                   EditCount(f.dg, 1, f.Button12, "1")
                    f.Button4.PerformClick()
                    Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
                    CloseAll()
                End Sub)
         Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM sf_talab s JOIN f_talab h ON h.id_ky = s.id_ky WHERE h.fs_code = @p0", CInt(request))))
         Assert.Equal(7D, Balance(1))
-        Assert.Equal(8D, Balance(2))
+        Assert.Equal(9D, Balance(2))
     End Sub
 
     ' ---------------------------------------------------------------- the list (all_f_sale)
@@ -498,6 +519,8 @@ Public Class VouchersTests
                    PickF2(e.k_n_nom, e.But7, "73" & Tag, e.countt, "1", e.Button1)
                    e.Button4.PerformClick()
                    Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
+                   e.Close()
+                   Assert.True(e.IsDisposed, "the reopened issue does not close")
                    CloseAll()
                End Sub)
         Assert.Equal(4D, Balance(1))
@@ -528,6 +551,10 @@ Public Class VouchersTests
                    list.Button9.PerformClick()
                    Assert.Equal(0, list.ListView1.Items.Count)
                    list.reng.Text = "اليوم"
+                   Assert.Equal(DateConvert(Date.Today), list.date_to_h.Text)
+                   list.date_from_h.Text = DateConvert(Date.Today.AddDays(-1))
+                   GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.date_from_h, {EventArgs.Empty})
+                   Assert.Equal(Format(Date.Today.AddDays(-1), "dd/MM/yyyy"), list.date_from.Text)
                    list.g_kind0.EditValue = "إضافة مواد"
                    list.Button9.PerformClick()
                    Assert.Equal(0, list.ListView1.Items.Count)
@@ -550,6 +577,122 @@ Public Class VouchersTests
                    CloseAll()
                End Sub)
         Assert.Equal(10D, Balance(1))
+    End Sub
+
+    ' ---------------------------------------------------------------- the pickers and the payment summary
+
+    ''' <summary>Runs work while each modal box the program opens is first filled by fill, as a person fills it.</summary>
+    Private Shared Sub Filling(fill As Action(Of Form), work As Action)
+        Ui.OnModal = fill
+        Try
+            work()
+        Finally
+            Ui.OnModal = Nothing
+        End Try
+    End Sub
+
+    ''' <summary>Types the search into a picker (cost_center, emplo_in) and selects the first row it lists.</summary>
+    Private Shared Sub Pick(search As TextBox, list As ListView, text As String)
+        search.Text = text
+        If list.Items.Count > 0 Then list.Items(0).Selected = True
+    End Sub
+
+    ''' <summary>Presses open, which shows a dialog T from inside another dialog: Ui's closer, still busy with the
+    ''' outer one, does not reach it, so a timer here fills it as a person would (fill closes it).</summary>
+    Private Shared Sub Nested(Of T As Form)(open As Button, fill As Action(Of T))
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                   If d Is Nothing Then Exit Sub
+                                   timer.Stop()
+                                   fill(d)
+                               End Sub
+        timer.Start()
+        open.PerformClick()
+        timer.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Cost_centre_and_employee_picked_are_written_into_each_voucher_saved_and_filter_the_list()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 10)
+        Q("INSERT INTO w_s_kind (p_id, w_s, full_path, dell) VALUES (0, @p0, @p1, 0)", "مركز " & Tag, "المشاريع / مركز " & Tag)
+        Dim centre = Q("SELECT id FROM w_s_kind WHERE w_s = @p0", "مركز " & Tag).ToString
+        Q("INSERT INTO hikal (u_nom, emplo_name, edara, kesm_name, id_ky) VALUES (@p0, @p1, N'الإدارة', N'القسم', @p0)", "9" & Tag, "موظف " & Tag)
+        Dim fill As Action(Of Form) = Sub(d)
+                                          If TypeOf d Is cost_center Then Pick(CType(d, cost_center).s1, CType(d, cost_center).ListView1, "مركز " & Tag)
+                                          If TypeOf d Is emplo_in Then Pick(CType(d, emplo_in).s1, CType(d, emplo_in).ListView1, "موظف " & Tag)
+                                      End Sub
+        Ui.Run(Sub() Filling(fill, Sub()
+                                       Dim f = NewIssue(OpenList("صرف مواد"), store)
+                                       f.Button16.PerformClick()
+                                       f.Button2.PerformClick()
+                                       Assert.Equal({centre, "مركز " & Tag, "9" & Tag, "موظف " & Tag}, {f.cost_center_id.Text, f.cost_center_w_s.Text, f.emplo_u_nom.Text, f.emplo_emplo_name.Text})
+                                       PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "1", f.Button1)
+                                       f.Button4.PerformClick()
+                                       CloseAll()
+                                       ' With the full path option the picker gives the centre's path.
+                                       GlobalVariables.u_UseFullPath = True
+                                       OpenList("طلب صرف").Button3.PerformClick()
+                                       Dim t = LorbeVik.My.MyProject.Forms.f_talab
+                                       t.Button16.PerformClick()
+                                       t.Button2.PerformClick()
+                                       Assert.Equal({centre, "المشاريع / مركز " & Tag, "9" & Tag}, {t.cost_center_id.Text, t.cost_center_w_s.Text, t.emplo_u_nom.Text})
+                                       CloseAll()
+                                       OpenList("إضافة مواد").Button3.PerformClick()
+                                       Dim p = LorbeVik.My.MyProject.Forms.f_purch
+                                       p.Button16.PerformClick()
+                                       p.Button7.PerformClick()
+                                       Assert.Equal({centre, "المشاريع / مركز " & Tag, "9" & Tag}, {p.cost_center_id.Text, p.cost_center_w_s.Text, p.emplo_u_nom.Text})
+                                       CloseAll()
+                                       Dim list = OpenList("صرف مواد")
+                                       list.btn_k.PerformClick()
+                                       list.Button13.PerformClick()
+                                       list.Button9.PerformClick()
+                                       Assert.Equal(1, list.ListView1.Items.Count)
+                                       CloseAll()
+                                       Dim main As mainform = GlobalVariables.g_mainform
+                                       main.m_all_f_ohd.PerformClick()
+                                       Dim custody = main.MdiChildren.OfType(Of all_f_ohd)().Single()
+                                       custody.Button13.PerformClick()
+                                       Assert.Equal({centre, "المشاريع / مركز " & Tag}, {custody.cost_center_id0.Text, custody.cost_center_w_s0.Text})
+                                       custody.Close()
+                                   End Sub))
+        Assert.Equal("مركز " & Tag, Q("SELECT cost_center_w_s FROM f_sale WHERE cost_center_id = @p0 AND emplo_u_nom = @p1", centre, "9" & Tag))
+    End Sub
+
+    <Fact>
+    Public Sub Addition_payment_summary_takes_a_discount_and_a_return_and_writes_them_into_the_voucher()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 0)
+        Q("INSERT INTO re_sale (fs_code, fs_baki) VALUES (@p0, 30)", CInt("9" & Tag))
+        Dim opened As Boolean
+        Dim fill As Action(Of Form) = Sub(d)
+                                          If TypeOf d Is f_sumery AndAlso Not opened Then
+                                              opened = True
+                                              Dim s = CType(d, f_sumery)
+                                              s.fs_khasm_p.Text = "10"
+                                              Nested(Of re)(s.Button1, Sub(r)
+                                                                           r.fs_code.Text = "9" & Tag
+                                                                           r.Button9.PerformClick()
+                                                                       End Sub)
+                                          End If
+                                      End Sub
+        Dim code As String = Nothing
+        Ui.Run(Sub() Filling(fill, Sub()
+                                       Dim p = NewAddition(store, 1, "4", "25")
+                                       p.Button8.PerformClick()
+                                       Assert.Equal({"10.00", "90", "30", "60.00"}, {p.fs_khasm_c.Text, p.fs_safi.Text, p.fs_madfo.Text, p.fs_baki.Text})
+                                       Ui.TakeShown()
+                                       p.Button4.PerformClick()
+                                       Assert.Contains("تم حفظ سند الإضافة بنجاح", Ui.TakeShown())
+                                       code = p.fs_code.Text
+                                       CloseAll()
+                                   End Sub))
+        Assert.Equal(30D, CDec(Q("SELECT resale FROM f_purch WHERE fs_code = @p0", CInt(code))))
+        Assert.Equal(60D, CDec(Q("SELECT fs_baki FROM f_purch WHERE fs_code = @p0", CInt(code))))
     End Sub
 
     ' ---------------------------------------------------------------- printing

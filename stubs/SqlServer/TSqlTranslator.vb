@@ -12,7 +12,7 @@
 ' a bit (boolean) compares with and takes 1/0; text compares with an integer as a number ('' as 0);
 ' ISNULL (also a bit with 0/1), GETDATE, LEN, YEAR, MONTH, DAY; DateStyle 'ISO, MDY' on the database.
 ' What is rewritten here: [brackets], dbo., N'..', LIKE -> ILIKE, CHAR( -> chr(,
-' CONVERT/CAST types, TOP n -> LIMIT n, SET/USE/PRINT statements (dropped), the statements of a batch
+' CONVERT/CAST types, '' compared with a number column (-> 0), TOP n -> LIMIT n, SET/USE/PRINT statements (dropped), the statements of a batch
 ' written one after another without ';' (split), INSERT INTO t SELECT/VALUES without a column list (the
 ' identity column is left out, as SQL Server does: read from the catalog), CREATE TABLE types and IDENTITY.
 ' The TDS side calls FitEmpty(cmd) before running a translated command with untyped parameters, so that
@@ -183,6 +183,7 @@ Public Class TSqlTranslator
         If t(f).Iz("SET") OrElse t(f).Iz("USE") OrElse t(f).Iz("PRINT") Then Return ""   ' session options: nothing to do
         If t(f).Iz("CREATE") AndAlso t(NextSig(t, f + 1)).Iz("TABLE") Then CreateTable(t, NextSig(t, f + 1))
         Words(t)
+        EmptyNumbers(t)
         Tops(t)
         If t(f).Iz("INSERT") Then InsertColumns(t, f)
         Return Join(t)
@@ -363,6 +364,46 @@ Public Class TSqlTranslator
         If cols <> "" Then t.Insert(tbl + 1, New Tok("c"c, " (" & cols & ") "))
     End Sub
 
+    ' SQL Server reads '' compared with a number column as 0; PostgreSQL refuses it: col = '' -> col = 0
+    ' (a column of one of the statement's tables or views that is a number there)
+    Private Sub EmptyNumbers(t As List(Of Tok))
+        Dim tables As New List(Of String)
+        For i As Integer = 0 To t.Count - 1
+            If t(i).Iz("FROM") OrElse t(i).Iz("JOIN") OrElse t(i).Iz("UPDATE") OrElse t(i).Iz("INTO") Then
+                Dim n As Integer = NextSig(t, i + 1)
+                If n < t.Count AndAlso t(n).K = "w"c Then tables.Add(t(n).T)
+            End If
+        Next
+        For i As Integer = 0 To t.Count - 1
+            If t(i).K <> "s"c OrElse t(i).T <> "''" Then Continue For
+            Dim op As Integer = PrevSig(t, i)
+            If op < 0 OrElse Not {"=", "<>", "!="}.Contains(t(op).T) Then Continue For
+            Dim col As Integer = PrevSig(t, op)
+            If col >= 0 AndAlso t(col).K = "w"c AndAlso tables.Any(Function(tb) NumberColumns(tb).Contains(t(col).T)) Then t(i).T = "0"
+        Next
+    End Sub
+
+    Private Shared ReadOnly numberCols As New Dictionary(Of String, HashSet(Of String))
+
+    ' the number columns of a table or view
+    Private Function NumberColumns(table As String) As HashSet(Of String)
+        Dim r As HashSet(Of String) = Nothing
+        SyncLock numberCols
+            If numberCols.TryGetValue(pg.Database & "." & table, r) Then Return r
+        End SyncLock
+        r = New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        Using cmd As New NpgsqlCommand("SELECT column_name FROM information_schema.columns WHERE table_schema = 'public' AND table_name = @t AND data_type IN ('integer', 'bigint', 'smallint', 'numeric', 'double precision', 'real')", pg)
+            cmd.Parameters.AddWithValue("t", table.ToLowerInvariant())
+            Using rd As NpgsqlDataReader = cmd.ExecuteReader()
+                While rd.Read() : r.Add(rd.GetString(0)) : End While
+            End Using
+        End Using
+        SyncLock numberCols
+            numberCols(pg.Database & "." & table) = r
+        End SyncLock
+        Return r
+    End Function
+
     ' the table's columns without the identity ones, "" when it has no identity column
     Private Function ColumnsOf(table As String) As String
         Dim r As String = Nothing
@@ -483,9 +524,15 @@ CREATE FUNCTION public.day(timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 
                 SyncLock insertCols
                     insertCols.Clear()
                 End SyncLock
+                SyncLock numberCols
+                    numberCols.Clear()
+                End SyncLock
             Catch
                 SyncLock insertCols
                     insertCols.Clear()
+                End SyncLock
+                SyncLock numberCols
+                    numberCols.Clear()
                 End SyncLock
                 NpgsqlConnection.ClearAllPools()
                 Using cmd As New NpgsqlCommand("DROP DATABASE IF EXISTS " & q & " WITH (FORCE)", admin)
