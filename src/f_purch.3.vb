@@ -31,7 +31,7 @@ Partial Public Class f_purch
         waset.Enabled = False
         k_n_nom.Enabled = False
         s_kind.Enabled = False
-        aspap.Enabled = False
+        sapap.Enabled = False
         Button16.Enabled = False
         s_time.Enabled = False
         s_date.Enabled = False
@@ -67,7 +67,7 @@ Partial Public Class f_purch
         waset.Enabled = True
         k_n_nom.Enabled = True
         s_kind.Enabled = True
-        aspap.Enabled = True
+        sapap.Enabled = True
         Button16.Enabled = True
         s_time.Enabled = True
         s_date.Enabled = True

@@ -38,7 +38,7 @@ Partial Public Class f_sale
         Button6.Enabled = True
         Button5.Enabled = True
         s_kind.Enabled = False
-        aspap.Enabled = False
+        sapap.Enabled = False
         Button2.Enabled = False
         Button16.Enabled = False
         Button11.Enabled = False
@@ -75,7 +75,7 @@ Partial Public Class f_sale
         Button6.Enabled = False
         Button5.Enabled = False
         s_kind.Enabled = True
-        aspap.Enabled = True
+        sapap.Enabled = True
         Button2.Enabled = True
         Button16.Enabled = True
         Button11.Enabled = True

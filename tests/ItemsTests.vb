@@ -613,6 +613,8 @@ Public Class ItemsTests
         Session.SignIn()
         Ui.TakeShown()
         Dim serials As String = Ui.Run(Function()
+                                           ' Opened fresh: a voucher's line options leave the dialog hidden with its serials.
+                                           F.kind_prop = Nothing
                                            Dim k As kind_prop = F.kind_prop
                                            k.Show()
                                            k.p.Text = "12345"

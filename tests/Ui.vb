@@ -5,6 +5,7 @@
 ''' </summary>
 Public Module Ui
     Private host As Form
+    Private hostThread As Threading.Thread
     Public ReadOnly Shown As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
     ''' <summary>When set, runs on each modal box before it is closed, as a person would fill it.</summary>
@@ -26,8 +27,23 @@ Public Module Ui
                             End Sub)
         t.SetApartmentState(Threading.ApartmentState.STA)
         t.IsBackground = True
+        If hostThread Is Nothing Then AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopHost
+        hostThread = t
         t.Start()
         ready.WaitOne()
+    End Sub
+
+    ''' <summary>At the end of the run, disposes the forms left open and ends the UI thread's loop: a UI thread
+    ''' that the unload aborts mid-paint leaves Mono's finalizers stuck, and the run ends without its summary.</summary>
+    Private Sub StopHost(sender As Object, e As EventArgs)
+        If host Is Nothing OrElse host.IsDisposed OrElse Not hostThread.IsAlive Then Exit Sub
+        host.Invoke(Sub()
+                        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot host).ToList()
+                            f.Dispose()
+                        Next
+                        Application.ExitThread()
+                    End Sub)
+        hostThread.Join(10000)
     End Sub
 
     Private Sub CloseModals(sender As Object, e As EventArgs)

@@ -12,7 +12,8 @@
 ' a bit (boolean) compares with and takes 1/0; text compares with an integer as a number ('' as 0);
 ' ISNULL (also a bit with 0/1), GETDATE, LEN, YEAR, MONTH, DAY; DateStyle 'ISO, MDY' on the database.
 ' What is rewritten here: [brackets], dbo., N'..', LIKE -> ILIKE, CHAR( -> chr(,
-' CONVERT/CAST types, '' compared with a number column (-> 0), TOP n -> LIMIT n, SET/USE/PRINT statements (dropped), the statements of a batch
+' CONVERT/CAST types, '' compared with a number column (-> 0), a one-table SELECT without ORDER BY (-> ORDER BY
+' its primary key, the order SQL Server reads it in), TOP n -> LIMIT n, SET/USE/PRINT statements (dropped), the statements of a batch
 ' written one after another without ';' (split), INSERT INTO t SELECT/VALUES without a column list (the
 ' identity column is left out, as SQL Server does: read from the catalog), CREATE TABLE types and IDENTITY.
 ' The TDS side calls FitEmpty(cmd) before running a translated command with untyped parameters, so that
@@ -184,6 +185,7 @@ Public Class TSqlTranslator
         If t(f).Iz("CREATE") AndAlso t(NextSig(t, f + 1)).Iz("TABLE") Then CreateTable(t, NextSig(t, f + 1))
         Words(t)
         EmptyNumbers(t)
+        KeyOrder(t)
         Tops(t)
         If t(f).Iz("INSERT") Then InsertColumns(t, f)
         Return Join(t)
@@ -364,6 +366,60 @@ Public Class TSqlTranslator
         If cols <> "" Then t.Insert(tbl + 1, New Tok("c"c, " (" & cols & ") "))
     End Sub
 
+    ' SQL Server reads a table without ORDER BY in the order of its clustered primary key, and the
+    ' program relies on it (the last store of a list, the first row of a lookup): a SELECT of one table
+    ' with no ORDER BY, grouping, aggregate, join or union gets ORDER BY that key.
+    Private Sub KeyOrder(t As List(Of Tok))
+        Dim f As Integer = NextSig(t, 0)
+        If f >= t.Count OrElse Not t(f).Iz("SELECT") Then Return
+        Dim d As Integer = 0, from As Integer = -1
+        For i As Integer = f To t.Count - 1
+            If t(i).T = "(" Then d += 1
+            If t(i).T = ")" Then d -= 1
+            If t(i).K <> "w"c Then Continue For
+            Dim w As String = t(i).T.ToUpperInvariant()
+            If {"COUNT", "SUM", "MAX", "MIN", "AVG"}.Contains(w) AndAlso NextSig(t, i + 1) < t.Count AndAlso t(NextSig(t, i + 1)).T = "(" Then Return
+            If d <> 0 Then Continue For
+            Select Case w
+                Case "ORDER", "GROUP", "UNION", "JOIN", "DISTINCT", "INTO", "FOR", "HAVING", "EXCEPT", "INTERSECT" : Return
+                Case "FROM" : If from >= 0 Then Return Else from = i
+            End Select
+        Next
+        If from < 0 Then Return
+        Dim tb As Integer = NextSig(t, from + 1)
+        If tb >= t.Count OrElse t(tb).K <> "w"c Then Return
+        For i As Integer = tb + 1 To t.Count - 1
+            If t(i).T = "," AndAlso Not t.GetRange(from, i - from).Any(Function(x) x.Iz("WHERE")) Then Return   ' FROM a, b
+        Next
+        Dim key As String = KeyOf(t(tb).T)
+        If key = "" Then Return
+        Dim e As Integer = t.Count
+        While e > 0 AndAlso t(e - 1).K = "c"c : e -= 1 : End While
+        t.Insert(e, New Tok("c"c, " ORDER BY " & key))
+    End Sub
+
+    Private Shared ReadOnly keyCols As New Dictionary(Of String, String)
+
+    ' the primary key columns of a table, "" for a view or a table without one
+    Private Function KeyOf(table As String) As String
+        Dim r As String = Nothing
+        SyncLock keyCols
+            If keyCols.TryGetValue(pg.Database & "." & table, r) Then Return r
+        End SyncLock
+        Dim names As New List(Of String)
+        Using cmd As New NpgsqlCommand("SELECT a.attname FROM pg_index i JOIN pg_attribute a ON a.attrelid = i.indrelid AND a.attnum = ANY(i.indkey) WHERE i.indrelid = to_regclass(@t) AND i.indisprimary", pg)
+            cmd.Parameters.AddWithValue("t", table.ToLowerInvariant())
+            Using rd As NpgsqlDataReader = cmd.ExecuteReader()
+                While rd.Read() : names.Add("""" & rd.GetString(0) & """") : End While
+            End Using
+        End Using
+        r = String.Join(", ", names)
+        SyncLock keyCols
+            keyCols(pg.Database & "." & table) = r
+        End SyncLock
+        Return r
+    End Function
+
     ' SQL Server reads '' compared with a number column as 0; PostgreSQL refuses it: col = '' -> col = 0
     ' (a column of one of the statement's tables or views that is a number there)
     Private Sub EmptyNumbers(t As List(Of Tok))
@@ -526,6 +582,7 @@ CREATE FUNCTION public.day(timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 
                 End SyncLock
                 SyncLock numberCols
                     numberCols.Clear()
+                    keyCols.Clear()
                 End SyncLock
             Catch
                 SyncLock insertCols
@@ -533,6 +590,7 @@ CREATE FUNCTION public.day(timestamp) RETURNS integer LANGUAGE sql IMMUTABLE AS 
                 End SyncLock
                 SyncLock numberCols
                     numberCols.Clear()
+                    keyCols.Clear()
                 End SyncLock
                 NpgsqlConnection.ClearAllPools()
                 Using cmd As New NpgsqlCommand("DROP DATABASE IF EXISTS " & q & " WITH (FORCE)", admin)
