@@ -50,7 +50,6 @@ Public Class SalesTests
 
     ''' <summary>The invoices list, opened from the main menu.</summary>
     Private Shared Function OpenList() As re_sl
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Dim main As mainform = GlobalVariables.g_mainform
         If main Is Nothing OrElse main.IsDisposed Then
             main = New mainform
