@@ -112,7 +112,17 @@ Public Class ad_box
     End Sub
 
     Private Sub ad_box_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
+        ' A new box takes the next code of the boxes, as acounts.maxid_acounts numbers an account of a kind.
+        If hala.Text <> "new" OrElse ac_code.Text <> "" Then Exit Sub
+        Try
+            Dim cmd As New SqlCommand("SELECT max(CONVERT(INT, ac_code)) FROM acounts WHERE ac_kind=@kind", Conn)
+            cmd.Parameters.AddWithValue("@kind", "صندوق")
+            Conn.Open()
+            ac_code.Text = NZ(cmd.ExecuteScalar()) + 1
+            Conn.Close()
+        Catch ex As Exception
+            Conn.Close()
+        End Try
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs)

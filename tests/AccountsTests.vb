@@ -455,10 +455,10 @@ Public Class AccountsTests
     <Fact>
     Public Sub AdBox_saves_a_new_cash_box_under_the_boxes_account_and_refuses_its_name_again()
         Dim k As String = Key()
-        Dim code As String = NewAccount("x").Replace("9", "8")
         Dim f As ad_box = CType(Open("m_ad_box"), ad_box)
+        Dim code As String = f.ac_code.Text
+        Assert.True(CInt(code) > 11101)
         Ui.Run(Sub()
-                   f.ac_code.Text = code
                    f.box_name.Text = "صندوق " & k
                    Ui.TakeShown()
                    f.Button3.PerformClick()
