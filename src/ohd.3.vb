@@ -136,7 +136,9 @@ Partial Public Class ohd
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         If dg.SelectedRows.Count > 0 Then
             ' Only the first selected row is removed; the totals are then summed again.
-            dg.Rows.Remove(dg.SelectedRows(0))
+            ' Mono's grid leaves a bound row in its table on Rows.Remove, so a loaded line is deleted
+            ' through its DataRowView.
+            If dg.SelectedRows(0).DataBoundItem Is Nothing Then dg.Rows.Remove(dg.SelectedRows(0)) Else CType(dg.SelectedRows(0).DataBoundItem, DataRowView).Delete()
             resum_count()
             dg.ClearSelection()
         Else

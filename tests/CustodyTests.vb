@@ -217,6 +217,37 @@ Public Class CustodyTests
         Assert.Equal("افتتاحي", Q("SELECT sx FROM all_emplo_main WHERE emplo_u_nom = @p0", nom))
     End Sub
 
+    <Fact>
+    Public Sub Opening_custody_line_deleted_before_saving_is_not_saved()
+        Session.SignIn()
+        Dim nom = Setup()
+        Ui.Run(Sub()
+                   Dim p = Employees()
+                   p.emplo_list_fill()
+                   p.emplo_list.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = nom).Selected = True
+                   LorbeVik.My.MyProject.Forms.ohd = Nothing   ' an earlier custody window, closed
+                   p.Button33.PerformClick()
+                   Dim f = LorbeVik.My.MyProject.Forms.ohd
+                   f.stor_name.Text = "مخزن العهد " & Tag
+                   f.stor_id.Text = (300000 + CInt(Tag)).ToString
+                   f.ChkB1.Checked = False
+                   For Each line In {"81", "82"}
+                       f.k_n_nom.Text = line & Tag
+                       f.leave_code()
+                       f.countt.Text = "3"
+                       f.Button1.PerformClick()
+                   Next
+                   f.dg.ClearSelection()
+                   f.dg.Rows(1).Selected = True
+                   f.Button14.PerformClick()
+                   Assert.Equal(1, f.dg.RowCount)
+                   f.Button4.PerformClick()
+                   CloseAll()
+                   LorbeVik.My.MyProject.Forms.ohd = Nothing
+               End Sub)
+        Assert.Equal(3D, CDec(Q("SELECT SUM(sf_count) FROM sf_ohd WHERE id_ky = @p0 AND fs_code = @p0", nom)))
+    End Sub
+
     ' ---------------------------------------------------------------- custody movements (all_f_ohd)
 
     ''' <summary>Chooses the employee in the picker that btn_k opens (emplo_in), searching by number, as a
