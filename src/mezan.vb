@@ -434,15 +434,15 @@ Public Class mezan
             report.end_dayen.DataBindings.Add(bind11)
             Dim bind012 As New XRBinding("Text", _ds, "sql_dakhl.raseed")
             report.raseed.DataBindings.Add(bind012)
-            ' Totals are read from level-1 rows of dakhl and ignore the account, level and
+            ' Totals sum the level-1 rows of dakhl and ignore the account, level and
             ' non-zero filters applied to the detail rows.
-            report.teft_maden.Text = DLookup("eft_maden", "dakhl", "AccLevel='1'")
-            report.teft_dayen.Text = DLookup("eft_dayen", "dakhl", "AccLevel='1'")
-            report.tac_maden.Text = DLookup("ac_maden", "dakhl", "AccLevel='1'")
-            report.tac_dayen.Text = DLookup("ac_dayen", "dakhl", "AccLevel='1'")
-            report.tend_maden.Text = DLookup("end_maden", "dakhl", "AccLevel='1'")
-            report.tend_dayen.Text = DLookup("end_dayen", "dakhl", "AccLevel='1'")
-            report.traseed.Text = DLookup("raseed", "dakhl", "AccLevel='1'")
+            report.teft_maden.Text = Dsum("eft_maden", "dakhl", "AccLevel='1'")
+            report.teft_dayen.Text = Dsum("eft_dayen", "dakhl", "AccLevel='1'")
+            report.tac_maden.Text = Dsum("ac_maden", "dakhl", "AccLevel='1'")
+            report.tac_dayen.Text = Dsum("ac_dayen", "dakhl", "AccLevel='1'")
+            report.tend_maden.Text = Dsum("end_maden", "dakhl", "AccLevel='1'")
+            report.tend_dayen.Text = Dsum("end_dayen", "dakhl", "AccLevel='1'")
+            report.traseed.Text = Dsum("raseed", "dakhl", "AccLevel='1'")
             AddHandler report.PrintingSystem.StartPrint, AddressOf ReportOnStartPrint
             report.ShowPreview()
 

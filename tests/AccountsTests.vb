@@ -284,7 +284,8 @@ Public Class AccountsTests
     <Fact>
     Public Sub Mezan_previews_the_trial_balance_with_the_period_figures()
         Dim k As String = Key()
-        Dim a1 As String = NewAccount("ميزان أ " & k), a2 As String = NewAccount("ميزان ب " & k)
+        ' The two accounts sit under two top-level accounts (expenses 4, revenues 3).
+        Dim a1 As String = NewAccount("ميزان أ " & k), a2 As String = NewAccount("ميزان ب " & k, "31")
         NewEntry(Date.Today, a1, 300, a2, -300)
         Dim f As mezan = CType(Open("m_mezan"), mezan)
         Ui.Run(Sub()
@@ -293,6 +294,13 @@ Public Class AccountsTests
                End Sub)
         Assert.Equal(300D, CDec(Sql("SELECT end_maden FROM dakhl WHERE ac_code=@p0", a1)))
         Assert.Equal(300D, CDec(Sql("SELECT end_dayen FROM dakhl WHERE ac_code=@p0", a2)))
+        ' The totals line holds the sums of all the top-level accounts, not the figures of one of them.
+        Dim totals As String() = Ui.Run(Function()
+                                            Dim r As mezan01 = CType(Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Last(Function(x) TypeOf x.Report Is mezan01).Report, mezan01)
+                                            Return {r.tend_maden.Text, r.tend_dayen.Text}
+                                        End Function)
+        Assert.Equal(CDec(Sql("SELECT SUM(end_maden) FROM dakhl WHERE AccLevel='1'")), CDec(totals(0)))
+        Assert.Equal(CDec(Sql("SELECT SUM(end_dayen) FROM dakhl WHERE AccLevel='1'")), CDec(totals(1)))
         Dim text As String = Preview(Of mezan01)()
         Assert.Contains("ميزان أ " & k, text)
         Assert.Contains("300", text)
