@@ -655,7 +655,7 @@ Public Class gornal
             If msgbox_3.DialogResult = Windows.Forms.DialogResult.Yes Then
                ' On a bound grid this marks the DataRow deleted, so the Deleted pass in sav
                ' removes it from the database.
-               dg.Rows.RemoveAt(dg.CurrentRow.Index)
+               dg.Rows.RemoveAt(e.RowIndex)
                total_ac_maden.Text = Val(gerTotal(dg, 3))
                total_ac_dayen.Text = Val(gerTotal(dg, 4))
                taw()

@@ -258,6 +258,29 @@ Public Class AccountsTests
         Ui.Run(Sub() g.Close())
     End Sub
 
+    <Fact>
+    Public Sub Gornal_deletes_the_line_whose_delete_button_is_clicked()
+        Dim a1 As String = NewAccount("و"), a2 As String = NewAccount("ز"), a3 As String = NewAccount("ح")
+        Dim g As gornal = CType(Open("m_gornal"), gornal)
+        Ui.Answer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       AddLine(g, a1, 100, 0)
+                       AddLine(g, a2, 50, 0)
+                       AddLine(g, a3, 0, 150)
+                       ' Under Mono a click on a button cell leaves the current row where it was: here the first.
+                       g.dg.CurrentCell = g.dg.Rows(0).Cells("ac_code")
+                       GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                           .Invoke(g.dg, {New DataGridViewCellEventArgs(g.dg.Columns("del").Index, 1)})
+                       Assert.Equal({a1, a3}, g.dg.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("ac_code").Value)))
+                       Assert.Equal("100", g.total_ac_maden.Text)
+                       g.Close()
+                   End Sub)
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
+    End Sub
+
     ''' <summary>A journal entry of its own dated d: each pair is an account code and its debit (+) or credit (-).</summary>
     Private Shared Sub NewEntry(d As Date, ParamArray lines() As Object)
         Dim id_ky As String = "t" & Key() & "-1-" & d.Year
