@@ -83,9 +83,10 @@ Public Class edahat03
         Dim aa1 As New acount_in
         aa1.s1.Focus()
         If aa1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' Setting Text updates the bound edahat row only at EndCurrentEdit. A picked code is
-            ' therefore stored only through Button9.
+            ' Text set in code reaches the bound edahat row only through WriteValue (Mono's
+            ' EndCurrentEdit does not read the box); Button9 then stores it.
             a09.Text = aa1.ListView1.SelectedItems(0).SubItems(2).Text
+            a09.DataBindings(0).WriteValue()
         End If
     End Sub
 
@@ -94,6 +95,7 @@ Public Class edahat03
         aa1.s1.Focus()
         If aa1.ShowDialog = Windows.Forms.DialogResult.OK Then
             a10.Text = aa1.ListView1.SelectedItems(0).SubItems(2).Text
+            a10.DataBindings(0).WriteValue()
         End If
     End Sub
 
@@ -102,6 +104,7 @@ Public Class edahat03
         aa1.s1.Focus()
         If aa1.ShowDialog = Windows.Forms.DialogResult.OK Then
             a11.Text = aa1.ListView1.SelectedItems(0).SubItems(2).Text
+            a11.DataBindings(0).WriteValue()
         End If
     End Sub
 
@@ -110,6 +113,7 @@ Public Class edahat03
         aa1.s1.Focus()
         If aa1.ShowDialog = Windows.Forms.DialogResult.OK Then
             a12.Text = aa1.ListView1.SelectedItems(0).SubItems(2).Text
+            a12.DataBindings(0).WriteValue()
         End If
     End Sub
 
@@ -118,6 +122,7 @@ Public Class edahat03
         aa1.s1.Focus()
         If aa1.ShowDialog = Windows.Forms.DialogResult.OK Then
             edahat_2.Text = aa1.ListView1.SelectedItems(0).SubItems(2).Text
+            edahat_2.DataBindings(0).WriteValue()
         End If
     End Sub
 
@@ -126,6 +131,7 @@ Public Class edahat03
         aa1.s1.Focus()
         If aa1.ShowDialog = Windows.Forms.DialogResult.OK Then
             edahat_18.Text = aa1.ListView1.SelectedItems(0).SubItems(2).Text
+            edahat_18.DataBindings(0).WriteValue()
         End If
     End Sub
 
@@ -134,6 +140,7 @@ Public Class edahat03
         aa1.s1.Focus()
         If aa1.ShowDialog = Windows.Forms.DialogResult.OK Then
             edahat_19.Text = aa1.ListView1.SelectedItems(0).SubItems(2).Text
+            edahat_19.DataBindings(0).WriteValue()
         End If
     End Sub
 End Class

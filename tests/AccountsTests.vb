@@ -544,6 +544,32 @@ Public Class AccountsTests
     End Sub
 
     <Fact>
+    Public Sub Edahat03_saves_an_account_chosen_with_the_picker()
+        Dim k As String = Key()
+        Dim ac As String = NewAccount("إيضاح " & k)
+        Dim old As String = CStr(Sql("SELECT edahat_19 FROM edahat"))
+        Dim f As edahat03 = CType(Open("m_edahat03"), edahat03)
+        ' The picker (acount_in) is shown modal: the account is found by name and chosen there.
+        Ui.OnModal = Sub(d)
+                         Dim p = TryCast(d, acount_in)
+                         If p Is Nothing Then Exit Sub
+                         p.s1.Text = "إيضاح " & k
+                         p.ListView1.Items(0).Selected = True
+                     End Sub
+        Try
+            Ui.Run(Sub()
+                       f.Button7.PerformClick()
+                       Assert.Equal(ac, f.edahat_19.Text)
+                       f.Button9.PerformClick()
+                   End Sub)
+            Assert.Equal(ac, CStr(Sql("SELECT edahat_19 FROM edahat")))
+        Finally
+            Ui.OnModal = Nothing
+            Sql("UPDATE edahat SET edahat_19=@p0", old)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Gornal_finds_an_account_while_typing_and_takes_it_into_the_line()
         Dim k As String = Key()
         Dim ac As String = NewAccount("صيانة " & k)
