@@ -118,14 +118,14 @@ Partial Public Class props
     End Sub
 
     ' Stores: new, edit, delete.
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ad_stors.Show()
         ad_stors.hala.Text = "new"
         ad_stors.hala2.Text = "جديد"
         ad_stors.maxid_id()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If String.IsNullOrEmpty(a1.Text) Then
             msgbox_f0("يرجى اختيار مستودع للتعديل عليه ")
         Else
@@ -150,7 +150,7 @@ Partial Public Class props
         End If
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If String.IsNullOrEmpty(a1.Text) Then
             msgbox_f0("يرجى اختيار مستودع للحذف ")
         Else
@@ -174,13 +174,13 @@ Partial Public Class props
     End Sub
 
     ' Units: new, edit, delete (ad_units saves and refreshes units_list).
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ad_units.Show()
         ad_units.hala.Text = "new"
         ad_units.hala2.Text = "جديد"
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If String.IsNullOrEmpty(a4.Text) Or units_list.SelectedItems.Count = 0 Then
             msgbox_f0("يرجى اختيار وحدة للتعديل عليها ")
         Else
@@ -192,7 +192,7 @@ Partial Public Class props
         End If
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If String.IsNullOrEmpty(a4.Text) Then
             msgbox_f0("يرجى اختيار وحدة للحذف ")
         Else

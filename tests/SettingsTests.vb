@@ -98,9 +98,10 @@ Public Class SettingsTests
         Session.SignIn()
         Dim name As String = Uniq("مستودع اختبار")
         Dim lastUnit As Integer = CInt(Q("SELECT COALESCE(MAX(oto), 0) FROM kinds_units"))
+        ' The stores' buttons are the three beside stors_list: Button2 new, Button3 edit, Button7 delete.
         Dim id As String = Ui.Run(Function()
                                       Dim p As props = OpenProps(Function(x) x.NavigationPage4)
-                                      p.Button4.PerformClick()
+                                      p.Button2.PerformClick()
                                       Dim s As ad_stors = LorbeVik.My.MyProject.Forms.ad_stors
                                       Dim n As String = s.stor_id.Text
                                       s.stor_name.Text = name
@@ -116,7 +117,7 @@ Public Class SettingsTests
         Ui.Run(Sub()
                    Dim p As props = LorbeVik.My.MyProject.Forms.props
                    Pick(p.stors_list, 2, name)
-                   p.Button5.PerformClick()
+                   p.Button3.PerformClick()
                    Dim s As ad_stors = LorbeVik.My.MyProject.Forms.ad_stors
                    Assert.Equal(name, s.stor_name.Text)
                    s.stor_name.Text = name & " 2"
@@ -128,7 +129,7 @@ Public Class SettingsTests
             Ui.Run(Sub()
                        Dim p As props = LorbeVik.My.MyProject.Forms.props
                        Pick(p.stors_list, 2, name & " 2")
-                       p.Button6.PerformClick()
+                       p.Button7.PerformClick()
                        Assert.False(p.stors_list.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(2).Text = name & " 2"))
                    End Sub)
         Finally
@@ -142,14 +143,15 @@ Public Class SettingsTests
     Public Sub A_unit_is_added_edited_and_deleted_from_props()
         Session.SignIn()
         Dim name As String = Uniq("وحدة")
+        ' The units' buttons are the three beside units_list: Button4 new, Button5 edit, Button6 delete.
         Ui.Run(Sub()
                    Dim p As props = OpenProps(Function(x) x.NavigationPage4)
-                   p.Button2.PerformClick()
+                   p.Button4.PerformClick()
                    LorbeVik.My.MyProject.Forms.ad_units.unit_name.Text = name
                    LorbeVik.My.MyProject.Forms.ad_units.Button3.PerformClick()
                    Assert.True(p.units_list.Items.Cast(Of ListViewItem)().Any(Function(i) i.SubItems(1).Text = name))
                    Pick(p.units_list, 1, name)
-                   p.Button3.PerformClick()
+                   p.Button5.PerformClick()
                    Assert.Equal(name, LorbeVik.My.MyProject.Forms.ad_units.unit_name.Text)
                    LorbeVik.My.MyProject.Forms.ad_units.unit_name.Text = name & " 2"
                    LorbeVik.My.MyProject.Forms.ad_units.Button3.PerformClick()
@@ -160,7 +162,7 @@ Public Class SettingsTests
             Ui.Run(Sub()
                        Dim p As props = LorbeVik.My.MyProject.Forms.props
                        Pick(p.units_list, 1, name & " 2")
-                       p.Button7.PerformClick()
+                       p.Button6.PerformClick()
                    End Sub)
         Finally
             Ui.Answer = DialogResult.OK
