@@ -282,6 +282,8 @@ Partial Public Class props
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         If String.IsNullOrEmpty(sa_e.Text) Or ListAspap.SelectedItems.Count = 0 Then
             msgbox_f0("يرجى اختيار نوع للتعديل عليه ")
+        ElseIf ListAspap.SelectedItems(0).SubItems(2).Text = "عهده" Or ListAspap.SelectedItems(0).SubItems(2).Text = "إرجاع عهده" Then
+            msgbox_f0("هذا النوع خاص بالعهد ولا يمكن التعديل عليه ")
         Else
             aspap.Show()
             aspap.hala.Text = "edit"
@@ -295,6 +297,8 @@ Partial Public Class props
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         If String.IsNullOrEmpty(sa_e.Text) Then
             msgbox_f0("يرجى اختيار نوع للحذف ")
+        ElseIf ListAspap.Items.Cast(Of ListViewItem)().Any(Function(i) i.Text = sa_e.Text And (i.SubItems(2).Text = "عهده" Or i.SubItems(2).Text = "إرجاع عهده")) Then
+            msgbox_f0("هذا النوع خاص بالعهد ولا يمكن حذفه ")
         Else
             msgbox_30("هل أنت متأكد من هذا الإجراء")
             If msgbox_3.DialogResult = DialogResult.Yes Then

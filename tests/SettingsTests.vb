@@ -485,4 +485,28 @@ Public Class SettingsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub The_custody_issue_types_are_neither_edited_nor_deleted()
+        Session.SignIn()
+        Ui.TakeShown()
+        Ui.Answer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Dim p As props = OpenProps(Function(x) x.NavigationPage6)
+                       For Each kind As String In {"عهده", "إرجاع عهده"}
+                           Pick(p.ListAspap, 2, kind)
+                           p.Button25.PerformClick()
+                           Assert.Contains("لا يمكن التعديل عليه", Ui.TakeShown())
+                           Assert.False(LorbeVik.My.MyProject.Forms.aspap.Visible)
+                           p.Button24.PerformClick()
+                           Assert.Contains("لا يمكن حذفه", Ui.TakeShown())
+                       Next
+                       p.Close()
+                   End Sub)
+        Finally
+            Ui.Answer = DialogResult.OK
+        End Try
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM aspap WHERE main_sap IN (N'عهده', N'إرجاع عهده')")))
+    End Sub
+
 End Class
