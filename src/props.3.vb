@@ -361,6 +361,7 @@ Partial Public Class props
 
                 aksam.k_nom.Text = reader_k("k_nom")
                 aksam.k_name.Text = reader_k("k_name")
+                aksam.ext.Text = reader_k("ext").ToString
 
                 reader_k.Close()
                 Conn.Close()

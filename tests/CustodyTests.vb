@@ -95,6 +95,7 @@ Public Class CustodyTests
                    Assert.Equal("new", f.hala.Text)
                    Assert.NotEqual("", f.k_nom.Text)
                    f.k_name.Text = "قسم " & Tag
+                   f.ext.Text = "Q" & Tag
                    Ui.TakeShown()
                    f.Button2.PerformClick()
                    Assert.Contains("تم الحفظ", Ui.TakeShown())
@@ -103,6 +104,7 @@ Public Class CustodyTests
                    f = LorbeVik.My.MyProject.Forms.aksam
                    Assert.Equal("edit", f.hala.Text)
                    Assert.Equal("قسم " & Tag, f.k_name.Text)
+                   Assert.Equal("Q" & Tag, f.ext.Text)
                    f.k_name.Text = "قسم العهد " & Tag
                    f.Button2.PerformClick()
                    Assert.Contains("تم التعديل", Ui.TakeShown())
@@ -110,6 +112,7 @@ Public Class CustodyTests
                End Sub)
         Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM aksam WHERE k_name = @p0", "قسم العهد " & Tag)))
         Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM aksam WHERE k_name = @p0", "قسم " & Tag)))
+        Assert.Equal("Q" & Tag, Q("SELECT ext FROM aksam WHERE k_name = @p0", "قسم العهد " & Tag))
     End Sub
 
     <Fact>
