@@ -407,7 +407,7 @@ Partial Public Class ohd
 
         End Try
 
-        unit_count.Text = Val(gerTotal(dg, 5))
+        resum_count()
         ' Column 0 is renumbered 1, 2, 3… after loading; this runs even if the load failed.
         For i As Integer = 0 To dg.RowCount - 1 Step 1
             dg.Rows.Item(i).Cells(0).Value = i + 1

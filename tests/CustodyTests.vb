@@ -454,4 +454,31 @@ Public Class CustodyTests
                End Sub)
     End Sub
 
+    ' ---------------------------------------------------------------- opening custody reopened (ohd)
+
+    <Fact>
+    Public Sub Opening_custody_reopened_shows_its_totals_and_saves_them_again()
+        Session.SignIn()
+        Dim nom = Setup()
+        Q("INSERT INTO sf_ohd (fs_code, sf_k_code, sf_k_name, sf_k_unit_name, sf_count, sf_cost, sf_total_cost, sf_sale, sf_b_total, id_ky) " &
+          "VALUES (@p0, @p1, @p2, N'حبة', 3, 5, 15, 7, 21, @p0)", nom, "71" & Tag, "عهدة 1" & Tag)
+        Q("UPDATE hikal SET fs_tak = 15, fs_total = 21 WHERE u_nom = @p0", nom)
+        Ui.Run(Sub()
+                   Dim p = Employees()
+                   p.emplo_list_fill()
+                   p.emplo_list.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = nom).Selected = True
+                   LorbeVik.My.MyProject.Forms.ohd = Nothing   ' an earlier custody window, closed
+                   p.Button33.PerformClick()
+                   Dim f = LorbeVik.My.MyProject.Forms.ohd
+                   Assert.Equal({3D, 21D, 15D}, {CDec(f.unit_count.Text), CDec(f.fs_total.Text), CDec(f.fs_tak.Text)})
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
+                   CloseAll()
+                   LorbeVik.My.MyProject.Forms.ohd = Nothing
+               End Sub)
+        Assert.Equal(21D, CDec(Q("SELECT fs_total FROM hikal WHERE u_nom = @p0", nom)))
+        Assert.Equal(15D, CDec(Q("SELECT fs_tak FROM hikal WHERE u_nom = @p0", nom)))
+    End Sub
+
 End Class
