@@ -95,6 +95,7 @@ Public Class CustodyTests
                    Assert.Equal("new", f.hala.Text)
                    Assert.NotEqual("", f.k_nom.Text)
                    f.k_name.Text = "قسم " & Tag
+                   f.ext.Text = "Q" & Tag
                    Ui.TakeShown()
                    f.Button2.PerformClick()
                    Assert.Contains("تم الحفظ", Ui.TakeShown())
@@ -103,6 +104,7 @@ Public Class CustodyTests
                    f = LorbeVik.My.MyProject.Forms.aksam
                    Assert.Equal("edit", f.hala.Text)
                    Assert.Equal("قسم " & Tag, f.k_name.Text)
+                   Assert.Equal("Q" & Tag, f.ext.Text)
                    f.k_name.Text = "قسم العهد " & Tag
                    f.Button2.PerformClick()
                    Assert.Contains("تم التعديل", Ui.TakeShown())
@@ -110,6 +112,7 @@ Public Class CustodyTests
                End Sub)
         Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM aksam WHERE k_name = @p0", "قسم العهد " & Tag)))
         Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM aksam WHERE k_name = @p0", "قسم " & Tag)))
+        Assert.Equal("Q" & Tag, Q("SELECT ext FROM aksam WHERE k_name = @p0", "قسم العهد " & Tag))
     End Sub
 
     <Fact>
@@ -449,6 +452,33 @@ Public Class CustodyTests
                    Assert.Contains("مفتوح مسبقا", Ui.TakeShown())
                    CloseAll()
                End Sub)
+    End Sub
+
+    ' ---------------------------------------------------------------- opening custody reopened (ohd)
+
+    <Fact>
+    Public Sub Opening_custody_reopened_shows_its_totals_and_saves_them_again()
+        Session.SignIn()
+        Dim nom = Setup()
+        Q("INSERT INTO sf_ohd (fs_code, sf_k_code, sf_k_name, sf_k_unit_name, sf_count, sf_cost, sf_total_cost, sf_sale, sf_b_total, id_ky) " &
+          "VALUES (@p0, @p1, @p2, N'حبة', 3, 5, 15, 7, 21, @p0)", nom, "71" & Tag, "عهدة 1" & Tag)
+        Q("UPDATE hikal SET fs_tak = 15, fs_total = 21 WHERE u_nom = @p0", nom)
+        Ui.Run(Sub()
+                   Dim p = Employees()
+                   p.emplo_list_fill()
+                   p.emplo_list.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = nom).Selected = True
+                   LorbeVik.My.MyProject.Forms.ohd = Nothing   ' an earlier custody window, closed
+                   p.Button33.PerformClick()
+                   Dim f = LorbeVik.My.MyProject.Forms.ohd
+                   Assert.Equal({3D, 21D, 15D}, {CDec(f.unit_count.Text), CDec(f.fs_total.Text), CDec(f.fs_tak.Text)})
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
+                   CloseAll()
+                   LorbeVik.My.MyProject.Forms.ohd = Nothing
+               End Sub)
+        Assert.Equal(21D, CDec(Q("SELECT fs_total FROM hikal WHERE u_nom = @p0", nom)))
+        Assert.Equal(15D, CDec(Q("SELECT fs_tak FROM hikal WHERE u_nom = @p0", nom)))
     End Sub
 
 End Class
