@@ -41,7 +41,7 @@ Public Class add_talab
     Sub fil_sf_talab()
         List2.Items.Clear()
         Try
-            Dim sql As String = "SELECT s.oto, s.sf_k_code, s.sf_k_name, s.sf_k_unit_name, s.sf_count FROM sf_talab s INNER JOIN f_talab f ON s.id_ky = f.id_ky WHERE f.fs_code = @fs_code order by s.oto"
+            Dim sql As String = "SELECT s.oto, s.sf_k_code, s.sf_k_name, s.sf_k_unit_name, s.matlop FROM sf_talab s INNER JOIN f_talab f ON s.id_ky = f.id_ky WHERE f.fs_code = @fs_code order by s.oto"
             Dim cmd As New SqlClient.SqlCommand(sql, Conn)
             cmd.Parameters.Add("@fs_code", SqlDbType.Int).Value = Val(s1.Text)
             Dim da As New SqlClient.SqlDataAdapter(cmd)

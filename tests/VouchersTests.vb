@@ -452,8 +452,8 @@ Public Class VouchersTests
                    t.emplo_u_nom.Text = "E1"
                    t.emplo_emplo_name.Text = "موظف اختبار"
                    t.ChkB1.Checked = False
-                   PickF2(t.k_n_nom, t.But7, "71" & Tag, t.countt, "3", t.Button1)
-                   PickF2(t.k_n_nom, t.But7, "72" & Tag, t.countt, "2", t.Button1)
+                   PickF2(t.k_n_nom, t.But7, "71" & Tag, t.countt_mt, "3", t.Button1)
+                   PickF2(t.k_n_nom, t.But7, "72" & Tag, t.countt_mt, "2", t.Button1)
                    t.dg.ClearSelection()
                    t.dg.Rows(0).Selected = True
                    t.Button12.PerformClick()
@@ -471,7 +471,7 @@ Public Class VouchersTests
                    f.talap_id_ky.Text = request
                    f.Button17.PerformClick()
                    Assert.Equal(2, f.dg.RowCount)
-                   Assert.Equal(3D, CDec(f.dg.Rows(0).Cells("sf_count").Value))
+                   Assert.Equal({3D, 2D}, {CDec(f.dg.Rows(0).Cells("sf_count").Value), CDec(f.dg.Rows(1).Cells("sf_count").Value)})
                    Assert.Equal("72" & Tag, f.dg.Rows(1).Cells("sf_k_code").Value.ToString)
                    EditCount(f.dg, 1, f.Button12, "1")
                    f.Button4.PerformClick()
