@@ -293,7 +293,7 @@ Partial Public Class all_f_sale
             ListView1.Items.Clear()
             List2.Items.Clear()
             Conn.Open()
-            Dim u_fas_comand As String = "SELECT * from " & kind_table() & " where fs_date >= @date_from and fs_date <= @date_to"
+            Dim u_fas_comand As String = "SELECT *" & If(kind_table() = "f_purch", ", (SELECT SUM(s.new_sale * s.sf_count) FROM sub_purch s WHERE s.id_ky = f_purch.id_ky) AS estimate", "") & " from " & kind_table() & " where fs_date >= @date_from and fs_date <= @date_to"
             If Not String.IsNullOrEmpty(fs_code_0.Text) Then u_fas_comand += " and fs_code = @fs_code"
             If Not String.IsNullOrEmpty(stor_id0.Text) Then u_fas_comand += " and stor_id = @stor_id"
             If Not String.IsNullOrEmpty(user0.Text) Then u_fas_comand += " and user_add = @user_add"
@@ -340,8 +340,8 @@ Partial Public Class all_f_sale
                 row(9) = ds.Tables(0).Rows(ii)("sapap").ToString
                 row(10) = ds.Tables(0).Rows(ii)("emplo_emplo_name").ToString
                 row(11) = ds.Tables(0).Rows(ii)("cost_center_w_s").ToString
-                row(12) = ds.Tables(0).Rows(ii)("fs_tak").ToString
-                row(13) = ds.Tables(0).Rows(ii)("fs_total").ToString
+                row(12) = ds.Tables(0).Rows(ii)(If(kind_table() = "f_purch", "fs_total", "fs_tak")).ToString
+                row(13) = ds.Tables(0).Rows(ii)(If(kind_table() = "f_purch", "estimate", "fs_total")).ToString
                 row(14) = ds.Tables(0).Rows(ii)("id_ky").ToString
                 g1.Text = Val(g1.Text) + Val(row(12))
                 g2.Text = Val(g2.Text) + Val(row(13))

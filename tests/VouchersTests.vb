@@ -752,4 +752,25 @@ Public Class VouchersTests
                    Ui.TakeShown()
                End Sub)
     End Sub
+
+    ' ---------------------------------------------------------------- issue #20
+
+    <Fact>
+    Public Sub List_totals_of_additions_show_their_cost_and_their_estimate()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 0)
+        Ui.Run(Sub()
+                   Dim p = NewAddition(store, 1, "4", "25")
+                   p.Button4.PerformClick()
+                   Dim code = p.fs_code.Text
+                   CloseAll()
+                   Ui.TakeShown()
+                   Dim list = OpenList("إضافة مواد")
+                   list.fs_code_0.Text = code
+                   list.Button9.PerformClick()
+                   Assert.Equal({"100", "28"}, {list.g1.Text, list.g2.Text})
+                   CloseAll()
+               End Sub)
+    End Sub
 End Class
