@@ -565,6 +565,7 @@ Public Class VouchersTests
                    list.Button6.PerformClick()
                    Dim summary = Printed(Of report_01)()
                    Assert.Contains(store, summary)
+                   Assert.True(summary.IndexOf("تقرير توضيحي") < summary.IndexOf("رقم المستند"), summary)
 
                    list.ListView1.Items(0).Selected = True
                    Ui.Answer = DialogResult.Yes

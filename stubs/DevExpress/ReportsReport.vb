@@ -69,8 +69,7 @@ Namespace DevExpress.XtraReports.UI
             Dim rows = ReportRows()
             allRows = If(rows, New List(Of DataRow))
             Dim firstRow As DataRow = allRows.FirstOrDefault()
-            NewPage(firstRow)
-            Place(BandOf(Of ReportHeaderBand)(), firstRow)
+            NewPage(firstRow, BandOf(Of ReportHeaderBand)())
             If rows Is Nothing Then
                 Place(BandOf(Of DetailBand)(), Nothing)
             Else
@@ -90,12 +89,13 @@ Namespace DevExpress.XtraReports.UI
             Return If(f Is Nothing, 0, f.HeightF)
         End Function
 
-        Private Sub NewPage(row As DataRow)
+        Private Sub NewPage(row As DataRow, Optional reportHeader As Band = Nothing)
             pages.Add(New List(Of ReportItem))
             pageRows = New List(Of DataRow)
             y = 0
             Place(BandOf(Of TopMarginBand)(), row, -1, False)
             y = Margins.Top
+            Place(reportHeader, row, -1, False)
             Place(BandOf(Of PageHeaderBand)(), row, -1, False)
         End Sub
 
