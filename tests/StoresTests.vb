@@ -117,6 +117,7 @@ Public Class StoresTests
         Assert.Equal(2D, Balance("72", b))
         Assert.Contains("صنف 71" & Tag, printout)
         Assert.Contains("صنف 72" & Tag, printout)
+        Assert.Contains("| 5.000 | 10.000 | 25.000 | أعده /", printout)
 
         Ui.Run(Sub()
                    Dim f = Reopen(LorbeVik.My.MyProject.Forms.stor_trans,

@@ -145,7 +145,7 @@ Namespace DevExpress.XtraReports.UI
         End Function
 
         Private Shared Function Binding(c As XRControl) As XRBinding
-            Return c.DataBindings.FirstOrDefault(Function(b) b.PropertyName = "Text")
+            Return c.DataBindings.LastOrDefault(Function(b) b.PropertyName = "Text")
         End Function
 
         ' "table.column" (or "table.x.column"): the column of the given row when it is of that table, else of its first row.
