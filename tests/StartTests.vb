@@ -84,4 +84,22 @@ Public Class StartTests
                End Sub)
         Assert.Empty(failed)
     End Sub
+    <Fact>
+    Public Sub The_connection_setting_follows_the_config_file()
+        ' The program reads its config when it starts: a new application domain on an edited copy of the config.
+        Dim file As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(file, IO.File.ReadAllText(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile).Replace("127.0.0.1,1433;Initial Catalog=stor1", "127.0.0.1,1444;Initial Catalog=stor2"))
+        Dim started As AppDomain = AppDomain.CreateDomain("start", Nothing, New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, .ConfigurationFile = file})
+        Try
+            started.DoCallBack(AddressOf ReadConnection)
+            Assert.Contains("127.0.0.1,1444;Initial Catalog=stor2;", CStr(started.GetData("connection")))
+        Finally
+            AppDomain.Unload(started)
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    Private Shared Sub ReadConnection()
+        AppDomain.CurrentDomain.SetData("connection", LorbeVik.My.MySettings.Default.stor1ConnectionString)
+    End Sub
 End Class
