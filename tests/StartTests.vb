@@ -102,4 +102,41 @@ Public Class StartTests
     Private Shared Sub ReadConnection()
         AppDomain.CurrentDomain.SetData("connection", LorbeVik.My.MySettings.Default.stor1ConnectionString)
     End Sub
+
+    <Fact>
+    Public Sub A_new_installation_lists_items_and_opens_an_addition_voucher_on_the_shipped_store_and_box()
+        ' No default chosen yet in default_s_b: each user setting holds its default (Mono's Reset keeps the saved values).
+        For Each p As Configuration.SettingsProperty In LorbeVik.My.MySettings.Default.Properties
+            If p.Name <> "stor1ConnectionString" Then LorbeVik.My.MySettings.Default(p.Name) = p.DefaultValue
+        Next
+        Session.SignIn()
+        Dim code As String = "9" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand("INSERT INTO kinds (k_code, k_name, k_nosale, stopk, kham02, tax, k_tax_valu, wasf, model, Txte_image) VALUES (@c, @c, 0, 0, 0, 0, 0, '', '', ''); " &
+                                      "INSERT INTO kinds_units (k_code, k_unit_nom, k_unit_name, k_unit_barcode, k_uint_puy, k_unit_price1, k_khasm) VALUES (@c, 1, N'حبة', @c, 5, 7, 0); " &
+                                      "INSERT INTO kinds_frist_r (k_code, k_unit_nom, k_unit_name, stor_id, stor_name, les_count) VALUES (@c, 1, N'حبة', 1, N'المستودع الرئيسي', 0)", c)
+            cmd.Parameters.AddWithValue("@c", code)
+            cmd.ExecuteNonQuery()
+        End Using
+        Ui.Run(Sub()
+                   Dim main As New mainform
+                   GlobalVariables.g_mainform = main
+                   main.Show()
+                   main.m_all_kinds.PerformClick()
+                   Dim items As all_kinds = LorbeVik.My.MyProject.Forms.all_kinds
+                   items.s1.Text = code
+                   items.Button9.PerformClick()
+                   Assert.Equal(1, items.ListView1.Items.Count)
+                   main.m_all_f_sale.PerformClick()
+                   Dim list As all_f_sale = main.MdiChildren.OfType(Of all_f_sale)().Single()
+                   list.g_kind0.EditValue = "إضافة مواد"
+                   list.Button3.PerformClick()
+                   Dim voucher As f_purch = LorbeVik.My.MyProject.Forms.f_purch
+                   Assert.Equal("المستودع الرئيسي", voucher.stor_name.Text)
+                   Assert.Equal("1", voucher.stor_id.Text)
+                   Assert.Equal("الصندوق الرئيسي", voucher.box_name.Text)
+                   main.Dispose()
+               End Sub)
+    End Sub
 End Class
