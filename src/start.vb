@@ -9,6 +9,8 @@ Module start
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
+        ' An error in a handler shows its message and the program goes on, as on .NET (Mono ends Application.Run).
+        AddHandler Application.ThreadException, Sub(sender, e) MsgBox(e.Exception.Message, MsgBoxStyle.Critical)
         If sign_in.ShowDialog() <> DialogResult.OK Then Exit Sub
         g_mainform = mainform
         Application.Run(g_mainform)

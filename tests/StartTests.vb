@@ -139,4 +139,43 @@ Public Class StartTests
                    main.Dispose()
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Start_shows_the_error_of_a_handler_and_keeps_the_main_window()
+        Session.SignIn()
+        Ui.TakeShown()
+        GlobalVariables.g_mainform = Nothing
+        ' The program's start on a thread of its own; Ui answers its sign-in.
+        Dim program As New Threading.Thread(Sub() start.Main())
+        program.SetApartmentState(Threading.ApartmentState.STA)
+        program.Start()
+        Dim main As Form = Nothing
+        For i As Integer = 1 To 200
+            main = GlobalVariables.g_mainform
+            If main IsNot Nothing AndAlso main.IsHandleCreated AndAlso main.Visible Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Try
+            ' user21's change-password button throws (its trial check finds no conn.txt); an error of a handler
+            ' reaches Application.OnThreadException, as the framework's message dispatch hands it on.
+            main.Invoke(Sub()
+                            Dim u As user21 = LorbeVik.My.MyProject.Forms.user21
+                            u.MdiParent = main
+                            u.Show()
+                            Try
+                                u.Button2.PerformClick()
+                            Catch ex As Exception
+                                Application.OnThreadException(ex)
+                            End Try
+                        End Sub)
+            Dim shown As String = Ui.TakeShown()
+            Assert.Contains("conn.txt", shown)
+            Assert.DoesNotContain("تعديل كلمة المرور", shown)
+            Assert.False(main.IsDisposed)
+            Assert.True(program.IsAlive)
+        Finally
+            If Not main.IsDisposed Then main.Invoke(Sub() main.Close())
+            program.Join(10000)
+        End Try
+    End Sub
 End Class
