@@ -31,15 +31,10 @@ Partial Class mainform
         Me.m_all_kinds = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_sim_kind = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_all_groups = New System.Windows.Forms.ToolStripMenuItem()
-        Me.m_p_parcode = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_barcode_disin = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_edit_salePrice = New System.Windows.Forms.ToolStripMenuItem()
         Me.mg_sarf = New System.Windows.Forms.ToolStripMenuItem()
-        Me.m_f_sale = New System.Windows.Forms.ToolStripMenuItem()
-        Me.m_f_talab = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_all_f_sale = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mg_edafa = New System.Windows.Forms.ToolStripMenuItem()
-        Me.m_f_purch = New System.Windows.Forms.ToolStripMenuItem()
         Me.mg_stors = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_stor_trans = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_gard = New System.Windows.Forms.ToolStripMenuItem()
@@ -49,7 +44,6 @@ Partial Class mainform
         Me.m_movment = New System.Windows.Forms.ToolStripMenuItem()
         Me.mg_ohd = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_all_f_ohd = New System.Windows.Forms.ToolStripMenuItem()
-        Me.m_ohd = New System.Windows.Forms.ToolStripMenuItem()
         Me.mg_reports = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_mezan = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_dakhl = New System.Windows.Forms.ToolStripMenuItem()
@@ -57,7 +51,6 @@ Partial Class mainform
         Me.m_kashf_h_ac = New System.Windows.Forms.ToolStripMenuItem()
         Me.mg_sales = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_re_sl = New System.Windows.Forms.ToolStripMenuItem()
-        Me.m_res = New System.Windows.Forms.ToolStripMenuItem()
         Me.mg_props = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_props = New System.Windows.Forms.ToolStripMenuItem()
         Me.m_default_s_b = New System.Windows.Forms.ToolStripMenuItem()
@@ -72,7 +65,7 @@ Partial Class mainform
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mg_acc, Me.mg_kinds, Me.mg_sarf, Me.mg_edafa, Me.mg_stors, Me.mg_ohd, Me.mg_reports, Me.mg_sales, Me.mg_props, Me.m_exit})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mg_acc, Me.mg_kinds, Me.mg_sarf, Me.mg_stors, Me.mg_ohd, Me.mg_reports, Me.mg_sales, Me.mg_props, Me.m_exit})
         Me.MenuStrip1.Name = "MenuStrip1"
         '
         'mg_acc
@@ -123,7 +116,7 @@ Partial Class mainform
         '
         'mg_kinds
         '
-        Me.mg_kinds.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_all_kinds, Me.m_sim_kind, Me.m_all_groups, Me.m_p_parcode, Me.m_barcode_disin, Me.m_edit_salePrice})
+        Me.mg_kinds.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_all_kinds, Me.m_sim_kind, Me.m_all_groups, Me.m_barcode_disin, Me.m_edit_salePrice})
         Me.mg_kinds.Name = "mg_kinds"
         Me.mg_kinds.Text = "الأصناف"
         '
@@ -142,11 +135,6 @@ Partial Class mainform
         Me.m_all_groups.Name = "m_all_groups"
         Me.m_all_groups.Text = "مجموعات اصناف اللمس"
         '
-        'm_p_parcode
-        '
-        Me.m_p_parcode.Name = "m_p_parcode"
-        Me.m_p_parcode.Text = "طباعة ملصقات الباركود"
-        '
         'm_barcode_disin
         '
         Me.m_barcode_disin.Name = "m_barcode_disin"
@@ -159,35 +147,14 @@ Partial Class mainform
         '
         'mg_sarf
         '
-        Me.mg_sarf.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_f_sale, Me.m_f_talab, Me.m_all_f_sale})
+        Me.mg_sarf.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_all_f_sale})
         Me.mg_sarf.Name = "mg_sarf"
         Me.mg_sarf.Text = "الصرف"
-        '
-        'm_f_sale
-        '
-        Me.m_f_sale.Name = "m_f_sale"
-        Me.m_f_sale.Text = "صرف مواد"
-        '
-        'm_f_talab
-        '
-        Me.m_f_talab.Name = "m_f_talab"
-        Me.m_f_talab.Text = "طلب صرف مواد"
         '
         'm_all_f_sale
         '
         Me.m_all_f_sale.Name = "m_all_f_sale"
         Me.m_all_f_sale.Text = "سندات صرف وإضافة المواد"
-        '
-        'mg_edafa
-        '
-        Me.mg_edafa.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_f_purch})
-        Me.mg_edafa.Name = "mg_edafa"
-        Me.mg_edafa.Text = "الإضافة"
-        '
-        'm_f_purch
-        '
-        Me.m_f_purch.Name = "m_f_purch"
-        Me.m_f_purch.Text = "سند إضافة"
         '
         'mg_stors
         '
@@ -227,7 +194,7 @@ Partial Class mainform
         '
         'mg_ohd
         '
-        Me.mg_ohd.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_all_f_ohd, Me.m_ohd})
+        Me.mg_ohd.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_all_f_ohd})
         Me.mg_ohd.Name = "mg_ohd"
         Me.mg_ohd.Text = "الموظفين والعهد"
         '
@@ -235,11 +202,6 @@ Partial Class mainform
         '
         Me.m_all_f_ohd.Name = "m_all_f_ohd"
         Me.m_all_f_ohd.Text = "حركة العهده للموظفين"
-        '
-        'm_ohd
-        '
-        Me.m_ohd.Name = "m_ohd"
-        Me.m_ohd.Text = "افتتاحي عهدة"
         '
         'mg_reports
         '
@@ -269,7 +231,7 @@ Partial Class mainform
         '
         'mg_sales
         '
-        Me.mg_sales.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_re_sl, Me.m_res})
+        Me.mg_sales.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.m_re_sl})
         Me.mg_sales.Name = "mg_sales"
         Me.mg_sales.Text = "المبيعات"
         '
@@ -277,11 +239,6 @@ Partial Class mainform
         '
         Me.m_re_sl.Name = "m_re_sl"
         Me.m_re_sl.Text = "الفواتير"
-        '
-        'm_res
-        '
-        Me.m_res.Name = "m_res"
-        Me.m_res.Text = "فاتورة بيع"
         '
         'mg_props
         '
@@ -360,15 +317,10 @@ Partial Class mainform
     Friend WithEvents m_all_kinds As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_sim_kind As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_all_groups As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents m_p_parcode As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_barcode_disin As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_edit_salePrice As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mg_sarf As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents m_f_sale As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents m_f_talab As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_all_f_sale As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mg_edafa As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents m_f_purch As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mg_stors As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_stor_trans As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_gard As System.Windows.Forms.ToolStripMenuItem
@@ -378,7 +330,6 @@ Partial Class mainform
     Friend WithEvents m_movment As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mg_ohd As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_all_f_ohd As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents m_ohd As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mg_reports As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_mezan As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_dakhl As System.Windows.Forms.ToolStripMenuItem
@@ -386,7 +337,6 @@ Partial Class mainform
     Friend WithEvents m_kashf_h_ac As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mg_sales As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_re_sl As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents m_res As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mg_props As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_props As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents m_default_s_b As System.Windows.Forms.ToolStripMenuItem

@@ -255,7 +255,7 @@ Public Class ItemsTests
         Dim code As String = Ui.Run(Function() NewItem(name, bar))
         Ui.TakeShown()
         Ui.Run(Sub()
-                   Main().m_f_sale.PerformClick()
+                   Main().m_all_f_sale.PerformClick() : F.all_f_sale.Button3.PerformClick() : F.all_f_sale.Close()
                    Dim v As f_sale = F.f_sale
                    v.stor_name.Text = MainStore()
                    ' Lines are added by hand here, not as soon as an item is chosen.
@@ -590,7 +590,7 @@ Public Class ItemsTests
         Dim store As String = MainStore()
         Ui.TakeShown()
         Ui.Run(Sub()
-                   Main().m_f_sale.PerformClick()
+                   Main().m_all_f_sale.PerformClick() : F.all_f_sale.Button3.PerformClick() : F.all_f_sale.Close()
                    Dim v As f_sale = F.f_sale
                    v.stor_name.Text = store
                    v.ChkB1.Checked = False

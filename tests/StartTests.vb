@@ -84,4 +84,59 @@ Public Class StartTests
                End Sub)
         Assert.Empty(failed)
     End Sub
+
+    <Fact>
+    Public Sub MainWindow_menu_refuses_a_user_without_the_flag_as_the_openers_do()
+        Dim name As String = "mn" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand("INSERT INTO users (U_username, U_password, u_level) VALUES (@n, 'pw', N'مستخدم')", c)
+            cmd.Parameters.AddWithValue("@n", name)
+            cmd.ExecuteNonQuery()
+        End Using
+        Assert.Equal(DialogResult.OK, Session.TrySignIn(name, "pw").DialogResult)
+        Ui.TakeShown()
+        Try
+            Dim opened As New List(Of String)
+            Ui.Run(Sub()
+                       Dim main As New mainform
+                       GlobalVariables.g_mainform = main
+                       main.Show()
+                       For Each entry In {main.m_acounts, main.m_sim_kind, main.m_barcode_disin, main.m_edit_salePrice, main.m_stor_balanc, main.m_movment, main.m_userscontrol}
+                           entry.PerformClick()
+                           If main.MdiChildren.Length > 0 Then opened.Add(entry.Name) : main.MdiChildren(0).Dispose()
+                       Next
+                       main.Dispose()
+                   End Sub)
+            Assert.Empty(opened)
+            Assert.Equal(7, Ui.TakeShown().Split({"ليس لديك صلاحية"}, StringSplitOptions.None).Length - 1)
+        Finally
+            Session.SignIn()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MainWindow_menu_opens_user21_on_the_signed_in_user_and_saves_it()
+        Session.SignIn()
+        Ui.Run(Sub()
+                   Dim main As New mainform
+                   GlobalVariables.g_mainform = main
+                   main.Show()
+                   main.m_user21.PerformClick()
+                   Dim u As user21 = CType(main.ActiveMdiChild, user21)
+                   Assert.Equal("admin", u.uu.Text)
+                   Assert.Equal("1", u.print_count.Text)
+                   Assert.True(u.chk7.Checked)
+                   u.print_count.Text = "2"
+                   u.ValidateChildren()
+                   u.Button1.PerformClick()
+                   main.Dispose()
+               End Sub)
+        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+            c.Open()
+            Assert.Equal(2, CInt(New SqlCommand("SELECT print_count FROM users WHERE U_username = 'admin'", c).ExecuteScalar()))
+            Call New SqlCommand("UPDATE users SET print_count = 1 WHERE U_username = 'admin'", c).ExecuteNonQuery()
+        End Using
+        Session.SignIn()
+    End Sub
 End Class
