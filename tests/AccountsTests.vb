@@ -580,4 +580,27 @@ Public Class AccountsTests
         Ui.Run(Sub() f.Close())
     End Sub
 
+    <Fact>
+    Public Sub Pickers_open_at_their_designed_width()
+        Dim widths As New List(Of Integer)
+        Dim f As acounts = CType(Open("m_acounts"), acounts)
+        Dim m As movment = CType(Open("m_movment"), movment)
+        Ui.OnModal = Sub(d) widths.Add(d.ClientSize.Width)
+        Try
+            Ui.Run(Sub()
+                       f.Button1.PerformClick()
+                       m.Button1.PerformClick()
+                       f.Close()
+                       m.Close()
+                       ' The pickers are left without the kind and screen set here.
+                       LorbeVik.My.MyProject.Forms.acount_in = Nothing
+                       LorbeVik.My.MyProject.Forms.kind_in_2 = Nothing
+                   End Sub)
+        Finally
+            Ui.OnModal = Nothing
+        End Try
+        ' As designed (500 and 456), or wider where the screen's font scales it.
+        Assert.True(widths.Count = 2 AndAlso widths(0) >= 500 AndAlso widths(1) >= 456, String.Join(", ", widths))
+    End Sub
+
 End Class
