@@ -73,7 +73,7 @@ Public Class khamat
                     .Add("@kh_unit_barcode", SqlDbType.NVarChar).Value = units_list.SelectedItems(0).SubItems(3).Text
                     .Add("@kh_count", SqlDbType.Decimal).Value = units_list.SelectedItems(0).SubItems(4).Text
                     .Add("@kh_unit_name", SqlDbType.NVarChar).Value = units_list.SelectedItems(0).SubItems(5).Text
-                    .Add("@kh_unit_nom", SqlDbType.NVarChar).Value = DLookup("k_unit_nom", "kinds_frist_r", "k_code='" & SqlLiteral(k_code.Text) & "' and k_unit_name='" & SqlLiteral(units_list.SelectedItems(0).SubItems(5).Text) & "' ")
+                    .Add("@kh_unit_nom", SqlDbType.NVarChar).Value = DLookup("k_unit_nom", "kinds_frist_r", "k_code='" & SqlLiteral(units_list.SelectedItems(0).SubItems(1).Text) & "' and k_unit_name='" & SqlLiteral(units_list.SelectedItems(0).SubItems(5).Text) & "' ")
                     .Add("@k_uint_puy", SqlDbType.Decimal).Value = Val(units_list.SelectedItems(0).SubItems(6).Text)
                 End With
                 If cmdk_u.ExecuteNonQuery Then conn.Close()
@@ -151,7 +151,7 @@ Public Class khamat
             ST(2) = dsStore_Units_1.Tables(0).Rows(X).Item("kh_name").ToString
             ST(3) = dsStore_Units_1.Tables(0).Rows(X).Item("kh_unit_barcode").ToString
             ST(4) = dsStore_Units_1.Tables(0).Rows(X).Item("kh_count").ToString
-            ST(5) = dsStore_Units_1.Tables(0).Rows(X).Item("k_unit_name").ToString
+            ST(5) = dsStore_Units_1.Tables(0).Rows(X).Item("kh_unit_name").ToString
             ST(6) = dsStore_Units_1.Tables(0).Rows(X).Item("k_uint_puy").ToString
 
             Dim lvi As New ListViewItem(ST)

@@ -100,8 +100,9 @@ Public Class ItemsTests
         u.Button2.PerformClick()
     End Sub
 
-    ''' <summary>Creates an item through all_kinds "new" and the item card; returns its code.</summary>
-    Private Shared Function NewItem(name As String, barcode As String, Optional firstCount As String = Nothing) As String
+    ''' <summary>Creates an item through all_kinds "new" and the item card, with the units حبة and (unless
+    ''' carton is False) كرتون; returns its code.</summary>
+    Private Shared Function NewItem(name As String, barcode As String, Optional firstCount As String = Nothing, Optional carton As Boolean = True) As String
         Main().m_all_kinds.PerformClick()
         F.all_kinds.Button3.PerformClick()
         Dim k As kinds = F.kinds
@@ -110,7 +111,7 @@ Public Class ItemsTests
         If k.k_code.Text = "" Then k.k_code.Text = CStr(rnd.Next(1000000, 9999999))
         k.k_name.Text = name
         AddUnit("حبة", "1", barcode, "5", "4")
-        AddUnit("كرتون", "12", barcode & "9", "55", "45")
+        If carton Then AddUnit("كرتون", "12", barcode & "9", "55", "45")
         If firstCount IsNot Nothing Then k.dg.Rows(0).Cells("first_count_dg").Value = firstCount
         k.Button2.PerformClick()
         Dim code As String = k.k_code.Text
@@ -668,6 +669,50 @@ Public Class ItemsTests
         Assert.Contains("هذه الوحدة مخزنة من قبل غير اسم الوحدة", shown(3))
         Assert.Contains("هذا الكود موجود مسبقا لصنف آخر يرجى تغيير الكود", shown(4))
         Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM kinds WHERE k_code=@p0", takenCode)))
+    End Sub
+
+    <Fact>
+    Public Sub Components_reopened_show_their_own_unit_and_keep_its_number()
+        Session.SignIn()
+        Dim part As String = Uniq("خامة")
+        Dim product As String = Uniq("منتج")
+        Ui.Run(Function() NewItem(part, NewBarcode()))
+        ' The product has no carton: the carton's unit number is the part's own.
+        Dim code As String = Ui.Run(Function() NewItem(product, NewBarcode(), Nothing, False))
+        Ui.TakeShown()
+        ' In the picker the part's carton is chosen.
+        Ui.OnModal = Sub(d)
+                         If TypeOf d Is kind_in Then
+                             For Each i As ListViewItem In CType(d, kind_in).ListView1.Items
+                                 i.Selected = (i.SubItems(3).Text = "كرتون")
+                             Next
+                         End If
+                     End Sub
+        Dim shown As String
+        Try
+            shown = Ui.Run(Function()
+                               FindInList(product).Button2.PerformClick()
+                               Dim k As kinds = F.kinds
+                               k.kham01.Text = "صنف منتج"
+                               k.dg1.ClearSelection()
+                               k.dg1.Rows(0).Selected = True
+                               k.Button8.PerformClick()
+                               F.khamat.k_n_nom.Text = part
+                               F.khamat.But7.PerformClick()
+                               F.khamat.countt.Text = "2"
+                               F.khamat.Button9.PerformClick()
+                               F.khamat.Button2.PerformClick()
+                               k.Button8.PerformClick()
+                               Dim s As String = F.khamat.units_list.Items(0).SubItems(5).Text
+                               F.khamat.Close()
+                               k.Close()
+                               Return s
+                           End Function)
+        Finally
+            Ui.OnModal = Nothing
+        End Try
+        Assert.Equal("كرتون", shown)
+        Assert.Equal(2, CInt(Q("SELECT kh_unit_nom FROM khamat WHERE k_code=@p0", code)))
     End Sub
 
 End Class
