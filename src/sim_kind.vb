@@ -102,7 +102,7 @@ Public Class sim_kind
                 cmd.Parameters.Add("@k_code", SqlDbType.NVarChar).Value = k_code.Text
                 ' Unit number 1 matches the basic unit that sav_unts writes.
                 cmd.Parameters.Add("@k_unit_nom", SqlDbType.NVarChar).Value = "1"
-                cmd.Parameters.Add("@k_unit_name", SqlDbType.NVarChar).Value = "حبة"
+                cmd.Parameters.Add("@k_unit_name", SqlDbType.NVarChar).Value = k_unit_name.Text
                 cmd.Parameters.Add("@stor_id", SqlDbType.Int).Value = stor_id
                 cmd.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name
                 cmd.Parameters.Add("@raseed_f", SqlDbType.NVarChar).Value = "kinds"

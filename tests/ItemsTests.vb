@@ -715,4 +715,39 @@ Public Class ItemsTests
         Assert.Equal(2, CInt(Q("SELECT kh_unit_nom FROM khamat WHERE k_code=@p0", code)))
     End Sub
 
+    <Fact>
+    Public Sub Quick_add_shows_the_new_item_in_the_store_in_the_unit_chosen()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف سريع بالكرتون")
+        Dim bar As String = NewBarcode()
+        Ui.TakeShown()
+        Dim stores As String = Ui.Run(Function()
+                                          Main().m_sim_kind.PerformClick()
+                                          Dim s As sim_kind = F.sim_kind
+                                          s.maxid_kinds()
+                                          If s.k_code.Text = "" Then s.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+                                          s.k_name.Text = name
+                                          s.k_unit_name.Text = "كرتون"
+                                          s.k_unit_barcode.Text = bar
+                                          s.k_uint_puy.Text = "3"
+                                          s.k_unit_price1.Text = "4"
+                                          s.Button2.PerformClick()
+                                          ' The item's stock per store, as the issue voucher's information popup shows it.
+                                          Main().m_f_sale.PerformClick()
+                                          Dim v As f_sale = F.f_sale
+                                          v.ChkB1.Checked = False
+                                          v.k_n_nom0.Text = ""
+                                          v.k_n_nom.Text = bar
+                                          v.leave_code()
+                                          Assert.Equal("كرتون", v.k_unit_name0.Text)
+                                          v.Button13.PerformClick()
+                                          Dim r As String = String.Join("|", F.memo.List1.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(0).Text))
+                                          F.memo.Button5.PerformClick()
+                                          v.Close()
+                                          Return r
+                                      End Function)
+        Assert.Contains("تم حفظ الصنف بنجاح", Ui.TakeShown())
+        Assert.Contains(MainStore(), stores)
+    End Sub
+
 End Class
