@@ -245,11 +245,13 @@ Public Class p_parcode
     End Sub
 
     ''' <summary>
-    ''' Prints one label for the clicked button. It uses SelectedRows(0), not e.RowIndex, and adds
-    ''' the hidden wasf description line.
+    ''' Prints one label for the clicked button. The clicked row is selected first (under Mono a click
+    ''' on a cell selects no row), then read as SelectedRows(0); it adds the hidden wasf description line.
     ''' </summary>
     Private Sub dg_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dg.CellContentClick
         If (e.ColumnIndex = Me.dg.Columns("print").Index) AndAlso e.RowIndex >= 0 Then
+            dg.ClearSelection()
+            dg.Rows(e.RowIndex).Selected = True
             If (dg.SelectedRows.Count > 0) Then
                 Dim y0 As Integer
                 Dim x01 As Integer

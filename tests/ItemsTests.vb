@@ -750,4 +750,29 @@ Public Class ItemsTests
         Assert.Contains(MainStore(), stores)
     End Sub
 
+    <Fact>
+    Public Sub Barcode_label_button_of_a_line_prints_that_line()
+        Session.SignIn()
+        Dim name As String = Uniq("ملصق سطر")
+        Dim bar As String = NewBarcode()
+        Ui.Run(Function() NewItem(name, bar))
+        Ui.TakeShown()
+        Dim text As String = Ui.Run(Function()
+                                        ClosePreviews()
+                                        FindInList(name).Button4.PerformClick()
+                                        Dim p As p_parcode = F.p_parcode
+                                        Dim row As Integer = p.dg.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("k_unit_barcode0").Value) = bar & "9").Index
+                                        ' A click on the line's print button, which under Mono selects no row.
+                                        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.dg, {New DataGridViewCellEventArgs(p.dg.Columns("print").Index, row)})
+                                        Dim s As String = String.Join("|", Previews().SelectMany(Function(x) x.DrawnText))
+                                        Assert.Equal(1, Previews().Count)
+                                        ClosePreviews()
+                                        p.Close()
+                                        Return s
+                                    End Function)
+        Assert.DoesNotContain("اختر صنف لطباعته", Ui.TakeShown())
+        Assert.Contains(bar & "9", text)
+        Assert.Contains("55", text)
+    End Sub
+
 End Class
