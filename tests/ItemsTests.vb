@@ -451,9 +451,8 @@ Public Class ItemsTests
         Session.SignIn()
         Dim name As String = Uniq("صنف لمس")
         Dim code As String = Ui.Run(Function() NewItem(name, NewBarcode()))
-        Dim gnom As String = "g" & rnd.Next(1000000)
-        Dim gname As String = Uniq("مجموعة")
-        Q("INSERT INTO t_group (g_nom, g_name, g_desc, g_on_of, g_Txte_image) VALUES (@p0, @p1, '', 0, '')", gnom, gname)
+        ' The group a new installation ships.
+        Dim gnom As String = "1"
         Ui.TakeShown()
         Ui.Run(Sub()
                    Main().m_all_groups.PerformClick()
@@ -462,7 +461,7 @@ Public Class ItemsTests
                    a.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = gnom).Selected = True
                    a.Button2.PerformClick()
                    Dim t As t_group = F.t_group
-                   Assert.Equal(gname, t.g_name.Text)
+                   Assert.Equal(gnom, t.g_nom.Text)
                    t.k_n_nom.Text = name
                    t.But7.PerformClick()
                    t.Button9.PerformClick()

@@ -1581,6 +1581,11 @@ GO
 INSERT INTO inv_kind (k_name, kind) VALUES (N'طلب صرف عادي', N'طلب صرف مواد')
 GO
 
+-- The touch screens (f_purch, tas) show one set of buttons, touch 1 to 20 with no group filter, so
+-- one group, number 1, holds them; t_group edits it and no screen adds another.
+INSERT INTO t_group (g_nom, g_name, g_desc, g_on_of, g_Txte_image) VALUES ('1', N'المجموعة 1', '', 'False', '')
+GO
+
 INSERT INTO barcode (top_marg, left_marg, r_marg, bar_wide, bar_hight, b_adress, k_name, k_kode, k_price, wasf,
     font, adress_size, k_name_size, k_price_size, adress_hight, b_hight, k_name_hight, wasf_hight,
     printer_list, curncy, barcode_kind, par_kind)
