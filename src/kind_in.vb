@@ -133,8 +133,9 @@ Public Class kind_in
                     Close()
                     f_sale.countt.Focus()
                     ' With the caller's ChkB1 checked, its Button1 is clicked straight away, then
-                    ' k_n_nom takes focus for the next item.
-                    If f_sale.ChkB1.Checked = True Then
+                    ' k_n_nom takes focus for the next item. Shown modal (F2), the caller adds the
+                    ' line itself once the picker closes and the balance is read.
+                    If f_sale.ChkB1.Checked = True And Not Modal Then
                         f_sale.Button1.PerformClick()
                         f_sale.k_n_nom.Focus()
                     End If
@@ -184,7 +185,7 @@ Public Class kind_in
                     ohd.k_nosale.Checked = ListView1.SelectedItems.Item(0).SubItems(18).Text
                     Close()
                     ohd.countt.Focus()
-                    If ohd.ChkB1.Checked = True Then
+                    If ohd.ChkB1.Checked = True And Not Modal Then
                         ohd.Button1.PerformClick()
                         ohd.k_n_nom.Focus()
                     End If
@@ -222,7 +223,7 @@ Public Class kind_in
                     f_talab.k_nosale.Checked = ListView1.SelectedItems.Item(0).SubItems(18).Text
                     Close()
                     f_talab.countt.Focus()
-                    If f_talab.ChkB1.Checked = True Then
+                    If f_talab.ChkB1.Checked = True And Not Modal Then
                         f_talab.Button1.PerformClick()
                         f_talab.k_n_nom.Focus()
                     End If

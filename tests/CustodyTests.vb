@@ -451,4 +451,57 @@ Public Class CustodyTests
                End Sub)
     End Sub
 
+    ' ---------------------------------------------------------------- quick add from the item picker (issue #19)
+
+    ''' <summary>With quick add (ChkB1) on, F2 (But7) on the search text; in the picker, shown modal, the first row
+    ''' is taken as Enter takes it. Returns the quantities of the voucher's lines.</summary>
+    Private Shared Function QuickPick(chk As DevExpress.XtraEditors.CheckButton, search As Control, f2 As Button, dg As DataGridView, text As String) As String
+        chk.Checked = True
+        search.Text = text
+        ' Queued before the picker opens, so it runs in the picker's own loop before Ui's closer gets to it.
+        Dim tries As Integer = 0
+        Dim pick As Action = Nothing
+        pick = Sub()
+                   Dim p = Application.OpenForms.OfType(Of kind_in)().FirstOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                   tries += 1
+                   If p IsNot Nothing Then
+                       p.kind_in_in()
+                   ElseIf tries < 50 Then
+                       search.BeginInvoke(pick)
+                   End If
+               End Sub
+        search.BeginInvoke(pick)
+        f2.PerformClick()
+        Return String.Join(",", dg.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) Val(r.Cells("sf_count").Value)))
+    End Function
+
+    <Fact>
+    Public Sub One_pick_with_quick_add_adds_one_line_of_one_after_reading_the_balance()
+        Session.SignIn()
+        Dim nom = Setup()
+        Dim store = "مخزن العهد " & Tag
+        Dim item = "عهدة 1" & Tag
+        Ui.Run(Sub()
+                   Dim p = Employees()
+                   p.emplo_list_fill()
+                   p.emplo_list.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = nom).Selected = True
+                   LorbeVik.My.MyProject.Forms.ohd = Nothing
+                   p.Button33.PerformClick()
+                   Dim o = LorbeVik.My.MyProject.Forms.ohd
+                   o.stor_name.Text = store
+                   Assert.Equal("1", QuickPick(o.ChkB1, o.k_n_nom, o.But7, o.dg, item))
+                   CloseAll()
+                   LorbeVik.My.MyProject.Forms.ohd = Nothing
+                   Dim v = Menu(Of f_sale)("m_f_sale")
+                   v.stor_name.Text = store
+                   Ui.TakeShown()
+                   Assert.Equal("1", QuickPick(v.ChkB1, v.k_n_nom, v.But7, v.dg, item))
+                   Assert.DoesNotContain("الرصيد المتوفر لا يكفي", Ui.TakeShown())
+                   Dim t = Menu(Of f_talab)("m_f_talab")
+                   t.stor_name.Text = store
+                   Assert.Equal("1", QuickPick(t.ChkB1, t.k_n_nom, t.But7, t.dg, item))
+                   CloseAll()
+               End Sub)
+    End Sub
+
 End Class
