@@ -100,8 +100,9 @@ Public Class ItemsTests
         u.Button2.PerformClick()
     End Sub
 
-    ''' <summary>Creates an item through all_kinds "new" and the item card; returns its code.</summary>
-    Private Shared Function NewItem(name As String, barcode As String, Optional firstCount As String = Nothing) As String
+    ''' <summary>Creates an item through all_kinds "new" and the item card, with the units حبة and (unless
+    ''' carton is False) كرتون; returns its code.</summary>
+    Private Shared Function NewItem(name As String, barcode As String, Optional firstCount As String = Nothing, Optional carton As Boolean = True) As String
         Main().m_all_kinds.PerformClick()
         F.all_kinds.Button3.PerformClick()
         Dim k As kinds = F.kinds
@@ -110,7 +111,7 @@ Public Class ItemsTests
         If k.k_code.Text = "" Then k.k_code.Text = CStr(rnd.Next(1000000, 9999999))
         k.k_name.Text = name
         AddUnit("حبة", "1", barcode, "5", "4")
-        AddUnit("كرتون", "12", barcode & "9", "55", "45")
+        If carton Then AddUnit("كرتون", "12", barcode & "9", "55", "45")
         If firstCount IsNot Nothing Then k.dg.Rows(0).Cells("first_count_dg").Value = firstCount
         k.Button2.PerformClick()
         Dim code As String = k.k_code.Text
@@ -450,9 +451,8 @@ Public Class ItemsTests
         Session.SignIn()
         Dim name As String = Uniq("صنف لمس")
         Dim code As String = Ui.Run(Function() NewItem(name, NewBarcode()))
-        Dim gnom As String = "g" & rnd.Next(1000000)
-        Dim gname As String = Uniq("مجموعة")
-        Q("INSERT INTO t_group (g_nom, g_name, g_desc, g_on_of, g_Txte_image) VALUES (@p0, @p1, '', 0, '')", gnom, gname)
+        ' The group a new installation ships.
+        Dim gnom As String = "1"
         Ui.TakeShown()
         Ui.Run(Sub()
                    Main().m_all_groups.PerformClick()
@@ -461,7 +461,7 @@ Public Class ItemsTests
                    a.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = gnom).Selected = True
                    a.Button2.PerformClick()
                    Dim t As t_group = F.t_group
-                   Assert.Equal(gname, t.g_name.Text)
+                   Assert.Equal(gnom, t.g_nom.Text)
                    t.k_n_nom.Text = name
                    t.But7.PerformClick()
                    t.Button9.PerformClick()
@@ -668,6 +668,110 @@ Public Class ItemsTests
         Assert.Contains("هذه الوحدة مخزنة من قبل غير اسم الوحدة", shown(3))
         Assert.Contains("هذا الكود موجود مسبقا لصنف آخر يرجى تغيير الكود", shown(4))
         Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM kinds WHERE k_code=@p0", takenCode)))
+    End Sub
+
+    <Fact>
+    Public Sub Components_reopened_show_their_own_unit_and_keep_its_number()
+        Session.SignIn()
+        Dim part As String = Uniq("خامة")
+        Dim product As String = Uniq("منتج")
+        Ui.Run(Function() NewItem(part, NewBarcode()))
+        ' The product has no carton: the carton's unit number is the part's own.
+        Dim code As String = Ui.Run(Function() NewItem(product, NewBarcode(), Nothing, False))
+        Ui.TakeShown()
+        ' In the picker the part's carton is chosen.
+        Ui.OnModal = Sub(d)
+                         If TypeOf d Is kind_in Then
+                             For Each i As ListViewItem In CType(d, kind_in).ListView1.Items
+                                 i.Selected = (i.SubItems(3).Text = "كرتون")
+                             Next
+                         End If
+                     End Sub
+        Dim shown As String
+        Try
+            shown = Ui.Run(Function()
+                               FindInList(product).Button2.PerformClick()
+                               Dim k As kinds = F.kinds
+                               k.kham01.Text = "صنف منتج"
+                               k.dg1.ClearSelection()
+                               k.dg1.Rows(0).Selected = True
+                               k.Button8.PerformClick()
+                               F.khamat.k_n_nom.Text = part
+                               F.khamat.But7.PerformClick()
+                               F.khamat.countt.Text = "2"
+                               F.khamat.Button9.PerformClick()
+                               F.khamat.Button2.PerformClick()
+                               k.Button8.PerformClick()
+                               Dim s As String = F.khamat.units_list.Items(0).SubItems(5).Text
+                               F.khamat.Close()
+                               k.Close()
+                               Return s
+                           End Function)
+        Finally
+            Ui.OnModal = Nothing
+        End Try
+        Assert.Equal("كرتون", shown)
+        Assert.Equal(2, CInt(Q("SELECT kh_unit_nom FROM khamat WHERE k_code=@p0", code)))
+    End Sub
+
+    <Fact>
+    Public Sub Quick_add_shows_the_new_item_in_the_store_in_the_unit_chosen()
+        Session.SignIn()
+        Dim name As String = Uniq("صنف سريع بالكرتون")
+        Dim bar As String = NewBarcode()
+        Ui.TakeShown()
+        Dim stores As String = Ui.Run(Function()
+                                          Main().m_sim_kind.PerformClick()
+                                          Dim s As sim_kind = F.sim_kind
+                                          s.maxid_kinds()
+                                          If s.k_code.Text = "" Then s.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+                                          s.k_name.Text = name
+                                          s.k_unit_name.Text = "كرتون"
+                                          s.k_unit_barcode.Text = bar
+                                          s.k_uint_puy.Text = "3"
+                                          s.k_unit_price1.Text = "4"
+                                          s.Button2.PerformClick()
+                                          ' The item's stock per store, as the issue voucher's information popup shows it.
+                                          Main().m_all_f_sale.PerformClick() : F.all_f_sale.Button3.PerformClick() : F.all_f_sale.Close()
+                                          Dim v As f_sale = F.f_sale
+                                          v.ChkB1.Checked = False
+                                          v.k_n_nom0.Text = ""
+                                          v.k_n_nom.Text = bar
+                                          v.leave_code()
+                                          Assert.Equal("كرتون", v.k_unit_name0.Text)
+                                          v.Button13.PerformClick()
+                                          Dim r As String = String.Join("|", F.memo.List1.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(0).Text))
+                                          F.memo.Button5.PerformClick()
+                                          v.Close()
+                                          Return r
+                                      End Function)
+        Assert.Contains("تم حفظ الصنف بنجاح", Ui.TakeShown())
+        Assert.Contains(MainStore(), stores)
+    End Sub
+
+    <Fact>
+    Public Sub Barcode_label_button_of_a_line_prints_that_line()
+        Session.SignIn()
+        Dim name As String = Uniq("ملصق سطر")
+        Dim bar As String = NewBarcode()
+        Ui.Run(Function() NewItem(name, bar))
+        Ui.TakeShown()
+        Dim text As String = Ui.Run(Function()
+                                        ClosePreviews()
+                                        FindInList(name).Button4.PerformClick()
+                                        Dim p As p_parcode = F.p_parcode
+                                        Dim row As Integer = p.dg.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("k_unit_barcode0").Value) = bar & "9").Index
+                                        ' A click on the line's print button, which under Mono selects no row.
+                                        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.dg, {New DataGridViewCellEventArgs(p.dg.Columns("print").Index, row)})
+                                        Dim s As String = String.Join("|", Previews().SelectMany(Function(x) x.DrawnText))
+                                        Assert.Equal(1, Previews().Count)
+                                        ClosePreviews()
+                                        p.Close()
+                                        Return s
+                                    End Function)
+        Assert.DoesNotContain("اختر صنف لطباعته", Ui.TakeShown())
+        Assert.Contains(bar & "9", text)
+        Assert.Contains("55", text)
     End Sub
 
 End Class
