@@ -731,6 +731,8 @@ Public Class ItemsTests
                                           s.k_uint_puy.Text = "3"
                                           s.k_unit_price1.Text = "4"
                                           s.Button2.PerformClick()
+                                          ' The items list shows it (its opening rows carry no reorder level).
+                                          Assert.Equal(1, FindInList(name).ListView1.Items.Count)
                                           ' The item's stock per store, as the issue voucher's information popup shows it.
                                           Main().m_all_f_sale.PerformClick() : F.all_f_sale.Button3.PerformClick() : F.all_f_sale.Close()
                                           Dim v As f_sale = F.f_sale

@@ -715,7 +715,7 @@ CREATE TABLE kinds_frist_r (
     stor_id int,
     stor_name nvarchar(100),
     first_count decimal(18,3),
-    les_count decimal(18,3),
+    les_count decimal(18,3) DEFAULT 0,
     raseed decimal(18,3),
     raseed_f nvarchar(50),
     last_py decimal(18,3),
