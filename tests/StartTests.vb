@@ -1,6 +1,18 @@
 ''' <summary>The start: the sign-in, then the main window and its menu.</summary>
 Public Class StartTests
 
+    ''' <summary>A new user (level مستخدم, password pw, no permissions) whose name starts with prefix.</summary>
+    Private Shared Function AddUser(prefix As String) As String
+        Dim name As String = prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand("INSERT INTO users (U_username, U_password, u_level) VALUES (@n, 'pw', N'مستخدم')", c)
+            cmd.Parameters.AddWithValue("@n", name)
+            cmd.ExecuteNonQuery()
+        End Using
+        Return name
+    End Function
+
     <Fact>
     Public Sub SignIn_admits_the_administrator_and_opens_the_session()
         Dim f As sign_in = Session.TrySignIn("admin", "admin")
@@ -24,13 +36,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub SignIn_holds_a_user_to_the_years_of_his_list()
-        Dim name As String = "yr" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
-            c.Open()
-            Dim cmd As New SqlCommand("INSERT INTO users (U_username, U_password, u_level) VALUES (@n, 'pw', N'مستخدم')", c)
-            cmd.Parameters.AddWithValue("@n", name)
-            cmd.ExecuteNonQuery()
-        End Using
+        Dim name As String = AddUser("yr")
         Ui.TakeShown()
         Assert.Equal(DialogResult.OK, Session.TrySignIn(name, "pw").DialogResult)
         Assert.Equal("مستخدم", GlobalVariables.u_level)
@@ -181,13 +187,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub MainWindow_menu_refuses_a_user_without_the_flag_as_the_openers_do()
-        Dim name As String = "mn" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Using c As New SqlConnection(LorbeVik.My.MySettings.Default.stor1ConnectionString)
-            c.Open()
-            Dim cmd As New SqlCommand("INSERT INTO users (U_username, U_password, u_level) VALUES (@n, 'pw', N'مستخدم')", c)
-            cmd.Parameters.AddWithValue("@n", name)
-            cmd.ExecuteNonQuery()
-        End Using
+        Dim name As String = AddUser("mn")
         Assert.Equal(DialogResult.OK, Session.TrySignIn(name, "pw").DialogResult)
         Ui.TakeShown()
         Try
