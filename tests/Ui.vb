@@ -47,7 +47,14 @@ Public Module Ui
     End Sub
 
     Private Sub CloseModals(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        Dim forms As List(Of Form)
+        Try
+            forms = Application.OpenForms.Cast(Of Form)().ToList()
+        Catch ex As InvalidOperationException
+            ' A form opened or closed on another UI thread (the program's start) meanwhile: the next tick looks again.
+            Exit Sub
+        End Try
+        For Each f As Form In forms
             If f.Modal AndAlso f.Visible Then
                 If OnModal IsNot Nothing Then OnModal(f)
                 SyncLock Shown
