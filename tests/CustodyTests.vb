@@ -63,6 +63,16 @@ Public Class CustodyTests
         Return p
     End Function
 
+    ''' <summary>The employee's opening custody, as the employees page of props opens it (a fresh window).</summary>
+    Private Shared Function OpenCustody(nom As String) As ohd
+        Dim p = Employees()
+        p.emplo_list_fill()
+        p.emplo_list.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = nom).Selected = True
+        LorbeVik.My.MyProject.Forms.ohd = Nothing   ' an earlier custody window, closed
+        p.Button33.PerformClick()
+        Return LorbeVik.My.MyProject.Forms.ohd
+    End Function
+
     ' ---------------------------------------------------------------- departments, sections, employees (props)
 
     <Fact>
@@ -234,12 +244,7 @@ Public Class CustodyTests
         Session.SignIn()
         Dim nom = Setup()
         Ui.Run(Sub()
-                   Dim p = Employees()
-                   p.emplo_list_fill()
-                   p.emplo_list.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = nom).Selected = True
-                   LorbeVik.My.MyProject.Forms.ohd = Nothing   ' an earlier custody window, closed
-                   p.Button33.PerformClick()
-                   Dim f = LorbeVik.My.MyProject.Forms.ohd
+                   Dim f = OpenCustody(nom)
                    f.stor_name.Text = "مخزن العهد " & Tag
                    f.stor_id.Text = (300000 + CInt(Tag)).ToString
                    f.ChkB1.Checked = False
@@ -473,12 +478,7 @@ Public Class CustodyTests
           "VALUES (@p0, @p1, @p2, N'حبة', 3, 5, 15, 7, 21, @p0)", nom, "71" & Tag, "عهدة 1" & Tag)
         Q("UPDATE hikal SET fs_tak = 15, fs_total = 21 WHERE u_nom = @p0", nom)
         Ui.Run(Sub()
-                   Dim p = Employees()
-                   p.emplo_list_fill()
-                   p.emplo_list.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = nom).Selected = True
-                   LorbeVik.My.MyProject.Forms.ohd = Nothing   ' an earlier custody window, closed
-                   p.Button33.PerformClick()
-                   Dim f = LorbeVik.My.MyProject.Forms.ohd
+                   Dim f = OpenCustody(nom)
                    Assert.Equal({3D, 21D, 15D}, {CDec(f.unit_count.Text), CDec(f.fs_total.Text), CDec(f.fs_tak.Text)})
                    Ui.TakeShown()
                    f.Button4.PerformClick()
@@ -520,12 +520,7 @@ Public Class CustodyTests
         Dim store = "مخزن العهد " & Tag
         Dim item = "عهدة 1" & Tag
         Ui.Run(Sub()
-                   Dim p = Employees()
-                   p.emplo_list_fill()
-                   p.emplo_list.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = nom).Selected = True
-                   LorbeVik.My.MyProject.Forms.ohd = Nothing
-                   p.Button33.PerformClick()
-                   Dim o = LorbeVik.My.MyProject.Forms.ohd
+                   Dim o = OpenCustody(nom)
                    o.stor_name.Text = store
                    Assert.Equal("1", QuickPick(o.ChkB1, o.k_n_nom, o.But7, o.dg, item))
                    CloseAll()

@@ -119,6 +119,24 @@ Public Class ItemsTests
         Return code
     End Function
 
+    ''' <summary>In the product's card (a produced item), two of part are added as the components of its first unit
+    ''' and saved; returns the card, still open.</summary>
+    Private Shared Function AddComponent(product As String, part As String) As kinds
+        FindInList(product).Button2.PerformClick()
+        Dim k As kinds = F.kinds
+        k.kham01.Text = "صنف منتج"
+        k.dg1.ClearSelection()
+        k.dg1.Rows(0).Selected = True
+        k.Button8.PerformClick()
+        Dim kh As khamat = F.khamat
+        kh.k_n_nom.Text = part
+        kh.But7.PerformClick()
+        kh.countt.Text = "2"
+        kh.Button9.PerformClick()
+        kh.Button2.PerformClick()
+        Return k
+    End Function
+
     <Fact>
     Public Sub Item_card_adds_an_item_with_two_units_prices_and_a_barcode()
         Session.SignIn()
@@ -227,21 +245,7 @@ Public Class ItemsTests
         Ui.Run(Function() NewItem(part, NewBarcode()))
         Dim code As String = Ui.Run(Function() NewItem(product, NewBarcode()))
         Ui.TakeShown()
-        Ui.Run(Sub()
-                   FindInList(product).Button2.PerformClick()
-                   Dim k As kinds = F.kinds
-                   k.kham01.Text = "صنف منتج"
-                   k.dg1.ClearSelection()
-                   k.dg1.Rows(0).Selected = True
-                   k.Button8.PerformClick()
-                   Dim kh As khamat = F.khamat
-                   kh.k_n_nom.Text = part
-                   kh.But7.PerformClick()
-                   kh.countt.Text = "2"
-                   kh.Button9.PerformClick()
-                   kh.Button2.PerformClick()
-                   k.Close()
-               End Sub)
+        Ui.Run(Sub() AddComponent(product, part).Close())
         Assert.Contains("تم حفظ الصنف بنجاح", Ui.TakeShown())
         Assert.Equal(part, Q("SELECT kh_name FROM khamat WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
         Assert.Equal(2D, CDec(Q("SELECT kh_count FROM khamat WHERE k_code=@p0", code)))
@@ -690,17 +694,7 @@ Public Class ItemsTests
         Dim shown As String
         Try
             shown = Ui.Run(Function()
-                               FindInList(product).Button2.PerformClick()
-                               Dim k As kinds = F.kinds
-                               k.kham01.Text = "صنف منتج"
-                               k.dg1.ClearSelection()
-                               k.dg1.Rows(0).Selected = True
-                               k.Button8.PerformClick()
-                               F.khamat.k_n_nom.Text = part
-                               F.khamat.But7.PerformClick()
-                               F.khamat.countt.Text = "2"
-                               F.khamat.Button9.PerformClick()
-                               F.khamat.Button2.PerformClick()
+                               Dim k As kinds = AddComponent(product, part)
                                k.Button8.PerformClick()
                                Dim s As String = F.khamat.units_list.Items(0).SubItems(5).Text
                                F.khamat.Close()
