@@ -13,12 +13,12 @@ Public Module DateConvertModule
 
     ' A Date gives its Hijri date. A "dd/MM/yyyy" text whose year is below 1600 is Hijri and
     ' gives the Gregorian date; any other text is read as a date with CDate and gives the Hijri
-    ' one. A Hijri day the month lacks (30 in a 29-day month) throws, as CDate does.
+    ' one. A Hijri day past the month's end (30 in a 29-day month) gives the month's last day.
     Public Function DateConvert(ByVal value As Object) As String
         If Not TypeOf value Is Date Then
             Dim p() As String = CStr(value).Trim().Split(" "c)(0).Split("/"c, "-"c)
             If p.Length = 3 AndAlso p(2).Length = 4 AndAlso Val(p(2)) < 1600 Then
-                Dim g As Date = hijri.ToDateTime(CInt(p(2)), CInt(p(1)), CInt(p(0)), 0, 0, 0, 0)
+                Dim g As Date = hijri.ToDateTime(CInt(p(2)), CInt(p(1)), Math.Min(CInt(p(0)), hijri.GetDaysInMonth(CInt(p(2)), CInt(p(1)))), 0, 0, 0, 0)
                 Return dd_mm_yyyy(g.Day, g.Month, g.Year)
             End If
             value = CDate(value)

@@ -473,10 +473,10 @@ Partial Public Class all_f_sale
                 f_sale.s_time.EditValue = Date.Now
                 f_sale.hala.Text = "new"
                 f_sale.hala2.Text = "جديد"
-                f_sale.stor_name.Text = My.Settings.default_stor
                 f_sale.stor_id.Text = My.Settings.stor_id
                 f_sale.MdiParent = g_mainform
                 f_sale.Show()
+                f_sale.stor_name.Text = My.Settings.default_stor
                 f_sale.maxid_sales()
                 f_sale.Focus()
             Case "طلب صرف"
@@ -490,10 +490,10 @@ Partial Public Class all_f_sale
                 f_talab.s_time.EditValue = Date.Now
                 f_talab.hala.Text = "new"
                 f_talab.hala2.Text = "جديد"
-                f_talab.stor_name.Text = My.Settings.default_stor
                 f_talab.stor_id.Text = My.Settings.stor_id
                 f_talab.MdiParent = g_mainform
                 f_talab.Show()
+                f_talab.stor_name.Text = My.Settings.default_stor
                 f_talab.maxid_talab()
                 f_talab.Focus()
             Case "إضافة مواد"

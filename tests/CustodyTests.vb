@@ -537,4 +537,26 @@ Public Class CustodyTests
                End Sub)
     End Sub
 
+    ' ---------------------------------------------------------------- Hijri presets (issue #23)
+
+    <Fact>
+    Public Sub Hijri_previous_year_preset_sets_both_Gregorian_dates_and_an_impossible_date_is_refused()
+        Session.SignIn()
+        Dim h As New Globalization.UmAlQuraCalendar
+        Dim y As Integer = h.GetYear(Date.Today) - 1
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Ui.Run(Sub()
+                   Dim f = Menu(Of all_f_ohd)("m_all_f_ohd")
+                   f.reng2.SelectedItem = "العام السابق"
+                   GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", flags).Invoke(f.reng2, {EventArgs.Empty})
+                   Assert.Equal({Format(h.ToDateTime(y, 1, 1, 0, 0, 0, 0), "dd/MM/yyyy"), Format(h.ToDateTime(y, 12, h.GetDaysInMonth(y, 12), 0, 0, 0, 0), "dd/MM/yyyy")},
+                                {f.date_from.Text, f.date_to.Text})
+                   Ui.TakeShown()
+                   f.date_to_h.Text = "45/13/" & y + 1
+                   GetType(Control).GetMethod("OnLeave", flags).Invoke(f.date_to_h, {EventArgs.Empty})
+                   Assert.Contains("تاريخ غير صالح", Ui.TakeShown())
+                   CloseAll()
+               End Sub)
+    End Sub
+
 End Class

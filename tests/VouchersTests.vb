@@ -774,4 +774,30 @@ Public Class VouchersTests
                    CloseAll()
                End Sub)
     End Sub
+
+    ' ---------------------------------------------------------------- issue #23
+
+    <Fact>
+    Public Sub New_issue_and_request_from_the_list_open_on_the_default_store_and_F2_lists_its_items()
+        Session.SignIn()
+        Dim store As String = LorbeVik.My.MySettings.Default.default_stor
+        NewItem(1, store, 10)
+        Ui.Run(Sub()
+                   OpenList("صرف مواد").Button3.PerformClick()
+                   Dim f = LorbeVik.My.MyProject.Forms.f_sale
+                   Assert.Equal(store, f.stor_name.Text)
+                   f.ChkB1.Checked = False
+                   PickF2(f.k_n_nom, f.But7, "71" & Tag, f.countt, "1", f.Button1)
+                   Assert.Equal(1, f.dg.RowCount)
+                   CloseAll()
+                   OpenList("طلب صرف").Button3.PerformClick()
+                   Dim t = LorbeVik.My.MyProject.Forms.f_talab
+                   Assert.Equal(store, t.stor_name.Text)
+                   t.ChkB1.Checked = False
+                   PickF2(t.k_n_nom, t.But7, "71" & Tag, t.countt, "1", t.Button1)
+                   Assert.Equal(1, t.dg.RowCount)
+                   CloseAll()
+                   Ui.TakeShown()
+               End Sub)
+    End Sub
 End Class
