@@ -795,7 +795,7 @@ Partial Class all_edahat
         '
         Me.p_visa.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.p_visa.Font = New System.Drawing.Font("Tahoma", 9.0!)
-        Me.p_visa.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.p_visa.ForeColor = System.Drawing.SystemColors.WindowText
         Me.p_visa.Location = New System.Drawing.Point(189, 331)
         Me.p_visa.Name = "p_visa"
         Me.p_visa.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -821,7 +821,7 @@ Partial Class all_edahat
         '
         Me.kh_in.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.kh_in.Font = New System.Drawing.Font("Tahoma", 9.0!)
-        Me.kh_in.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.kh_in.ForeColor = System.Drawing.SystemColors.WindowText
         Me.kh_in.Location = New System.Drawing.Point(189, 175)
         Me.kh_in.Name = "kh_in"
         Me.kh_in.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -847,7 +847,7 @@ Partial Class all_edahat
         '
         Me.tax_purch.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.tax_purch.Font = New System.Drawing.Font("Tahoma", 9.0!)
-        Me.tax_purch.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.tax_purch.ForeColor = System.Drawing.SystemColors.WindowText
         Me.tax_purch.Location = New System.Drawing.Point(189, 90)
         Me.tax_purch.Name = "tax_purch"
         Me.tax_purch.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -859,7 +859,7 @@ Partial Class all_edahat
         '
         Me.g_purch.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.g_purch.Font = New System.Drawing.Font("Tahoma", 9.0!)
-        Me.g_purch.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.g_purch.ForeColor = System.Drawing.SystemColors.WindowText
         Me.g_purch.Location = New System.Drawing.Point(189, 53)
         Me.g_purch.Name = "g_purch"
         Me.g_purch.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -596,7 +596,7 @@ Partial Class all_edahat
         '
         Me.g_purch4.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.g_purch4.Font = New System.Drawing.Font("Tahoma", 9.0!)
-        Me.g_purch4.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.g_purch4.ForeColor = System.Drawing.SystemColors.WindowText
         Me.g_purch4.Location = New System.Drawing.Point(201, 369)
         Me.g_purch4.Name = "g_purch4"
         Me.g_purch4.RightToLeft = System.Windows.Forms.RightToLeft.No

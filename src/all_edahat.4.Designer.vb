@@ -214,7 +214,7 @@ Partial Class all_edahat
         '
         Me.tak.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.tak.Font = New System.Drawing.Font("Tahoma", 9.0!)
-        Me.tak.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.tak.ForeColor = System.Drawing.SystemColors.WindowText
         Me.tak.Location = New System.Drawing.Point(200, 366)
         Me.tak.Name = "tak"
         Me.tak.RightToLeft = System.Windows.Forms.RightToLeft.No

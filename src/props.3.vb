@@ -174,6 +174,7 @@ Partial Public Class props
          }
         If drt.ShowDialog = Windows.Forms.DialogResult.OK Then
             img_path.Text = drt.SelectedPath
+            img_path.DataBindings(0).WriteValue()
         End If
     End Sub
 

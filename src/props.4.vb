@@ -93,6 +93,27 @@ Partial Public Class props
         Me.Close()
     End Sub
 
+    ' The logo the reports print (prop.logo, read into logopath at sign-in). Text set in code reaches
+    ' the bound row only through WriteValue (Mono's EndCurrentEdit does not read the box).
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Try
+            ofd.Filter = "Images|*.jpg;*.jpeg;*.png;*.bmp;*.gif|All Files|*.*"
+            ofd.FileName = ""
+            If ofd.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                Pic1.Image = Image.FromFile(ofd.FileName)
+                Txte_image.Text = ofd.FileName
+                Txte_image.DataBindings(0).WriteValue()
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Pic1.Image = Nothing
+        Txte_image.Text = ""
+        Txte_image.DataBindings(0).WriteValue()
+    End Sub
+
     Private Sub stors_list_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stors_list.SelectedIndexChanged
         If stors_list.SelectedItems.Count > 0 Then
             a1.Text = stors_list.SelectedItems(0).Text

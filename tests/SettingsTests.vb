@@ -509,4 +509,83 @@ Public Class SettingsTests
         Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM aspap WHERE main_sap IN (N'عهده', N'إرجاع عهده')")))
     End Sub
 
+    <Fact>
+    Public Sub The_logo_picked_in_props_is_saved_for_the_reports_and_cleared()
+        Session.SignIn()
+        Dim old As Object = Q("SELECT logo FROM prop")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "lorbevik-logo.png")
+        Using b As New Drawing.Bitmap(8, 8)
+            b.Save(file, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Try
+            Ui.Run(Sub()
+                       Dim p As props = OpenProps(Function(x) x.NavigationPage1)
+                       ' The file dialog is filled as a person does: the name typed, then its open button (Mono's own).
+                       Ui.OnModal = Sub(d)
+                                        Dim part = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(p.ofd)
+                                        CType(part("fileNameComboBox"), ComboBox).Text = file
+                                        CType(part("openSaveButton"), Button).PerformClick()
+                                    End Sub
+                       p.Button14.PerformClick()
+                       Ui.OnModal = Nothing
+                       Assert.Equal(file, p.Txte_image.Text)
+                       Assert.NotNull(p.Pic1.Image)
+                       p.Button1.PerformClick()
+                   End Sub)
+            Assert.Equal(file, Q("SELECT logo FROM prop"))
+            Session.SignIn()
+            Assert.Equal(file, GlobalVariables.logopath)
+            Ui.Run(Sub()
+                       Dim p As props = OpenProps(Function(x) x.NavigationPage1)
+                       p.Button15.PerformClick()
+                       Assert.Equal("", p.Txte_image.Text)
+                       Assert.Null(p.Pic1.Image)
+                       p.Button1.PerformClick()
+                   End Sub)
+            Assert.Equal("", Q("SELECT logo FROM prop"))
+        Finally
+            Ui.OnModal = Nothing
+            Q("UPDATE prop SET logo=@p0", old)
+            Ui.Run(Sub() LorbeVik.My.MyProject.Forms.props.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub The_item_images_folder_chosen_in_props_is_saved()
+        Session.SignIn()
+        Dim old As Object = Q("SELECT img_path FROM prop")
+        Try
+            Dim folder As String = Ui.Run(Function()
+                                              Dim p As props = OpenProps(Function(x) x.NavigationPage3)
+                                              p.Button16.PerformClick()
+                                              Dim chosen As String = p.img_path.Text
+                                              p.Button1.PerformClick()
+                                              Return chosen
+                                          End Function)
+            Assert.NotEqual(CStr(old), folder)
+            Assert.Equal(folder, Q("SELECT img_path FROM prop"))
+            Assert.Equal(folder, Ui.Run(Function() OpenProps(Function(x) x.NavigationPage3).img_path.Text))
+        Finally
+            Q("UPDATE prop SET img_path=@p0", old)
+            Ui.Run(Sub() LorbeVik.My.MyProject.Forms.props.Close())
+        End Try
+    End Sub
+
+    ''' <summary>A control and all the controls inside it.</summary>
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return {c}.Concat(c.Controls.Cast(Of Control)().SelectMany(AddressOf AllControls))
+    End Function
+
+    <Fact>
+    Public Sub Every_box_of_the_accounts_settings_shows_its_text()
+        Session.SignIn()
+        Ui.Run(Sub()
+                   Main().m_all_edahat.PerformClick()
+                   Dim f As all_edahat = LorbeVik.My.MyProject.Forms.all_edahat
+                   Dim unreadable = AllControls(f).OfType(Of TextBox)().Where(Function(b) b.ForeColor.ToArgb() = b.BackColor.ToArgb()).Select(Function(b) b.Name)
+                   Assert.Equal("", String.Join(" ", unreadable))
+                   f.Close()
+               End Sub)
+    End Sub
+
 End Class
