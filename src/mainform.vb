@@ -71,7 +71,8 @@ Public Class mainform
             Case "m_default_s_b" : frm = default_s_b
             Case "m_aspap" : frm = aspap
             Case "m_ad_units" : frm = ad_units
-            Case "m_user21" : frm = user21 : user21.uu.Text = My.Settings.user_in : uu_ss = My.Settings.user_in
+            Case "m_user21" : frm = user21 : If Application.OpenForms().OfType(Of user21).Any Then frm.BringToFront() : Exit Sub
+                user21.uu.Text = My.Settings.user_in : uu_ss = My.Settings.user_in
             Case "m_userscontrol" : flag = u_a09 : frm = userscontrol
             Case "m_inv_kind_f" : frm = inv_kind_f
         End Select

@@ -13,7 +13,16 @@ Module start
         AddHandler Application.ThreadException, Sub(sender, e) MsgBox(e.Exception.Message, MsgBoxStyle.Critical)
         If sign_in.ShowDialog() <> DialogResult.OK Then Exit Sub
         g_mainform = mainform
-        Application.Run(g_mainform)
+        ' Mono lets an error raised while a key moves the focus (a Leave handler on Tab) escape Application.Run:
+        ' it shows its message the same way and the loop goes on.
+        Do
+            Try
+                Application.Run(g_mainform)
+                Exit Do
+            Catch ex As Exception
+                Application.OnThreadException(ex)
+            End Try
+        Loop
     End Sub
 
 End Module
