@@ -485,7 +485,7 @@ Partial Class sanad_gor
         Me.dg.BackgroundColor = System.Drawing.Color.White
         Me.dg.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.dg.ColumnHeadersHeight = 35
-        Me.dg.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.s, Me.snd_kind, Me.id_ky, Me.fs_code, Me.fs_date, Me.fs_time, Me.stor_name, Me.ac_code, Me.ac_name, Me.fs_safi_a, Me.gor_id, Me.gor_id_ky, Me.lok, Me.tar, Me.opn, Me.ck, Me.chk, Me.des})
+        Me.dg.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.s, Me.snd_kind, Me.fs_code, Me.fs_date, Me.fs_time, Me.stor_name, Me.ac_code, Me.ac_name, Me.fs_safi_a, Me.lok, Me.tar, Me.opn, Me.chk, Me.des, Me.id_ky, Me.gor_id, Me.gor_id_ky, Me.ck})
         Me.dg.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.dg.Location = New System.Drawing.Point(5, 221)
         Me.dg.Name = "dg"

@@ -460,6 +460,9 @@ Public Class mezan
 
         ' Marks this form as the caller of the account picker before it is shown modally.
         acount_in.frms.Text = "mezan"
+        acount_in.ac_kind00.Text = ""
+        acount_in.s2.Text = ""
+        acount_in.s1.Text = ""
         Call acount_in.ShowDialog()
         acount_in.s1.Focus()
     End Sub

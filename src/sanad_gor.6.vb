@@ -409,6 +409,9 @@ Partial Public Class sanad_gor
 
     Private Sub btn_k_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_k.Click
         acount_in.frms.Text = "sanad_gor"
+        acount_in.ac_kind00.Text = ""
+        acount_in.s2.Text = ""
+        acount_in.s1.Text = ""
         Call acount_in.ShowDialog()
     End Sub
 

@@ -660,4 +660,56 @@ Public Class AccountsTests
         Assert.True(widths.Count = 2 AndAlso widths(0) >= 500 AndAlso widths(1) >= 456, String.Join(", ", widths))
     End Sub
 
+    <Fact>
+    Public Sub Mezan_picks_a_cash_box_after_the_account_card_picked_a_supplier()
+        Dim a As acounts = CType(Open("m_acounts"), acounts)
+        Dim f As mezan = CType(Open("m_mezan"), mezan)
+        ' The account card's picker is left on the supplier kind; mezan's picker lists every account, the cash box too.
+        Ui.OnModal = Sub(d)
+                         Dim p = TryCast(d, acount_in)
+                         If p Is Nothing OrElse p.frms.Text <> "mezan" Then Exit Sub
+                         Dim box = p.ListView1.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems(2).Text = "11101")
+                         If box IsNot Nothing Then box.Selected = True : p.in_ac()
+                     End Sub
+        Try
+            Ui.Run(Sub()
+                       a.ac_kind.EditValue = "مورد"
+                       a.Button1.PerformClick()
+                       a.Close()
+                       f.Button1.PerformClick()
+                       Assert.Equal("الصندوق الرئيسي", f.ac_name.Text)
+                       f.Close()
+                   End Sub)
+        Finally
+            Ui.OnModal = Nothing
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SanadGor_posts_the_voucher_whose_tar_is_clicked_in_a_row_that_is_not_the_current_one()
+        SetPostingAccounts()
+        Dim k As String = "c" & Key()
+        Dim ac As String = NewAccount("مورد " & k)
+        For Each n In {"1", "2", "3"}
+            Sql("INSERT INTO f_purch (id_ky,fs_code,fs_date,fs_time,stor_name,ac_code,ac_name,fs_total,fs_khasm_c,f_tax,fs_madfo,box_name,branch_id,yr,lok,user_add) " &
+                "VALUES (@p0,@p1,@p2,'10:00',N'المستودع الرئيسي',@p3,N'مورد',100,0,0,0,N'الصندوق الرئيسي',1,@p4,0,'admin')", k & n, CInt(n), Date.Today, ac, Date.Today.Year)
+        Next
+        Dim f As sanad_gor = CType(Open("m_sanad_gor"), sanad_gor)
+        Ui.Run(Sub()
+                   ' At its designed width the grid shows ترحيل without scrolling; the first voucher is the current one.
+                   f.dg.Width = 964
+                   Dim dg As DataGridView = ShowVouchers(f, "فواتير المشتريات", ac)
+                   Dim r As System.Drawing.Rectangle = dg.GetCellDisplayRectangle(dg.Columns("tar").Index, 1, False)
+                   Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+                   ' A click of the mouse on the second voucher's ترحيل: .NET acts on the release, Mono on the click.
+                   For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+                       GetType(Control).GetMethod(m, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg, {e})
+                   Next
+                   f.Close()
+               End Sub)
+        Assert.Contains("تم ترحيل القيد بنجاح", Ui.TakeShown())
+        Assert.False(String.IsNullOrEmpty(CStr(Sql("SELECT gor_id_ky FROM f_purch WHERE id_ky=@p0 AND lok=1", k & "2"))))
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM f_purch WHERE ac_code=@p0 AND lok=1", ac)))
+    End Sub
+
 End Class
