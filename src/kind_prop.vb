@@ -120,20 +120,20 @@ Public Class kind_prop
 
             Case "tas"
                 If (frm.Text = "new") Then
-                    tas.dg.Rows(tas.dg.RowCount - 1).Cells(12).Value = serials.Text
-                    tas.dg.Rows(tas.dg.RowCount - 1).Cells(13).Value = shohna.Text
+                    tas.dg.Rows(tas.dg.RowCount - 1).Cells("serials").Value = serials.Text
+                    tas.dg.Rows(tas.dg.RowCount - 1).Cells("shohna").Value = shohna.Text
                     tas.dg.Rows(tas.dg.RowCount - 1).Cells("wasf").Value = wasf.Text
-                    ' The "tas" grid takes serials and shipment code by column index 12 and 13.
-                    ' Its totals are recomputed from column 9 after each write.
-                    tas.fs_total.Text = Convert.ToDouble(gerTotal(tas.dg, 9))
-                    tas.TotalAmount.Text = Convert.ToDouble(gerTotal(tas.dg, 9))
+                    ' The "tas" grid takes serials and shipment code by name, like the other grids.
+                    ' Its totals are recomputed from sf_total (column 7) after each write.
+                    tas.fs_total.Text = Convert.ToDouble(gerTotal(tas.dg, 7))
+                    tas.TotalAmount.Text = Convert.ToDouble(gerTotal(tas.dg, 7))
 
                 ElseIf (frm.Text = "edit") Then
-                    tas.dg.SelectedRows(0).Cells(12).Value = serials.Text
-                    tas.dg.SelectedRows(0).Cells(13).Value = shohna.Text
+                    tas.dg.SelectedRows(0).Cells("serials").Value = serials.Text
+                    tas.dg.SelectedRows(0).Cells("shohna").Value = shohna.Text
                     tas.dg.SelectedRows(0).Cells("wasf").Value = wasf.Text
-                    tas.fs_total.Text = Val(gerTotal(tas.dg, 9))
-                    tas.TotalAmount.Text = Convert.ToDouble(gerTotal(tas.dg, 9))
+                    tas.fs_total.Text = Val(gerTotal(tas.dg, 7))
+                    tas.TotalAmount.Text = Convert.ToDouble(gerTotal(tas.dg, 7))
                 End If
 
                 Me.Close()

@@ -517,7 +517,7 @@ Public Class kinds
     Sub k_open()
         Try
 
-            dg.Rows.Clear()
+            dg.RowCount = 0
             ' The connection is opened explicitly, so it must be closed after Fill. The adapter
             ' leaves an already open connection open.
             Conn.Open()
@@ -538,7 +538,7 @@ Public Class kinds
 
 
         Try
-            dg1.Rows.Clear()
+            dg1.RowCount = 0
             Conn.Open()
             Dim da3 As New SqlDataAdapter(sql_kind_units, Conn)
             da3.Fill(DSet3, "ku")
@@ -701,7 +701,8 @@ Public Class kinds
     End Sub
 
     ''' <summary>
-    ''' Any content click in the unit grid reloads both grids from the database.
+    ''' Any content click in the unit grid runs k_open. The grids are bound by then, so RowCount = 0
+    ''' throws there and both grids keep their rows; only the unit numbers are redone.
     ''' </summary>
     Private Sub dg1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellContentClick
         k_open()

@@ -102,7 +102,7 @@ Public Class ItemsTests
 
     ''' <summary>Creates an item through all_kinds "new" and the item card, with the units حبة and (unless
     ''' carton is False) كرتون; returns its code.</summary>
-    Private Shared Function NewItem(name As String, barcode As String, Optional firstCount As String = Nothing, Optional carton As Boolean = True) As String
+    Private Shared Function NewItem(name As String, barcode As String, Optional firstCount As String = Nothing, Optional carton As Boolean = True, Optional beforeSave As Action(Of kinds) = Nothing) As String
         Main().m_all_kinds.PerformClick()
         F.all_kinds.Button3.PerformClick()
         Dim k As kinds = F.kinds
@@ -113,6 +113,7 @@ Public Class ItemsTests
         AddUnit("حبة", "1", barcode, "5", "4")
         If carton Then AddUnit("كرتون", "12", barcode & "9", "55", "45")
         If firstCount IsNot Nothing Then k.dg.Rows(0).Cells("first_count_dg").Value = firstCount
+        If beforeSave IsNot Nothing Then beforeSave(k)
         k.Button2.PerformClick()
         Dim code As String = k.k_code.Text
         k.Close()
@@ -768,6 +769,43 @@ Public Class ItemsTests
         Assert.DoesNotContain("اختر صنف لطباعته", Ui.TakeShown())
         Assert.Contains(bar & "9", text)
         Assert.Contains("55", text)
+    End Sub
+
+    <Fact>
+    Public Sub Clicking_a_new_items_unit_leaves_both_grids_as_they_are()
+        Session.SignIn()
+        Dim counts As New List(Of String)
+        Dim code As String = Ui.Run(Function() NewItem(Uniq("صنف نقر"), NewBarcode(), beforeSave:=
+            Sub(k)
+                counts.Add(k.dg1.RowCount & "/" & k.dg.RowCount)
+                ' A click on each unit's name.
+                For row As Integer = 0 To 1
+                    GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(k.dg1, {New DataGridViewCellEventArgs(k.dg1.Columns("k_unit_name0").Index, row)})
+                    counts.Add(k.dg1.RowCount & "/" & k.dg.RowCount)
+                Next
+            End Sub))
+        Assert.Contains("تم حفظ الصنف بنجاح", Ui.TakeShown())
+        Assert.Equal({counts(0), counts(0), counts(0)}, counts)
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0", code)))
+    End Sub
+
+    <Fact>
+    Public Sub Item_picker_opens_at_its_designed_size()
+        Session.SignIn()
+        Dim size As System.Drawing.Size, font As System.Drawing.SizeF
+        Ui.OnModal = Sub(d) If TypeOf d Is kind_in Then size = d.ClientSize : font = d.CurrentAutoScaleDimensions
+        Try
+            Ui.Run(Sub()
+                       Main().m_all_f_sale.PerformClick() : F.all_f_sale.Button3.PerformClick() : F.all_f_sale.Close()
+                       F.f_sale.But7.PerformClick()
+                       F.f_sale.Close()
+                   End Sub)
+        Finally
+            Ui.OnModal = Nothing
+        End Try
+        ' As designed (956 x 358 for a 6 x 13 font), scaled to the screen's font as the form scales.
+        Assert.InRange(size.Width, 956 * font.Width / 6 - 1, 956 * font.Width / 6 + 1)
+        Assert.InRange(size.Height, 358 * font.Height / 13 - 1, 358 * font.Height / 13 + 1)
     End Sub
 
 End Class

@@ -399,4 +399,30 @@ Public Class StoresTests
                    f.Close()
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Tas_lines_confirmed_in_their_options_dialog_are_saved_with_their_total()
+        Session.SignIn()
+        Dim a As String = NewStore("تسوية-ج")
+        Dim bc1 As String = NewItem("97", a, 10), bc2 As String = NewItem("98", a, 10)
+        Dim idKy As String = Nothing
+        ' Each line's options dialog (kind_prop) confirmed with موافق.
+        Ui.OnModal = Sub(d) If TypeOf d Is kind_prop Then CType(d, kind_prop).Button9.PerformClick()
+        Try
+            Ui.Run(Sub()
+                       Dim f = OpenFromMenu(Of tas)(Function(m) m.m_tas)
+                       f.ChkB1.Checked = False
+                       f.stor_name.Text = a
+                       AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "4", f.Button1)
+                       AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, "2", f.Button1)
+                       f.Button4.PerformClick()
+                       idKy = f.id_ky.Text
+                       f.Close()
+                   End Sub)
+        Finally
+            Ui.OnModal = Nothing
+        End Try
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM sub_tas WHERE id_ky = @p0", idKy)))
+        Assert.Equal(30D, CDec(Q("SELECT fs_total FROM tas WHERE id_ky = @p0", idKy)))
+    End Sub
 End Class
