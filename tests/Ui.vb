@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Runs the program's forms on one UI thread with a message loop, as the program does, and closes the modal
 ''' boxes they open (MsgBox, msgbox_f0, ShowDialog) so that no test waits on one: each box closed is recorded
 ''' in Shown with its texts, and answered with Answer.
@@ -56,14 +56,21 @@ Public Module Ui
         End Try
         For Each f As Form In forms
             If f.Modal AndAlso f.Visible Then
-                If OnModal IsNot Nothing Then OnModal(f)
-                SyncLock Shown
-                    Shown.Add(Texts(f))
-                End SyncLock
-                f.DialogResult = Answer
-                f.Close()
+                ' A box of another UI thread (the program's start) is closed on its own thread: Mono's shared
+                ' timers (the caret's) race when one thread closes another's form.
+                If f.InvokeRequired Then f.BeginInvoke(Sub() CloseModal(f)) Else CloseModal(f)
             End If
         Next
+    End Sub
+
+    Private Sub CloseModal(f As Form)
+        If Not (f.Modal AndAlso f.Visible) Then Exit Sub
+        If OnModal IsNot Nothing Then OnModal(f)
+        SyncLock Shown
+            Shown.Add(Texts(f))
+        End SyncLock
+        f.DialogResult = Answer
+        f.Close()
     End Sub
 
     ''' <summary>The texts of a control and of all the controls inside it.</summary>
