@@ -1,4 +1,4 @@
-''' <summary>The start: the sign-in, then the main window and its menu.</summary>
+﻿''' <summary>The start: the sign-in, then the main window and its menu.</summary>
 Public Class StartTests
 
     ''' <summary>A new user (level مستخدم, password pw, no permissions) whose name starts with prefix.</summary>
@@ -238,6 +238,8 @@ Public Class StartTests
     Public Sub Start_shows_an_error_raised_while_Tab_moves_the_focus_and_keeps_the_voucher()
         Session.SignIn()
         GlobalVariables.g_mainform = Nothing
+        ' Earlier tests' fonts are let go first: libgdiplus frees fonts unsafely while a second UI thread makes its own.
+        GC.Collect() : GC.WaitForPendingFinalizers()
         Dim ended As Exception = Nothing
         Dim program As New Threading.Thread(Sub()
                                                 Try
@@ -294,6 +296,7 @@ Public Class StartTests
         Finally
             If program.IsAlive AndAlso Not main.IsDisposed Then main.Invoke(Sub() main.Close())
             program.Join(10000)
+            GC.Collect() : GC.WaitForPendingFinalizers()
         End Try
     End Sub
 
