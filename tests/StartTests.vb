@@ -238,8 +238,6 @@ Public Class StartTests
     Public Sub Start_shows_an_error_raised_while_Tab_moves_the_focus_and_keeps_the_voucher()
         Session.SignIn()
         GlobalVariables.g_mainform = Nothing
-        ' Earlier tests' fonts are let go first: libgdiplus frees fonts unsafely while a second UI thread makes its own.
-        GC.Collect() : GC.WaitForPendingFinalizers()
         Dim ended As Exception = Nothing
         Dim program As New Threading.Thread(Sub()
                                                 Try
@@ -248,56 +246,60 @@ Public Class StartTests
                                                     ended = ex
                                                 End Try
                                             End Sub)
-        program.SetApartmentState(Threading.ApartmentState.STA)
-        program.Start()
-        Dim main As mainform = Nothing
-        For i As Integer = 1 To 200
-            main = GlobalVariables.g_mainform
-            If main IsNot Nothing AndAlso main.IsHandleCreated AndAlso main.Visible Then Exit For
-            Threading.Thread.Sleep(50)
-        Next
-        Ui.TakeShown()
-        ' Tab typed in a box: a key-down in the program's queue (Mono's XplatUI.PostMessage), which its loop preprocesses.
-        Dim forms As Reflection.Assembly = GetType(Form).Assembly
-        Dim post = forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static,
-                       Nothing, {GetType(IntPtr), forms.GetType("System.Windows.Forms.Msg"), GetType(IntPtr), GetType(IntPtr)}, Nothing)
-        Dim tab As Action(Of Control) = Sub(c) post.Invoke(Nothing, {c.Handle, [Enum].ToObject(forms.GetType("System.Windows.Forms.Msg"), &H100), New IntPtr(Keys.Tab), IntPtr.Zero})
-        Dim v As f_sale = Nothing
-        Try
-            ' A new issue voucher from the list, half a date in s_date, then Tab: s_date_Leave throws in CDate.
-            main.Invoke(Sub()
-                            main.m_all_f_sale.PerformClick()
-                            Dim list = main.MdiChildren.OfType(Of all_f_sale)().Single()
-                            list.g_kind0.EditValue = "صرف مواد"
-                            list.Button3.PerformClick()
-                            v = LorbeVik.My.MyProject.Forms.f_sale
-                            v.s_date.Focus()
-                            v.s_date.Text = "15/0"
-                            tab(v.s_date)
-                        End Sub)
-            Dim shown As String = ""
-            For i As Integer = 1 To 100
-                shown &= Ui.TakeShown()
-                If shown.Contains("15/0") OrElse Not program.IsAlive Then Exit For
-                Threading.Thread.Sleep(50)
-            Next
-            Assert.Null(ended)
-            Assert.Contains("15/0", shown)
-            ' The voucher stays open and takes a whole date.
-            main.Invoke(Sub()
-                            Assert.True(v.Visible AndAlso Not v.IsDisposed)
-                            v.s_date.Focus()
-                            v.s_date.Text = Date.Today.ToString("dd/MM/yyyy")
-                            tab(v.s_date)
-                        End Sub)
-            main.Invoke(Sub() Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), v.s_date.Text))
-            Assert.Equal("", Ui.TakeShown())
-            Assert.True(program.IsAlive)
-        Finally
-            If program.IsAlive AndAlso Not main.IsDisposed Then main.Invoke(Sub() main.Close())
-            program.Join(10000)
-            GC.Collect() : GC.WaitForPendingFinalizers()
-        End Try
+        ' Ui's thread waits while the program's runs: Mono's drawing (libgdiplus, pango) is not safe on two at once.
+        Ui.Run(Sub()
+               program.SetApartmentState(Threading.ApartmentState.STA)
+               program.Start()
+               Dim main As mainform = Nothing
+               For i As Integer = 1 To 200
+                   main = GlobalVariables.g_mainform
+                   If main IsNot Nothing AndAlso main.IsHandleCreated AndAlso main.Visible Then Exit For
+                   Ui.CloseModals(Nothing, Nothing)
+                   Threading.Thread.Sleep(50)
+               Next
+               Ui.TakeShown()
+               ' Tab typed in a box: a key-down in the program's queue (Mono's XplatUI.PostMessage), which its loop preprocesses.
+               Dim forms As Reflection.Assembly = GetType(Form).Assembly
+               Dim post = forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static,
+                              Nothing, {GetType(IntPtr), forms.GetType("System.Windows.Forms.Msg"), GetType(IntPtr), GetType(IntPtr)}, Nothing)
+               Dim tab As Action(Of Control) = Sub(c) post.Invoke(Nothing, {c.Handle, [Enum].ToObject(forms.GetType("System.Windows.Forms.Msg"), &H100), New IntPtr(Keys.Tab), IntPtr.Zero})
+               Dim v As f_sale = Nothing
+               Try
+                   ' A new issue voucher from the list, half a date in s_date, then Tab: s_date_Leave throws in CDate.
+                   main.Invoke(Sub()
+                                   main.m_all_f_sale.PerformClick()
+                                   Dim list = main.MdiChildren.OfType(Of all_f_sale)().Single()
+                                   list.g_kind0.EditValue = "صرف مواد"
+                                   list.Button3.PerformClick()
+                                   v = LorbeVik.My.MyProject.Forms.f_sale
+                                   v.s_date.Focus()
+                                   v.s_date.Text = "15/0"
+                                   tab(v.s_date)
+                               End Sub)
+                   Dim shown As String = ""
+                   For i As Integer = 1 To 100
+                       shown &= Ui.TakeShown()
+                       If shown.Contains("15/0") OrElse Not program.IsAlive Then Exit For
+                       Ui.CloseModals(Nothing, Nothing)
+                       Threading.Thread.Sleep(50)
+                   Next
+                   Assert.Null(ended)
+                   Assert.Contains("15/0", shown)
+                   ' The voucher stays open and takes a whole date.
+                   main.Invoke(Sub()
+                                   Assert.True(v.Visible AndAlso Not v.IsDisposed)
+                                   v.s_date.Focus()
+                                   v.s_date.Text = Date.Today.ToString("dd/MM/yyyy")
+                                   tab(v.s_date)
+                               End Sub)
+                   main.Invoke(Sub() Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), v.s_date.Text))
+                   Assert.Equal("", Ui.TakeShown())
+                   Assert.True(program.IsAlive)
+               Finally
+                   If program.IsAlive AndAlso Not main.IsDisposed Then main.Invoke(Sub() main.Close())
+                   program.Join(10000)
+               End Try
+               End Sub)
     End Sub
 
     <Fact>

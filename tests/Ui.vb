@@ -46,7 +46,8 @@ Public Module Ui
         hostThread.Join(10000)
     End Sub
 
-    Private Sub CloseModals(sender As Object, e As EventArgs)
+    ''' <summary>Closes the modal boxes open now; a test whose UI thread waits on another's calls it itself.</summary>
+    Public Sub CloseModals(sender As Object, e As EventArgs)
         Dim forms As List(Of Form)
         Try
             forms = Application.OpenForms.Cast(Of Form)().ToList()
