@@ -253,6 +253,8 @@ Public Class StartTests
                                             End Sub) With {.IsBackground = True}
         ' Ui's thread waits while the program's runs: Mono's drawing (libgdiplus, pango) is not safe on two at once.
         Ui.Run(Sub()
+               ' Earlier tests' fonts are freed first: the finalizer's frees race the program thread's new fonts.
+               GC.Collect() : GC.WaitForPendingFinalizers() : GC.Collect()
                program.SetApartmentState(Threading.ApartmentState.STA)
                program.Start()
                Dim main As mainform = Nothing
