@@ -239,22 +239,15 @@ Public Class StartTests
         Session.SignIn()
         GlobalVariables.g_mainform = Nothing
         Dim ended As Exception = Nothing
-        Dim running As Boolean = True
-        ' The program's thread stays after its start ends: Mono's text drawing frees what the thread made at its end,
-        ' and the fonts it made are freed later.
         Dim program As New Threading.Thread(Sub()
                                                 Try
                                                     start.Main()
                                                 Catch ex As Exception
                                                     ended = ex
                                                 End Try
-                                                running = False
-                                                Threading.Thread.Sleep(Threading.Timeout.Infinite)
-                                            End Sub) With {.IsBackground = True}
+                                            End Sub)
         ' Ui's thread waits while the program's runs: Mono's drawing (libgdiplus, pango) is not safe on two at once.
         Ui.Run(Sub()
-               ' Earlier tests' fonts are freed first: the finalizer's frees race the program thread's new fonts.
-               GC.Collect() : GC.WaitForPendingFinalizers() : GC.Collect()
                program.SetApartmentState(Threading.ApartmentState.STA)
                program.Start()
                Dim main As mainform = Nothing
@@ -286,7 +279,7 @@ Public Class StartTests
                    Dim shown As String = ""
                    For i As Integer = 1 To 100
                        shown &= Ui.TakeShown()
-                       If shown.Contains("15/0") OrElse Not running Then Exit For
+                       If shown.Contains("15/0") OrElse Not program.IsAlive Then Exit For
                        Ui.CloseModals(Nothing, Nothing)
                        Threading.Thread.Sleep(50)
                    Next
@@ -301,13 +294,10 @@ Public Class StartTests
                                End Sub)
                    main.Invoke(Sub() Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), v.s_date.Text))
                    Assert.Equal("", Ui.TakeShown())
-                   Assert.True(running)
+                   Assert.True(program.IsAlive)
                Finally
-                   If running AndAlso Not main.IsDisposed Then main.Invoke(Sub() main.Close())
-                   For i As Integer = 1 To 200
-                       If Not running Then Exit For
-                       Threading.Thread.Sleep(50)
-                   Next
+                   If program.IsAlive AndAlso Not main.IsDisposed Then main.Invoke(Sub() main.Close())
+                   program.Join(10000)
                End Try
                End Sub)
     End Sub
