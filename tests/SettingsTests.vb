@@ -513,18 +513,24 @@ Public Class SettingsTests
     Public Sub The_logo_picked_in_props_is_saved_for_the_reports_and_cleared()
         Session.SignIn()
         Dim old As Object = Q("SELECT logo FROM prop")
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "lorbevik-logo.png")
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "lorbevik-logo")
+        Dim file As String = IO.Path.Combine(folder, "picked", "logo.png")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(file))
         Using b As New Drawing.Bitmap(8, 8)
             b.Save(file, Drawing.Imaging.ImageFormat.Png)
         End Using
         Try
             Ui.Run(Sub()
                        Dim p As props = OpenProps(Function(x) x.NavigationPage1)
-                       ' The file dialog is filled as a person does: the name typed, then its open button (Mono's own).
+                       ' The file dialog is filled as a person does: a folder typed and opened (Mono's dialog may
+                       ' start on a desktop folder this machine lacks, and refuses a file there), then the name. The
+                       ' folder holds no picture: Mono's dialog draws thumbnails on a thread that outlives it.
                        Ui.OnModal = Sub(d)
                                         Dim part = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(p.ofd)
-                                        CType(part("fileNameComboBox"), ComboBox).Text = file
-                                        CType(part("openSaveButton"), Button).PerformClick()
+                                        For Each typed As String In {folder, file}
+                                            CType(part("fileNameComboBox"), ComboBox).Text = typed
+                                            CType(part("openSaveButton"), Button).PerformClick()
+                                        Next
                                     End Sub
                        p.Button14.PerformClick()
                        Ui.OnModal = Nothing

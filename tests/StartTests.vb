@@ -146,43 +146,64 @@ Public Class StartTests
                End Sub)
     End Sub
 
+    ''' <summary>Runs the program's start on Ui's thread, Ui answering its sign-in (a second UI thread that ends
+    ''' leaves Mono's text drawing to free its fonts twice). Once the main window stands, a timer plays each step
+    ''' until it returns True, then closes the main window. Returns the first error of a step.</summary>
+    Private Shared Function RunStart(ParamArray steps As Func(Of mainform, Boolean)()) As Exception
+        Dim failed As Exception = Nothing
+        Ui.Run(Sub()
+                   Dim done As Integer = 0, ticks As Integer = 0
+                   Dim player As New System.Windows.Forms.Timer With {.Interval = 100}
+                   AddHandler player.Tick, Sub()
+                                               Dim main As mainform = GlobalVariables.g_mainform
+                                               If main Is Nothing OrElse Not main.Visible Then Exit Sub
+                                               ticks += 1
+                                               Try
+                                                   If steps(done)(main) Then done += 1
+                                                   If ticks > 100 Then Throw New TimeoutException("step " & done & " never ended")
+                                               Catch ex As Exception
+                                                   failed = ex
+                                               End Try
+                                               If done = steps.Length OrElse failed IsNot Nothing Then player.Stop() : main.Close()
+                                           End Sub
+                   GlobalVariables.g_mainform = Nothing
+                   player.Start()
+                   Try
+                       start.Main()
+                   Finally
+                       player.Dispose()
+                   End Try
+               End Sub)
+        Return failed
+    End Function
+
     <Fact>
     Public Sub Start_shows_the_error_of_a_handler_and_keeps_the_main_window()
         Session.SignIn()
         Ui.TakeShown()
-        GlobalVariables.g_mainform = Nothing
-        ' The program's start on a thread of its own; Ui answers its sign-in.
-        Dim program As New Threading.Thread(Sub() start.Main())
-        program.SetApartmentState(Threading.ApartmentState.STA)
-        program.Start()
-        Dim main As Form = Nothing
-        For i As Integer = 1 To 200
-            main = GlobalVariables.g_mainform
-            If main IsNot Nothing AndAlso main.IsHandleCreated AndAlso main.Visible Then Exit For
-            Threading.Thread.Sleep(50)
-        Next
-        Try
-            ' user21's change-password button throws (its trial check finds no conn.txt); an error of a handler
-            ' reaches Application.OnThreadException, as the framework's message dispatch hands it on.
-            main.Invoke(Sub()
-                            Dim u As user21 = LorbeVik.My.MyProject.Forms.user21
-                            u.MdiParent = main
-                            u.Show()
-                            Try
-                                u.Button2.PerformClick()
-                            Catch ex As Exception
-                                Application.OnThreadException(ex)
-                            End Try
-                        End Sub)
-            Dim shown As String = Ui.TakeShown()
-            Assert.Contains("conn.txt", shown)
-            Assert.DoesNotContain("تعديل كلمة المرور", shown)
-            Assert.False(main.IsDisposed)
-            Assert.True(program.IsAlive)
-        Finally
-            If Not main.IsDisposed Then main.Invoke(Sub() main.Close())
-            program.Join(10000)
-        End Try
+        Dim shown As String = Nothing
+        Dim failed As Exception = RunStart(
+            Function(main)
+                ' user21's change-password button throws (its trial check finds no conn.txt); an error of a handler
+                ' reaches Application.OnThreadException, as the framework's message dispatch hands it on.
+                Dim u As user21 = LorbeVik.My.MyProject.Forms.user21
+                u.MdiParent = main
+                u.Show()
+                Try
+                    u.Button2.PerformClick()
+                Catch ex As Exception
+                    Application.OnThreadException(ex)
+                End Try
+                Return True
+            End Function,
+            Function(main)
+                ' The main window still stands after the message.
+                shown = Ui.TakeShown()
+                Return True
+            End Function)
+        Assert.Null(failed)
+        Assert.Contains("conn.txt", shown)
+        Assert.DoesNotContain("تعديل كلمة المرور", shown)
     End Sub
 
     <Fact>
@@ -237,69 +258,45 @@ Public Class StartTests
     <Fact>
     Public Sub Start_shows_an_error_raised_while_Tab_moves_the_focus_and_keeps_the_voucher()
         Session.SignIn()
-        GlobalVariables.g_mainform = Nothing
-        Dim ended As Exception = Nothing
-        Dim program As New Threading.Thread(Sub()
-                                                Try
-                                                    start.Main()
-                                                Catch ex As Exception
-                                                    ended = ex
-                                                End Try
-                                            End Sub)
-        ' Ui's thread waits while the program's runs: Mono's drawing (libgdiplus, pango) is not safe on two at once.
-        Ui.Run(Sub()
-               program.SetApartmentState(Threading.ApartmentState.STA)
-               program.Start()
-               Dim main As mainform = Nothing
-               For i As Integer = 1 To 200
-                   main = GlobalVariables.g_mainform
-                   If main IsNot Nothing AndAlso main.IsHandleCreated AndAlso main.Visible Then Exit For
-                   Ui.CloseModals(Nothing, Nothing)
-                   Threading.Thread.Sleep(50)
-               Next
-               Ui.TakeShown()
-               ' Tab typed in a box: a key-down in the program's queue (Mono's XplatUI.PostMessage), which its loop preprocesses.
-               Dim forms As Reflection.Assembly = GetType(Form).Assembly
-               Dim post = forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static,
-                              Nothing, {GetType(IntPtr), forms.GetType("System.Windows.Forms.Msg"), GetType(IntPtr), GetType(IntPtr)}, Nothing)
-               Dim tab As Action(Of Control) = Sub(c) post.Invoke(Nothing, {c.Handle, [Enum].ToObject(forms.GetType("System.Windows.Forms.Msg"), &H100), New IntPtr(Keys.Tab), IntPtr.Zero})
-               Dim v As f_sale = Nothing
-               Try
-                   ' A new issue voucher from the list, half a date in s_date, then Tab: s_date_Leave throws in CDate.
-                   main.Invoke(Sub()
-                                   main.m_all_f_sale.PerformClick()
-                                   Dim list = main.MdiChildren.OfType(Of all_f_sale)().Single()
-                                   list.g_kind0.EditValue = "صرف مواد"
-                                   list.Button3.PerformClick()
-                                   v = LorbeVik.My.MyProject.Forms.f_sale
-                                   v.s_date.Focus()
-                                   v.s_date.Text = "15/0"
-                                   tab(v.s_date)
-                               End Sub)
-                   Dim shown As String = ""
-                   For i As Integer = 1 To 100
-                       shown &= Ui.TakeShown()
-                       If shown.Contains("15/0") OrElse Not program.IsAlive Then Exit For
-                       Ui.CloseModals(Nothing, Nothing)
-                       Threading.Thread.Sleep(50)
-                   Next
-                   Assert.Null(ended)
-                   Assert.Contains("15/0", shown)
-                   ' The voucher stays open and takes a whole date.
-                   main.Invoke(Sub()
-                                   Assert.True(v.Visible AndAlso Not v.IsDisposed)
-                                   v.s_date.Focus()
-                                   v.s_date.Text = Date.Today.ToString("dd/MM/yyyy")
-                                   tab(v.s_date)
-                               End Sub)
-                   main.Invoke(Sub() Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), v.s_date.Text))
-                   Assert.Equal("", Ui.TakeShown())
-                   Assert.True(program.IsAlive)
-               Finally
-                   If program.IsAlive AndAlso Not main.IsDisposed Then main.Invoke(Sub() main.Close())
-                   program.Join(10000)
-               End Try
-               End Sub)
+        Ui.TakeShown()
+        ' Tab typed in a box: a key-down in the program's queue (Mono's XplatUI.PostMessage), which its loop preprocesses.
+        Dim forms As Reflection.Assembly = GetType(Form).Assembly
+        Dim post = forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static,
+                       Nothing, {GetType(IntPtr), forms.GetType("System.Windows.Forms.Msg"), GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        Dim tab As Action(Of Control) = Sub(c) post.Invoke(Nothing, {c.Handle, [Enum].ToObject(forms.GetType("System.Windows.Forms.Msg"), &H100), New IntPtr(Keys.Tab), IntPtr.Zero})
+        Dim v As f_sale = Nothing
+        Dim shown As String = "", typed As String = Nothing
+        Dim failed As Exception = RunStart(
+            Function(main)
+                ' A new issue voucher from the list, half a date in s_date, then Tab: s_date_Leave throws in CDate.
+                main.m_all_f_sale.PerformClick()
+                Dim list = main.MdiChildren.OfType(Of all_f_sale)().Single()
+                list.g_kind0.EditValue = "صرف مواد"
+                list.Button3.PerformClick()
+                v = LorbeVik.My.MyProject.Forms.f_sale
+                v.s_date.Focus()
+                v.s_date.Text = "15/0"
+                tab(v.s_date)
+                Return True
+            End Function,
+            Function(main)
+                shown &= Ui.TakeShown()
+                If Not shown.Contains("15/0") Then Return False
+                ' The voucher stays open and takes a whole date.
+                Assert.True(v.Visible AndAlso Not v.IsDisposed)
+                v.s_date.Focus()
+                v.s_date.Text = Date.Today.ToString("dd/MM/yyyy")
+                tab(v.s_date)
+                Return True
+            End Function,
+            Function(main)
+                typed = v.s_date.Text
+                shown = Ui.TakeShown()
+                Return True
+            End Function)
+        Assert.Null(failed)
+        Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), typed)
+        Assert.Equal("", shown)
     End Sub
 
     <Fact>

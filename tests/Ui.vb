@@ -6,6 +6,7 @@
 Public Module Ui
     Private host As Form
     Private hostThread As Threading.Thread
+    Private stopping As Boolean
     Public ReadOnly Shown As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
     ''' <summary>When set, runs on each modal box before it is closed, as a person would fill it.</summary>
@@ -23,7 +24,11 @@ Public Module Ui
                                 Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
                                 AddHandler closer.Tick, AddressOf CloseModals
                                 closer.Start()
-                                Application.Run(host)
+                                ' The program's start run in a test's work ends this loop with its own (Mono quits the
+                                ' thread's outer loop too): it runs again until the run ends.
+                                Do
+                                    Application.Run(host)
+                                Loop Until stopping OrElse host.IsDisposed
                             End Sub)
         t.SetApartmentState(Threading.ApartmentState.STA)
         t.IsBackground = True
@@ -37,6 +42,7 @@ Public Module Ui
     ''' that the unload aborts mid-paint leaves Mono's finalizers stuck, and the run ends without its summary.</summary>
     Private Sub StopHost(sender As Object, e As EventArgs)
         If host Is Nothing OrElse host.IsDisposed OrElse Not hostThread.IsAlive Then Exit Sub
+        stopping = True
         host.Invoke(Sub()
                         For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot host).ToList()
                             f.Dispose()
@@ -46,32 +52,17 @@ Public Module Ui
         hostThread.Join(10000)
     End Sub
 
-    ''' <summary>Closes the modal boxes open now; a test whose UI thread waits on another's calls it itself.</summary>
-    Public Sub CloseModals(sender As Object, e As EventArgs)
-        Dim forms As List(Of Form)
-        Try
-            forms = Application.OpenForms.Cast(Of Form)().ToList()
-        Catch ex As InvalidOperationException
-            ' A form opened or closed on another UI thread (the program's start) meanwhile: the next tick looks again.
-            Exit Sub
-        End Try
-        For Each f As Form In forms
+    Private Sub CloseModals(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal AndAlso f.Visible Then
-                ' A box of another UI thread (the program's start) is closed on its own thread: Mono's shared
-                ' timers (the caret's) race when one thread closes another's form.
-                If f.InvokeRequired Then f.BeginInvoke(Sub() CloseModal(f)) Else CloseModal(f)
+                If OnModal IsNot Nothing Then OnModal(f)
+                SyncLock Shown
+                    Shown.Add(Texts(f))
+                End SyncLock
+                f.DialogResult = Answer
+                f.Close()
             End If
         Next
-    End Sub
-
-    Private Sub CloseModal(f As Form)
-        If Not (f.Modal AndAlso f.Visible) Then Exit Sub
-        If OnModal IsNot Nothing Then OnModal(f)
-        SyncLock Shown
-            Shown.Add(Texts(f))
-        End SyncLock
-        f.DialogResult = Answer
-        f.Close()
     End Sub
 
     ''' <summary>The texts of a control and of all the controls inside it.</summary>
