@@ -76,6 +76,16 @@ Public Class StoresTests
         add.PerformClick()
     End Sub
 
+    ''' <summary>Opens the adjustment (tas) from the menu on store a, lines typed by hand, and adds two lines.</summary>
+    Private Shared Function TasWithLines(a As String, bc1 As String, q1 As String, bc2 As String, q2 As String) As tas
+        Dim f = OpenFromMenu(Of tas)(Function(m) m.m_tas)
+        f.ChkB1.Checked = False
+        f.stor_name.Text = a
+        AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, q1, f.Button1)
+        AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, q2, f.Button1)
+        Return f
+    End Function
+
     ''' <summary>Reopens a saved voucher the way a list screen opens one (all_f_sale.2.vb): view mode, in the main
     ''' window, shown, then its queries set and its t_Open_* run. Closing it validates every bound box, so a value
     ''' that cannot go back into its column (e.g. a NULL decimal) keeps it open.</summary>
@@ -175,11 +185,7 @@ Public Class StoresTests
                        f.Button4.PerformClick()
                        f.Close()
 
-                       Dim t = OpenFromMenu(Of tas)(Function(m) m.m_tas)
-                       t.ChkB1.Checked = False
-                       t.stor_name.Text = a
-                       AddLine(t.k_n_nom, AddressOf t.leave_code, bc2, t.countt, "4", t.Button1)
-                       AddLine(t.k_n_nom, AddressOf t.leave_code, bc2, t.countt, "2", t.Button1)
+                       Dim t = TasWithLines(a, bc2, "4", bc2, "2")
                        Assert.Equal(1, t.dg.RowCount)
                        Assert.Equal(6D, CDec(t.dg.Rows(0).Cells("sf_count").Value))
                        Assert.Equal("6", t.unit_count.Text)
@@ -277,11 +283,7 @@ Public Class StoresTests
         Dim idKy As String = Nothing, printout As String = Nothing
         Ui.TakeShown()
         Ui.Run(Sub()
-                   Dim f = OpenFromMenu(Of tas)(Function(m) m.m_tas)
-                   f.ChkB1.Checked = False
-                   f.stor_name.Text = a
-                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "4", f.Button1)
-                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, "-3", f.Button1)
+                   Dim f = TasWithLines(a, bc1, "4", bc2, "-3")
                    f.Button4.PerformClick()
                    idKy = f.id_ky.Text
                    f.Button5.PerformClick()
@@ -314,11 +316,7 @@ Public Class StoresTests
         Dim bc1 As String = NewItem("93", a, 1), bc2 As String = NewItem("94", a, 1)
         Ui.TakeShown()
         Ui.Run(Sub()
-                   Dim f = OpenFromMenu(Of tas)(Function(m) m.m_tas)
-                   f.ChkB1.Checked = False
-                   f.stor_name.Text = a
-                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "4", f.Button1)
-                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, "2", f.Button1)
+                   Dim f = TasWithLines(a, bc1, "4", bc2, "2")
                    Ui.TakeShown()
                    f.Button14.PerformClick()
                    Assert.Contains("اختر صنف لحذفه", Ui.TakeShown())
@@ -410,11 +408,7 @@ Public Class StoresTests
         Ui.OnModal = Sub(d) If TypeOf d Is kind_prop Then CType(d, kind_prop).Button9.PerformClick()
         Try
             Ui.Run(Sub()
-                       Dim f = OpenFromMenu(Of tas)(Function(m) m.m_tas)
-                       f.ChkB1.Checked = False
-                       f.stor_name.Text = a
-                       AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "4", f.Button1)
-                       AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, "2", f.Button1)
+                       Dim f = TasWithLines(a, bc1, "4", bc2, "2")
                        f.Button4.PerformClick()
                        idKy = f.id_ky.Text
                        f.Close()
