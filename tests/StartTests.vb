@@ -1,4 +1,4 @@
-﻿''' <summary>The start: the sign-in, then the main window and its menu.</summary>
+''' <summary>The start: the sign-in, then the main window and its menu.</summary>
 Public Class StartTests
 
     ''' <summary>A new user (level مستخدم, password pw, no permissions) whose name starts with prefix.</summary>

@@ -1,4 +1,4 @@
-﻿''' <summary>
+''' <summary>
 ''' Runs the program's forms on one UI thread with a message loop, as the program does, and closes the modal
 ''' boxes they open (MsgBox, msgbox_f0, ShowDialog) so that no test waits on one: each box closed is recorded
 ''' in Shown with its texts, and answered with Answer.
