@@ -435,6 +435,36 @@ Public Class VouchersTests
         Assert.Equal(12D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code = @p0", "71" & Tag)))
     End Sub
 
+    <Fact>
+    Public Sub Addition_voucher_takes_the_supplier_picked_after_Enter_in_its_name_box_and_the_issue_voucher_does_not()
+        Session.SignIn()
+        Dim store = NewStore()
+        NewItem(1, store, 0)
+        Q("INSERT INTO acounts (ac_kind, ac_code, ac_name, Acctype, tax) VALUES (N'مورد', @p0, @p1, '2', 1)", "6" & Tag, "مورد سند " & Tag)
+        Dim listed As Integer = -1
+        Dim code As String = Nothing
+        Dim fill As Action(Of Form) = Sub(d)
+                                          Dim a = TryCast(d, acount_in)
+                                          If a Is Nothing Then Exit Sub
+                                          listed = a.ListView1.Items.Count
+                                          If listed > 0 Then a.ListView1.Items(0).Selected = True
+                                      End Sub
+        Ui.Run(Sub() Filling(fill, Sub()
+                                       Dim p = NewAddition(store, 1, "1", "5")
+                                       p.ac_name0.Text = "سند " & Tag
+                                       GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.ac_name0, {New KeyEventArgs(Keys.Enter)})
+                                       Assert.Equal({"1", "6" & Tag, "مورد سند " & Tag, "True"}, {listed.ToString, p.ac_code0.Text, p.ac_name0.Text, p.ac_tax.Checked.ToString})
+                                       p.Button4.PerformClick()
+                                       code = p.fs_code.Text
+                                       CloseAll()
+                                       OpenList("صرف مواد").Button3.PerformClick()
+                                       Dim f = LorbeVik.My.MyProject.Forms.f_sale
+                                       Assert.Equal("", f.emplo_u_nom.Text & f.emplo_emplo_name.Text)
+                                       CloseAll()
+                                   End Sub))
+        Assert.Equal("مورد سند " & Tag, Q("SELECT ac_name FROM f_purch WHERE fs_code = @p0 AND ac_code = @p1", CInt(code), "6" & Tag))
+    End Sub
+
     ' ---------------------------------------------------------------- request (f_talab) copied into an issue
 
     <Fact>
