@@ -193,17 +193,18 @@ Partial Public Class f_purch
 
     Private Sub ac_name0_KeyDown(sender As Object, e As KeyEventArgs) Handles ac_name0.KeyDown
         If e.KeyCode = Keys.Enter Then
-            acount_in.frms.Text = "f_purch"
-            acount_in.ac_kind00.Text = "مورد"
-            acount_in.s2.Text = "مورد"
-            acount_in.s1.Text = ac_name0.Text
-            If acount_in.ShowDialog() = DialogResult.OK Then
-                ac_code0.Text = acount_in.ListView1.SelectedItems(0).SubItems(2).Text
-                ac_name0.Text = acount_in.ListView1.SelectedItems(0).SubItems(3).Text
-                ac_tax.Checked = acount_in.ListView1.SelectedItems(0).SubItems(4).Text
+            Dim acount_in1 As New acount_in
+            acount_in1.frms.Text = "f_purch"
+            acount_in1.ac_kind00.Text = "مورد"
+            acount_in1.s2.Text = "مورد"
+            acount_in1.s1.Text = ac_name0.Text
+            If acount_in1.ShowDialog() = DialogResult.OK Then
+                ac_code0.Text = acount_in1.ListView1.SelectedItems(0).SubItems(2).Text
+                ac_name0.Text = acount_in1.ListView1.SelectedItems(0).SubItems(3).Text
+                ac_tax.Checked = acount_in1.ListView1.SelectedItems(0).SubItems(4).Text
             End If
-            acount_in.Focus()
-            acount_in.s1.Focus()
+            acount_in1.Focus()
+            acount_in1.s1.Focus()
 
         End If
 

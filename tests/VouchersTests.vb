@@ -441,6 +441,7 @@ Public Class VouchersTests
         Dim store = NewStore()
         NewItem(1, store, 0)
         Q("INSERT INTO acounts (ac_kind, ac_code, ac_name, Acctype, tax) VALUES (N'مورد', @p0, @p1, '2', 1)", "6" & Tag, "مورد سند " & Tag)
+        Q("INSERT INTO acounts (ac_kind, ac_code, ac_name, Acctype, tax) VALUES (N'موظف', @p0, @p1, '2', 0)", "8" & Tag, "موظف سند " & Tag)
         Dim listed As Integer = -1
         Dim code As String = Nothing
         Dim fill As Action(Of Form) = Sub(d)
@@ -448,6 +449,7 @@ Public Class VouchersTests
                                           If a Is Nothing Then Exit Sub
                                           listed = a.ListView1.Items.Count
                                           If listed > 0 Then a.ListView1.Items(0).Selected = True
+                                          a.in_ac()
                                       End Sub
         Ui.Run(Sub() Filling(fill, Sub()
                                        Dim p = NewAddition(store, 1, "1", "5")
@@ -460,6 +462,10 @@ Public Class VouchersTests
                                        OpenList("صرف مواد").Button3.PerformClick()
                                        Dim f = LorbeVik.My.MyProject.Forms.f_sale
                                        Assert.Equal("", f.emplo_u_nom.Text & f.emplo_emplo_name.Text)
+                                       ' The shared picker of the issue voucher's employee box keeps no supplier filter.
+                                       f.emplo_emplo_name.Text = "موظف سند " & Tag
+                                       GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.emplo_emplo_name, {New KeyEventArgs(Keys.Enter)})
+                                       Assert.Equal({"1", "8" & Tag}, {listed.ToString, f.emplo_u_nom.Text})
                                        CloseAll()
                                    End Sub))
         Assert.Equal("مورد سند " & Tag, Q("SELECT ac_name FROM f_purch WHERE fs_code = @p0 AND ac_code = @p1", CInt(code), "6" & Tag))
