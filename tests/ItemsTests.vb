@@ -280,7 +280,7 @@ Public Class ItemsTests
                    v.k_n_nom0.Text = ""
                    v.k_name0.Text = ""
                    v.k_n_nom.Text = code
-                   GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(v.k_n_nom, {New KeyEventArgs(Keys.D0)})
+                   Ui.Press(v.k_n_nom, "OnKeyUp", Keys.D0)
                    Dim row As ListViewItem = p.ListView1.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text = "كرتون")
                    row.Selected = True
                    p.kind_in_in()

@@ -65,6 +65,11 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>Raises a control's key event (OnKeyDown or OnKeyUp, which are protected) as a key pressed in it does.</summary>
+    Public Sub Press(c As Control, onKey As String, key As Keys)
+        GetType(Control).GetMethod(onKey, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
     ''' <summary>The texts of a control and of all the controls inside it.</summary>
     Public Function Texts(c As Control) As String
         Dim s As String = c.Text

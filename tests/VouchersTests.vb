@@ -454,7 +454,7 @@ Public Class VouchersTests
         Ui.Run(Sub() Filling(fill, Sub()
                                        Dim p = NewAddition(store, 1, "1", "5")
                                        p.ac_name0.Text = "سند " & Tag
-                                       GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.ac_name0, {New KeyEventArgs(Keys.Enter)})
+                                       Ui.Press(p.ac_name0, "OnKeyDown", Keys.Enter)
                                        Assert.Equal({"1", "6" & Tag, "مورد سند " & Tag, "True"}, {listed.ToString, p.ac_code0.Text, p.ac_name0.Text, p.ac_tax.Checked.ToString})
                                        p.Button4.PerformClick()
                                        code = p.fs_code.Text
@@ -464,7 +464,7 @@ Public Class VouchersTests
                                        Assert.Equal("", f.emplo_u_nom.Text & f.emplo_emplo_name.Text)
                                        ' The shared picker of the issue voucher's employee box keeps no supplier filter.
                                        f.emplo_emplo_name.Text = "موظف سند " & Tag
-                                       GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.emplo_emplo_name, {New KeyEventArgs(Keys.Enter)})
+                                       Ui.Press(f.emplo_emplo_name, "OnKeyUp", Keys.Enter)
                                        Assert.Equal({"1", "8" & Tag}, {listed.ToString, f.emplo_u_nom.Text})
                                        CloseAll()
                                    End Sub))
