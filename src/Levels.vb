@@ -26,7 +26,8 @@ Public Class levels
             level4.DataBindings.Add("EditValue", DSet1, "levels.level4")
             level5.DataBindings.Add("EditValue", DSet1, "levels.level5")
             total.DataBindings.Add("EditValue", DSet1, "levels.total")
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub levels_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -37,8 +38,12 @@ Public Class levels
         ' The five EditValues are added as Objects at run time, so the sum follows their Decimal
         ' values; for example 2+2+3+3+4 gives 14. Because total is bound, the sum also goes into
         ' the row's total column.
-        total.EditValue = level1.EditValue + level2.EditValue + level3.EditValue + level4.EditValue + level5.EditValue
+        total.EditValue = LevelValue(level1.EditValue) + LevelValue(level2.EditValue) + LevelValue(level3.EditValue) + LevelValue(level4.EditValue) + LevelValue(level5.EditValue)
     End Sub
+    Private Function LevelValue(ByVal v As Object) As Object
+        If IsDBNull(v) Then Return 0D
+        Return v
+    End Function
     Private Sub level1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles level1.EditValueChanged
         Call summ()
 
