@@ -7,6 +7,7 @@ Public Class acount_in
     Sub fill_all_acounts()
         ListView1.Items.Clear()
         Conn.Open()
+        Try
         Dim cmd As SqlCommand
         Dim da As SqlDataAdapter
         Dim ds As DataSet
@@ -42,7 +43,9 @@ Public Class acount_in
             Dim itm As New ListViewItem(str)
             ListView1.Items.Add(itm)
         Next
+        Finally
         Conn.Close()
+        End Try
     End Sub
     
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -121,6 +124,7 @@ Public Class acount_in
         Catch ex As Exception
             ' The connection is closed here so later queries can open it again.
             Conn.Close()
+            acounts.ac_code.Text = "" : MsgBox(ex.Message) : Exit Sub
         End Try
         ' A code of 1 means the kind had no usable maximum. The start then comes from the kind's
         ' prop value, so a stored 3000 gives 3001. Other kinds keep 1.
@@ -148,7 +152,7 @@ Public Class acount_in
     End Sub
     Private Sub ListView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyDown
         If e.KeyCode = Keys.Up Then
-            If ListView1.FocusedItem.Index = 0 Then s1.Focus() : s1.SelectAll()
+            If ListView1.FocusedItem IsNot Nothing AndAlso ListView1.FocusedItem.Index = 0 Then s1.Focus() : s1.SelectAll()
         End If
     End Sub
 End Class
