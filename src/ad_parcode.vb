@@ -3,6 +3,7 @@ Public Class ad_parcode
     Private Sub Button3_Click_1(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         Dim x As String = ""
         x = p.Text
+        If x = "" Then Exit Sub
         ' Codes are joined with dashes and no leading dash: entering 12 then 34 gives 12-34.
         If all_P.Text = "" Then
             all_P.Text = x
