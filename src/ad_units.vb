@@ -5,8 +5,8 @@ Public Class ad_units
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
 
-        ' A name of only spaces passes this check.
-        If String.IsNullOrEmpty(unit_name.Text) Then
+        ' A name of only spaces is treated as empty by this check.
+        If String.IsNullOrWhiteSpace(unit_name.Text) Then
             msgbox_f0("لا يمكن ترك اسم المخزن / الفرع فارغا ")
         Else
             ' hala holds the mode and starts as "new" from the designer; the caller sets "edit"
