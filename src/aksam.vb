@@ -81,8 +81,8 @@ Public Class aksam
 
 
     Private Sub k_nom_KeyPress(sender As Object, e As KeyPressEventArgs) Handles k_nom.KeyPress
-        ' Only digits, Backspace and the dot get through.
-        If Not IsNumeric(e.KeyChar) AndAlso Not e.KeyChar = ControlChars.Back AndAlso Not e.KeyChar = CChar(".") Then
+        ' Only digits and Backspace get through.
+        If Not IsNumeric(e.KeyChar) AndAlso Not e.KeyChar = ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
