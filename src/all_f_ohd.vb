@@ -604,7 +604,7 @@ Public Class all_f_ohd
                 ' the Sunday before. After the one-day shift the range runs Saturday to Friday.
                 Case "الأسبوع الحالي"
                     '******انشاء متغير من نوع تاريخ لحساب بداية أسبوع محدد
-                    Dim TodayDiv As Integer = Date.Today.DayOfWeek
+                    Dim TodayDiv As Integer = (CInt(Date.Today.DayOfWeek) + 1) Mod 7 - 1
                     Dim FirstDayOfWeek As Date = Date.Today.AddDays(-1 * TodayDiv)
                     '******انشاء متغير من نوع تاريخ لحساب نهاية أسبوع محدد
                     Dim LastDayOfWeek As Date = Date.Today.AddDays(7 - TodayDiv).AddSeconds(-1)
@@ -622,16 +622,16 @@ Public Class all_f_ohd
                     '******انشاء متغير يعطي اول العام
                     date_from.Text = CDate("01/01/" & Year(Date.Today))
                     '******انشاء متغير يعطي اخر العام
-                    date_to.Text = CDate("30/12/" & Year(Date.Today))
+                    date_to.Text = CDate("31/12/" & Year(Date.Today))
                 Case "العام السابق"
                     '******انشاء متغير يعطي اول العام
                     date_from.Text = CDate("01/01/" + CStr(Year(Date.Today) - 1))
                     '******انشاء متغير يعطي اخر العام
-                    date_to.Text = CDate("30/12/" + CStr(Year(Date.Today) - 1))
+                    date_to.Text = CDate("31/12/" + CStr(Year(Date.Today) - 1))
                 Case "من البداية"
-                    date_from.Text = CDate("01/01/" & Year(Date.Today))
+                    date_from.Text = CDate(DLookup2("mindate", "prop").ToString)
                     '******انشاء متغير يعطي اخر العام
-                    date_to.Text = CDate("30/12/" & Year(Date.Today))
+                    date_to.Text = CDate("31/12/" & Year(Date.Today))
             End Select
             ' One Hijri sync covers every preset above.
             to_hj()
@@ -720,7 +720,9 @@ Public Class all_f_ohd
         Dim st As New report_01_oh
 
         If System.IO.File.Exists(logopath) = True Then
-            st.Pic.Image = Image.FromFile(logopath)
+            Using logo As Image = Image.FromFile(logopath)
+                st.Pic.Image = New Bitmap(logo)
+            End Using
         End If
         st.copmpany.Text = copmpany_a_t
         st.et1.Text = eta_t
@@ -786,7 +788,9 @@ Public Class all_f_ohd
     Sub print_rep()
         Dim report_emplo_oh As New emplo_move
         If System.IO.File.Exists(logopath) = True Then
-            report_emplo_oh.Pic.Image = Image.FromFile(logopath)
+            Using logo As Image = Image.FromFile(logopath)
+                report_emplo_oh.Pic.Image = New Bitmap(logo)
+            End Using
         End If
 
         report_emplo_oh.copmpany.Text = copmpany_a_t
@@ -899,7 +903,7 @@ Public Class all_f_ohd
             Exit Sub
 
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
             Conn.Close()
         End Try
     End Sub
@@ -972,6 +976,11 @@ Public Class all_f_ohd
     ''' </summary>
     Private Sub reng2_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles reng2.SelectionChangeCommitted
         Try
+            ' Today, or the day before it where today's Hijri day is no Gregorian day (30/02), so CDate can read it.
+            Dim hd As Date = System.DateTime.Today
+            Do While Not IsDate(DateConvert(CStr(hd)))
+                hd = hd.AddDays(-1)
+            Loop
 
             Select Case reng2.Text
                 Case "من تاريخ"
@@ -990,7 +999,7 @@ Public Class all_f_ohd
 
                 Case "الأسبوع الحالي"
                     '******انشاء متغير من نوع تاريخ لحساب بداية أسبوع محدد
-                    Dim TodayDiv As Integer = Date.Today.DayOfWeek
+                    Dim TodayDiv As Integer = (CInt(Date.Today.DayOfWeek) + 1) Mod 7 - 1
                     Dim FirstDayOfWeek As Date = Date.Today.AddDays(-1 * TodayDiv)
                     '******انشاء متغير من نوع تاريخ لحساب نهاية أسبوع محدد
                     Dim LastDayOfWeek As Date = Date.Today.AddDays(7 - TodayDiv).AddSeconds(-1)
@@ -1000,28 +1009,28 @@ Public Class all_f_ohd
 
                 Case "الشهر الحالي"
                     '******انشاء متغير يعطي اول الشهر
-                    Dim cd As Date = CDate(DateConvert(CStr(System.DateTime.Today)))
+                    Dim cd As Date = CDate(DateConvert(CStr(hd)))
                     date_from_h.Text = CDate("01/" + Month(cd).ToString.PadLeft(2, "0") + "/" & Year(cd))
                     '******انشاء متغير يعطي اخر الشهر
-                    date_to_h.Text = CDate("01/" & Month(cd).ToString.PadLeft(2, "0") + 1 & "/" & Year(cd))
+                    date_to_h.Text = DateAdd(DateInterval.Month, 1, DateSerial(Year(cd), Month(cd), 1))
                     to_mi()
                 Case "العام الحالي"
                     '******انشاء متغير يعطي اول العام
-                    Dim cd As Date = CDate(DateConvert(CStr(System.DateTime.Today)))
+                    Dim cd As Date = CDate(DateConvert(CStr(hd)))
                     date_from_h.Text = CDate("01/01/" & Year(cd))
                     '******انشاء متغير يعطي اخر العام
                     date_to_h.Text = CDate("01/01/" + CStr(Year(cd) + 1))
                     to_mi()
                 Case "العام السابق"
                     '******انشاء متغير يعطي اول العام
-                    Dim cd As Date = CDate(DateConvert(CStr(System.DateTime.Today)))
+                    Dim cd As Date = CDate(DateConvert(CStr(hd)))
                     date_from_h.Text = CDate("01/01/" + CStr(Year(cd) - 1))
                     '******انشاء متغير يعطي اخر العام
                     date_to_h.Text = CDate("30/12/" + CStr(Year(cd) - 1))
                     to_mi()
                 Case "من البداية"
-                    Dim cd As Date = CDate(DateConvert(CStr(System.DateTime.Today)))
-                    date_from_h.Text = CDate("01/01/" & Year(cd))
+                    Dim cd As Date = CDate(DateConvert(CStr(hd)))
+                    date_from_h.Text = DateConvert(CDate(DLookup2("mindate", "prop").ToString))
                     '******انشاء متغير يعطي اخر العام
                     date_to_h.Text = CDate("30/12/" & Year(cd))
                     to_mi()
@@ -1055,7 +1064,9 @@ Public Class all_f_ohd
     Sub print_rep_safi()
         Dim report_emplo_safi_oh As New emplo_safi
         If System.IO.File.Exists(logopath) = True Then
-            report_emplo_safi_oh.Pic.Image = Image.FromFile(logopath)
+            Using logo As Image = Image.FromFile(logopath)
+                report_emplo_safi_oh.Pic.Image = New Bitmap(logo)
+            End Using
         End If
 
         report_emplo_safi_oh.copmpany.Text = copmpany_a_t
