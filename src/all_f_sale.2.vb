@@ -75,6 +75,11 @@ Partial Public Class all_f_sale
                     Exit Sub
                 End If
 
+                If String.IsNullOrEmpty(oto00.Text) Then
+                    msgbox_f0("يرجى اختيار سند لعرضه ")
+                    Exit Sub
+                End If
+
                 f_purch.hala.Text = "view"
                 f_purch.hala2.Text = "عرض"
                 f_purch.MdiParent = g_mainform
@@ -162,6 +167,11 @@ Partial Public Class all_f_sale
     ''' </summary>
     Private Sub reng2_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles reng2.SelectionChangeCommitted
         Try
+            ' Today, or the day before it where today's Hijri day is no Gregorian day (30/02), so it reads as a Date.
+            Dim hd As Date = Date.Today
+            Do While Not IsDate(DateConvert(hd))
+                hd = hd.AddDays(-1)
+            Loop
             Select Case reng2.Text
 
                 Case "من تاريخ"
@@ -184,7 +194,7 @@ Partial Public Class all_f_sale
 
                     ' DayOfWeek counts from Sunday = 0. On Wednesday the 10th, SingDay is 3,
                     ' startdate is Sunday the 7th and enddate is Saturday the 13th at 23:59:59.
-                    SingDay = Date.Today.DayOfWeek
+                    SingDay = (CInt(Date.Today.DayOfWeek) + 1) Mod 7 - 1
                     startdate = Date.Today.AddDays(-1 * SingDay)
                     enddate = Date.Today.AddDays(7 - SingDay).AddSeconds(-1)
 
@@ -195,7 +205,7 @@ Partial Public Class all_f_sale
                     to_hj()
 
                 Case "الشهر الحالي"
-                    Dim y As Date = DateConvert(DateTime.Today)
+                    Dim y As Date = DateConvert(hd)
                     ' CDate parses with the current culture, so these day-first strings depend on
                     ' it.
                     date_from_h.Text = CDate("01/" & Month(y).ToString.PadLeft(2, "0"c) & "/" & Year(y))
@@ -210,29 +220,30 @@ Partial Public Class all_f_sale
                     to_mi()
 
                 Case "العام الحالي"
-                    Dim y As Date = DateConvert(DateTime.Today)
+                    Dim y As Date = DateConvert(hd)
                     date_from_h.Text = CDate("01/01/" & Year(y))
                     ' The year's end bound is 1 January of the following year.
                     date_to_h.Text = CDate("01/01/" & Year(y) + 1)
                     to_mi()
 
                 Case "العام السابق"
-                    Dim y As Date = DateConvert(DateTime.Today)
+                    Dim y As Date = DateConvert(hd)
                     date_from_h.Text = CDate("01/01/" & Year(y) - 1)
                     date_to_h.Text = CDate("30/12/" & Year(y) - 1)
                     to_mi()
 
                 Case "من البداية"
-                    Dim y As Date = DateConvert(DateTime.Today)
-                    date_from_h.Text = CDate("01/01/" & Year(y))
+                    Dim y As Date = DateConvert(hd)
+                    date_from_h.Text = DateConvert(CDate(DLookup2("mindate", "prop").ToString))
                     date_to_h.Text = CDate("30/12/" & Year(y))
                     to_mi()
 
             End Select
         Catch ex As Exception
-            ' Any failure in a preset only closes the shared connection. Boxes already filled keep
-            ' their values.
+            ' Any failure in a preset closes the shared connection and is shown to the user. Boxes
+            ' already filled keep their values.
             Conn.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -555,7 +566,9 @@ Partial Public Class all_f_sale
         On Error Resume Next
         Dim st As New report_01
         If System.IO.File.Exists(logopath) = True Then
-            st.Pic.Image = Image.FromFile(logopath)
+            Using logo As Image = Image.FromFile(logopath)
+                st.Pic.Image = New Bitmap(logo)
+            End Using
         End If
         st.copmpany.Text = copmpany_a_t
         st.et1.Text = eta_t
@@ -668,7 +681,7 @@ Partial Public Class all_f_sale
                     date_from.Text = Format(DateAdd(DateInterval.Day, -1, Date.Today), "dd/MM/yyyy")
                     date_to.Text = Format(DateAdd(DateInterval.Day, -1, Date.Today), "dd/MM/yyyy")
                 Case "الأسبوع الحالي"
-                    Dim TodayDiv As Integer = Date.Today.DayOfWeek
+                    Dim TodayDiv As Integer = (CInt(Date.Today.DayOfWeek) + 1) Mod 7 - 1
                     Dim FirstDayOfWeek As Date = Date.Today.AddDays(-1 * TodayDiv)
                     Dim LastDayOfWeek As Date = Date.Today.AddDays(7 - TodayDiv).AddSeconds(-1)
                     date_from.Text = Format(DateAdd(DateInterval.Day, -1, FirstDayOfWeek), "dd/MM/yyyy")
@@ -676,8 +689,11 @@ Partial Public Class all_f_sale
                 Case "الشهر الحالي"
                     date_from.Text = Format(New Date(Date.Today.Year, Date.Today.Month, 1), "dd/MM/yyyy")
                     date_to.Text = Format(New Date(Date.Today.Year, Date.Today.Month, DateTime.DaysInMonth(Date.Today.Year, Date.Today.Month)), "dd/MM/yyyy")
-                Case "العام الحالي", "من البداية"
+                Case "العام الحالي"
                     date_from.Text = Format(New Date(Date.Today.Year, 1, 1), "dd/MM/yyyy")
+                    date_to.Text = Format(New Date(Date.Today.Year, 12, 31), "dd/MM/yyyy")
+                Case "من البداية"
+                    date_from.Text = Format(CDate(DLookup2("mindate", "prop").ToString), "dd/MM/yyyy")
                     date_to.Text = Format(New Date(Date.Today.Year, 12, 31), "dd/MM/yyyy")
                 Case "العام السابق"
                     date_from.Text = Format(New Date(Date.Today.Year - 1, 1, 1), "dd/MM/yyyy")
