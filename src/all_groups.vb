@@ -22,9 +22,10 @@ Public Class all_groups
     End Sub
     Sub fill_all_kinds()
         ListView1.Items.Clear()
-        ' Conn is shared and Open throws if it is already open, so it must be closed on entry. If
-        ' Fill throws, the Close below is not reached.
+        ' Conn is shared and Open throws if it is already open, so it must be closed on entry. The
+        ' Finally below closes it even if Fill or the loop throws.
         Conn.Open()
+        Try
         Dim d_Sel As String = String.Empty
         Dim r As Integer
         d_Sel = "SELECT * from t_group  "
@@ -53,7 +54,9 @@ Public Class all_groups
             ListView1.Items.Add(lvi)
 
         Next
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
         ' The group rows were rebuilt and the selection is gone, so the old unit rows are cleared
         ' to match.
         units_list.Items.Clear()
@@ -140,6 +143,7 @@ Public Class all_groups
     Sub units_list_fill()
 
         units_list.Items.Clear()
+        Try
         Conn.Open()
         Dim d_Sel As String = String.Empty
 
@@ -167,7 +171,11 @@ Public Class all_groups
             units_list.Items.Add(lvi)
 
         Next
-        Conn.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            Conn.Close()
+        End Try
 
     End Sub
 
@@ -289,7 +297,8 @@ Public Class all_groups
         FromListView(order_table, ListView1)
 
         ' The report binds member "table1". An unnamed table gets the default name Table1 only
-        ' when it is the first added to dsa. Later clicks add Table2, Table3 and so on.
+        ' when it is the first added to dsa, so each click starts from a new, empty dsa.
+        dsa = New DataSet
         dsa.Tables.Add(order_table)
 
 
