@@ -159,6 +159,8 @@ Public Class barcode_disin
 
             End If
             e.Graphics.DrawString(Str, disFont, myBrush, e.Bounds)
+            If disFont IsNot Nothing Then disFont.Dispose()
+            family.Dispose()
         Finally
             If myBrush IsNot Nothing Then
                 myBrush.Dispose()
