@@ -61,7 +61,7 @@ Public Class edit_count2
     ''' the discount amount. Both Leave handlers end here.
     ''' </summary>
     Sub lev()
-        If IsNumeric(CDbl(Mod2.NZ(k_khasm0_c.Text) * 100 / (Mod2.NZ(CDbl(sf_count.Text) * Mod2.NZ(CDbl(sf_sale.Text)))))) Then
+        If CDbl(Mod2.NZ(CDbl(sf_count.Text) * Mod2.NZ(CDbl(sf_sale.Text)))) <> 0 Then
             k_khasm0.Text = CDbl(Mod2.NZ(k_khasm0_c.Text) * 100 / (Mod2.NZ(CDbl(sf_count.Text) * Mod2.NZ(CDbl(sf_sale.Text)))))
         Else
             k_khasm0.Text = 0
@@ -89,6 +89,7 @@ Public Class edit_count2
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
 
 
+        If CDbl(sf_count.Text) = 0 OrElse CDbl(sf_total.Text) = 0 Then Exit Sub
         Dim con As Decimal = sf_total.Text / sf_count.Text ' بعد الضريبة
         n_price.Text = (sf_sale.Text * sf_sale.Text) / (con)
     End Sub
