@@ -178,6 +178,8 @@ Partial Public Class entag
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            fs_code.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
     Sub t_Open_entag()
@@ -262,6 +264,8 @@ Partial Public Class entag
             MsgBox(SQLex.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            Conn.Close()
         End Try
 
         unit_count.Text = Val(gerTotal(dg, 5))
@@ -303,6 +307,8 @@ Partial Public Class entag
             MsgBox(SQLex.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            Conn.Close()
         End Try
 
         unit_count_ent.Text = Val(gerTotal(dg_ent, 5))
@@ -411,10 +417,9 @@ Partial Public Class entag
                     End If
                 End If
 
-            Else
-                msgbox_f0("اختر صنف للتعديل عليه")
-
             End If
+        Else
+            msgbox_f0("اختر صنف للتعديل عليه")
         End If
     End Sub
     Private Sub But7_Click(sender As Object, e As EventArgs) Handles But7.Click
