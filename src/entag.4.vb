@@ -35,7 +35,13 @@ Partial Public Class entag
                 Dim ds1 As New DataSet()
                 'In short: if the total count is greater than or equal to the requested count, then stop adding. 
                 ' When adding the rows, the next count is always less than the requested count, except for the last (necessary) row.
-                da1.Fill(ds1, "Tablev")
+                Try
+                    da1.Fill(ds1, "Tablev")
+                Catch ex As Exception
+                    Conn.Close()
+                    MsgBox(ex.Message)
+                    Exit Sub
+                End Try
                 Conn.Close()
                 Dim x As Integer = 0
                 Dim z As Double = 0
@@ -60,7 +66,11 @@ Partial Public Class entag
 
             ' The file name stored in kinds is joined to the image folder read from prop.
             If Not String.IsNullOrEmpty(ccode) Then
-                memo.Pic1.Image = Bitmap.FromFile(DLookup2("img_path", "prop") & "\" & ccode)
+                Dim oldImg As Image = memo.Pic1.Image
+                Using src As Image = Bitmap.FromFile(DLookup2("img_path", "prop") & "\" & ccode)
+                    memo.Pic1.Image = New Bitmap(src)
+                End Using
+                If oldImg IsNot Nothing Then oldImg.Dispose()
             End If
             fill_rassed()
 
@@ -184,7 +194,13 @@ Partial Public Class entag
                 com1.Parameters.AddWithValue("@k_unit_name", k_unit_name0_ent.Text)
                 Dim da1 As New SqlDataAdapter(com1)
                 Dim ds1 As New DataSet()
-                da1.Fill(ds1, "Tablev")
+                Try
+                    da1.Fill(ds1, "Tablev")
+                Catch ex As Exception
+                    Conn.Close()
+                    MsgBox(ex.Message)
+                    Exit Sub
+                End Try
                 Conn.Close()
                 Dim x As Integer = 0
                 Dim z As Double = 0
@@ -202,7 +218,11 @@ Partial Public Class entag
 
 
             If Not String.IsNullOrEmpty(ccode) Then
-                memo.Pic1.Image = Bitmap.FromFile(DLookup2("img_path", "prop") & "\" & ccode)
+                Dim oldImg As Image = memo.Pic1.Image
+                Using src As Image = Bitmap.FromFile(DLookup2("img_path", "prop") & "\" & ccode)
+                    memo.Pic1.Image = New Bitmap(src)
+                End Using
+                If oldImg IsNot Nothing Then oldImg.Dispose()
             End If
             fill_rassed_ent()
 
