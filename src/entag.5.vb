@@ -46,9 +46,9 @@ Partial Public Class entag
         End If
 
         Dim sf_count_ent1 As String
-        ' The balance check runs only when p_rassed is "False" or pricing mode is 3. It sums every
-        ' grid row with the same code and unit, so repeated entries of one item share one balance.
-        ' On failure the count box is reset to what is still available.
+        ' Grid rows of the same code and unit are summed when p_rassed is "False" or pricing mode
+        ' is 3, so repeated entries of one item share one balance. The count is refused only when
+        ' p_rassed is "False"; on refusal the count box is reset to what is still available.
         If p_rassed = "False" Or ent_p_cost = "3" Then
             sf_count_ent1 = 0
             For i = 0 To dg_ent.RowCount - 1
@@ -57,7 +57,7 @@ Partial Public Class entag
                 End If
             Next
             ssm_ent.Text = sf_count_ent1
-            If Val(chk_raseed_ent.Text) - Val(ssm_ent.Text) < Val(countt_ent.Text) Then
+            If p_rassed = "False" AndAlso Val(chk_raseed_ent.Text) - Val(ssm_ent.Text) < Val(countt_ent.Text) Then
                 msgbox_f0("الرصيد المتوفر لا يكفي للكمية المدخله")
                 countt_ent.Focus()
                 countt_ent.Text = Val(chk_raseed_ent.Text) - Val(ssm_ent.Text)
@@ -102,11 +102,9 @@ Partial Public Class entag
                         .Rows(.Rows.Count - 1).Cells("tot_ent").Value = tot0_ent.Text
                         .Rows(.Rows.Count - 1).Cells("fs_code1_ent").Value = fs_code.Text
                         .Rows(.Rows.Count - 1).Cells("setu_ent").Value = "new"
-                        ' The LIKE pattern matches any code that contains the entered code, so a
-                        ' short code can also match other kinds. Only % around the text is added,
-                        ' and SqlText does not escape % or _ typed by the user.
-                        .Rows(.Rows.Count - 1).Cells("wasf_ent").Value = NZ(DLookup("wasf", "kinds", "k_code like '%" & SqlText(k_n_nom0_ent.Text) & "%'"))
-                        .Rows(.Rows.Count - 1).Cells("model_ent").Value = NZ(DLookup("model", "kinds", "k_code like '%" & SqlText(k_n_nom0_ent.Text) & "%'"))
+                        ' The lookup matches the entered code exactly, so only this kind is read.
+                        .Rows(.Rows.Count - 1).Cells("wasf_ent").Value = NZ(DLookup("wasf", "kinds", "k_code = '" & SqlText(k_n_nom0_ent.Text) & "'"))
+                        .Rows(.Rows.Count - 1).Cells("model_ent").Value = NZ(DLookup("model", "kinds", "k_code = '" & SqlText(k_n_nom0_ent.Text) & "'"))
 
                         ' The pricing mode overrides the cost and totals written just above. In
                         ' these branches both totals are priced on the full count, not on the
@@ -117,7 +115,7 @@ Partial Public Class entag
                                 .Rows(.Rows.Count - 1).Cells("sf_total_ent").Value = (CDbl(.Rows(.Rows.Count - 1).Cells("sf_cost_ent").Value) * CDbl(.Rows(.Rows.Count - 1).Cells("sf_count_ent").Value)).ToString("#.00")
                                 .Rows(.Rows.Count - 1).Cells("sf_total_rel_ent").Value = .Rows(.Rows.Count - 1).Cells("sf_total_ent").Value
                             Case "2" ' من جرد سابق
-                                .Rows(.Rows.Count - 1).Cells("sf_cost_ent").Value = NZ(DLast("oto", "sf_cost", "sub_purch", "sf_k_code='" & SqlText(k_n_nom0.Text) & "' and sf_k_unit_name='" & SqlText(k_unit_name0_ent.Text) & "'")) * .Rows(.Rows.Count - 1).Cells("sf_count_ent").Value
+                                .Rows(.Rows.Count - 1).Cells("sf_cost_ent").Value = NZ(DLast("oto", "sf_cost", "sub_purch", "sf_k_code='" & SqlText(k_n_nom0_ent.Text) & "' and sf_k_unit_name='" & SqlText(k_unit_name0_ent.Text) & "'"))
                                 .Rows(.Rows.Count - 1).Cells("sf_total_ent").Value = (CDbl(.Rows(.Rows.Count - 1).Cells("sf_cost_ent").Value) * CDbl(.Rows(.Rows.Count - 1).Cells("sf_count_ent").Value)).ToString("#.00")
                                 .Rows(.Rows.Count - 1).Cells("sf_total_rel_ent").Value = .Rows(.Rows.Count - 1).Cells("sf_total_ent").Value
                             Case "3" ' متوسط الشراء 
@@ -128,7 +126,7 @@ Partial Public Class entag
                                 ' Below one unit there is nothing to average, so the sub_purch
                                 ' cost is used instead.
                                 If Val(NZ(chk_raseed_ent.Text) - Val(ssm_ent.Text)) < 1 Then
-                                    .Rows(.Rows.Count - 1).Cells("sf_cost_ent").Value = NZ(DLast("oto", "sf_cost", "sub_purch", "sf_k_code='" & SqlText(k_n_nom0.Text) & "' and sf_k_unit_name='" & SqlText(k_unit_name0_ent.Text) & "'")) * .Rows(.Rows.Count - 1).Cells("sf_count_ent").Value
+                                    .Rows(.Rows.Count - 1).Cells("sf_cost_ent").Value = NZ(DLast("oto", "sf_cost", "sub_purch", "sf_k_code='" & SqlText(k_n_nom0_ent.Text) & "' and sf_k_unit_name='" & SqlText(k_unit_name0_ent.Text) & "'"))
                                     .Rows(.Rows.Count - 1).Cells("sf_total_ent").Value = (CDbl(.Rows(.Rows.Count - 1).Cells("sf_cost_ent").Value) * CDbl(.Rows(.Rows.Count - 1).Cells("sf_count_ent").Value)).ToString("#.00")
                                     .Rows(.Rows.Count - 1).Cells("sf_total_rel_ent").Value = .Rows(.Rows.Count - 1).Cells("sf_total_ent").Value
                                 ElseIf Val(NZ(chk_raseed_ent.Text) - Val(ssm_ent.Text)) >= 1 Then
@@ -145,7 +143,13 @@ Partial Public Class entag
                                     cmd.Parameters.AddWithValue("@sf_k_unit_name", k_unit_name0_ent.Text)
                                     Dim da As New SqlClient.SqlDataAdapter(cmd)
                                     Dim tableName As New DataSet
-                                    da.Fill(tableName, "Tablev")
+                                    Try
+                                        da.Fill(tableName, "Tablev")
+                                    Catch ex As Exception
+                                        Conn.Close()
+                                        MsgBox(ex.Message)
+                                        Exit Sub
+                                    End Try
                                     Conn.Close()
                                     Dim avg_1 As Double = 0
                                     Dim ass_b_ As Double = 0
@@ -178,8 +182,8 @@ Partial Public Class entag
                     rw = dg_ent.Rows(rw0)
                     ' Merging adds the entered count to the count already on the row.
                     rw.Cells("sf_count_ent").Value = CDbl(countt_ent.Text) + CDbl(rw.Cells("sf_count_ent").Value)
-                    rw.Cells("Added_ent").Value = CDbl(countt_ent.Text) - CDbl(rw.Cells("sf_count_ent").Value)
-                    rw.Cells("sf_total_ent").Value = (Val(rw.Cells("Added_ent").Value) * sale_p_ent.Text + CDbl(rw.Cells("sf_total_ent").Value)).ToString("#.00")
+                    rw.Cells("Added_ent").Value = CDbl(countt_ent.Text) - CDbl(s_raseed_ent.Text)
+                    rw.Cells("sf_total_ent").Value = (Val(rw.Cells("Added_ent").Value) * Val(sale_p_ent.Text) + CDbl(rw.Cells("sf_total_ent").Value)).ToString("#.00")
                 End If
                 cleartxt_ent()
                 Call re_sum_gard_ent()
@@ -220,7 +224,7 @@ Partial Public Class entag
                     r("shohna_ent") = 0
                     r("tot_ent") = tot0_ent.Text
                     r("fs_code_ent") = fs_code.Text
-                    r("wasf_ent") = NZ(DLookup("wasf", "kinds", "k_code like '%" & SqlText(k_n_nom0_ent.Text) & "%'"))
+                    r("wasf_ent") = NZ(DLookup("wasf", "kinds", "k_code = '" & SqlText(k_n_nom0_ent.Text) & "'"))
                     DSet22.Tables("sub_entag2").Rows.Add(r)
                     ' Serials are renumbered from 1 after the table row is added, so the numbering
                     ' matches the grid order.
@@ -231,8 +235,8 @@ Partial Public Class entag
                     Dim rw As New DataGridViewRow
                     rw = dg_ent.Rows(rw0)
                     rw.Cells("sf_count_ent").Value = Val(countt_ent.Text) + Val(rw.Cells("sf_count_ent").Value)
-                    rw.Cells("Added_ent").Value = CDbl(countt_ent.Text) - CDbl(rw.Cells("sf_count_ent").Value)
-                    rw.Cells("sf_total_ent").Value = (Val(rw.Cells("Added_ent").Value) * sale_p_ent.Text + CDbl(rw.Cells("sf_total_ent").Value)).ToString("#.00")
+                    rw.Cells("Added_ent").Value = CDbl(countt_ent.Text) - CDbl(s_raseed_ent.Text)
+                    rw.Cells("sf_total_ent").Value = (Val(rw.Cells("Added_ent").Value) * Val(sale_p_ent.Text) + CDbl(rw.Cells("sf_total_ent").Value)).ToString("#.00")
                 End If
                 cleartxt_ent()
                 Call re_sum_gard_ent()
@@ -257,9 +261,9 @@ Partial Public Class entag
     End Sub
     Private Sub dg_ent_CellContentClick(ByVal sender As Object, ByVal e As _
     System.Windows.Forms.DataGridViewCellEventArgs) Handles dg_ent.CellContentClick
-        ' Nothing happens without a selected row, and a click on the row header column (-1) is
-        ' ignored. Content clicks in columns other than edit and delete only show the prompt to
-        ' pick an item.
+        ' Without a selected row only the prompt to pick an item shows, and a click on the row
+        ' header column (-1) is ignored. Content clicks in columns other than edit and delete do
+        ' nothing.
         If dg_ent.SelectedRows.Count > 0 Then
             If e.ColumnIndex = -1 Then Exit Sub
             If dg_ent.Columns(e.ColumnIndex).Name = "edit_ent" Then
@@ -288,10 +292,9 @@ Partial Public Class entag
                     Exit Sub
                 End If
                 Exit Sub
-            Else
-                msgbox_f0("اختر صنف للتعديل عليه")
-                Exit Sub
             End If
+        Else
+            msgbox_f0("اختر صنف للتعديل عليه")
         End If
     End Sub
     Private Sub s_date_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles s_date.Leave
@@ -339,11 +342,13 @@ Partial Public Class entag
     Private Sub stor_name_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stor_name.SelectionChangeCommitted
         On Error Resume Next
         ' SelectionChangeCommitted fires only on a user choice, not when the list is set from
-        ' code. On a failed lookup the old store id is kept.
+        ' code. On a failed lookup the store id is left empty.
+        stor_id_to.Text = ""
         stor_id_to.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & SqlText(stor_name.Text) & "'"))
     End Sub
     Private Sub stor_name_ent_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stor_name_ent.SelectionChangeCommitted
         On Error Resume Next
+        stor_id.Text = ""
         stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & SqlText(stor_name.Text) & "'"))
     End Sub
 
