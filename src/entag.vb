@@ -34,32 +34,31 @@ Partial Public Class entag
 
             k_n_nom.Focus()
 
-        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length > 8 Then
+        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length >= 8 Then
 
-            ' The LIKE pattern wraps the typed digits in %, so any stored barcode that contains
-            ' them matches, not only an exact barcode.
-            If NZ(DLookup("k_code", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")) <> 0 Then
+            ' A unit's barcode field may hold several barcodes joined by dashes; only one equal to the typed digits matches.
+            If NZ(DLookup("k_code", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")) <> 0 Then
 
                 ' The balance is taken only when the item has a row for the selected store.
                 ' Otherwise s_raseed keeps its previous value. A k_nosale item always shows a
                 ' balance of 0.
-                If Not IsDBNull(DLookup("raseed", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%' and stor_name='" & SqlText(stor_name_ent.Text) & "'")) Then
+                If Not IsDBNull(DLookup("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%' and stor_name='" & SqlText(stor_name_ent.Text) & "'")) Then
 
-                    If DLookup("k_nosale", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%' ") = True Then
+                    If DLookup("k_nosale", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%' ") = True Then
                         s_raseed.Text = 0
 
 
                     Else
-                        s_raseed.Text = NZ(DLookup("raseed", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%' and stor_name='" & SqlText(stor_name_ent.Text) & "'"))
+                        s_raseed.Text = NZ(DLookup("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%' and stor_name='" & SqlText(stor_name_ent.Text) & "'"))
 
                     End If
 
                 End If
 
 
-                k_n_nom0.Text = DLookup("k_code", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")
-                k_name0.Text = DLookup("k_name", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")
-                k_unit_name0.Text = DLookup("k_unit_name", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")
+                k_n_nom0.Text = DLookup("k_code", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")
+                k_name0.Text = DLookup("k_name", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")
+                k_unit_name0.Text = DLookup("k_unit_name", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")
 
 
                 ' Sums sf_count over grid rows with the same code and unit, so ssm is the quantity
@@ -110,7 +109,13 @@ Partial Public Class entag
                             Cmd_lst1.Parameters.AddWithValue("@sf_k_unit_name", k_unit_name0.Text)
                             Dim Cda_lst1 As New System.Data.SqlClient.SqlDataAdapter(Cmd_lst1)
                             Dim ds_lst1 As New DataSet
-                            Cda_lst1.Fill(ds_lst1, "Tablev")
+                            Try
+                                Cda_lst1.Fill(ds_lst1, "Tablev")
+                            Catch ex As Exception
+                                Conn.Close()
+                                MsgBox(ex.Message)
+                                Exit Sub
+                            End Try
                             Conn.Close()
 
                             ' Walk purchases newest first and keep a running weighted average
@@ -144,7 +149,7 @@ Partial Public Class entag
                 End If
 
 
-            ElseIf NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")) = 0 Then
+            ElseIf NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")) = 0 Then
                 msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
                 ' The answer is read from msgbox_3 after msgbox_30 returns. No and Cancel both
                 ' just reselect the typed text.
@@ -182,12 +187,12 @@ Partial Public Class entag
 
             k_n_nom_ent.Focus()
 
-        ElseIf IsNumeric(k_n_nom_ent.Text) And k_n_nom_ent.Text.Length > 8 Then
+        ElseIf IsNumeric(k_n_nom_ent.Text) And k_n_nom_ent.Text.Length >= 8 Then
 
-            If NZ(DLookup("k_code", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom_ent.Text) & "%'")) <> 0 Then
+            If NZ(DLookup("k_code", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom_ent.Text) & "-%'")) <> 0 Then
 
-                If Not IsDBNull(DLookup("raseed", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom_ent.Text) & "%' and stor_name='" & SqlText(stor_name_ent.Text) & "'")) Then
-                    If DLookup("k_nosale", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom_ent.Text) & "%' ") = True Then
+                If Not IsDBNull(DLookup("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom_ent.Text) & "-%' and stor_name='" & SqlText(stor_name_ent.Text) & "'")) Then
+                    If DLookup("k_nosale", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom_ent.Text) & "-%' ") = True Then
                         s_raseed_ent.Text = 0
                     Else
                         ' In this variant the displayed balance is "0" on both branches.
@@ -198,9 +203,9 @@ Partial Public Class entag
                 End If
 
 
-                k_n_nom0_ent.Text = DLookup("k_code", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom_ent.Text) & "%'")
-                k_name0_ent.Text = DLookup("k_name", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom_ent.Text) & "%'")
-                k_unit_name0_ent.Text = DLookup("k_unit_name", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom_ent.Text) & "%'")
+                k_n_nom0_ent.Text = DLookup("k_code", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom_ent.Text) & "-%'")
+                k_name0_ent.Text = DLookup("k_name", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom_ent.Text) & "-%'")
+                k_unit_name0_ent.Text = DLookup("k_unit_name", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom_ent.Text) & "-%'")
 
 
                 Dim x As String = 0, y As Integer = 0
@@ -212,6 +217,24 @@ Partial Public Class entag
                     End If
                 Next
                 ssm_ent.Text = x
+                ' The balance is reset to 0 and recomputed only when p_rassed is False or
+                ' ent_p_cost is "3". The "#.00" format shows zero as ".00", which Val still reads
+                ' as 0.
+                chk_raseed_ent.Text = 0
+                If GlobalVariables.p_rassed = False Or GlobalVariables.ent_p_cost = "3" Then
+
+                    ' With u_fasl on, the balance covers only the current year. Otherwise it
+                    ' covers every year for the branch.
+                    If GlobalVariables.u_fasl = True Then
+                        chk_raseed_ent.Text = Val(Dsum("raseed", "f_in_2", "k_code='" & SqlText(k_n_nom0_ent.Text) & "' and k_unit_name='" & SqlText(k_unit_name0_ent.Text) & "' and yr ='" & GlobalVariables.curnt_year & "' and branch_id = '" & GlobalVariables.c_Branch_Id & "'")).ToString("#.00")
+
+                    Else
+                        chk_raseed_ent.Text = Val(Dsum("raseed", "f_in_2", "k_code='" & SqlText(k_n_nom0_ent.Text) & "' and k_unit_name='" & SqlText(k_unit_name0_ent.Text) & "' and branch_id = '" & GlobalVariables.c_Branch_Id & "'")).ToString("#.00")
+
+                    End If
+
+
+                End If
 
 
 
@@ -240,7 +263,13 @@ Partial Public Class entag
                             Cmd_lst1.Parameters.AddWithValue("@sf_k_unit_name", k_unit_name0_ent.Text)
                             Dim Cda_lst1 As New System.Data.SqlClient.SqlDataAdapter(Cmd_lst1)
                             Dim ds_lst1 As New DataSet
-                            Cda_lst1.Fill(ds_lst1, "Tablev")
+                            Try
+                                Cda_lst1.Fill(ds_lst1, "Tablev")
+                            Catch ex As Exception
+                                Conn.Close()
+                                MsgBox(ex.Message)
+                                Exit Sub
+                            End Try
                             Conn.Close()
 
                             For x111 = 0 To ds_lst1.Tables(0).Rows.Count - 1
@@ -262,26 +291,8 @@ Partial Public Class entag
                 If ChkB1_ent.Checked = True Then
                     Button1_ent.PerformClick()
                 End If
-                ' The balance is reset to 0 and recomputed only when p_rassed is False or
-                ' ent_p_cost is "3". The "#.00" format shows zero as ".00", which Val still reads
-                ' as 0.
-                chk_raseed_ent.Text = 0
-                If GlobalVariables.p_rassed = False Or GlobalVariables.ent_p_cost = "3" Then
 
-                    ' With u_fasl on, the balance covers only the current year. Otherwise it
-                    ' covers every year for the branch.
-                    If GlobalVariables.u_fasl = True Then
-                        chk_raseed_ent.Text = Val(Dsum("raseed", "f_in_2", "k_code='" & SqlText(k_n_nom0_ent.Text) & "' and k_unit_name='" & SqlText(k_unit_name0_ent.Text) & "' and yr ='" & GlobalVariables.curnt_year & "' and branch_id = '" & GlobalVariables.c_Branch_Id & "'")).ToString("#.00")
-
-                    Else
-                        chk_raseed_ent.Text = Val(Dsum("raseed", "f_in_2", "k_code='" & SqlText(k_n_nom0_ent.Text) & "' and k_unit_name='" & SqlText(k_unit_name0_ent.Text) & "' and branch_id = '" & GlobalVariables.c_Branch_Id & "'")).ToString("#.00")
-
-                    End If
-
-
-                End If
-
-            ElseIf NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlText(k_n_nom_ent.Text) & "%'")) = 0 Then
+            ElseIf NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom_ent.Text) & "-%'")) = 0 Then
                 msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
                 If msgbox_3.DialogResult = Windows.Forms.DialogResult.Yes Then
                     kind_in.Left = k_n_nom_ent.Left + k_n_nom_ent.Width - kind_in.Width
@@ -505,7 +516,7 @@ Partial Public Class entag
         If repet = False Then rowInd = -1
         If rowInd <> -1 Then
             Dim r As DataGridViewRow = dg.Rows(rowInd)
-            r.Cells("sf_count").Value = CDbl(countt.Text) + CDbl(r.Cells("sf_count").Value)
+            r.Cells("sf_count").Value = Val(countt.Text) + Val(r.Cells("sf_count").Value)
             r.Cells("added").Value = CDbl(r.Cells("sf_count").Value) - CDbl(r.Cells("sf_raseed").Value)
         ElseIf hala.Text = "new" Then
             dg.Rows.Add()
@@ -525,8 +536,8 @@ Partial Public Class entag
                 .Cells("tot").Value = tot0.Text
                 .Cells("fs_code1").Value = fs_code.Text
                 .Cells("setu").Value = "new"
-                .Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code like '%" & SqlText(k_n_nom0.Text) & "%'"))
-                .Cells("model").Value = NZ(DLookup("model", "kinds", "k_code like '%" & SqlText(k_n_nom0.Text) & "%'"))
+                .Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code = '" & SqlText(k_n_nom0.Text) & "'"))
+                .Cells("model").Value = NZ(DLookup("model", "kinds", "k_code = '" & SqlText(k_n_nom0.Text) & "'"))
             End With
         ElseIf hala.Text = "edit" Then
             Dim row As DataRow = DSet2.Tables("sub_entag1").NewRow
