@@ -35,7 +35,8 @@ Partial Public Class f_purch
     Private Sub stor_name_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles stor_name.SelectionChangeCommitted
         On Error Resume Next
         ' Single quotes are doubled so store names with apostrophes still match. If the lookup
-        ' raises, stor_id keeps its previous value.
+        ' raises, stor_id is left empty.
+        stor_id.Text = ""
         stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & Replace(stor_name.Text, "'", "''") & "'"))
 
     End Sub
