@@ -12,6 +12,7 @@ Partial Public Class f_purch
         f_hala.Enabled = False
         fs_ref.Enabled = False
         Button1.Enabled = False
+        dg.Enabled = False
         stor_name.Enabled = False
         box_name.Enabled = False
         Button14.Enabled = False
@@ -48,7 +49,7 @@ Partial Public Class f_purch
         f_hala.Enabled = True
         fs_ref.Enabled = True
         Button1.Enabled = True
-        ' lok_b never sets dg, so dg keeps whatever state it had before the lock.
+        ' lok_b disables dg, so it is re-enabled here.
         dg.Enabled = True
         stor_name.Enabled = True
         box_name.Enabled = True
