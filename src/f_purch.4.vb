@@ -232,8 +232,8 @@ Partial Public Class f_purch
                     .Rows(.Rows.Count - 1).Cells("tot").Value = tot0.Text
                     .Rows(.Rows.Count - 1).Cells("fs_code1").Value = fs_code.Text
                     .Rows(.Rows.Count - 1).Cells("setu").Value = "new"
-                    .Rows(.Rows.Count - 1).Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code like '%" & Replace(k_n_nom0.Text, "'", "''") & "%'"))
-                    .Rows(.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code like '%" & Replace(k_n_nom0.Text, "'", "''") & "%'"))
+                    .Rows(.Rows.Count - 1).Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code='" & Replace(k_n_nom0.Text, "'", "''") & "'"))
+                    .Rows(.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code='" & Replace(k_n_nom0.Text, "'", "''") & "'"))
                     .Rows(.Rows.Count - 1).Cells("new_sale").Value = sale_p2.Text
                     ' A line is flagged when the new sale price differs from the stored one. div1
                     ' counts these flags.
@@ -284,7 +284,7 @@ Partial Public Class f_purch
                     .Item("shohna") = 0
                     .Item("tot") = tot0.Text
                     .Item("fs_code") = fs_code.Text
-                    .Item("wasf") = NZ(DLookup("wasf", "kinds", "k_code like '%" & Replace(k_n_nom0.Text, "'", "''") & "%'"))
+                    .Item("wasf") = NZ(DLookup("wasf", "kinds", "k_code='" & Replace(k_n_nom0.Text, "'", "''") & "'"))
                     .Item("new_sale") = sale_p2.Text
                     If sale_p2.Text <> d_sale_p2.Text Then
                         .Item("dev") = "dev"
@@ -419,8 +419,6 @@ ByVal c As Int16) As Integer
 
         kind_in.Close()
 
-        ' Digit-only text of exactly 8 characters matches none of these branches, so leaving the
-        ' field then does nothing.
         If Not IsNumeric(k_n_nom.Text) And k_n_nom0.Text.Length = 0 And k_n_nom.Text.Length <> 0 Then
             k_n_nom.Focus()
             Exit Sub
@@ -430,15 +428,15 @@ ByVal c As Int16) As Integer
 
 
 
-        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length > 8 Then
-            ' The barcode is matched with LIKE '%…%', so a partial barcode can hit some other
-            ' item. Doubling quotes keeps the text inside the SQL literal.
-            If NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & Replace(k_n_nom.Text, "'", "''") & "%'")) <> 0 Then
+        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length >= 8 Then
+            ' A unit's barcode field may hold several barcodes joined by dashes; only one equal to the typed digits matches. Doubling quotes keeps the text
+            ' inside the SQL literal.
+            If NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & Replace(k_n_nom.Text, "'", "''") & "-%'")) <> 0 Then
 
 
-                k_n_nom0.Text = DLookup("k_code", "f_in", "k_unit_barcode like '%" & Replace(k_n_nom.Text, "'", "''") & "%'")
-                k_name0.Text = DLookup("k_name", "f_in", "k_unit_barcode like '%" & Replace(k_n_nom.Text, "'", "''") & "%'")
-                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "k_unit_barcode like '%" & Replace(k_n_nom.Text, "'", "''") & "%'")
+                k_n_nom0.Text = DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & Replace(k_n_nom.Text, "'", "''") & "-%'")
+                k_name0.Text = DLookup("k_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & Replace(k_n_nom.Text, "'", "''") & "-%'")
+                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & Replace(k_n_nom.Text, "'", "''") & "-%'")
 
                 ' Price, discount and tax rate start at 0, so chk_tax below yields a tax of 0
                 ' until staff enter a price.
@@ -454,7 +452,7 @@ ByVal c As Int16) As Integer
 
                 chk_tax()
 
-            ElseIf NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & Replace(k_n_nom.Text, "'", "''") & "%'")) = 0 Then
+            ElseIf NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & Replace(k_n_nom.Text, "'", "''") & "-%'")) = 0 Then
                 msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
 
                 If msgbox_3.DialogResult = Windows.Forms.DialogResult.Yes Then
@@ -465,7 +463,7 @@ ByVal c As Int16) As Integer
                     kind_in.s1.Text = k_n_nom.Text
                     kind_in.stor_name0.Text = stor_name.Text
                     ' Tells kind_in which form opened it.
-                    kind_in.f.Text = "f_sale"
+                    kind_in.f.Text = "f_purch"
 
                     kind_in.fill_all_kinds()
                     kind_in.Show()
@@ -492,10 +490,10 @@ ByVal c As Int16) As Integer
             If ac_tax.Checked = False Then
 
                 If k_tax.Checked = True Then
-                    ' Tax is charged on count × price less one unit discount, rounded to 2 places
-                    ' away from zero. For count 4, price 50, pu_k 5 and rate 15: (200 - 5) × 15 /
-                    ' 100 = 29.25. CDbl throws on empty text.
-                    pu_tax.Text = Math.Round(((CDbl((countt.Text)) * CDbl(sale_p.Text)) - CDbl(pu_k.Text)) * CDbl(k_tax_valu.Text) / 100, 2, MidpointRounding.AwayFromZero)
+                    ' Tax is charged on count × price less the unit discount times count, rounded to
+                    ' 2 places away from zero. For count 4, price 50, pu_k 5 and rate 15: (200 - 20)
+                    ' × 15 / 100 = 27. CDbl throws on empty text.
+                    pu_tax.Text = Math.Round(((CDbl((countt.Text)) * CDbl(sale_p.Text)) - CDbl(pu_k.Text) * CDbl(countt.Text)) * CDbl(k_tax_valu.Text) / 100, 2, MidpointRounding.AwayFromZero)
                 ElseIf k_tax.Checked = False Then
                     pu_tax.Text = 0
                 End If
