@@ -61,6 +61,7 @@ Partial Public Class f_purch
                 ac_tax.Checked = acount_in1.ListView1.SelectedItems(0).SubItems(4).Text
 
         End Select
+        acount_in1.Dispose()
     End Sub
 
     ''' <summary>
