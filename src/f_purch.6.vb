@@ -7,12 +7,15 @@ Imports DevExpress.XtraBars
 Partial Public Class f_purch
     Inherits System.Windows.Forms.Form
 
+    Private sav_ok As Boolean
+
     ''' <summary>
     ''' Writes the voucher header and its lines according to hala. The row count and voucher type
     ''' checks repeat those in Button4_Click, so sav refuses an empty or untyped voucher when called
     ''' directly.
     ''' </summary>
     Sub sav()
+        sav_ok = False
         If dg.RowCount > 0 Then
             If String.IsNullOrEmpty(s_kind.Text) Then
                 msgbox_f0("لا يمكن الحفظ بدون نوع السند")
@@ -114,8 +117,13 @@ Partial Public Class f_purch
                     ' SqlConnection throws.
                     Conn.Close()
                     up_sale()
+                    sav_ok = True
                     in_sub_fatora()
-                    msgbox_save2n("تم حفظ سند الإضافة بنجاح ")
+                    If sav_ok Then
+                        msgbox_save2n("تم حفظ سند الإضافة بنجاح ")
+                    Else
+                        msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                    End If
 
 
                 End If
@@ -176,9 +184,8 @@ Partial Public Class f_purch
                 Comm.Parameters.AddWithValue("@emplo_emplo_name", emplo_emplo_name.Text)
                 Comm.Parameters.AddWithValue("@cost_center_id", cost_center_id.Text)
                 Comm.Parameters.AddWithValue("@cost_center_w_s", cost_center_w_s.Text)
-                ' The date is sent as text in month/day/year order, and the server converts it
-                ' into the column.
-                Comm.Parameters.AddWithValue("@fs_date", Format(CDate(s_date.Text), "MM/dd/yyyy"))
+                ' The date is sent as a date. CDate reads s_date using the current culture.
+                Comm.Parameters.AddWithValue("@fs_date", CDate(s_date.Text))
                 Comm.Parameters.AddWithValue("@yr_h", Strings.Right(s_date_h.Text, 4))
                 Comm.Parameters.AddWithValue("@khasm_code", GlobalVariables.f_p_khasm_code & "")
                 Comm.Parameters.AddWithValue("@amr_shera_nom", amr_shera_nom.Text)
@@ -197,9 +204,10 @@ Partial Public Class f_purch
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
+                Exit Sub
             End Try
-            ' This Try runs even when the header update above failed, and the success message
-            ' after it is shown in either case.
+            ' This Try runs only when the header update above succeeded, and the success message
+            ' after it is shown only when saving the lines succeeded too.
             Try
                 ' In the edit path prices are pushed before the lines are saved, while the new
                 ' path does it after the header insert.
@@ -236,11 +244,12 @@ Partial Public Class f_purch
                     ' the changes pending, so the next save sends them again.
                     DSet2.AcceptChanges()
                 End If
+                sav_ok = True
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 02 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
             End Try
-            msgbox_save2n("تم حفظ سند الإضافة بنجاح ")
+            If sav_ok Then msgbox_save2n("تم حفظ سند الإضافة بنجاح ")
         End If
     End Sub
 
@@ -306,7 +315,10 @@ Partial Public Class f_purch
             Exit Sub
         End If
         sav()
-        ' These steps and the switch to view run even when sav showed an error. After this, sav
+        If Not sav_ok Then
+            Exit Sub
+        End If
+        ' These steps and the switch to view run only when sav completed the save. After this, sav
         ' does nothing until hala is set back to "new" or "edit".
         lok_b()
         div1()
