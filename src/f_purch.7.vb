@@ -11,8 +11,8 @@ Partial Public Class f_purch
     ''' <summary>
     ''' Writes each grid row by its state in column 20: "new" rows are inserted and "edit" rows
     ''' update the row whose oto equals column 17. Rows in any other state are skipped. There is no
-    ''' transaction, so the first row that throws ends the loop silently: rows written before it
-    ''' stay saved and later rows are not written.
+    ''' transaction, so the first row that throws ends the loop and clears sav_ok: rows written
+    ''' before it stay saved and later rows are not written.
     ''' </summary>
     Public Sub in_sub_fatora()
         Try
@@ -74,7 +74,7 @@ Partial Public Class f_purch
                     mycomand2.Parameters.AddWithValue("@serials", dg.Item(15, i).Value & "")
                     mycomand2.Parameters.AddWithValue("@shohna", dg.Item(16, i).Value & "")
                     mycomand2.Parameters.AddWithValue("@model", dg.Item(21, i).Value & "")
-                    mycomand2.Parameters.AddWithValue("@wasf", dg.Item(22, i).Value & "")
+                    mycomand2.Parameters.AddWithValue("@wasf", dg.Item(23, i).Value & "")
                     mycomand2.Parameters.AddWithValue("@new_sale", dg.Item("new_sale", i).Value & "")
                     mycomand2.Parameters.AddWithValue("@dev", dg.Item("dev", i).Value & "")
                     mycomand2.Parameters.AddWithValue("@up_d", dg.Item("up_d", i).Value & "")
@@ -87,6 +87,8 @@ Partial Public Class f_purch
                 End If
             Next
         Catch
+            Conn.Close()
+            sav_ok = False
         End Try
 
     End Sub
@@ -183,6 +185,7 @@ Partial Public Class f_purch
 
         ' Saving comes before printing because the reports read the saved lines from the database.
         sav()
+        If Not sav_ok Then Exit Sub
 
         If C_pr Then
 
@@ -351,7 +354,7 @@ Partial Public Class f_purch
     ''' <summary>
     ''' Proposes the next voucher number as the highest existing code plus one. CONVERT(INT) makes
     ''' codes compare as numbers; as text, "9" would outrank "10" and give 10 instead of 11. On any
-    ''' error fs_code keeps its previous value.
+    ''' error fs_code is emptied and the error shown.
     ''' </summary>
     Public Sub maxid_sales()
 
@@ -381,6 +384,8 @@ Partial Public Class f_purch
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            fs_code.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
 
     End Sub
