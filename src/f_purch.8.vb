@@ -145,6 +145,10 @@ Partial Public Class f_purch
             MsgBox(SqlEx.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            If Conn.State <> ConnectionState.Closed Then
+                Conn.Close()
+            End If
         End Try
 
         ' Column 5 is sf_count. This runs even when the load above failed.
