@@ -120,7 +120,9 @@ Partial Public Class f_purch
             memo.a7.Text = NZ(DLast("oto", "sf_cost", "sub_purch", "sf_k_code='" & kCode & "' and sf_k_unit_name='" & kUnit & "'"))
             memo.a8.Text = Math.Round(NZ(DLookup("av", "purch_av", "sf_k_code= '" & kCode & "' and sf_k_unit_name= '" & kUnit & "'")), 2)
             If Not String.IsNullOrEmpty(imgName) Then
+                Dim oldImg As System.Drawing.Image = memo.Pic1.Image
                 memo.Pic1.Image = System.Drawing.Image.FromFile(DLookup2("img_path", "prop") & "\" & imgName)
+                If oldImg IsNot Nothing Then oldImg.Dispose()
             End If
 
             fill_rassed()
@@ -205,6 +207,7 @@ Partial Public Class f_purch
             End If
             acount_in1.Focus()
             acount_in1.s1.Focus()
+            acount_in1.Dispose()
 
         End If
 
@@ -407,6 +410,7 @@ Partial Public Class f_purch
             emplo_u_nom.Text = fr.ListView1.SelectedItems.Item(0).SubItems.Item(1).Text
             emplo_emplo_name.Text = fr.ListView1.SelectedItems.Item(0).SubItems.Item(2).Text
         End If
+        fr.Dispose()
     End Sub
 
     Private Sub Button16_Click_1(sender As Object, e As EventArgs) Handles Button16.Click
@@ -426,6 +430,7 @@ Partial Public Class f_purch
                 cost_center_w_s.Text = fr.ListView1.SelectedItems.Item(0).SubItems.Item(2).Text
             End If
         End If
+        fr.Dispose()
     End Sub
 
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
