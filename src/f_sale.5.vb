@@ -44,7 +44,7 @@ Partial Public Class f_sale
 
                 ' Example: stock 10, already listed 4, requested 7. Then 10 - 4 = 6 < 7, so the
                 ' line is refused and countt is set to the 6 still available.
-                If Val(chk_raseed.Text) - Val(ssm.Text) < Val(countt.Text) Then
+                If GlobalVariables.p_rassed = False AndAlso Val(chk_raseed.Text) - Val(ssm.Text) < Val(countt.Text) Then
                     msgbox_f0("الرصيد المتوفر لا يكفي الكمية المصروفه")
                     countt.Focus()
                     countt.Text = Val(chk_raseed.Text) - Val(ssm.Text)
@@ -106,8 +106,11 @@ Partial Public Class f_sale
                                     Dim adpd As New SqlDataAdapter(cmdp)
                                     Dim dst As New DataSet
 
-                                    adpd.Fill(dst, "Tablev")
-                                    Conn.Close()
+                                    Try
+                                        adpd.Fill(dst, "Tablev")
+                                    Finally
+                                        Conn.Close()
+                                    End Try
                                     Dim sm_count As Double = 0
                                     Dim sm_total As Double = 0
 
@@ -138,9 +141,9 @@ Partial Public Class f_sale
                         .Rows(.Rows.Count - 1).Cells("tot").Value = tot0.Text
                         .Rows(.Rows.Count - 1).Cells("fs_code1").Value = fs_code.Text
                         .Rows(.Rows.Count - 1).Cells("setu").Value = "new"
-                        ' The kinds lookup matches by containment (Like '%code%'), not equality.
-                        .Rows(.Rows.Count - 1).Cells("wasf").Value = DLookup("wasf", "kinds", "k_code Like '%" & k_n_nom0.Text.Replace("'", "''") & "%'")
-                        .Rows(.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code like '%" & k_n_nom0.Text.Replace("'", "''") & "%'"))
+                        ' The kinds lookup matches the item code exactly.
+                        .Rows(.Rows.Count - 1).Cells("wasf").Value = DLookup("wasf", "kinds", "k_code='" & k_n_nom0.Text.Replace("'", "''") & "'")
+                        .Rows(.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code='" & k_n_nom0.Text.Replace("'", "''") & "'"))
                         .Rows(.Rows.Count - 1).Cells("matlop").Value = NZ(countt_mt.Text)
                     End With
 
@@ -149,8 +152,8 @@ Partial Public Class f_sale
 
                     r = dg.Rows(q2)
                     ' Merging adds to the quantity and the sale total of the matched row.
-                    r.Cells("sf_count").Value = CDbl(countt.Text) + CDbl(r.Cells("sf_count").Value)
-                    r.Cells("sf_b_total").Value = Val(Val(countt.Text) * CDbl(sale_p.Text)) + CDbl(r.Cells("sf_b_total").Value)
+                    r.Cells("sf_count").Value = Val(countt.Text) + Val(r.Cells("sf_count").Value)
+                    r.Cells("sf_b_total").Value = Val(Val(countt.Text) * Val(sale_p.Text)) + Val(r.Cells("sf_b_total").Value)
                     Select Case GlobalVariables.u_p_cost
                         Case "1"
                             r.Cells("sf_cost").Value = NZ(DLookup("k_uint_puy", "f_in", "k_code='" & k_n_nom0.Text.Replace("'", "''") & "' and k_unit_name ='" & k_unit_name0.Text.Replace("'", "''") & "'"))
@@ -172,8 +175,11 @@ Partial Public Class f_sale
                                 Dim adpd As New SqlDataAdapter(cmdp)
                                 Dim dst As New DataSet
 
-                                adpd.Fill(dst, "Tablev")
-                                Conn.Close()
+                                Try
+                                    adpd.Fill(dst, "Tablev")
+                                Finally
+                                    Conn.Close()
+                                End Try
                                 Dim sm_count As Double = 0
                                 Dim sm_total As Double = 0
 
@@ -241,8 +247,11 @@ Partial Public Class f_sale
                                 Dim adpd As New SqlDataAdapter(cmdp)
                                 Dim dst As New DataSet
 
-                                adpd.Fill(dst, "Tablev")
-                                Conn.Close()
+                                Try
+                                    adpd.Fill(dst, "Tablev")
+                                Finally
+                                    Conn.Close()
+                                End Try
                                 Dim sm_count As Double = 0
                                 Dim sm_total As Double = 0
 
@@ -266,8 +275,8 @@ Partial Public Class f_sale
                     rowww("shohna") = 0
                     rowww("tot") = tot0.Text
                     rowww("fs_code") = fs_code.Text
-                    rowww("wasf") = DLookup("wasf", "kinds", "k_code like '%" & k_n_nom0.Text.Replace("'", "''") & "%'")
-                    rowww("shamel") = NZ(DLookup("shamel", "kinds", "k_code like '%" & k_n_nom0.Text.Replace("'", "''") & "%'"))
+                    rowww("wasf") = DLookup("wasf", "kinds", "k_code='" & k_n_nom0.Text.Replace("'", "''") & "'")
+                    rowww("shamel") = NZ(DLookup("shamel", "kinds", "k_code='" & k_n_nom0.Text.Replace("'", "''") & "'"))
                     rowww("matlop") = NZ(countt_mt.Text)
 
                     DSet2.Tables("sf_sale").Rows.Add(rowww)
@@ -282,7 +291,7 @@ Partial Public Class f_sale
 
                     r = dg.Rows(q2)
                     r.Cells("sf_count").Value = Val(countt.Text) + Val(r.Cells("sf_count").Value).ToString("#.00")
-                    r.Cells("sf_b_total").Value = (Val(Val(countt.Text) * CDbl(sale_p.Text)) + CDbl(r.Cells("sf_b_total").Value)).ToString("#.00")
+                    r.Cells("sf_b_total").Value = (Val(Val(countt.Text) * Val(sale_p.Text)) + CDbl(r.Cells("sf_b_total").Value)).ToString("#.00")
                     Select Case GlobalVariables.u_p_cost
                         Case "1"
                             r.Cells("sf_cost").Value = NZ(DLookup("k_uint_puy", "f_in", "k_code='" & k_n_nom0.Text.Replace("'", "''") & "' and k_unit_name ='" & k_unit_name0.Text.Replace("'", "''") & "'"))
@@ -304,8 +313,11 @@ Partial Public Class f_sale
                                 Dim adpd As New SqlDataAdapter(cmdp)
                                 Dim dst As New DataSet
 
-                                adpd.Fill(dst, "Tablev")
-                                Conn.Close()
+                                Try
+                                    adpd.Fill(dst, "Tablev")
+                                Finally
+                                    Conn.Close()
+                                End Try
                                 Dim sm_count As Double = 0
                                 Dim sm_total As Double = 0
 
@@ -395,7 +407,7 @@ Partial Public Class f_sale
         On Error Resume Next
         Dim f As Decimal
         For i As Short = 0 To dg.RowCount - 1
-            If dg.Item(w, i).Value = "True" Then
+            If Convert.ToString(dg.Item(w, i).Value) = "True" Then
                 f += Val(dg.Item(c, i).Value)
             Else : f += 0
 
