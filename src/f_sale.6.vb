@@ -11,6 +11,8 @@ Partial Public Class f_sale
         Return value.Replace("'", "''")
     End Function
 
+    Private sav_failed As Boolean
+
     Public Sub leave_code()
         kind_in.Close()
         Dim k_n_nom_mizan As String
@@ -22,6 +24,7 @@ Partial Public Class f_sale
         ElseIf IsNumeric(k_n_nom.Text) = True And k_n_nom0.Text.Length = 0 And k_n_nom.Text.Length < 8 Then
             k_n_nom.Focus()
         ElseIf IsNumeric(k_n_nom.Text) = True And k_n_nom.Text.Length >= 8 Then
+            mizan_vr = False
 
             ' Scale-label check. The barcode must be exactly u_miz_tall characters and start with
             ' the two characters in u_miz_begn. Mid is 1-based, so the item code starts at
@@ -31,11 +34,11 @@ Partial Public Class f_sale
                 If k_n_nom.Text.Length = u_miz_tall Then
                     If Mid(k_n_nom.Text, 1, 2) = u_miz_begn Then
                         k_n_nom_mizan = Mid(k_n_nom.Text, 3, u_miz_code)
-                        k_n_nom_mizan = DLookup("k_unit_barcode", "f_in", "k_code ='" & SqlLiteralText(k_n_nom_mizan) & "'")
+                        k_n_nom_mizan = Convert.ToString(DLookup("k_unit_barcode", "f_in", "k_code ='" & SqlLiteralText(k_n_nom_mizan) & "'"))
                         k_n_nom_wzn = Mid(k_n_nom.Text, 3 + u_miz_code, u_miz_wzn)
-                        ' mizan_vr is a form field that is cleared only after an item is found. If
-                        ' the lookup below finds nothing, it stays True into the next call.
-                        mizan_vr = True
+                        ' mizan_vr is a form field that is set only when the item code is found,
+                        ' and cleared at the start of each scan and after an item is found.
+                        mizan_vr = Not String.IsNullOrEmpty(k_n_nom_mizan)
                     End If
                 End If
             End If
@@ -47,38 +50,37 @@ Partial Public Class f_sale
                 countt.Text = k_n_nom_wzn / 1000
                 k_n_nom.Text = k_n_nom_mizan
             End If
-            ' The barcode is matched as a substring with LIKE, so a short code can match more than
-            ' one item. Every field below is read with the same pattern. SqlLiteralText only
-            ' doubles quotes, so % or _ in the text still act as wildcards.
-            If NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")) <> 0 Then
-                Me.k_nosale.Checked = DLookup("k_nosale", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
-                k_n_nom0.Text = DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
-                k_name0.Text = DLookup("k_name", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
-                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
+            ' A unit's barcode field may hold several barcodes joined by dashes; only one equal to the typed digits matches. Every field below is read with the
+            ' same criterion. SqlLiteralText doubles quotes.
+            If NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")) <> 0 Then
+                Me.k_nosale.Checked = DLookup("k_nosale", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
+                k_n_nom0.Text = DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
+                k_name0.Text = DLookup("k_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
+                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
 
                 ' This is the last price this customer paid for the barcode, or 0 when there is
                 ' none.
-                Dim v_test As Decimal = NZ(DLast("oto", "sf_sale", "last_sale_for_cust", "ac_code='" & SqlLiteralText(emplo_u_nom.Text) & "' and k_unit_barcode like'%" & SqlLiteralText(k_n_nom.Text) & "%'"))
+                Dim v_test As Decimal = NZ(DLast("oto", "sf_sale", "last_sale_for_cust", "ac_code='" & SqlLiteralText(emplo_u_nom.Text) & "' and '-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'"))
 
                 If Not String.IsNullOrEmpty(emplo_u_nom.Text) Then
                     ' With the last-price option off, or with no customer chosen, the list price
                     ' k_unit_price1 is used. With the option on, the last price is used only when
                     ' it is above zero; a negative value leaves sale_p as it was.
                     If v_chk3 = "False" Then
-                        sale_p.Text = DLookup("k_unit_price1", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
+                        sale_p.Text = DLookup("k_unit_price1", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
                     Else
                         If v_test > 0 Then
-                            sale_p.Text = NZ(DLast("oto", "sf_sale", "last_sale_for_cust", "ac_code='" & SqlLiteralText(emplo_u_nom.Text) & "' and k_unit_barcode like'%" & SqlLiteralText(k_n_nom.Text) & "%'"))
+                            sale_p.Text = NZ(DLast("oto", "sf_sale", "last_sale_for_cust", "ac_code='" & SqlLiteralText(emplo_u_nom.Text) & "' and '-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'"))
                         ElseIf v_test = 0 Then
-                            sale_p.Text = DLookup("k_unit_price1", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
+                            sale_p.Text = DLookup("k_unit_price1", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
                         End If
                     End If
                 Else
-                    sale_p.Text = DLookup("k_unit_price1", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
+                    sale_p.Text = DLookup("k_unit_price1", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
                 End If
-                k_khasm0.Text = DLookup("k_khasm", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
-                Me.k_tax.Checked = DLookup("tax", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
-                k_tax_valu.Text = DLookup("k_tax_valu", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")
+                k_khasm0.Text = DLookup("k_khasm", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
+                Me.k_tax.Checked = DLookup("tax", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
+                k_tax_valu.Text = DLookup("k_tax_valu", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")
                 ' The discount amount is percent times price over 100, so 5 and 200 give 10. Val
                 ' turns blank or non-numeric text into 0.
                 k_khasm0_c.Text = (Val(k_khasm0.Text) * Val(sale_p.Text)) / 100
@@ -88,7 +90,9 @@ Partial Public Class f_sale
                 ' nothing.
                 k_n_nom.Text = k_name0.Text
                 If u_v_image = "True" Then
+                    Dim oldImg As Image = Picx2.Image
                     Picx2.Image = Nothing
+                    If oldImg IsNot Nothing Then oldImg.Dispose()
                     Dim pathtoImg As String = DLookup("Txte_image", "kinds", "k_code ='" & SqlLiteralText(k_n_nom0.Text) & "'")
                     If Not String.IsNullOrEmpty(pathtoImg) Then
                         Picx2.Image = Image.FromFile(DLookup2("img_path", "prop") & "\" & pathtoImg)
@@ -114,7 +118,7 @@ Partial Public Class f_sale
                 If (ChkB1.Checked) Then
                     Button1.PerformClick()
                 End If
-            ElseIf NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteralText(k_n_nom.Text) & "%'")) = 0 Then
+            ElseIf NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteralText(k_n_nom.Text) & "-%'")) = 0 Then
 
                 ' The barcode is unknown. Yes opens the item search with the typed text; No and
                 ' Cancel both return to the box with its text selected.
@@ -191,6 +195,7 @@ Partial Public Class f_sale
                 emplo_emplo_name.Text = .ListView1.SelectedItems(0).SubItems(2).Text
             End If
         End With
+        em.Dispose()
     End Sub
 
     Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
@@ -222,6 +227,7 @@ Partial Public Class f_sale
     ''' other mode does nothing.
     ''' </summary>
     Public Sub sav()
+        sav_failed = False
 
         If hala.Text = "new" Then
 
@@ -237,9 +243,9 @@ Partial Public Class f_sale
                     emplo_u_nom.Text = 0
                 End If
                 Dim sQLstr As String = "INSERT INTO f_sale " & _
-                "(fs_code,s_kind,fs_date,fs_date_h,fs_time,stor_name,fs_ref,ac_code,ac_name,fs_pmethod,fs_total,fs_tak,fs_memo,user_add,date_add,f_hala,net_code,resale_code,tax_code,erad_code,khasm_code,yr,yr_h,branch_id,id_ky,gor_id,gor_id_ky,lok,emplo_u_nom,emplo_emplo_name,cost_center_id,cost_center_w_s,stor_id,sapap,talap_id_ky,waset)" & _
+                "(fs_code,s_kind,fs_date,fs_date_h,fs_time,stor_name,fs_ref,ac_code,ac_name,fs_pmethod,fs_total,fs_khasm_p,fs_khasm_c,fs_tak,fs_memo,user_add,date_add,f_hala,net_code,resale_code,tax_code,erad_code,khasm_code,yr,yr_h,branch_id,id_ky,gor_id,gor_id_ky,lok,emplo_u_nom,emplo_emplo_name,cost_center_id,cost_center_w_s,stor_id,sapap,talap_id_ky,waset)" & _
                 "values" & _
-                " (@fs_code,@s_kind,@fs_date,@fs_date_h,@fs_time,@stor_name,@fs_ref,@ac_code,@ac_name,@fs_pmethod,@fs_total,@fs_tak,@fs_memo,@user_add,@date_add,@f_hala,@net_code,@resale_code,@tax_code,@erad_code,@khasm_code,@yr,@yr_h,@branch_id,@id_ky,@gor_id,@gor_id_ky,@lok,@emplo_u_nom,@emplo_emplo_name,@cost_center_id,@cost_center_w_s,@stor_id,@sapap,@talap_id_ky,@waset)"
+                " (@fs_code,@s_kind,@fs_date,@fs_date_h,@fs_time,@stor_name,@fs_ref,@ac_code,@ac_name,@fs_pmethod,@fs_total,@fs_khasm_p,@fs_khasm_c,@fs_tak,@fs_memo,@user_add,@date_add,@f_hala,@net_code,@resale_code,@tax_code,@erad_code,@khasm_code,@yr,@yr_h,@branch_id,@id_ky,@gor_id,@gor_id_ky,@lok,@emplo_u_nom,@emplo_emplo_name,@cost_center_id,@cost_center_w_s,@stor_id,@sapap,@talap_id_ky,@waset)"
                 Dim SqlComm As New SqlCommand(sQLstr, Conn)
                 Conn.Open()
                 SqlComm.Parameters.Add("@fs_code", SqlDbType.Int).Value = fs_code.Text
@@ -292,12 +298,17 @@ Partial Public Class f_sale
                     Conn.Close()
 
                     in_sub_fatora()
-                    msgbox_save2n("تم حفظ السند بنجاح ")
+                    If sav_failed Then
+                        msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                    Else
+                        msgbox_save2n("تم حفظ السند بنجاح ")
+                    End If
                 End If
                 Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
+                sav_failed = True
             End Try
 
         ElseIf hala.Text = "edit" Then
@@ -332,9 +343,8 @@ Partial Public Class f_sale
                 earCommand.Parameters.AddWithValue("@sapap", sapap.Text)
                 earCommand.Parameters.AddWithValue("@waset", waset.Text)
                 earCommand.Parameters.AddWithValue("@talap_id_ky", talap_id_ky.Text)
-                ' The date is passed as MM/dd/yyyy text. CDate reads s_date using the current
-                ' culture.
-                earCommand.Parameters.AddWithValue("@fs_date", Format(CDate(s_date.Text), "MM/dd/yyyy"))
+                ' The date is passed as a date. CDate reads s_date using the current culture.
+                earCommand.Parameters.AddWithValue("@fs_date", CDate(s_date.Text))
                 earCommand.Parameters.AddWithValue("@fs_date_h", s_date_h.Text)
                 earCommand.Parameters.AddWithValue("@yr_h", Microsoft.VisualBasic.Right(s_date_h.Text, 4))
                 earCommand.Parameters.AddWithValue("@oto", oto.Text)
@@ -345,6 +355,7 @@ Partial Public Class f_sale
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
+                sav_failed = True
             End Try
             Try
                 Dim dsBefore As New DataSet
@@ -380,9 +391,11 @@ Partial Public Class f_sale
 
             Catch ex As Exception
                 Conn.Close()
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                sav_failed = True
             End Try
-            ' This message is shown after both blocks, whether or not either one caught an error.
-            msgbox_save2n("تم حفظ السند بنجاح ")
+            ' This message is shown only when neither block above caught an error.
+            If Not sav_failed Then msgbox_save2n("تم حفظ السند بنجاح ")
         End If
     End Sub
 
@@ -402,8 +415,9 @@ Partial Public Class f_sale
             Exit Sub
         End If
         sav()
-        ' After sav, the voucher is locked and the screen is put in view mode, whatever sav's
-        ' outcome.
+        If sav_failed Then Exit Sub
+        ' After sav, the voucher is locked and the screen is put in view mode, unless sav reported
+        ' an error.
         lok_b()
         hala.Text = "view"
         hala2.Text = "عرض"
