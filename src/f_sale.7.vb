@@ -157,6 +157,9 @@ Partial Public Class f_sale
             Next
 
         Catch
+            sav_failed = True
+        Finally
+            Conn.Close()
         End Try
     End Sub
 
@@ -190,7 +193,7 @@ Partial Public Class f_sale
                 dg.SelectedRows(0).Cells("wasf").Value = kind_prop.wasf.Text
                 ' Cost is written back only when serial use is on and the dialog returned a
                 ' non-empty, non-zero cost. Otherwise the row keeps its old cost.
-                If GlobalVariables.u_use_serial And Not String.IsNullOrEmpty(kind_prop.cost.Text) And kind_prop.cost.Text <> 0 Then
+                If GlobalVariables.u_use_serial AndAlso Not String.IsNullOrEmpty(kind_prop.cost.Text) AndAlso kind_prop.cost.Text <> 0 Then
                     dg.SelectedRows(0).Cells("sf_cost").Value = Val(kind_prop.cost.Text)
                     ' Total cost is recalculated from the new cost, for example 12.5 * 4 = 50.
                     dg.SelectedRows(0).Cells("sf_total_cost").Value = dg.SelectedRows(0).Cells("sf_cost").Value * dg.SelectedRows(0).Cells("sf_count").Value
@@ -270,6 +273,7 @@ Partial Public Class f_sale
         ' voucher decides whether it prints.
         Dim yes_print As Boolean = cprint.Checked
         sav()
+        If sav_failed Then Exit Sub
         ' Printing must come before the reset because the report reads the header fields and id_ky
         ' from the form, and its lines from the rows sav wrote.
         If yes_print Then print_out()
@@ -309,7 +313,9 @@ Partial Public Class f_sale
         Dim report2 As New inv_netaq
         If GlobalVariables.v_hed_1_t = True Then
             If File.Exists(GlobalVariables.logopath) Then
-                report2.Pic.Image = Image.FromFile(GlobalVariables.logopath)
+                Using logo As Image = Image.FromFile(GlobalVariables.logopath)
+                    report2.Pic.Image = New Bitmap(logo)
+                End Using
             End If
             report2.copmpany_a.Text = GlobalVariables.copmpany_a_t
             report2.copmpany_e.Text = GlobalVariables.copmpany_e_t
@@ -377,6 +383,7 @@ Partial Public Class f_sale
             report2.ShowPreview()
         Else
             report2.Print()
+            report2.Dispose()
         End If
     End Sub
     Private Sub ReportOnStartPrint(ByVal sender As Object, ByVal e As PrintDocumentEventArgs)
@@ -409,6 +416,8 @@ Partial Public Class f_sale
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            fs_code.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
 
