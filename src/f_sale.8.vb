@@ -92,6 +92,8 @@ Partial Public Class f_sale
             MsgBox(myerror.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch myerror As Exception
             MsgBox(myerror.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            Conn.Close()
         End Try
 
         ' Uses grid column 6 by position, so reordering the columns changes this value.
@@ -109,6 +111,7 @@ Partial Public Class f_sale
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' Saves the current invoice before the fields are reset for a new one.
         Call sav()
+        If sav_failed Then Exit Sub
         s_date.Text = Date.Today
         s_date_h.Text = DateConvert(Date.Today)
         s_time.EditValue = Date.Now
@@ -192,9 +195,8 @@ Partial Public Class f_sale
             kind_prop.serials.Text = dg.SelectedRows(0).Cells("serials").Value
             kind_prop.shohna.Text = dg.SelectedRows(0).Cells("shohna").Value
             kind_prop.wasf.Text = dg.SelectedRows(0).Cells("wasf").Value
-            ' The cell holds the line cost, so the dialog gets the unit cost. Example: 120 / 4 =
-            ' 30.
-            kind_prop.cost.Text = Val(dg.SelectedRows(0).Cells("sf_cost").Value) / Val(dg.SelectedRows(0).Cells("sf_count").Value)
+            ' The cell holds the unit cost, as Button15 and the line totals read it.
+            kind_prop.cost.Text = Val(dg.SelectedRows(0).Cells("sf_cost").Value)
             kind_prop.frm.Text = "edit"
             kind_prop.f.Text = "f_sale"
             If kind_prop.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -206,13 +208,13 @@ Partial Public Class f_sale
                     dg.Rows(dg.RowCount - 1).Cells("wasf").Value = kind_prop.wasf.Text
                     If u_use_serial = True And Not (String.IsNullOrEmpty(kind_prop.cost.Text)) And Not (kind_prop.cost.Text = 0) Then
 
-                        ' Stores unit cost × count back into sf_cost, matching the per-line figure
-                        ' divided out when the dialog opened. Only done when serials are in use
-                        ' and the entered cost is non-empty and non-zero.
-                        dg.Rows(dg.RowCount - 1).Cells("sf_cost").Value = Val(kind_prop.cost.Text) * Val(dg.Rows(dg.RowCount - 1).Cells("sf_count").Value)
+                        ' Stores the unit cost back into sf_cost, and the total cost is that cost
+                        ' times the row's count. Only done when serials are in use and the entered
+                        ' cost is non-empty and non-zero.
+                        dg.Rows(dg.RowCount - 1).Cells("sf_cost").Value = Val(kind_prop.cost.Text)
 
 
-                        dg.Rows(dg.RowCount - 1).Cells("sf_total_cost").Value = Val(dg.SelectedRows(0).Cells("sf_count").Value) * CDbl(dg.Rows(dg.RowCount - 1).Cells("sf_cost").Value)
+                        dg.Rows(dg.RowCount - 1).Cells("sf_total_cost").Value = Val(dg.Rows(dg.RowCount - 1).Cells("sf_count").Value) * CDbl(dg.Rows(dg.RowCount - 1).Cells("sf_cost").Value)
                     Else
                     End If
 
@@ -223,7 +225,7 @@ Partial Public Class f_sale
                     dg.SelectedRows(0).Cells("wasf").Value = kind_prop.wasf.Text
                     If u_use_serial = True And Not (String.IsNullOrEmpty(kind_prop.cost.Text)) And Not (kind_prop.cost.Text = 0) Then
 
-                        dg.SelectedRows(0).Cells("sf_cost").Value = Val(kind_prop.cost.Text) * Val(dg.SelectedRows(0).Cells("sf_count").Value)
+                        dg.SelectedRows(0).Cells("sf_cost").Value = Val(kind_prop.cost.Text)
                         dg.SelectedRows(0).Cells("sf_total_cost").Value = Val(dg.SelectedRows(0).Cells("sf_count").Value) * CDbl(dg.SelectedRows(0).Cells("sf_cost").Value)
                     End If
 
@@ -313,7 +315,9 @@ Partial Public Class f_sale
                 End If
 
                 If u_v_image = "True" Then
+                    Dim old_img As Image = Picx2.Image
                     Picx2.Image = Nothing
+                    If old_img IsNot Nothing Then old_img.Dispose()
                     Dim str_img As String
                     str_img = DLookup("Txte_image", "kinds", "k_code ='" & Replace(Me.k_n_nom0.Text, "'", "''") & "'")
                     If Not String.IsNullOrEmpty(str_img) Then
@@ -397,8 +401,11 @@ Partial Public Class f_sale
                 cmp.Parameters.AddWithValue("@sf_k_unit_name", k_unit_name0.Text)
                 Dim da14 As New SqlDataAdapter(cmp)
                 Dim dset14 As New DataSet
-                da14.Fill(dset14, "Tablev")
-                Conn.Close()
+                Try
+                    da14.Fill(dset14, "Tablev")
+                Finally
+                    Conn.Close()
+                End Try
                 Dim i = 0
                 Dim Xraseed As Double = 0
                 Dim Xcost As Double = 0
@@ -423,7 +430,9 @@ Partial Public Class f_sale
             If Not String.IsNullOrEmpty(str_img) Then
                 ' No error handler in this method, so a missing image file raises out of the
                 ' click.
+                Dim old_img As Image = memo.Pic1.Image
                 memo.Pic1.Image = Image.FromFile(DLookup2("img_path", "prop") & "\" & str_img)
+                If old_img IsNot Nothing Then old_img.Dispose()
             End If
             fill_rassed()
             memo.Show()
