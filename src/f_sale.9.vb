@@ -123,6 +123,7 @@ Partial Public Class f_sale
                 cost_center_w_s.Text = frm.ListView1.SelectedItems(0).SubItems(2).Text
             End If
         End If
+        frm.Dispose()
     End Sub
 
     ''' <summary>
@@ -163,6 +164,8 @@ Partial Public Class f_sale
 
     Private Sub stor_name_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles stor_name.SelectionChangeCommitted
         On Error Resume Next
+        ' If the lookup raises, stor_id is left empty.
+        stor_id.Text = ""
         stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" + SqlLiteral(stor_name.Text) + "'"))
     End Sub
 
@@ -237,6 +240,7 @@ Partial Public Class f_sale
                 Dim str0 As String = "SELECT  * FROM f_talab  where fs_code= @fs_code"
                 Dim cmd0 As New SqlCommand(str0, Conn)
                 cmd0.Parameters.AddWithValue("@fs_code", talap_id_ky.Text)
+                If Conn.State = 1 Then Conn.Close()
                 Conn.Open()
                 Dim reader As SqlDataReader = cmd0.ExecuteReader()
                 reader.Read()
@@ -267,6 +271,7 @@ Partial Public Class f_sale
                 ' Setting s_kind can raise SelectedIndexChanged, which refills the sapap list for
                 ' the loaded kind.
                 s_kind.Text = s_kind22
+                sapap.Text = sapap22
                 emplo_emplo_name.Text = emplo_emplo_name22
                 emplo_u_nom.Text = emplo_u_nom22
                 cost_center_w_s.Text = cost_center_w_s22
@@ -275,7 +280,9 @@ Partial Public Class f_sale
                 fs_memo.Text = fs_memo22
 
             Catch ex As Exception
+                MsgBox(ex.ToString)
                 Conn.Close()
+                Exit Sub
             End Try
 
             Try
