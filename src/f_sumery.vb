@@ -55,6 +55,7 @@ Public Class f_sumery
     ''' decimals, and fs_baki is what remains of fs_safi_a.
     ''' </summary>
     Private Sub fs_madfo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cash.TextChanged
+        If Not IsNumeric(cash.Text) Then Exit Sub
         fs_madfo.Text = CDbl(NZ(net.Text)) + CDbl(NZ(resale.Text)) + CDbl(CDbl(NZ(cash.Text)).ToString("#.00"))
         ' The "#.00" format drops the leading zero, so 0 shows as ".00" and 0.5 as ".50".
         fs_baki.Text = (CDbl(fs_safi_a.Text) - CDbl(fs_madfo.Text)).ToString("#.00")
@@ -78,14 +79,15 @@ Public Class f_sumery
     ''' cash 100.00, paid 150.00, change 100.00 and credit .00.
     ''' </summary>
     Private Sub pcash_TextChanged(sender As System.Object, e As System.EventArgs) Handles pcash.TextChanged
-        ' An empty box is skipped so it never reaches CDbl.
+        ' An empty or non-numeric box is skipped so it never reaches CDbl.
         If String.IsNullOrEmpty(pcash.Text) Then
-        ElseIf CDbl(NZ(pcash.Text)) >= CDbl(NZ(fs_safi_a.Text)) Then
+        ElseIf Not IsNumeric(pcash.Text) Then
+        ElseIf CDbl(NZ(pcash.Text)) >= CDbl(NZ(fs_safi_a.Text)) - CDbl(NZ(net.Text)) - CDbl(NZ(resale.Text)) Then
             cash.Text = (CDbl(fs_safi_a.Text) - (CDbl(net.Text) + CDbl(resale.Text))).ToString("#.00")
             fs_madfo.Text = (CDbl(net.Text) + CDbl(resale.Text) + CDbl(cash.Text)).ToString("#.00")
-            back.Text = (CDbl(pcash.Text) - (CDbl(net.Text) + CDbl(resale.Text) + CDbl(cash.Text))).ToString("#.00")
+            back.Text = (CDbl(pcash.Text) - CDbl(cash.Text)).ToString("#.00")
             fs_baki.Text = (CDbl(fs_safi_a.Text) - CDbl(fs_madfo.Text)).ToString("#.00")
-        ElseIf CDbl(NZ(pcash.Text)) < CDbl(NZ(fs_safi_a.Text)) Then
+        ElseIf CDbl(NZ(pcash.Text)) < CDbl(NZ(fs_safi_a.Text)) - CDbl(NZ(net.Text)) - CDbl(NZ(resale.Text)) Then
             cash.Text = CDbl(pcash.Text)
             fs_madfo.Text = (CDbl(net.Text) + CDbl(resale.Text) + CDbl(cash.Text)).ToString("#.00")
             fs_baki.Text = (CDbl(fs_safi_a.Text) - CDbl(fs_madfo.Text)).ToString("#.00")
