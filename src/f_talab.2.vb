@@ -106,6 +106,8 @@ Partial Public Class f_talab
     Sub cleartxt2()
         k_n_nom.Text = ""
         k_n_nom0.Text = ""
+        kham01.Text = ""
+        kham02.Checked = False
         countt.Text = "1"
         sale_p.Text = "0"
         fs_memo.Text = ""
