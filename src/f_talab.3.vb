@@ -121,8 +121,8 @@ Partial Public Class f_talab
                             .Rows(.Rows.Count - 1).Cells("tot").Value = tot0.Text
                             .Rows(.Rows.Count - 1).Cells("fs_code1").Value = fs_code.Text
                             .Rows(.Rows.Count - 1).Cells("setu").Value = "new"
-                            .Rows(.Rows.Count - 1).Cells("wasf").Value = DLookup("wasf", "kinds", "k_code Like '%" + k_n_nom0.Text + "%'")
-                            .Rows(.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code like '%" + k_n_nom0.Text + "%'"))
+                            .Rows(.Rows.Count - 1).Cells("wasf").Value = DLookup("wasf", "kinds", "k_code ='" + k_n_nom0.Text + "'")
+                            .Rows(.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code ='" + k_n_nom0.Text + "'"))
                             .Rows(.Rows.Count - 1).Cells("matlop").Value = NZ(countt_mt.Text)
 
                         End With
@@ -130,8 +130,8 @@ Partial Public Class f_talab
                     Else
                         Dim rowE As New DataGridViewRow
                         rowE = dg.Rows(j)
-                        rowE.Cells("sf_count").Value = CDbl(countt.Text) + CDbl(rowE.Cells("sf_count").Value)
-                        rowE.Cells("sf_b_total").Value = Val(Val(countt.Text) * CDbl(sale_p.Text)) + CDbl(rowE.Cells("sf_b_total").Value)
+                        rowE.Cells("sf_count").Value = Val(countt.Text) + Val(rowE.Cells("sf_count").Value)
+                        rowE.Cells("sf_b_total").Value = Val(Val(countt.Text) * Val(sale_p.Text)) + CDbl(rowE.Cells("sf_b_total").Value)
                         rowE.Cells("sf_cost").Value = 0
                         rowE.Cells("sf_total_cost").Value = CDbl(rowE.Cells("sf_count").Value) * Val(rowE.Cells("sf_cost").Value)
 
@@ -170,8 +170,8 @@ Partial Public Class f_talab
                         newRow("shohna") = 0
                         newRow("tot") = tot0.Text
                         newRow("fs_code") = fs_code.Text
-                        newRow("wasf") = DLookup("wasf", "kinds", "k_code like '%" + k_n_nom0.Text + "%'")
-                        newRow("shamel") = (NZ((DLookup("shamel", "kinds", "k_code like '%" + k_n_nom0.Text + "%'"))))
+                        newRow("wasf") = DLookup("wasf", "kinds", "k_code ='" + k_n_nom0.Text + "'")
+                        newRow("shamel") = (NZ((DLookup("shamel", "kinds", "k_code ='" + k_n_nom0.Text + "'"))))
                         newRow("matlop") = NZ(countt_mt.Text)
                         Me.DSet2.Tables("sf_talab").Rows.Add(newRow)
                         For i = 0 To dg.RowCount - 1
@@ -182,7 +182,7 @@ Partial Public Class f_talab
                         Dim rowE As New DataGridViewRow
                         rowE = dg.Rows(j)
                         rowE.Cells("sf_count").Value = Val(countt.Text) + CDbl(Val(rowE.Cells("sf_count").Value).ToString("#.00"))
-                        rowE.Cells("sf_b_total").Value = (Val(Val(countt.Text) * CDbl(sale_p.Text)) + CDbl(rowE.Cells("sf_b_total").Value)).ToString("#.00")
+                        rowE.Cells("sf_b_total").Value = (Val(Val(countt.Text) * Val(sale_p.Text)) + CDbl(rowE.Cells("sf_b_total").Value)).ToString("#.00")
                         rowE.Cells("sf_cost").Value = 0
                         rowE.Cells("sf_total_cost").Value = Val(rowE.Cells("sf_count").Value) * Val(rowE.Cells("sf_cost").Value)
 
@@ -238,7 +238,7 @@ Partial Public Class f_talab
         On Error Resume Next
         Dim row As Short
         For row = 0 To dg.RowCount - 1
-            If dg.Item(w, row).Value = "True" Then
+            If Convert.ToString(dg.Item(w, row).Value) = "True" Then
                 gerTotal_shamel += Val(dg.Item(c, row).Value)
 
             Else
@@ -263,13 +263,14 @@ Partial Public Class f_talab
 
         Else
             If IsNumeric(k_n_nom.Text) = True And k_n_nom.Text.Length >= 8 Then
+                mizan_vr = False
                 If u_miz_ok = True Then
                     If k_n_nom.Text.Length = u_miz_tall Then
                         If Mid(k_n_nom.Text, 1, 2) = u_miz_begn Then
                             Dim code As String = Mid(k_n_nom.Text, 3, u_miz_code)
-                            c = DLookup("k_unit_barcode", "f_in", "k_code ='" & code & "'")
+                            c = Convert.ToString(DLookup("k_unit_barcode", "f_in", "k_code ='" & code & "'"))
                             w = Mid(k_n_nom.Text, 3 + u_miz_code, u_miz_wzn)
-                            mizan_vr = True
+                            mizan_vr = Not String.IsNullOrEmpty(c)
                         End If
                     End If
                 End If
@@ -281,43 +282,43 @@ Partial Public Class f_talab
                 End If
 
 
-                If (NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'"))) <> 0 Then
+                If (NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'"))) <> 0 Then
 
-                    k_nosale.Checked = (DLookup("k_nosale", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'"))
+                    k_nosale.Checked = (DLookup("k_nosale", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'"))
 
 
-                    k_n_nom0.Text = DLookup("k_code", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
+                    k_n_nom0.Text = DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
 
-                    k_name0.Text = DLookup("k_name", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
-                    k_unit_name0.Text = DLookup("k_unit_name", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
+                    k_name0.Text = DLookup("k_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
+                    k_unit_name0.Text = DLookup("k_unit_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
 
-                    Dim l_s As Decimal = NZ(DLast("oto", "sf_sale", "last_sale_for_cust", "ac_code='" & emplo_u_nom.Text & "' and k_unit_barcode like'%" & k_n_nom.Text & "%'"))
+                    Dim l_s As Decimal = NZ(DLast("oto", "sf_sale", "last_sale_for_cust", "ac_code='" & emplo_u_nom.Text & "' and '-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'"))
 
                     If Not String.IsNullOrEmpty(emplo_u_nom.Text) Then
                         'last_sale
 
                         If v_chk3 = "False" Then
-                            sale_p.Text = DLookup("k_unit_price1", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
+                            sale_p.Text = DLookup("k_unit_price1", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
                         Else
                             If l_s > 0 Then
-                                sale_p.Text = NZ(DLast("oto", "sf_sale", "last_sale_for_cust", "ac_code='" & emplo_u_nom.Text & "' and k_unit_barcode like'%" & k_n_nom.Text & "%'"))
+                                sale_p.Text = NZ(DLast("oto", "sf_sale", "last_sale_for_cust", "ac_code='" & emplo_u_nom.Text & "' and '-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'"))
 
                             ElseIf l_s = 0 Then
-                                sale_p.Text = DLookup("k_unit_price1", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
+                                sale_p.Text = DLookup("k_unit_price1", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
 
                             End If
                         End If
                     Else
-                        sale_p.Text = DLookup("k_unit_price1", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
+                        sale_p.Text = DLookup("k_unit_price1", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
                     End If
 
 
-                    k_khasm0.Text = DLookup("k_khasm", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
+                    k_khasm0.Text = DLookup("k_khasm", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
 
 
-                    k_tax.Checked = DLookup("tax", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
+                    k_tax.Checked = DLookup("tax", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
 
-                    k_tax_valu.Text = DLookup("k_tax_valu", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
+                    k_tax_valu.Text = DLookup("k_tax_valu", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
 
 
                     k_khasm0_c.Text = Val(k_khasm0.Text) * Val(sale_p.Text) / 100
@@ -326,6 +327,7 @@ Partial Public Class f_talab
                     k_n_nom.Text = k_name0.Text
 
                     If u_v_image = "True" Then
+                        If Picx2.Image IsNot Nothing Then Picx2.Image.Dispose()
                         Picx2.Image = Nothing
                         Dim img As String = DLookup("Txte_image", "kinds", "k_code ='" & k_n_nom0.Text & "'")
                         If Not String.IsNullOrEmpty(img) Then
@@ -359,7 +361,7 @@ Partial Public Class f_talab
 
 
 
-                ElseIf (NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'"))) = 0 Then
+                ElseIf (NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'"))) = 0 Then
                     msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
 
 
@@ -368,7 +370,7 @@ Partial Public Class f_talab
                         kind_in.Top = k_n_nom.Top + 3 * k_n_nom.Height + 5
                         kind_in.s1.Text = k_n_nom.Text
                         kind_in.stor_name0.Text = stor_name.Text
-                        kind_in.f.Text = "f_sale"
+                        kind_in.f.Text = "f_talab"
                         kind_in.fill_all_kinds()
                         kind_in.Show()
                         k_n_nom.Focus()
@@ -432,6 +434,7 @@ Partial Public Class f_talab
             emplo_u_nom.Text = U.ListView1.SelectedItems(0).SubItems(1).Text
             emplo_emplo_name.Text = U.ListView1.SelectedItems(0).SubItems(2).Text
         End If
+        U.Dispose()
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
