@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Imports DevExpress.XtraEditors
 Partial Public Class f_talab
     Inherits System.Windows.Forms.Form
+    Private sav_ok As Boolean
 
     ''' <summary>
     ''' hala decides the path. "new" inserts the header and then the grid lines through
@@ -9,6 +10,7 @@ Partial Public Class f_talab
     ''' value saves nothing.
     ''' </summary>
     Sub sav()
+        sav_ok = True
         If hala.Text = "new" Then
             ' id_ky is built after maxid_talab runs, so it uses whatever fs_code that call leaves
             ' in the box.
@@ -27,10 +29,10 @@ Partial Public Class f_talab
                     emplo_u_nom.Text = 0
                 End If
                 Dim lagu_text_in As String = "INSERT INTO f_talab (fs_code,s_kind,fs_date,fs_date_h,fs_time,stor_name,fs_ref,ac_code,ac_name,fs_pmethod," &
-                "fs_total,fs_tak,fs_memo,user_add,date_add,f_hala,net_code,resale_code,tax_code,erad_code,khasm_code,yr,yr_h,branch_id,id_ky,gor_id,gor_id_ky,lok," &
+                "fs_total,fs_khasm_p,fs_khasm_c,fs_tak,fs_memo,user_add,date_add,f_hala,net_code,resale_code,tax_code,erad_code,khasm_code,yr,yr_h,branch_id,id_ky,gor_id,gor_id_ky,lok," &
                 "emplo_u_nom,emplo_emplo_name,cost_center_id,cost_center_w_s,stor_id,sapap,talap_id_ky,waset)" & _
                                   "values (@fs_code,@s_kind,@fs_date,@fs_date_h,@fs_time,@stor_name,@fs_ref,@ac_code,@ac_name,@fs_pmethod," &
-                "@fs_total,@fs_tak,@fs_memo,@user_add,@date_add,@f_hala,@net_code,@resale_code,@tax_code,@erad_code,@khasm_code,@yr,@yr_h,@branch_id,@id_ky,@gor_id,@gor_id_ky,@lok," &
+                "@fs_total,@fs_khasm_p,@fs_khasm_c,@fs_tak,@fs_memo,@user_add,@date_add,@f_hala,@net_code,@resale_code,@tax_code,@erad_code,@khasm_code,@yr,@yr_h,@branch_id,@id_ky,@gor_id,@gor_id_ky,@lok," &
                                   "@emplo_u_nom,@emplo_emplo_name,@cost_center_id,@cost_center_w_s,@stor_id,@sapap,@talap_id_ky,@waset)"
                 Dim comm As New SqlClient.SqlCommand(lagu_text_in, Conn)
 
@@ -90,7 +92,11 @@ Partial Public Class f_talab
                     ' Lines are written only when the header insert reports at least one affected
                     ' row.
                     in_sub_fatora()
-                    msgbox_save2n("تم حفظ الطلب بنجاح ")
+                    If sav_ok Then
+                        msgbox_save2n("تم حفظ الطلب بنجاح ")
+                    Else
+                        msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                    End If
                 End If
                 ' Closing a connection that is already closed does nothing, so this second Close
                 ' is harmless after the success path.
@@ -98,6 +104,7 @@ Partial Public Class f_talab
             Catch ex As Exception
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
+                sav_ok = False
             End Try
         ElseIf hala.Text = "edit" Then
 
@@ -137,9 +144,9 @@ Partial Public Class f_talab
                 comm.Parameters.Add("@sapap", SqlDbType.NVarChar).Value = sapap.Text
                 comm.Parameters.Add("@waset", SqlDbType.NVarChar).Value = waset.Text
                 comm.Parameters.Add("@talap_id_ky", SqlDbType.NVarChar).Value = talap_id_ky.Text
-                ' Unlike the insert, the date is sent as text in month/day/year form, and yr is
-                ' sent as text. The server converts them on assignment.
-                comm.Parameters.Add("@fs_date", SqlDbType.NVarChar).Value = Format(CDate(s_date.Text), "MM/dd/yyyy")
+                ' Unlike the insert, the date is converted here before it is sent, and yr is
+                ' sent as text. The server converts yr on assignment.
+                comm.Parameters.Add("@fs_date", SqlDbType.Date).Value = CDate(s_date.Text)
                 comm.Parameters.Add("@fs_date_h", SqlDbType.NVarChar).Value = s_date_h.Text
                 comm.Parameters.Add("@yr", SqlDbType.NVarChar).Value = CStr(DateAndTime.Year(s_date.Text))
                 comm.Parameters.Add("@yr_h", SqlDbType.NVarChar).Value = Microsoft.VisualBasic.Right(s_date_h.Text, 4)
@@ -153,6 +160,7 @@ Partial Public Class f_talab
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
+                sav_ok = False
             End Try
             ' This block runs even when the header update above failed. The line changes and the
             ' header are not written as one unit.
@@ -191,10 +199,13 @@ Partial Public Class f_talab
                 End If 'hasChanges
             Catch ex As Exception
                 Conn.Close()
+                sav_ok = False
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             End Try
-            ' This message is reached after both Try blocks whatever their outcome, because
-            ' neither Catch exits the sub.
-            msgbox_save2n("تم حفظ السند بنجاح ")
+            ' This message is shown only when neither Try block above failed.
+            If sav_ok Then
+                msgbox_save2n("تم حفظ السند بنجاح ")
+            End If
         End If
 
     End Sub 'fs-end
@@ -221,7 +232,8 @@ Partial Public Class f_talab
         End If
         'تحقق من شروط الحفظ
         sav()
-        ' The form is locked and set to view once sav returns, whether or not sav stored anything.
+        ' The form is locked and set to view once sav returns, unless sav reported an error.
+        If Not sav_ok Then Exit Sub
         lok_b()
         hala.Text = "view"
         hala2.Text = "عرض"
@@ -309,7 +321,7 @@ Partial Public Class f_talab
 
             Next
         Catch ex As Exception
-
+            sav_ok = False
         End Try
 
 
@@ -348,7 +360,7 @@ Partial Public Class f_talab
                 dg.SelectedRows(0).Cells("wasf").Value = kind_prop.wasf.Text
                 ' Cost is replaced only when serials are in use and the editor returned a
                 ' non-empty, non-zero cost. Otherwise the line keeps its cost and total.
-                If u_use_serial And (Not String.IsNullOrEmpty(kind_prop.cost.Text)) And CDbl(kind_prop.cost.Text) <> 0 Then
+                If u_use_serial And (Not String.IsNullOrEmpty(kind_prop.cost.Text)) AndAlso CDbl(kind_prop.cost.Text) <> 0 Then
                     dg.SelectedRows(0).Cells("sf_cost").Value = Val(kind_prop.cost.Text)
                     ' Total cost is recomputed from the new cost and the row's count. For example,
                     ' cost 12.5 with count 4 gives 50.
