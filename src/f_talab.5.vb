@@ -99,6 +99,7 @@ Partial Public Class f_talab
         ' was pressed.
         Dim u_pr As Boolean = cprint.Checked
         sav()
+        If Not sav_ok Then Exit Sub
         If (u_pr = True) Then
             ' Printing comes after saving because print_invoice7 loads the items from sf_talab by
             ' id_ky, not from the grid.
@@ -137,7 +138,9 @@ Partial Public Class f_talab
         ' its file to exist on disk.
         If v_hed_1_t Then
             If IO.File.Exists(logopath) = True Then
-                rpt.Pic.Image = System.Drawing.Image.FromFile(logopath)
+                Using logo As System.Drawing.Image = System.Drawing.Image.FromFile(logopath)
+                    rpt.Pic.Image = New System.Drawing.Bitmap(logo)
+                End Using
             End If
 
             rpt.copmpany_a.Text = copmpany_a_t
@@ -206,6 +209,7 @@ Partial Public Class f_talab
             rpt.ShowPreview()
         Else
             rpt.Print()
+            rpt.Dispose()
         End If
     End Sub
 
@@ -238,6 +242,8 @@ Partial Public Class f_talab
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            fs_code.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
 
@@ -321,6 +327,8 @@ Partial Public Class f_talab
             MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            Conn.Close()
         End Try
 
         ' unit_count is the total of grid column 21.
@@ -336,6 +344,7 @@ Partial Public Class f_talab
         ' Same reset as Button3, but saves without printing and without the checks on rows, kind
         ' and employee.
         sav()
+        If Not sav_ok Then Exit Sub
         s_date.Text = CStr(Date.Today)
         s_date_h.Text = DateConvert(CStr(Date.Today))
         Me.s_time.EditValue = DateTime.Now
@@ -415,9 +424,8 @@ Partial Public Class f_talab
             kind_prop.serials.Text = CStr(dg.SelectedRows(0).Cells("serials").Value)
             kind_prop.shohna.Text = CStr(dg.SelectedRows(0).Cells("shohna").Value)
             kind_prop.wasf.Text = CStr(dg.SelectedRows(0).Cells("wasf").Value)
-            ' Passes the unit cost (cost divided by quantity) to the dialog, with the same
-            ' zero-quantity result as in Button12.
-            kind_prop.cost.Text = Val(dg.SelectedRows(0).Cells("sf_cost").Value) / Val(dg.SelectedRows(0).Cells("sf_count").Value)
+            ' The cell holds the unit cost, as Button15 and the line totals read it.
+            kind_prop.cost.Text = Val(dg.SelectedRows(0).Cells("sf_cost").Value)
             kind_prop.frm.Text = "edit"
             kind_prop.f.Text = "f_talab"
             If (kind_prop.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
@@ -430,9 +438,9 @@ Partial Public Class f_talab
                     ' Cost changes only when serials are in use and the dialog returns a
                     ' non-empty, non-zero cost.
                     If (u_use_serial = True) And (Not String.IsNullOrEmpty(kind_prop.cost.Text)) And (CStr(kind_prop.cost.Text) <> 0) Then
-                        ' New row cost is unit cost times quantity, for example 12 × 3 = 36.
-                        dg.Rows((dg.RowCount - 1)).Cells("sf_cost").Value = Val(kind_prop.cost.Text) * Val(dg.Rows((dg.RowCount - 1)).Cells("sf_count").Value)
-                        dg.Rows((dg.RowCount - 1)).Cells("sf_total_cost").Value = Val(dg.SelectedRows(0).Cells("sf_count").Value) * CDbl(dg.Rows((dg.RowCount - 1)).Cells("sf_cost").Value)
+                        ' The total cost is unit cost times quantity, for example 12 × 3 = 36.
+                        dg.Rows((dg.RowCount - 1)).Cells("sf_cost").Value = Val(kind_prop.cost.Text)
+                        dg.Rows((dg.RowCount - 1)).Cells("sf_total_cost").Value = Val(dg.Rows((dg.RowCount - 1)).Cells("sf_count").Value) * CDbl(dg.Rows((dg.RowCount - 1)).Cells("sf_cost").Value)
                     End If
                 Else
                     If (kind_prop.frm.Text = "edit") Then
@@ -440,7 +448,7 @@ Partial Public Class f_talab
                         dg.SelectedRows(0).Cells("shohna").Value = kind_prop.shohna.Text
                         dg.SelectedRows(0).Cells("wasf").Value = kind_prop.wasf.Text
                         If (u_use_serial = True) And (Not String.IsNullOrEmpty(kind_prop.cost.Text)) And (CStr(kind_prop.cost.Text) <> 0) Then
-                            dg.SelectedRows(0).Cells("sf_cost").Value = Val(kind_prop.cost.Text) * Val(dg.SelectedRows(0).Cells("sf_count").Value)
+                            dg.SelectedRows(0).Cells("sf_cost").Value = Val(kind_prop.cost.Text)
                             dg.SelectedRows(0).Cells("sf_total_cost").Value = Val(dg.SelectedRows(0).Cells("sf_count").Value) * CDbl(dg.SelectedRows(0).Cells("sf_cost").Value)
                         End If
                     End If
