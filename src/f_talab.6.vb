@@ -80,7 +80,9 @@ Partial Public Class f_talab
                 End If
 
                 If GlobalVariables.u_v_image = "True" Then
+                    Dim oldPicx2 As Image = Picx2.Image
                     Picx2.Image = Nothing
+                    If oldPicx2 IsNot Nothing Then oldPicx2.Dispose()
                     Dim K_IMAGEx As String = DLookup("Txte_image", "kinds", "k_code ='" & SqlText(k_n_nom0.Text) & "'")
                     If Not String.IsNullOrEmpty(K_IMAGEx) Then
                         ' The image file is opened from the folder in prop.img_path.
@@ -180,7 +182,9 @@ Partial Public Class f_talab
             End If
 
             If Not String.IsNullOrEmpty(K_IMAGE) Then
+                Dim oldImg As Image = memo.Pic1.Image
                 memo.Pic1.Image = Image.FromFile(DLookup2("img_path", "prop") & "\" & K_IMAGE)
+                If oldImg IsNot Nothing Then oldImg.Dispose()
             End If
 
             fill_rassed()
@@ -293,6 +297,7 @@ Partial Public Class f_talab
                 cost_center_w_s.Text = dizz.ListView1.SelectedItems(0).SubItems(2).Text
             End If
         End If
+        dizz.Dispose()
     End Sub
 
     Private Sub DTP1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles DTP1.ValueChanged
@@ -338,7 +343,9 @@ Partial Public Class f_talab
 
     Private Sub stor_name_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles stor_name.SelectionChangeCommitted
         On Error Resume Next
-        ' The store id follows the chosen store name, and an unknown name goes through NZ.
+        ' The store id follows the chosen store name, and an unknown name goes through NZ. If the
+        ' lookup raises, stor_id is left empty.
+        stor_id.Text = ""
         stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & SqlText(stor_name.Text) & "'"))
     End Sub
 
