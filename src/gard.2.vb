@@ -6,12 +6,15 @@ Imports DevExpress.XtraPrinting
 Partial Public Class gard
     Inherits System.Windows.Forms.Form
 
+    Private sav_ok As Boolean
+
 
     ''' <summary>
     ''' A count can only be saved with at least one item line. Otherwise the user gets a message and
     ''' nothing is written.
     ''' </summary>
     Sub sav()
+        sav_ok = False
         If dg.RowCount > 0 Then
         Else
             msgbox_f0("لا يمكن حفظ جرد لا تحتوي على أصناف")
@@ -72,8 +75,20 @@ Partial Public Class gard
                     ' The connection is closed before in_sub_gard, which opens Conn itself for
                     ' each line. Opening an already open SqlConnection throws.
                     Conn.Close()
+                    sav_ok = True
                     in_sub_gard()
-                    msgbox_save2n("تم حفظ الجرد بنجاح ")
+                    If sav_ok Then
+                        msgbox_save2n("تم حفظ الجرد بنجاح ")
+                    Else
+                        ' A line failed: the header and the lines already written are removed, so
+                        ' nothing half-saved stays and the next save starts afresh.
+                        Conn.Close()
+                        Dim cmddel As SqlCommand = New SqlCommand("DELETE FROM sub_gard WHERE id_ky=@id_ky; DELETE FROM gard WHERE id_ky=@id_ky", Conn)
+                        cmddel.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky.Text
+                        Conn.Open()
+                        cmddel.ExecuteNonQuery()
+                        msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                    End If
                 End If
                 Conn.Close()
             Catch ex As Exception
@@ -106,6 +121,7 @@ Partial Public Class gard
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
+                Exit Sub
             End Try
             ' Edited counts keep their lines in DSet2, so line changes go through a data adapter
             ' instead of in_sub_gard.
@@ -160,7 +176,9 @@ Partial Public Class gard
             Catch exp As Exception
                 msgbox_f0("حدث خطأ 02 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
+                Exit Sub
             End Try
+            sav_ok = True
             msgbox_save2n("تم حفظ الجرد بنجاح ")
         End If
 
@@ -176,6 +194,7 @@ Partial Public Class gard
             Exit Sub
         End If
         sav()
+        If Not sav_ok Then Exit Sub
         ' After the save the form is locked and switched to "edit", so a second save updates this
         ' count instead of inserting it again.
         lok_b()
@@ -187,7 +206,8 @@ Partial Public Class gard
     ''' (update by oto), and rows with any other mark are skipped.
     ''' </summary>
     Sub in_sub_gard()
-        ' An exception ends the loop. Rows after it are not written, and no message is shown.
+        ' An exception ends the loop and clears sav_ok. Rows after it are not written; sav reports
+        ' the failure.
         Try
             For MyRowIndex As Integer = 0 To dg.RowCount - 1 Step 1
                 If dg(14, MyRowIndex).Value = "new" Then
@@ -245,6 +265,7 @@ Partial Public Class gard
             Next
 
         Catch ex As Exception
+            sav_ok = False
         End Try
     End Sub
 
@@ -361,6 +382,7 @@ Partial Public Class gard
             Exit Sub
         End If
         sav()
+        If Not sav_ok Then Exit Sub
         s_date.Text = CStr(Date.Today)
         s_time.EditValue = DateTime.Now()
 
@@ -474,7 +496,8 @@ Partial Public Class gard
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
-
+            fs_code.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
 
