@@ -124,6 +124,8 @@ Partial Public Class gard
             MsgBox(myerror.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch other_error As Exception
             MsgBox(other_error.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            If Conn.State = ConnectionState.Open Then Conn.Close()
         End Try
         ' Runs even when a load above failed, so the count reflects whatever rows the grid holds.
         unit_count.Text = Val(gerTotal(dg, 5))
@@ -251,8 +253,8 @@ Partial Public Class gard
                 On Error GoTo 0
                 Return
             End If
-            ' Only the edit column opens the item detail dialog; a click on any other column shows
-            ' a prompt. With no selected row, nothing happens.
+            ' Only the edit column opens the item detail dialog; a click on any other column does
+            ' nothing. With no selected row, a prompt asks for one.
             If dg.Columns(e.ColumnIndex).Name = "edit" Then
                 kind_prop.Lbl1.Text = dg.SelectedRows(0).Cells("sf_k_name").Value
                 kind_prop.serials.Text = dg.SelectedRows(0).Cells("serials").Value
@@ -261,9 +263,9 @@ Partial Public Class gard
                 kind_prop.frm.Text = "edit"
                 kind_prop.f.Text = "gard"
                 kind_prop.ShowDialog()
-            Else
-                msgbox_f0("اختر صنف للتعديل عليه")
             End If
+        Else
+            msgbox_f0("اختر صنف للتعديل عليه")
         End If
         On Error GoTo 0
     End Sub
@@ -340,8 +342,9 @@ Partial Public Class gard
 
     Private Sub s_date_h_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles s_date_h.Leave
         On Error Resume Next
+        Err.Clear()
         s_date.Text = DateConvert(s_date_h.Text)
-        If hala.Text = "new" Then
+        If hala.Text = "new" AndAlso Err.Number = 0 Then
             ' Same key rule as the Gregorian date handler. Under On Error Resume Next, a Hijri
             ' text that fails to convert is skipped silently, and id_ky keeps its previous value.
             id_ky.Text = fs_code.Text & "-" & c_Branch_Id & "-" & Year(CDate(s_date.Text)) & "-" & Microsoft.VisualBasic.Right(s_date_h.Text, 4)
@@ -362,7 +365,7 @@ Partial Public Class gard
     Private Sub stor_name_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stor_name.SelectionChangeCommitted
         On Error Resume Next
         ' The store id is looked up by the chosen name; NZ covers a name with no match.
-        stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & Replace(stor_name.Text, "'", "''") & "'"))
+        stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & Replace(stor_name.GetItemText(stor_name.SelectedItem), "'", "''") & "'"))
         On Error GoTo 0
     End Sub
 
