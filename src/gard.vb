@@ -92,8 +92,8 @@ Partial Public Class gard
                     grid.Rows(grid.Rows.Count - 1).Cells("tot").Value = tot0.Text
                     grid.Rows(grid.Rows.Count - 1).Cells("fs_code1").Value = fs_code.Text
                     grid.Rows(grid.Rows.Count - 1).Cells("setu").Value = "new"
-                    grid.Rows(grid.Rows.Count - 1).Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code like '%" & SqlText(k_n_nom0.Text) & "%'"))
-                    grid.Rows(grid.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code like '%" & SqlText(k_n_nom0.Text) & "%'"))
+                    grid.Rows(grid.Rows.Count - 1).Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code='" & SqlText(k_n_nom0.Text) & "'"))
+                    grid.Rows(grid.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code='" & SqlText(k_n_nom0.Text) & "'"))
                     grid = Nothing
                 Else
                     r = New DataGridViewRow
@@ -103,8 +103,8 @@ Partial Public Class gard
                     ' 10, Added is -3.
                     r.Cells("sf_count").Value = CDbl(countt.Text) + CDbl(r.Cells("sf_count").Value)
                     r.Cells("Added").Value = CDbl(r.Cells("sf_count").Value) - CDbl(s_raseed.Text)
-                    r.Cells("sf_total").Value = (Val(r.Cells("Added").Value) * sale_p.Text).ToString("#.00")
-                    r.Cells("sf_total_rel").Value = (CDbl(r.Cells("sf_count").Value) * CDbl(sale_p.Text).ToString("#.00"))
+                    r.Cells("sf_total").Value = (Val(r.Cells("Added").Value) * Val(sale_p.Text)).ToString("#.00")
+                    r.Cells("sf_total_rel").Value = (CDbl(r.Cells("sf_count").Value) * Val(sale_p.Text)).ToString("#.00")
                 End If
 
                 cleartxt()
@@ -149,7 +149,7 @@ Partial Public Class gard
                     row("shohna") = 0
                     row("tot") = tot0.Text
                     row("fs_code") = fs_code.Text
-                    row("wasf") = NZ(DLookup("wasf", "kinds", "k_code like '%" & SqlText(k_n_nom0.Text) & "%'"))
+                    row("wasf") = NZ(DLookup("wasf", "kinds", "k_code='" & SqlText(k_n_nom0.Text) & "'"))
                     DSet2.Tables("sub_gard").Rows.Add(row)
 
 
@@ -163,8 +163,8 @@ Partial Public Class gard
                     ' In edit mode, Added is taken against the line's own stored sf_raseed, not
                     ' the stock shown in s_raseed.
                     rr.Cells("Added").Value = (CDbl(rr.Cells("sf_count").Value) - CDbl(rr.Cells("sf_raseed").Value))
-                    rr.Cells("sf_total").Value = (Val(rr.Cells("Added").Value) * sale_p.Text).ToString("#.00")
-                    rr.Cells("sf_total_rel").Value = (CDbl(rr.Cells("sf_count").Value) * CDbl(sale_p.Text).ToString("#.00"))
+                    rr.Cells("sf_total").Value = (Val(rr.Cells("Added").Value) * Val(sale_p.Text)).ToString("#.00")
+                    rr.Cells("sf_total_rel").Value = (CDbl(rr.Cells("sf_count").Value) * Val(sale_p.Text)).ToString("#.00")
                 End If
 
                 cleartxt()
@@ -221,36 +221,34 @@ Partial Public Class gard
     End Sub
     Sub leave_code()
         kind_in.Close()
-        ' Only numeric entries longer than 8 characters are looked up as barcodes. An entry of
-        ' exactly 8 digits matches no branch and leaves all fields as they are.
+        ' Only numeric entries of 8 or more characters are looked up as barcodes.
         If Not IsNumeric(k_n_nom.Text) And k_n_nom0.Text.Length = 0 And k_n_nom.Text.Length <> 0 Then
             k_n_nom.Focus()
             Exit Sub
         ElseIf IsNumeric(k_n_nom.Text) And k_n_nom0.Text.Length = 0 And k_n_nom.Text.Length < 8 Then
             k_n_nom.Focus()
             Exit Sub
-        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length > 8 Then
-            ' LIKE '%...%' matches any barcode that contains the typed digits, not only an exact
-            ' barcode.
-            If NZ(DLookup("k_code", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")) <> 0 Then
+        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length >= 8 Then
+            ' A unit's barcode field may hold several barcodes joined by dashes; only one equal to the typed digits matches.
+            If NZ(DLookup("k_code", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")) <> 0 Then
                 ' If the store has no raseed value, s_raseed keeps its previous text. Items
                 ' flagged k_nosale always count as 0 stock.
-                If Not IsDBNull(DLookup("raseed", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%' and stor_name='" & SqlText(stor_name.Text) & "'")) Then
-                    If DLookup("k_nosale", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%' ") = True Then
+                If Not IsDBNull(DLookup("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%' and stor_name='" & SqlText(stor_name.Text) & "'")) Then
+                    If DLookup("k_nosale", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%' ") = True Then
                         s_raseed.Text = 0
                     Else
                         ' With u_fasl "True", stock is read for the current year only. Otherwise
                         ' all of the store's rows are summed.
                         If u_fasl = "True" Then
-                            s_raseed.Text = NZ(DLookup("raseed", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%' and stor_name='" & SqlText(stor_name.Text) & "'and yr ='" & curnt_year & "'"))
-                        Else : s_raseed.Text = NZ(Dsum("raseed", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%' and stor_name='" & SqlText(stor_name.Text) & "'"))
+                            s_raseed.Text = NZ(DLookup("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%' and stor_name='" & SqlText(stor_name.Text) & "'and yr ='" & curnt_year & "'"))
+                        Else : s_raseed.Text = NZ(Dsum("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%' and stor_name='" & SqlText(stor_name.Text) & "'"))
                         End If
                     End If
 
                 End If
-                k_n_nom0.Text = DLookup("k_code", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")
-                k_name0.Text = DLookup("k_name", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")
-                k_unit_name0.Text = DLookup("k_unit_name", "f_in_2", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")
+                k_n_nom0.Text = DLookup("k_code", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")
+                k_name0.Text = DLookup("k_name", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")
+                k_unit_name0.Text = DLookup("k_unit_name", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")
                 ' countSum is a String, but + with a Double adds numerically. It ends up holding
                 ' the quantity already counted in the grid for this code and unit.
                 Dim countSum As String = 0
@@ -296,8 +294,11 @@ Partial Public Class gard
                             UcmSQLc.Parameters.AddWithValue("@sf_k_unit_name", Me.k_unit_name0.Text)
                             Dim dasc As New SqlClient.SqlDataAdapter(UcmSQLc)
                             Dim dssc As New DataSet
-                            dasc.Fill(dssc, "Tablev")
-                            Conn.Close()
+                            Try
+                                dasc.Fill(dssc, "Tablev")
+                            Finally
+                                Conn.Close()
+                            End Try
                             Dim i As Integer = 0
                             Dim ssm_count As Double = 0
                             Dim ssm_total_avrg As Double = 0
@@ -319,7 +320,7 @@ Partial Public Class gard
                 ' When ChkB1 is checked, a scanned item is added at once with whatever is in
                 ' countt.
                 If ChkB1.Checked = True Then Button1.PerformClick()
-            ElseIf NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlText(k_n_nom.Text) & "%'")) = 0 Then
+            ElseIf NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlText(k_n_nom.Text) & "-%'")) = 0 Then
                 msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
                 If msgbox_3.DialogResult = Windows.Forms.DialogResult.Yes Then
                     ' The picker is right-aligned with k_n_nom and placed three box heights plus 5
