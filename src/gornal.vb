@@ -13,6 +13,8 @@ Public Class gornal
    ''' </summary>
    Dim da1 As New SqlDataAdapter(SQLstr_gornal, Conn)
    Dim CON As New ClassConvertNO
+   Dim sav_ok As Boolean
+   Dim sav_tr As SqlTransaction
    ''' <summary>
    ''' Locks the header after a save and enables New and Print. unlok_b is its exact reverse, so any
    ''' control added to one must be added to the other.
@@ -199,10 +201,9 @@ Public Class gornal
       End If
    End Sub
    Private Function lookup_ac_code(code As String) As Object
-      ' The code is wrapped in % on both sides, so this is a substring match that returns any
-      ' account containing the text, not an exact code.
-      Dim cmd As New SqlCommand("SELECT TOP 1 ac_code FROM acounts WHERE ac_code LIKE @ac_code", Conn)
-      cmd.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = "%" & code & "%"
+      ' The code is matched exactly, so only an account with this very code is returned.
+      Dim cmd As New SqlCommand("SELECT TOP 1 ac_code FROM acounts WHERE ac_code = @ac_code", Conn)
+      cmd.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = code
       Try
          If Conn.State <> ConnectionState.Open Then Conn.Open()
          Dim found As Object = cmd.ExecuteScalar()
@@ -215,7 +216,7 @@ Public Class gornal
       End Try
    End Function
    Private Sub k_n_nom_KeyUp(sender As Object, e As KeyEventArgs) Handles k_n_nom.KeyUp
-      If Application.OpenForms.OfType(Of kind_in).Any Then
+      If Application.OpenForms.OfType(Of ac_in).Any Then
          If k_n_nom.Text.Length > 0 Then
             ac_in.s1.Text = k_n_nom.Text
             ac_in.f.Text = "gornal"
@@ -250,17 +251,20 @@ Public Class gornal
    End Sub
 
    Sub sav()
+      sav_ok = False
       If hala.Text = "view" Then
          Me.Close()
       ElseIf hala.Text = "new" Then
          ' The id is recomputed right before the insert so it takes the latest max plus one.
          maxid_gornal()
-         id_ky.Text = gor_id0.Text & "-1-" & Year(CDate(gor_date.EditValue))
+         id_ky.Text = gor_id0.Text & "-" & c_Branch_Id & "-" & Year(CDate(gor_date.EditValue))
          Try
             Dim qin = "INSERT INTO gornal (gor_id,gor_date,gor_time,gor_kind,gor_ref,gor_memo,total_ac_maden,total_ac_dayen,aprove,user_add,date_add,Branch_Id,id_ky,yr,lok)values (@gor_id,@gor_date,@gor_time,@gor_kind,@gor_ref,@gor_memo,@total_ac_maden,@total_ac_dayen,@aprove,@user_add,@date_add,@Branch_Id,@id_ky,@yr,@lok)"
 
             Dim cmd As New SqlCommand(qin, Conn)
             Conn.Open()
+            sav_tr = Conn.BeginTransaction()
+            cmd.Transaction = sav_tr
             cmd.Parameters.Add("@gor_id", SqlDbType.Int).Value = gor_id0.Text
             cmd.Parameters.Add("@gor_date", SqlDbType.Date).Value = gor_date.EditValue
             cmd.Parameters.Add("@gor_time", SqlDbType.Time).Value = DateTime.Now.TimeOfDay
@@ -282,11 +286,12 @@ Public Class gornal
                cmd.Parameters.Add("@lok", SqlDbType.Bit).Value = False
             End If
 
-            ' A nonzero affected-row count reads as True. Conn must be closed first because
-            ' in_sub_gornal opens it again for each line.
+            ' A nonzero affected-row count reads as True. Conn stays open so in_sub_gornal
+            ' writes the lines inside the same transaction.
             If cmd.ExecuteNonQuery Then
-               Conn.Close()
                in_sub_gornal()
+               sav_tr.Commit()
+               sav_ok = True
                msgbox_save2n("تم حفظ القيد بنجاح ")
             End If
             Conn.Close()
@@ -294,7 +299,9 @@ Public Class gornal
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
          End Try
+         sav_tr = Nothing
       ElseIf hala.Text = "edit" Then
+         sav_ok = True
          If String.IsNullOrEmpty(q_inv_oto.Text) Then
             q_inv_oto.Text = 0
          End If
@@ -327,6 +334,7 @@ Public Class gornal
             Conn.Close()
 
          Catch ex As Exception
+            sav_ok = False
             MsgBox(ex.ToString)
             msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
@@ -363,10 +371,11 @@ Public Class gornal
 
             End If
          Catch ex As Exception
+            sav_ok = False
             msgbox_f0("حدث خطأ 02 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
          End Try
-         msgbox_save2n("تم حفظ القيد بنجاح ")
+         If sav_ok Then msgbox_save2n("تم حفظ القيد بنجاح ")
       End If
 
    End Sub
@@ -386,8 +395,9 @@ Public Class gornal
          Exit Sub
       End If
       sav()
+      If Not sav_ok Then Exit Sub
       lok_b()
-      ' After any save the form stays on the same entry in edit mode with the header locked.
+      ' After a successful save the form stays on the same entry in edit mode with the header locked.
       hala.Text = "edit"
       hala2.Text = "تعديل"
 
@@ -396,14 +406,14 @@ Public Class gornal
    Sub in_sub_gornal()
       Try
          Dim j As Integer
-         ' Each new line opens and closes Conn on its own, matching how sav hands over the
-         ' connection.
+         ' Outside a save transaction each new line opens and closes Conn on its own. Within sav
+         ' the lines use its open connection and transaction.
          For j = 0 To dg.RowCount - 1
 
             If dg.Item("stu", j).Value = "new" Then
                Dim qin2 = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
-               Dim cmd2 As New SqlCommand(qin2, Conn)
-               Conn.Open()
+               Dim cmd2 As New SqlCommand(qin2, Conn, sav_tr)
+               If sav_tr Is Nothing Then Conn.Open()
                cmd2.Parameters.Add("@gor_id", SqlDbType.Int).Value = gor_id0.Text
                cmd2.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = dg.Item("ac_code", j).Value
                cmd2.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = dg.Item("ac_name", j).Value
@@ -412,13 +422,14 @@ Public Class gornal
                cmd2.Parameters.Add("@ac_memo", SqlDbType.NVarChar).Value = dg.Item("ac_memo", j).Value
                cmd2.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = gor_id0.Text & "-" & c_Branch_Id & "-" & Year(CDate(gor_date.Text))
                cmd2.ExecuteNonQuery()
-               Conn.Close()
+               If sav_tr Is Nothing Then Conn.Close()
             ElseIf dg.Item(17, j).Value = "edit" Then
 
             End If
          Next
 
       Catch ex As Exception
+         If sav_tr IsNot Nothing Then Throw
          MsgBox(ex.ToString)
          msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
          Conn.Close()
@@ -428,7 +439,9 @@ Public Class gornal
       Dim r As New p_gornal
       ' The logo is optional; a missing file just leaves the picture empty.
       If File.Exists(logopath) Then
-         r.Pic.Image = Image.FromFile(logopath)
+         Using logo As Image = Image.FromFile(logopath)
+            r.Pic.Image = New Bitmap(logo)
+         End Using
       End If
       r.copmpany_a.Text = copmpany_a_t
       r.copmpany_e.Text = copmpany_e_t
@@ -451,13 +464,13 @@ Public Class gornal
          .DataMember = "gornal2"
          .DataSource = ds_r
 
-         Dim gor_idc As New XRBinding("Text", ds_r, "gornal2.gornal.gor_id")
+         Dim gor_idc As New XRBinding("Text", ds_r, "gornal2.gor_id")
          r.gor_id.DataBindings.Add(gor_idc)
          ' The quoted slashes print literally, so the date shows as dd/MM/yyyy whatever the
          ' culture's separator.
          Dim gor_datec As New XRBinding("Text", ds_r, "gornal2.gor_date", "{0:dd'/'MM'/'yyyy}")
          r.gor_date.DataBindings.Add(gor_datec)
-         Dim gor_kindc As New XRBinding("Text", ds_r, "gornal2.gornal.gor_kind")
+         Dim gor_kindc As New XRBinding("Text", ds_r, "gornal2.gor_kind")
          r.gor_kind.DataBindings.Add(gor_kindc)
 
          Dim gor_refc As New XRBinding("Text", ds_r, "gornal2.gor_ref")
@@ -513,7 +526,7 @@ Public Class gornal
             sc = "Select max(CONVERT(INT, gor_id)) As id FROM gornal"
          End If
          Dim cmdbarcode As New SqlCommand(sc, Conn)
-         cmdbarcode.Parameters.Add("@yr", SqlDbType.NVarChar).Value = CStr(curnt_year)
+         cmdbarcode.Parameters.Add("@yr", SqlDbType.NVarChar).Value = CStr(Year(CDate(gor_date.EditValue)))
          Conn.Open()
          Dim row As SqlDataReader = cmdbarcode.ExecuteReader
          row.Read()
@@ -594,8 +607,9 @@ Public Class gornal
    End Sub
 
    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-      ' The current entry is saved before the form switches to a new one.
+      ' The current entry is saved before the form switches to a new one; a failed save keeps it.
       sav()
+      If Not sav_ok Then Exit Sub
       gor_date.EditValue = DateTime.Today
       gor_time.EditValue = DateTime.Now
       hala.Text = "new"
@@ -715,9 +729,9 @@ Public Class gornal
       ' painting is suppressed.
       If e.ColumnIndex = 10 AndAlso e.RowIndex >= 0 Then
          e.Paint(e.CellBounds, DataGridViewPaintParts.All)
-         Dim pic As Bitmap = My.Resources.Resources.delete
-         Dim ico = Icon.FromHandle(pic.GetHicon())
-         e.Graphics.DrawIcon(ico, e.CellBounds.Left + 9, e.CellBounds.Top + 3)
+         Using pic As Bitmap = My.Resources.Resources.delete
+            e.Graphics.DrawImageUnscaled(pic, e.CellBounds.Left + 9, e.CellBounds.Top + 3)
+         End Using
          e.Handled = True
 
       End If
