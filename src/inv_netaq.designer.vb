@@ -986,7 +986,7 @@ Public Class inv_netaq
         Me.sf_b_total_sum.StylePriority.UseBorderWidth = False
         Me.sf_b_total_sum.StylePriority.UseFont = False
         Me.sf_b_total_sum.StylePriority.UseTextAlignment = False
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.sf_b_total_sum.Summary = XrSummary3
         Me.sf_b_total_sum.Text = "0"
         Me.sf_b_total_sum.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
