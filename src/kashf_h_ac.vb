@@ -8,7 +8,7 @@ Public Class kashf_h_ac
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        If String.IsNullOrEmpty(ac_code.Text) Or String.IsNullOrEmpty(from_date.Text) Or String.IsNullOrEmpty(to_date.Text) Then
+        If String.IsNullOrEmpty(ac_code.Text) Or Not IsDate(from_date.Text) Or Not IsDate(to_date.Text) Then
             msgbox_f0("يجب كتابة معايير كشف الحساب")
         Else
             print_list()
