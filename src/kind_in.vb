@@ -61,6 +61,7 @@ Public Class kind_in
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -157,10 +158,9 @@ Public Class kind_in
                     f_purch.k_tax.Checked = ListView1.SelectedItems.Item(0).SubItems(16).Text
                     f_purch.k_tax_valu.Text = ListView1.SelectedItems.Item(0).SubItems(17).Text
                     ' sale_p is always set here from k_uint_puy, whatever the earlier line put
-                    ' there. k_n_nom0 sits inside a LIKE '%...%' pattern, so the match is on any
-                    ' code that contains it.
-                    f_purch.sale_p.Text = DLookup("k_uint_puy", "f_in", "k_code like '%" + SqlLiteral(f_purch.k_n_nom0.Text) + "%' and k_unit_name='" + SqlLiteral(f_purch.k_unit_name0.Text) + "'")
-                    f_purch.sale_p2.Text = DLookup("k_unit_price1", "f_in", "k_code like '%" + SqlLiteral(f_purch.k_n_nom0.Text) + "%' and k_unit_name='" + SqlLiteral(f_purch.k_unit_name0.Text) + "'")
+                    ' there. k_n_nom0 must equal k_code exactly for the match.
+                    f_purch.sale_p.Text = DLookup("k_uint_puy", "f_in", "k_code='" + SqlLiteral(f_purch.k_n_nom0.Text) + "' and k_unit_name='" + SqlLiteral(f_purch.k_unit_name0.Text) + "'")
+                    f_purch.sale_p2.Text = DLookup("k_unit_price1", "f_in", "k_code='" + SqlLiteral(f_purch.k_n_nom0.Text) + "' and k_unit_name='" + SqlLiteral(f_purch.k_unit_name0.Text) + "'")
                     f_purch.d_sale_p2.Text = f_purch.sale_p2.Text
                     ' Called only after the prices and tax fields above are filled.
                     f_purch.chk_tax()
@@ -287,7 +287,13 @@ Public Class kind_in
                                 cmdh.Parameters.AddWithValue("@sf_k_unit_name", gard.k_unit_name0.Text)
                                 Dim dah As New SqlDataAdapter(cmdh)
                                 Dim dsh As New DataSet
-                                dah.Fill(dsh, "Tablev")
+                                Try
+                                    dah.Fill(dsh, "Tablev")
+                                Catch ex As Exception
+                                    Conn.Close()
+                                    MsgBox(ex.Message)
+                                    Exit Sub
+                                End Try
                                 Conn.Close()
                                 Dim n As Integer = 0
                                 Dim wajeb_dof As Double = 0
@@ -354,7 +360,13 @@ Public Class kind_in
                                 cmdh.Parameters.AddWithValue("@sf_k_unit_name", entag.k_unit_name0.Text)
                                 Dim dah As New SqlDataAdapter(cmdh)
                                 Dim dsh As New DataSet
-                                dah.Fill(dsh, "Tablev")
+                                Try
+                                    dah.Fill(dsh, "Tablev")
+                                Catch ex As Exception
+                                    Conn.Close()
+                                    MsgBox(ex.Message)
+                                    Exit Sub
+                                End Try
                                 Conn.Close()
                                 Dim n As Integer = 0
                                 Dim wajeb_dof As Double = 0
@@ -414,7 +426,13 @@ Public Class kind_in
                                 cmdh.Parameters.AddWithValue("@sf_k_unit_name", entag.k_unit_name0_ent.Text)
                                 Dim dah As New SqlDataAdapter(cmdh)
                                 Dim dsh As New DataSet
-                                dah.Fill(dsh, "Tablev")
+                                Try
+                                    dah.Fill(dsh, "Tablev")
+                                Catch ex As Exception
+                                    Conn.Close()
+                                    MsgBox(ex.Message)
+                                    Exit Sub
+                                End Try
                                 Conn.Close()
                                 Dim n As Integer = 0
                                 Dim wajeb_dof As Double = 0
@@ -471,7 +489,13 @@ Public Class kind_in
                                 cmdh.Parameters.AddWithValue("@sf_k_unit_name", stor_trans.k_unit_name0.Text)
                                 Dim dah As New SqlDataAdapter(cmdh)
                                 Dim dsh As New DataSet
-                                dah.Fill(dsh, "Tablev")
+                                Try
+                                    dah.Fill(dsh, "Tablev")
+                                Catch ex As Exception
+                                    Conn.Close()
+                                    MsgBox(ex.Message)
+                                    Exit Sub
+                                End Try
                                 Conn.Close()
                                 Dim n As Integer = 0
                                 Dim wajeb_dof As Double = 0
@@ -532,7 +556,13 @@ Public Class kind_in
                                 cmdh.Parameters.AddWithValue("@sf_k_unit_name", tas.k_unit_name0.Text)
                                 Dim dah As New SqlDataAdapter(cmdh)
                                 Dim dsh As New DataSet
-                                dah.Fill(dsh, "Tablev")
+                                Try
+                                    dah.Fill(dsh, "Tablev")
+                                Catch ex As Exception
+                                    Conn.Close()
+                                    MsgBox(ex.Message)
+                                    Exit Sub
+                                End Try
                                 Conn.Close()
                                 Dim n As Integer = 0
                                 Dim wajeb_dof As Double = 0
