@@ -12,6 +12,7 @@ Public Class kind_in_2
         ListView1.Items.Clear()
         ' Conn must be closed on entry, because Open on an open connection throws.
         Conn.Open()
+        Try
 
         Dim sSQL As String = String.Empty
         ' The typed text goes in as a parameter, but % or _ inside it still act as LIKE wildcards.
@@ -31,7 +32,9 @@ Public Class kind_in_2
             ListView1.Items.Add(lvi)
 
         Next
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
     End Sub
 
