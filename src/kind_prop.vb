@@ -161,7 +161,7 @@ Public Class kind_prop
         Dim rand As New Random()
         Dim rand1 As Integer = rand.Next(0, 999999998)
 
-        Dim rand8 As New Random()
+        Dim rand8 As New Random(Guid.NewGuid().GetHashCode())
         Dim rand81 As Integer = rand8.Next(1, 777777778)
 
         ' LSet pads or cuts the joined digits to exactly 13 characters. For example, 123456789 and
