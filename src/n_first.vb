@@ -40,7 +40,7 @@ Public Class n_first
 
                 .Rows(.Rows.Count - 1).Cells(0).Value = kinds.dg.RowCount
                 .Rows(.Rows.Count - 1).Cells("k_code_dg").Value = k_code.Text
-                .Rows(.Rows.Count - 1).Cells("k_unit_nom_dg").Value = k_unit_nom.Text
+                .Rows(.Rows.Count - 1).Cells("k_unit_nom_gd").Value = k_unit_nom.Text
                 .Rows(.Rows.Count - 1).Cells("k_unit_name_dg").Value = k_unit_name.Text
                 .Rows(.Rows.Count - 1).Cells("stor_name_dg").Value = stor_name.Text
                 .Rows(.Rows.Count - 1).Cells("first_count_dg").Value = first_count.Text
@@ -52,18 +52,20 @@ Public Class n_first
             End With
 
             Dim objRow As DataRow
+            If DataSet1.Tables("kf") Is Nothing Then DataSet1.Tables.Add("kf").Columns.AddRange({New DataColumn("s"), New DataColumn("k_code_dg"), New DataColumn("k_unit_nom_dg"), New DataColumn("k_unit_name_dg"), New DataColumn("stor_name_dg"), New DataColumn("first_count_dg"), New DataColumn("les_count_dg"), New DataColumn("raseed_dg")})
             objRow = DataSet1.Tables("kf").NewRow()
 
             kinds.dg.Rows(kinds.dg.RowCount - 1).Cells(0).Value = kinds.dg.RowCount
             objRow.Item(0) = kinds.dg.RowCount
-            objRow("k_code_dg").Value = k_code.Text
-            objRow("k_unit_nom_dg").Value = k_unit_nom.Text
-            objRow("k_unit_name_dg").Value = k_unit_name.Text
-            objRow("stor_name_dg").Value = stor_name.Text
-            objRow("first_count_dg").Value = first_count.Text
-            objRow("les_count_dg").Value = les_count.Text
+            objRow("k_code_dg") = k_code.Text
+            objRow("k_unit_nom_dg") = k_unit_nom.Text
+            objRow("k_unit_name_dg") = k_unit_name.Text
+            objRow("stor_name_dg") = stor_name.Text
+            objRow("first_count_dg") = first_count.Text
+            objRow("les_count_dg") = les_count.Text
 
-            objRow("raseed_dg").Value = raseed.Text
+            objRow("raseed_dg") = raseed.Text
+            DataSet1.Tables("kf").Rows.Add(objRow)
 
             'ترقيم الصفوف
             For i As Integer = 0 To kinds.dg.RowCount - 1
