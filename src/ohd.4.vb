@@ -73,9 +73,9 @@ Partial Public Class ohd
 
                     ' The cost is written back only when serials are in use and the entered cost
                     ' is non-empty and non-zero. Otherwise the row keeps its stored cost.
-                    If u_use_serial = True And Not String.IsNullOrEmpty(kind_prop.cost.Text) And Not CDbl(kind_prop.cost.Text) = 0 Then
+                    If u_use_serial = True AndAlso Not String.IsNullOrEmpty(kind_prop.cost.Text) AndAlso Not CDbl(kind_prop.cost.Text) = 0 Then
                         Me.dg.Rows(Me.dg.RowCount - 1).Cells("sf_cost").Value = Val(kind_prop.cost.Text) * Val(Me.dg.Rows(dg.RowCount - 1).Cells("sf_count").Value)
-                        Me.dg.Rows(Me.dg.RowCount - 1).Cells("sf_total_cost").Value = Val(Me.dg.SelectedRows(0).Cells("sf_count").Value) * CDbl(Me.dg.Rows(Me.dg.RowCount - 1).Cells("sf_cost").Value)
+                        Me.dg.Rows(Me.dg.RowCount - 1).Cells("sf_total_cost").Value = Val(Me.dg.Rows(Me.dg.RowCount - 1).Cells("sf_count").Value) * CDbl(Me.dg.Rows(Me.dg.RowCount - 1).Cells("sf_cost").Value)
 
                     End If
 
@@ -84,7 +84,7 @@ Partial Public Class ohd
                     Me.dg.SelectedRows(0).Cells("shohna").Value = kind_prop.shohna.Text
                     Me.dg.SelectedRows(0).Cells("wasf").Value = kind_prop.wasf.Text
 
-                    If u_use_serial = True And Not String.IsNullOrEmpty(kind_prop.cost.Text) And Not CDbl(kind_prop.cost.Text) = 0 Then
+                    If u_use_serial = True AndAlso Not String.IsNullOrEmpty(kind_prop.cost.Text) AndAlso Not CDbl(kind_prop.cost.Text) = 0 Then
                         Me.dg.SelectedRows(0).Cells("sf_cost").Value = Val(kind_prop.cost.Text) * Val(Me.dg.SelectedRows(0).Cells("sf_count").Value)
                         Me.dg.SelectedRows(0).Cells("sf_total_cost").Value = Val(Me.dg.SelectedRows(0).Cells("sf_count").Value) * CDbl(Me.dg.SelectedRows(0).Cells("sf_cost").Value)
 
@@ -222,8 +222,11 @@ Partial Public Class ohd
                 cmd2.Parameters.AddWithValue("@k_unit_name", k_unit_name0.Text)
                 Dim ad2 As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(cmd2)
                 Dim dss2 As DataSet = New DataSet
-                ad2.Fill(dss2, "Tablev")
-                Conn.Close()
+                Try
+                    ad2.Fill(dss2, "Tablev")
+                Finally
+                    Conn.Close()
+                End Try
                 Dim ii As Integer = 0
                 Dim fr_count As Double = 0
                 Dim pp_count As Double = 0
@@ -247,7 +250,9 @@ Partial Public Class ohd
 
             If Not String.IsNullOrEmpty(fnam0) Then
                 ' The image path is the folder stored in prop joined with the item's file name.
+                Dim oldImg As Image = memo.Pic1.Image
                 memo.Pic1.Image = Image.FromFile(DLookup2("img_path", "prop") & "\" & fnam0)
+                If oldImg IsNot Nothing Then oldImg.Dispose()
             End If
 
             Call fill_rassed()
@@ -316,7 +321,7 @@ Partial Public Class ohd
     Private Sub stor_name_SelectionChangeCommitted_1(ByVal sender As Object, ByVal e As EventArgs) Handles stor_name.SelectionChangeCommitted
         On Error Resume Next
         ' Errors are skipped here, so a failed lookup leaves stor_id with its previous value.
-        stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & Replace(stor_name.Text, "'", "''") & "'"))
+        stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & Replace(stor_name.GetItemText(stor_name.SelectedItem), "'", "''") & "'"))
 
     End Sub
 
