@@ -7,6 +7,7 @@ Imports System.Drawing.Imaging
 Public Class p_parcode
     Private DSet2 As New DataSet
     Dim j As Integer
+    Dim count2 As Object
     Private Sub all_acounts_Load(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
@@ -38,6 +39,8 @@ Public Class p_parcode
         Catch ex2 As Exception
             MsgBox(ex2.Message, MsgBoxStyle.Critical, "General Error")
 
+        Finally
+            Conn.Close()
         End Try
         ' Runs even after an error, so no row starts selected.
         dg.ClearSelection()
@@ -65,7 +68,7 @@ Public Class p_parcode
             ' is cut and shorter text is padded with trailing spaces. For example, 123456789 &
             ' 98765 gives "12345678998765" (14 characters), stored as "1234567899876".
             numm = LSet(randomNumber & randomNumber2, 13)
-            If String.IsNullOrEmpty(dg.Item("k_unit_barcode0", i).Value) Then
+            If String.IsNullOrEmpty(Convert.ToString(dg.Item("k_unit_barcode0", i).Value)) Then
                 Dim cmb As New SqlCommand()
                 cmb.Connection = Conn
                 cmb.CommandType = CommandType.Text
@@ -76,8 +79,14 @@ Public Class p_parcode
                 cmb.Parameters.AddWithValue("@code", Convert.ToString(dg.Item("k_code0", i).Value))
                 cmb.Parameters.AddWithValue("@unit", Convert.ToString(dg.Item("k_unit_name0", i).Value))
                 Conn.Open()
-                cmb.ExecuteNonQuery()
-                Conn.Close()
+                Try
+                    cmb.ExecuteNonQuery()
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+                    Exit Sub
+                Finally
+                    Conn.Close()
+                End Try
                 ' Shows one message per generated number, so many empty rows mean many dialogs.
                 MsgBox("تم توليد الرقم " & numm, MsgBoxStyle.OkOnly, " توليد رقم بار كود")
 
@@ -133,7 +142,9 @@ Public Class p_parcode
         Dim command1 As New SqlCommand(q1, Conn)
 
         Conn.Open()
-        Dim res1 As SqlDataReader = command1.ExecuteReader()
+        Dim res1 As SqlDataReader = Nothing
+        Try
+        res1 = command1.ExecuteReader()
         ' Only the first settings row is read. If the table is empty, the field reads below throw.
         res1.Read()
         y0 = res1("top_marg")
@@ -165,7 +176,13 @@ Public Class p_parcode
         printer_list = res1("printer_list")
         k_hight = res1("k_name_hight")
         s_curncy = res1("curncy")
-        Conn.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+            Exit Sub
+        Finally
+            If res1 IsNot Nothing Then res1.Close()
+            Conn.Close()
+        End Try
         For i As Integer = 0 To dg.RowCount - 1
 
             Dim Report_Form As New bar1()
@@ -280,7 +297,9 @@ Public Class p_parcode
                 Dim q1 As String = ("SELECT top 1 * from barcode ")
                 Dim command1 As New SqlCommand(q1, Conn)
                 Conn.Open()
-                Dim res1 As SqlDataReader = command1.ExecuteReader()
+                Dim res1 As SqlDataReader = Nothing
+                Try
+                res1 = command1.ExecuteReader()
                 res1.Read()
                 y0 = res1("top_marg")
                 x01 = res1("left_marg")
@@ -313,7 +332,13 @@ Public Class p_parcode
                 printer_list = res1("printer_list")
                 k_hight = res1("k_name_hight")
                 s_curncy = res1("curncy")
-                Conn.Close()
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+                    Exit Sub
+                Finally
+                    If res1 IsNot Nothing Then res1.Close()
+                    Conn.Close()
+                End Try
 
 
                 Dim Report_Form As New bar1()
@@ -386,6 +411,7 @@ Public Class p_parcode
                 ' Replaces the printer from the settings table, so the single-label print always
                 ' goes to GlobalVariables.u_par_printer.
                 Report_Form.PrinterName = GlobalVariables.u_par_printer
+                count2 = dg.SelectedRows(0).Cells("countt").Value
                 AddHandler Report_Form.PrintingSystem.StartPrint, New PrintDocumentEventHandler(AddressOf ReportOnStartPrint2)
                 ' Preview defers printing to the preview window. ReportOnStartPrint2 runs only
                 ' when printing actually starts.
@@ -407,10 +433,10 @@ Public Class p_parcode
         End If
     End Sub
     ''' <summary>
-    ''' Reads the count at print start from the current selection. From a preview, it uses whichever
-    ''' row is selected at that moment.
+    ''' Applies at print start the count taken from the row selected when the label was requested,
+    ''' even if the selection changes while a preview is open.
     ''' </summary>
     Private Sub ReportOnStartPrint2(ByVal sender As Object, ByVal e As PrintDocumentEventArgs)
-        e.PrintDocument.PrinterSettings.Copies = CType(dg.SelectedRows(0).Cells("countt").Value, Short)
+        e.PrintDocument.PrinterSettings.Copies = CType(count2, Short)
     End Sub
 End Class
