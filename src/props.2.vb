@@ -72,6 +72,7 @@ Partial Public Class props
         ' Once it is opened here, Fill leaves it open, so the Close at the end is what releases
         ' it.
         Conn.Open()
+        Try
 
         Dim sql As String = String.Empty
 
@@ -117,7 +118,9 @@ Partial Public Class props
         Next
 
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
 
     End Sub
@@ -129,6 +132,7 @@ Partial Public Class props
 
         ' Same rule as the other fills: Conn must be closed before this call.
         Conn.Open()
+        Try
 
         Dim sql As String = String.Empty
 
@@ -172,7 +176,9 @@ Partial Public Class props
         Next
 
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
 
     End Sub
@@ -183,6 +189,7 @@ Partial Public Class props
         users_list.Items.Clear()
 
         Conn.Open()
+        Try
 
         Dim sql As String = String.Empty
 
@@ -224,7 +231,9 @@ Partial Public Class props
         Next
 
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
 
     End Sub
@@ -235,6 +244,7 @@ Partial Public Class props
         units_list.Items.Clear()
 
         Conn.Open()
+        Try
 
         Dim sql As String = String.Empty
 
@@ -277,7 +287,9 @@ Partial Public Class props
         Next
 
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
 
     End Sub
@@ -287,6 +299,7 @@ Partial Public Class props
         aksam_list.Items.Clear()
 
         Conn.Open()
+        Try
 
         Dim sql As String = String.Empty
 
@@ -324,7 +337,9 @@ Partial Public Class props
         Next
 
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
 
     End Sub
@@ -335,6 +350,7 @@ Partial Public Class props
         edarat_list.Items.Clear()
 
         Conn.Open()
+        Try
 
         Dim sql As String = String.Empty
 
@@ -372,7 +388,9 @@ Partial Public Class props
         Next
 
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
 
     End Sub
