@@ -306,18 +306,20 @@ Partial Public Class props
                 Conn.Open()
                 Dim reader_e As SqlDataReader = cmd_e.ExecuteReader()
                 ' The result of Read is not checked. If the row no longer exists, the field reads
-                ' throw, the catch only closes the connection, and the edit form stays open with
-                ' just the key filled.
+                ' throw, and the catch closes the connection and the edit form and reports the
+                ' error.
                 reader_e.Read()
 
 
-                edarat.e_nom.Text = reader_e("e_nom")
-                edarat.e_name.Text = reader_e("e_name")
+                edarat.e_nom.Text = reader_e("e_nom").ToString
+                edarat.e_name.Text = reader_e("e_name").ToString
 
                 reader_e.Close()
                 Conn.Close()
             Catch ex As Exception
                 Conn.Close()
+                edarat.Close()
+                msgbox_f0("تعذر تحميل بيانات الإدارة المختارة")
             End Try
 
         End If
@@ -360,14 +362,16 @@ Partial Public Class props
                 reader_k.Read()
 
 
-                aksam.k_nom.Text = reader_k("k_nom")
-                aksam.k_name.Text = reader_k("k_name")
+                aksam.k_nom.Text = reader_k("k_nom").ToString
+                aksam.k_name.Text = reader_k("k_name").ToString
                 aksam.ext.Text = reader_k("ext").ToString
 
                 reader_k.Close()
                 Conn.Close()
             Catch ex As Exception
                 Conn.Close()
+                aksam.Close()
+                msgbox_f0("تعذر تحميل بيانات القسم المختار")
             End Try
 
         End If
@@ -514,6 +518,7 @@ Partial Public Class props
 
 
         Conn.Open()
+        Try
 
 
         Dim cmd As SqlCommand
@@ -541,7 +546,9 @@ Partial Public Class props
 
         Next
 
-        Conn.Close()
+        Finally
+            Conn.Close()
+        End Try
 
     End Sub
 
@@ -608,8 +615,9 @@ Partial Public Class props
 
 
         Catch
-            ' Any error ends the build with a partial tree and no message.
+            ' Any error ends the build with a partial tree and a message.
             Conn.Close()
+            msgbox_f0("تعذر تحميل شجرة الموظفين بالكامل")
 
         End Try
     End Sub
@@ -675,8 +683,9 @@ Partial Public Class props
 
 
         Catch
-            ' As with the staff tree, an error leaves a partial tree without a message.
+            ' An error leaves a partial tree and a message.
             Conn.Close()
+            msgbox_f0("تعذر تحميل الشجرة بالكامل")
 
         End Try
     End Sub
