@@ -17,6 +17,7 @@ Public Class re_sl
     Private Sub all_acounts_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         If u_level = "مستخدم" And u_s01 = False And u_s05 = False And u_s17 = False Then
             msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
             Return
         End If
         ComboBoxData(stor_name0, "stors", "stor_name", "stor_name like'%%'", "stor_name")
@@ -63,7 +64,7 @@ Public Class re_sl
             str = "SELECT * from f_sale "
             str &= "where fs_date >='" & yy11 & "' and  fs_date <='" & yy22 & "'"
             str &= " and stor_name like '%' + @stor_name + '%'"
-            str &= " and ac_code like '%' + @ac_code + '%'"
+            str &= " and (@ac_code = '' or ac_code = @ac_code)"
             str &= " and box_name like '%' + @box_name + '%'"
             str &= " and mandop like '%' + @mandop + '%'"
             str &= " and fs_ref like '%' + @fs_ref + '%'"
@@ -179,6 +180,7 @@ Public Class re_sl
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            msgbox_f0("حدث خطأ غير معروف أثناء تحميل الأصناف يرجى المحاوله مره أخرى ")
             Exit Sub
         End Try
     End Sub
@@ -259,7 +261,7 @@ Public Class re_sl
                 date_to.Text = CDate("31/12/" & Year(DateTime.Today) - 1)
                 Exit Sub
             Case "من البداية"
-                date_from.Text = CDate("01/01/" & Year(DateTime.Today))
+                date_from.Text = System.Data.SqlTypes.SqlDateTime.MinValue.Value.Date
                 date_to.Text = CDate("31/12/" & Year(DateTime.Today))
                 Exit Sub
         End Select
@@ -291,6 +293,7 @@ Public Class re_sl
             Me.ac_code0.Text = fr.ListView1.SelectedItems(0).SubItems(2).Text
             Me.ac_name0.Text = fr.ListView1.SelectedItems(0).SubItems(3).Text
         End If
+        fr.Dispose()
     End Sub
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
         stor_name0.Text = ""
