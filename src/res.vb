@@ -294,6 +294,8 @@ Public Class res
             MsgBox(exp.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            Conn.Close()
         End Try
 
         ' Column 5 is sf_count, so this is the total quantity across all lines.
