@@ -43,8 +43,9 @@ Partial Public Class sanad_gor
         ' maxid_gornal sets maxid_gornal_nom. That one number becomes gor_id of the header and of
         ' every line, so it must be read before any insert.
         maxid_gornal()
-        ' Each insert runs as its own command with no transaction. If a later step throws, the
-        ' rows already written stay, and the source record is not locked.
+        ' All inserts and the lock run in one transaction. If a later step throws, it is rolled
+        ' back, so no rows stay and the source record is not locked.
+        Dim tran As SqlClient.SqlTransaction = Nothing
         Try
             Dim sql_ins1 As String = "INSERT INTO gornal (gor_id,gor_date,gor_time,gor_kind,gor_ref,gor_memo,total_ac_maden,total_ac_dayen,aprove,user_add,date_add,Branch_Id,id_ky,yr,lok,s_kind,s_id_ky)values (@gor_id,@gor_date,@gor_time,@gor_kind,@gor_ref,@gor_memo,@total_ac_maden,@total_ac_dayen,@aprove,@user_add,@date_add,@Branch_Id,@id_ky,@yr,@lok,@s_kind,@s_id_ky)"
             Dim SQL_CMD1 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins1, Conn)
@@ -57,8 +58,8 @@ Partial Public Class sanad_gor
             SQL_CMD1.Parameters.Add("@gor_kind", SqlDbType.NVarChar).Value = "قيد مرحل من السندات"
             SQL_CMD1.Parameters.Add("@gor_ref", SqlDbType.NVarChar).Value = ds.Tables(0).Rows(0).Item("id_ky").ToString
             SQL_CMD1.Parameters.Add("@gor_memo", SqlDbType.NVarChar).Value = "قيد مرحل من سند الصرف رقم : " & ds.Tables(0).Rows(0).Item("s_code").ToString & " لعام : " & Year(CDate(ds.Tables(0).Rows(0).Item("s_date").ToString))
-            SQL_CMD1.Parameters.Add("@total_ac_maden", SqlDbType.Int).Value = amount
-            SQL_CMD1.Parameters.Add("@total_ac_dayen", SqlDbType.Int).Value = amount
+            SQL_CMD1.Parameters.Add("@total_ac_maden", SqlDbType.Decimal).Value = amount
+            SQL_CMD1.Parameters.Add("@total_ac_dayen", SqlDbType.Decimal).Value = amount
             SQL_CMD1.Parameters.Add("@aprove", SqlDbType.NVarChar).Value = "قيد معتمد"
             SQL_CMD1.Parameters.Add("@user_add", SqlDbType.NVarChar).Value = My.Settings.user_in
             SQL_CMD1.Parameters.Add("@date_add", SqlDbType.DateTime).Value = Date.Now
@@ -72,16 +73,15 @@ Partial Public Class sanad_gor
             SQL_CMD1.Parameters.Add("@lok", SqlDbType.Bit).Value = True
             SQL_CMD1.Parameters.Add("@s_kind", SqlDbType.NVarChar).Value = "سندات الصرف"
             SQL_CMD1.Parameters.Add("@s_id_ky", SqlDbType.NVarChar).Value = ds.Tables(0).Rows(0).Item("id_ky").ToString
+            tran = Conn.BeginTransaction()
+            SQL_CMD1.Transaction = tran
 
             ' ExecuteNonQuery's row count is read as a Boolean. If 0 rows are inserted, no lines
             ' are written, the voucher stays unlocked and no message is shown.
             If SQL_CMD1.ExecuteNonQuery Then
-                Conn.Close()
                 Dim sql_ins2 As String = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
-                Dim SQL_CMD22 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins2, Conn)
+                Dim SQL_CMD22 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins2, Conn, tran)
 
-                Conn.Close()
-                Conn.Open()
                 SQL_CMD22.Parameters.Add("@gor_id", SqlDbType.Int).Value = maxid_gornal_nom
                 SQL_CMD22.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = ac_code
                 SQL_CMD22.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = ac_name
@@ -92,12 +92,9 @@ Partial Public Class sanad_gor
                 SQL_CMD22.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky_in
 
                 SQL_CMD22.ExecuteNonQuery()
-                Conn.Close()
                 Dim sql_ins3 As String = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
-                Dim SQL_CMD23 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins3, Conn)
+                Dim SQL_CMD23 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins3, Conn, tran)
 
-                Conn.Close()
-                Conn.Open()
                 SQL_CMD23.Parameters.Add("@gor_id", SqlDbType.Int).Value = maxid_gornal_nom
                 SQL_CMD23.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = tax_ac_code
                 SQL_CMD23.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = tax_ac_name
@@ -109,12 +106,9 @@ Partial Public Class sanad_gor
                 SQL_CMD23.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky_in
 
                 SQL_CMD23.ExecuteNonQuery()
-                Conn.Close()
                 Dim sql_ins4 As String = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
-                Dim SQL_CMD24 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins4, Conn)
+                Dim SQL_CMD24 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins4, Conn, tran)
 
-                Conn.Close()
-                Conn.Open()
                 SQL_CMD24.Parameters.Add("@gor_id", SqlDbType.Int).Value = maxid_gornal_nom
                 SQL_CMD24.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = box_container
                 SQL_CMD24.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = box_name
@@ -126,9 +120,9 @@ Partial Public Class sanad_gor
                 SQL_CMD24.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky_in
 
                 SQL_CMD24.ExecuteNonQuery()
-                Conn.Close()
                 Dim cmd4 As New SqlClient.SqlCommand
                 cmd4.Connection = Conn
+                cmd4.Transaction = tran
                 cmd4.CommandType = CommandType.Text
                 ' Locking the voucher after all lines are in marks it as posted and links it to
                 ' the entry through gor_id and gor_id_ky. SQL Server converts the 'True' string to
@@ -137,9 +131,8 @@ Partial Public Class sanad_gor
                 cmd4.Parameters.AddWithValue("@gor_id", CStr(maxid_gornal_nom))
                 cmd4.Parameters.AddWithValue("@gor_id_ky", id_ky_in)
                 cmd4.Parameters.AddWithValue("@id_ky", ds.Tables(0).Rows(0).Item("id_ky").ToString)
-                Conn.Close()
-                Conn.Open()
                 cmd4.ExecuteNonQuery()
+                tran.Commit()
                 Conn.Close()
                 msgbox_save2n("تم ترحيل القيد بنجاح ")
             End If
@@ -148,6 +141,7 @@ Partial Public Class sanad_gor
 
 
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             ' Conn is closed here too, so a failed posting does not leave it open for the next
             ' call.
@@ -184,6 +178,7 @@ Partial Public Class sanad_gor
         Dim from_box_ac_code As String = DLookup("ac_code", "acounts", "ac_name='" & sql_text(from_box) & "'")
 
         maxid_gornal()
+        Dim tran As SqlClient.SqlTransaction = Nothing
         Try
             Dim sql_ins1 As String = "INSERT INTO gornal (gor_id,gor_date,gor_time,gor_kind,gor_ref,gor_memo,total_ac_maden,total_ac_dayen,aprove,user_add,date_add,Branch_Id,id_ky,yr,lok,s_kind,s_id_ky)values (@gor_id,@gor_date,@gor_time,@gor_kind,@gor_ref,@gor_memo,@total_ac_maden,@total_ac_dayen,@aprove,@user_add,@date_add,@Branch_Id,@id_ky,@yr,@lok,@s_kind,@s_id_ky)"
             Dim SQL_CMD1 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins1, Conn)
@@ -194,8 +189,8 @@ Partial Public Class sanad_gor
             SQL_CMD1.Parameters.Add("@gor_kind", SqlDbType.NVarChar).Value = "قيد مرحل من السندات"
             SQL_CMD1.Parameters.Add("@gor_ref", SqlDbType.NVarChar).Value = ds.Tables(0).Rows(0).Item("id_ky").ToString
             SQL_CMD1.Parameters.Add("@gor_memo", SqlDbType.NVarChar).Value = "قيد مرحل من سند تحويل رقم : " & ds.Tables(0).Rows(0).Item("s_code").ToString & " لعام : " & Year(CDate(ds.Tables(0).Rows(0).Item("s_date").ToString))
-            SQL_CMD1.Parameters.Add("@total_ac_maden", SqlDbType.Int).Value = amount
-            SQL_CMD1.Parameters.Add("@total_ac_dayen", SqlDbType.Int).Value = amount
+            SQL_CMD1.Parameters.Add("@total_ac_maden", SqlDbType.Decimal).Value = amount
+            SQL_CMD1.Parameters.Add("@total_ac_dayen", SqlDbType.Decimal).Value = amount
             SQL_CMD1.Parameters.Add("@aprove", SqlDbType.NVarChar).Value = "قيد معتمد"
             SQL_CMD1.Parameters.Add("@user_add", SqlDbType.NVarChar).Value = My.Settings.user_in
             SQL_CMD1.Parameters.Add("@date_add", SqlDbType.DateTime).Value = Date.Now
@@ -206,14 +201,14 @@ Partial Public Class sanad_gor
             SQL_CMD1.Parameters.Add("@lok", SqlDbType.Bit).Value = True
             SQL_CMD1.Parameters.Add("@s_kind", SqlDbType.NVarChar).Value = "سندات التحويل"
             SQL_CMD1.Parameters.Add("@s_id_ky", SqlDbType.NVarChar).Value = ds.Tables(0).Rows(0).Item("id_ky").ToString
+            tran = Conn.BeginTransaction()
+            SQL_CMD1.Transaction = tran
 
 
             If SQL_CMD1.ExecuteNonQuery Then
-                Conn.Close()
                 Dim sql_ins2 As String = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
-                Dim SQL_CMD22 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins2, Conn)
+                Dim SQL_CMD22 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins2, Conn, tran)
 
-                Conn.Open()
                 SQL_CMD22.Parameters.Add("@gor_id", SqlDbType.Int).Value = maxid_gornal_nom
                 SQL_CMD22.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = to_box_ac_code
                 SQL_CMD22.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = to_box
@@ -223,14 +218,10 @@ Partial Public Class sanad_gor
                 SQL_CMD22.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky_in
 
                 SQL_CMD22.ExecuteNonQuery()
-                Conn.Close()
-                ' The second Close has no effect on an already closed connection. The Open below
-                ' needs the connection closed.
-                Conn.Close()
+                ' The connection stays open so the next insert runs in the same transaction.
                 Dim sql_ins3 As String = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
-                Dim SQL_CMD23 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins3, Conn)
+                Dim SQL_CMD23 As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql_ins3, Conn, tran)
 
-                Conn.Open()
                 SQL_CMD23.Parameters.Add("@gor_id", SqlDbType.Int).Value = maxid_gornal_nom
                 SQL_CMD23.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = from_box_ac_code
                 SQL_CMD23.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = from_box
@@ -240,24 +231,24 @@ Partial Public Class sanad_gor
                 SQL_CMD23.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky_in
 
                 SQL_CMD23.ExecuteNonQuery()
-                Conn.Close()
 
                 Dim cmd4 As New SqlClient.SqlCommand
                 cmd4.Connection = Conn
+                cmd4.Transaction = tran
                 cmd4.CommandType = CommandType.Text
                 cmd4.CommandText = "UPDATE trans_to_box SET gor_id=@gor_id,gor_id_ky=@gor_id_ky,lok='True' WHERE id_ky=@id_ky"
                 cmd4.Parameters.AddWithValue("@gor_id", CStr(maxid_gornal_nom))
                 cmd4.Parameters.AddWithValue("@gor_id_ky", id_ky_in)
                 cmd4.Parameters.AddWithValue("@id_ky", ds.Tables(0).Rows(0).Item("id_ky").ToString)
-                Conn.Close()
-                Conn.Open()
                 cmd4.ExecuteNonQuery()
+                tran.Commit()
                 Conn.Close()
                 msgbox_save2n("تم ترحيل القيد بنجاح ")
             End If
 
             Conn.Close()
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then tran.Rollback()
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try
@@ -295,8 +286,8 @@ Partial Public Class sanad_gor
         Dim om_tar_name As String = DLookup("ac_name", "acounts", "ac_code='" & sql_text(om_tar_code) & "'")
         Dim mor_tar_code As String = NZ(DLookup2("mor_tar", "edahat"))
         Dim mor_tar_name As String = DLookup("ac_name", "acounts", "ac_code='" & sql_text(mor_tar_code) & "'")
-        ' Header totals take the non-zero side. If both ac_maden and ac_dayen are positive, the
-        ' ac_dayen block runs last and its value wins. If both are zero, the totals stay 0.
+        ' Header totals add the non-zero sides. If both ac_maden and ac_dayen are positive, the
+        ' totals are their sum, matching the lines posted. If both are zero, the totals stay 0.
         Dim totbal_maden As Decimal
         Dim totbal_dayen As Decimal
         If ac_maden > 0 Then
@@ -304,8 +295,8 @@ Partial Public Class sanad_gor
             totbal_dayen = ac_maden
         End If
         If ac_dayen > 0 Then
-            totbal_maden = ac_dayen
-            totbal_dayen = ac_dayen
+            totbal_maden += ac_dayen
+            totbal_dayen += ac_dayen
         End If
         maxid_gornal()
         Try
@@ -319,8 +310,8 @@ Partial Public Class sanad_gor
             SQL_CMD1.Parameters.Add("@gor_kind", SqlDbType.NVarChar).Value = "قيد ترصيد إفتتاحي"
             SQL_CMD1.Parameters.Add("@gor_ref", SqlDbType.NVarChar).Value = ds.Tables(0).Rows(0).Item("ac_code").ToString
             SQL_CMD1.Parameters.Add("@gor_memo", SqlDbType.NVarChar).Value = "قيد مرحل من ترصيد حساب رقم : " & ds.Tables(0).Rows(0).Item("ac_code").ToString & " لعام : " & Year(CDate(ds.Tables(0).Rows(0).Item("ac_r_date").ToString))
-            SQL_CMD1.Parameters.Add("@total_ac_maden", SqlDbType.Int).Value = totbal_maden
-            SQL_CMD1.Parameters.Add("@total_ac_dayen", SqlDbType.Int).Value = totbal_dayen
+            SQL_CMD1.Parameters.Add("@total_ac_maden", SqlDbType.Decimal).Value = totbal_maden
+            SQL_CMD1.Parameters.Add("@total_ac_dayen", SqlDbType.Decimal).Value = totbal_dayen
             SQL_CMD1.Parameters.Add("@aprove", SqlDbType.NVarChar).Value = "قيد معتمد"
             SQL_CMD1.Parameters.Add("@user_add", SqlDbType.NVarChar).Value = My.Settings.user_in
             SQL_CMD1.Parameters.Add("@date_add", SqlDbType.DateTime).Value = Date.Now
@@ -331,9 +322,12 @@ Partial Public Class sanad_gor
             SQL_CMD1.Parameters.Add("@lok", SqlDbType.Bit).Value = True
             SQL_CMD1.Parameters.Add("@s_kind", SqlDbType.NVarChar).Value = "ترصيد إفتتاحي"
             SQL_CMD1.Parameters.Add("@s_id_ky", SqlDbType.NVarChar).Value = ds.Tables(0).Rows(0).Item("ac_code").ToString
+            ' The header, the lines and the lock run in gor_tr, which isert_sub_gor and
+            ' updat_sanad_gor_ac join.
+            gor_tr = Conn.BeginTransaction()
+            SQL_CMD1.Transaction = gor_tr
 
             If SQL_CMD1.ExecuteNonQuery Then
-                Conn.Close()
                 ' A debit balance is posted as a debit to the account, with the matching credit
                 ' going to the edahat.om_tar account. For example, a 500 debit balance gives
                 ' account debit 500 and om_tar credit 500.
@@ -350,10 +344,12 @@ Partial Public Class sanad_gor
                 ' The lock runs whenever the header insert succeeds. With both sides zero, the
                 ' header is written and locked with no lines.
                 updat_sanad_gor_ac("sub_acounts", maxid_gornal_nom, id_ky_in, ds.Tables(0).Rows(0).Item("ac_code").ToString)
+                gor_tr.Commit()
                 msgbox_save2n("تم ترحيل القيد بنجاح ")
             End If
             Conn.Close()
         Catch ex As Exception
+            If gor_tr IsNot Nothing AndAlso gor_tr.Connection IsNot Nothing Then gor_tr.Rollback()
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try
