@@ -7,7 +7,7 @@ Partial Public Class sanad_gor
     ''' </summary>
     Private Sub dg_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg.CellContentClick
         If dg.SelectedRows.Count > 0 Then
-            If dg.Columns(e.ColumnIndex).Index = -1 Then Exit Sub
+            If e.ColumnIndex < 0 Then Exit Sub
             ' Only the tar, opn and des button columns act. Clicks on snd_kind, id_ky, lok or ck
             ' fall through.
             If dg.Columns(e.ColumnIndex).Name = "tar" Then
