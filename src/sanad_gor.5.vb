@@ -62,6 +62,8 @@ Partial Public Class sanad_gor
             Dim comm12 As New SqlCommand(insert12, Conn)
 
             Conn.Open()
+            Dim tr As SqlTransaction = Conn.BeginTransaction()
+            comm12.Transaction = tr
             comm12.Parameters.Add("@gor_id", SqlDbType.Int).Value = maxid_gornal_nom
             comm12.Parameters.Add("@gor_date", SqlDbType.Date).Value = DataSet.Tables("gard1").Rows(0)("fs_date").ToString
             comm12.Parameters.Add("@gor_time", SqlDbType.Time).Value = DataSet.Tables("gard1").Rows(0)("fs_time").ToString
@@ -70,8 +72,8 @@ Partial Public Class sanad_gor
             ' Tables(0) is the same gard1 table, because it is the only table filled.
             comm12.Parameters.Add("@gor_memo", SqlDbType.NVarChar).Value = "قيد مرحل من كشف جرد رقم   : " & DataSet.Tables("gard1").Rows(0)("fs_code").ToString & " لعام : " & Year(DataSet.Tables(0).Rows(0)("fs_date").ToString)
 
-            comm12.Parameters.Add("@total_ac_maden", SqlDbType.Int).Value = total
-            comm12.Parameters.Add("@total_ac_dayen", SqlDbType.Int).Value = total
+            comm12.Parameters.Add("@total_ac_maden", SqlDbType.Decimal).Value = total
+            comm12.Parameters.Add("@total_ac_dayen", SqlDbType.Decimal).Value = total
 
             comm12.Parameters.Add("@aprove", SqlDbType.NVarChar).Value = "قيد معتمد"
 
@@ -93,12 +95,10 @@ Partial Public Class sanad_gor
             ' affected row. A nonzero count converts to True.
             If comm12.ExecuteNonQuery Then
 
-                Conn.Close()
                 Dim insert1 As String
                 insert1 = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
-                Dim comm1 As New SqlCommand(insert1, Conn)
+                Dim comm1 As New SqlCommand(insert1, Conn, tr)
 
-                Conn.Open()
                 comm1.Parameters.Add("@gor_id", SqlDbType.Int).Value = maxid_gornal_nom
                 comm1.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = ac1_code
                 comm1.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = ac1_name
@@ -110,16 +110,13 @@ Partial Public Class sanad_gor
                 comm1.Parameters.Add("@ac_memo", SqlDbType.NVarChar).Value = "قيد مرحل من كشف جرد رقم   : " & DataSet.Tables("gard1").Rows(0)("fs_code").ToString
                 comm1.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky_in
                 comm1.ExecuteNonQuery()
-                Conn.Close()
 
 
-                Conn.Close()
                 Dim insert2 As String
                 insert2 = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
-                Dim comm2 As New SqlCommand(insert2, Conn)
+                Dim comm2 As New SqlCommand(insert2, Conn, tr)
 
 
-                Conn.Open()
                 comm2.Parameters.Add("@gor_id", SqlDbType.Int).Value = maxid_gornal_nom
                 comm2.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = ac2_code
                 comm2.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = ac2_name
@@ -129,11 +126,11 @@ Partial Public Class sanad_gor
                 comm2.Parameters.Add("@ac_memo", SqlDbType.NVarChar).Value = "قيد مرحل من كشف جرد رقم   : " & DataSet.Tables("gard1").Rows(0)("fs_code").ToString
                 comm2.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky_in
                 comm2.ExecuteNonQuery()
-                Conn.Close()
 
                 ''''''''''''''''''''''    تحديث رقم القيد في السندات '''''''''''
                 Dim cmd_s As New SqlCommand
                 cmd_s.Connection = Conn
+                cmd_s.Transaction = tr
                 cmd_s.CommandType = CommandType.Text
                 ' Setting lok marks the count as posted. The row also records which journal it
                 ' went to, stored as text.
@@ -141,9 +138,8 @@ Partial Public Class sanad_gor
                 cmd_s.Parameters.Add("@gor_id", SqlDbType.NVarChar).Value = CStr(maxid_gornal_nom)
                 cmd_s.Parameters.Add("@gor_id_ky", SqlDbType.NVarChar).Value = id_ky_in
                 cmd_s.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = DataSet.Tables("gard1").Rows(0)("id_ky").ToString
-                Conn.Close()
-                Conn.Open()
                 cmd_s.ExecuteNonQuery()
+                tr.Commit()
                 Conn.Close()
                 msgbox_save2n("تم ترحيل القيد بنجاح ")
             End If
