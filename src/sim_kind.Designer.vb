@@ -262,6 +262,7 @@ Partial Class sim_kind
         Me.Button3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button3.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Button3.ImageIndex = 4
+        Me.Button3.ImageList = Me.ImageList1
         Me.Button3.Location = New System.Drawing.Point(220, 188)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(85, 27)
