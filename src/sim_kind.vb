@@ -57,6 +57,8 @@ Public Class sim_kind
                 msgbox_save2n("تم حفظ الصنف بنجاح ")
                 new_kind.Close()
                 Me.Close()
+                ' This runs only on the saved path.
+                Me.DialogResult = Windows.Forms.DialogResult.OK
 
             End If
             ' Closing an already-closed SqlConnection has no effect, so this is harmless after the
@@ -67,8 +69,6 @@ Public Class sim_kind
             msgbox_f0("01حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try
-        ' This runs on both the saved and the error path.
-        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
 
@@ -125,6 +125,7 @@ Public Class sim_kind
         Catch ex As System.Data.SqlClient.SqlException
             MsgBox(ex.ToString)
             Conn.Close()
+            Throw
 
         End Try
     End Sub
@@ -156,7 +157,8 @@ Public Class sim_kind
                 Conn.Close()
             End If
         Catch ex As Exception
-
+            Conn.Close()
+            Throw
         End Try
     End Sub
 
@@ -194,12 +196,10 @@ Public Class sim_kind
 
         Dim ra As New Random
         Dim ran1 As Integer = ra.Next(0, 999999999)
-        Dim ra2 As New Random
-        Dim ran2 As Integer = ra2.Next(1, 777777777)
-        ' LSet pads or cuts to exactly 13 characters. For example, 123456789 and 42 join to
-        ' "12345678942", which is padded with two spaces. Two nine-digit numbers give 18 digits,
-        ' cut to the first 13.
-        s = LSet(ran1 & ran2, 13)
+        Dim ran2 As Integer = ra.Next(1, 777777777)
+        ' LSet pads or cuts to exactly 13 characters. Each number is written as nine digits with
+        ' leading zeros, so the two give 18 digits, cut to the first 13.
+        s = LSet(ran1.ToString("D9") & ran2.ToString("D9"), 13)
         Me.k_unit_barcode.Text = s
     End Sub
 
