@@ -4,6 +4,8 @@ Imports System.Data.SqlClient
 Partial Public Class stor_trans
     Inherits Form
 
+    Private sav_ok As Boolean
+
     ''' <summary>
     ''' Val reads only the leading numeric part of each cell, so "12abc" adds 12 and non-numeric
     ''' text adds 0.
@@ -35,25 +37,24 @@ Partial Public Class stor_trans
             '# 2 if input enter number less than 8 letters number #
         ElseIf IsNumeric(k_n_nom.Text) And k_n_nom0.Text.Length = 0 And k_n_nom.Text.Length < 8 Then
             k_n_nom.Focus()
-            '# 2 if input enter number more than 8 letters number #
-        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length > 8 Then
-            ' The barcode is matched with LIKE '%...%', so any stored barcode containing the typed
-            ' digits counts as a hit.
-            If NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")) <> 0 Then
+            '# 2 if input enter number of 8 or more letters number #
+        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length >= 8 Then
+            ' A unit's barcode field may hold several barcodes joined by dashes; only one equal to the typed digits matches.
+            If NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")) <> 0 Then
                 ' The balance is set only when this store has an f_in_2 row for the item.
                 ' Otherwise s_raseed keeps its previous value.
-                If Not (IsDBNull(DLookup("raseed", "f_in_2", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%' and stor_name='" & SqlLiteral(stor_name.Text) & "'"))) Then
+                If Not (IsDBNull(DLookup("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%' and stor_name='" & SqlLiteral(stor_name.Text) & "'"))) Then
                     ' Items flagged k_nosale always show a balance of 0.
-                    If DLookup("k_nosale", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%' ") = True Then
+                    If DLookup("k_nosale", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%' ") = True Then
                         s_raseed.Text = 0
                     Else
-                        s_raseed.Text = NZ(DLookup("raseed", "f_in_2", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%' and stor_name='" & SqlLiteral(stor_name.Text) & "'"))
+                        s_raseed.Text = NZ(DLookup("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%' and stor_name='" & SqlLiteral(stor_name.Text) & "'"))
                     End If
 
                 End If
-                k_n_nom0.Text = DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")
-                k_name0.Text = DLookup("k_name", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")
-                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")
+                k_n_nom0.Text = DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")
+                k_name0.Text = DLookup("k_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")
+                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")
                 ' g_cost selects the costing method. 1 reads the unit purchase price from f_in, 2
                 ' reads sf_cost from sub_purch through DLast, and 3 reads the purch_av average
                 ' rounded to 2 places. Any other value leaves sale_p unchanged.
@@ -76,7 +77,7 @@ Partial Public Class stor_trans
                 End If
             Else
                 ' # if enter nubmers (k_code not defined) #
-                If NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")) = 0 Then
+                If NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")) = 0 Then
                     ' The prompt runs only when no barcode matched. Yes opens the item picker
                     ' preloaded with the typed text.
                     msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
@@ -88,7 +89,7 @@ Partial Public Class stor_trans
                         kind_in.Top = k_n_nom.Top + (3 * k_n_nom.Height) + 5
                         kind_in.s1.Text = k_n_nom.Text
                         kind_in.stor_name0.Text = stor_name.Text
-                        kind_in.f.Text = "f_sale"
+                        kind_in.f.Text = "stor_trans"
                         kind_in.fill_all_kinds()
                         kind_in.Show()
                         k_n_nom.Focus()
@@ -164,6 +165,7 @@ Partial Public Class stor_trans
        
     End Sub
     Sub sav()
+        sav_ok = False
         ' A transfer needs at least one line and both the source and target store.
         If dg.RowCount > 0 Then
             If String.IsNullOrEmpty(stor_name.Text) Or String.IsNullOrEmpty(to_stor.Text) Then
@@ -183,7 +185,7 @@ Partial Public Class stor_trans
             id_ky.Text = fs_code.Text & "-" & c_Branch_Id & "-" & Year(s_date.Text) & "-" & Strings.Right(s_date_h.Text, 4)
             Try
 
-                Dim sqltext As String = "INSERT INTO stor_trans (fs_code,fs_date,fs_time,stor_name,fs_ref,fs_total,fs_tak,fs_reph,fs_memo,user_add,date_add,to_stor,yr,branch_id,id_ky,gor_id,gor_id_ky,lok,fs_date_h,stor_id,stor_id_to,t_hala)values (@fs_code,@fs_date,@fs_time,@stor_name,@fs_ref,@fs_total,@fs_tak,@fs_reph,@fs_memo,@user_add,@date_add,@to_stor,@yr,@branch_id,@id_ky,@gor_id,@gor_id_ky,@lok,@fs_date_h,@stor_id,@stor_id_to,@t_hala)"
+                Dim sqltext As String = "INSERT INTO stor_trans (fs_code,fs_date,fs_time,stor_name,fs_ref,fs_total,fs_khasm_p,fs_tak,fs_reph,fs_memo,user_add,date_add,to_stor,yr,branch_id,id_ky,gor_id,gor_id_ky,lok,fs_date_h,stor_id,stor_id_to,t_hala,yr_h)values (@fs_code,@fs_date,@fs_time,@stor_name,@fs_ref,@fs_total,@fs_khasm_p,@fs_tak,@fs_reph,@fs_memo,@user_add,@date_add,@to_stor,@yr,@branch_id,@id_ky,@gor_id,@gor_id_ky,@lok,@fs_date_h,@stor_id,@stor_id_to,@t_hala,@yr_h)"
                 Dim sqlcmd As New SqlCommand(sqltext, Conn)
                 Conn.Open()
                 sqlcmd.Parameters.Add("@fs_code", SqlDbType.Int).Value = fs_code.Text
@@ -216,6 +218,7 @@ Partial Public Class stor_trans
                 ' Conn again for every line, and opening an already open SqlConnection throws.
                 If sqlcmd.ExecuteNonQuery() Then
                     Conn.Close()
+                    sav_ok = True
                     Call in_sub_stor_trans()
                     msgbox_save2n("تم حفظ التحويل بنجاح ")
 
@@ -256,6 +259,7 @@ Partial Public Class stor_trans
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
+                Exit Sub
             End Try
             ' update sub items
             Try
@@ -284,7 +288,9 @@ Partial Public Class stor_trans
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 02 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
+                Exit Sub
             End Try
+            sav_ok = True
             msgbox_save2n("تم حفظ التحويل بنجاح ")
         End If
     End Sub
@@ -299,6 +305,7 @@ Partial Public Class stor_trans
             Exit Sub
         End If
         sav()
+        If Not sav_ok Then Exit Sub
         lok_b()
         hala.Text = "view"
         hala2.Text = "عرض"
@@ -306,7 +313,7 @@ Partial Public Class stor_trans
     
     ''' <summary>
     ''' Column 13 holds each grid row's state. "new" rows are inserted, "edit" rows are updated by
-    ''' oto, and any other value is skipped. Any exception ends the loop silently, so rows before
+    ''' oto, and any other value is skipped. Any exception ends the loop and is passed to the caller, so rows before
     ''' the failing one stay written and the rest are not.
     ''' </summary>
     Sub in_sub_stor_trans()
@@ -355,6 +362,8 @@ Partial Public Class stor_trans
                 End If
             Next
         Catch ex As Exception
+            Conn.Close()
+            Throw
         End Try
     End Sub
 
