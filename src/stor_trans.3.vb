@@ -182,7 +182,14 @@ Partial Public Class stor_trans
         Rep.PrinterName = u_invoice_printer
         ' The handler sets the copy count on every print started from the preview.
         AddHandler Rep.PrintingSystem.StartPrint, AddressOf ReportOnStartPrint
-        Rep.ShowPreview()
+        Dim tool As New ReportPrintTool(Rep)
+        AddHandler tool.PreviewForm.FormClosed, Sub(s As Object, ev As FormClosedEventArgs)
+                                                     Dim img = Rep.Pic.Image
+                                                     Rep.Pic.Image = Nothing
+                                                     Rep.Dispose()
+                                                     If img IsNot Nothing Then img.Dispose()
+                                                 End Sub
+        tool.ShowPreview()
 
     End Sub
     Private Sub ReportOnStartPrint(ByVal sender As Object, ByVal e As DevExpress.XtraPrinting.PrintDocumentEventArgs)
@@ -218,7 +225,8 @@ Partial Public Class stor_trans
             MyReader.Close()
             Conn.Close()
         Catch ex As Exception
-
+            fs_code.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
             Conn.Close()
 
         End Try
@@ -304,6 +312,8 @@ Partial Public Class stor_trans
             MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            Conn.Close()
         End Try
         ' This runs even if loading failed. Val turns non-numeric text into 0.
         unit_count.Text = CStr(Val(gerTotal(dg, 5)))
@@ -419,8 +429,7 @@ Partial Public Class stor_trans
                 Exit Sub
             End If
 
-            ' Only the edit button column opens the item properties dialog. Clicks in other
-            ' columns show the select prompt.
+            ' Only the edit button column opens the item properties dialog.
             If dg.Columns(e.ColumnIndex).Name = "edit" Then
 
                 kind_prop.Lbl1.Text = CStr(dg.SelectedRows(0).Cells("sf_k_name").Value)
@@ -430,10 +439,10 @@ Partial Public Class stor_trans
                 kind_prop.frm.Text = "edit"
                 kind_prop.f.Text = "stor_trans"
                 kind_prop.ShowDialog()
-            Else
-                msgbox_f0("اختر صنف للتعديل عليه")
             End If
 
+        Else
+            msgbox_f0("اختر صنف للتعديل عليه")
         End If
     End Sub
     Private Sub CheckButton1_CheckedChanged_2(ByVal sender As Object, ByVal e As System.EventArgs)

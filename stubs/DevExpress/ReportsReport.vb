@@ -1,4 +1,5 @@
-' Stand-in for DevExpress.XtraReports.UI.XtraReport and XtraReportExtensions (ShowPreview, Print): a plain
+' Stand-in for DevExpress.XtraReports.UI.XtraReport, XtraReportExtensions (ShowPreview, Print) and
+' ReportPrintTool (a preview window made before it is shown): a plain
 ' layout of the report's bands over the rows of DataSource/DataMember, not a renderer. Header bands come
 ' once, the Detail band once for each row (once when there is no data), the group footer after the rows;
 ' bound labels show the row's value, summaries are computed, pages break at the page height.
@@ -286,4 +287,16 @@ Namespace DevExpress.XtraReports.UI
             If Not report.PrintPages(list) Then report.ShowPages(list)
         End Sub
     End Module
+
+    Public Class ReportPrintTool
+        Public ReadOnly Property PreviewForm As Form
+
+        Public Sub New(report As XtraReport)
+            PreviewForm = New ReportPreviewForm(report, report.CreatePages())
+        End Sub
+
+        Public Sub ShowPreview()
+            PreviewForm.Show()
+        End Sub
+    End Class
 End Namespace
