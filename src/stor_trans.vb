@@ -291,11 +291,11 @@ Partial Public Class stor_trans
                         .Rows(dg.RowCount() - 1).Cells("fs_code1").Value = fs_code.Text
                         .Rows(dg.RowCount() - 1).Cells("setu").Value = "new"
 
-                        ' The LIKE pattern matches any k_code that contains the chosen code, not
-                        ' only an exact match. Quotes are doubled so a code containing ' does not
+                        ' The lookup matches only the k_code equal to the chosen code. Quotes are
+                        ' doubled so a code containing ' does not
                         ' break the SQL.
-                        .Rows(dg.RowCount() - 1).Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code like '%" & k_n_nom0.Text.Replace("'", "''") & "%'"))
-                        .Rows(dg.RowCount() - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code like '%" & k_n_nom0.Text.Replace("'", "''") & "%'"))
+                        .Rows(dg.RowCount() - 1).Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code = '" & k_n_nom0.Text.Replace("'", "''") & "'"))
+                        .Rows(dg.RowCount() - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code = '" & k_n_nom0.Text.Replace("'", "''") & "'"))
 
 
                     End With
@@ -305,8 +305,8 @@ Partial Public Class stor_trans
                     ' A merge adds to the existing row's count and total but keeps its sf_cost.
                     ' The added part is priced at the current sale_p: 2 at 5 (10.00) plus 3 at 6
                     ' gives count 5 and total 28.00.
-                    r.Cells("sf_count").Value = CDbl(countt.Text) + CDbl(r.Cells("sf_count").Value)
-                    r.Cells("sf_total").Value = (Val(countt.Text) * CDbl(sale_p.Text) + CDbl(r.Cells("sf_total").Value)).ToString("#.00")
+                    r.Cells("sf_count").Value = Val(countt.Text) + Val(r.Cells("sf_count").Value)
+                    r.Cells("sf_total").Value = (Val(countt.Text) * Val(sale_p.Text) + Val(r.Cells("sf_total").Value)).ToString("#.00")
                 End If
                 ' The inputs can be cleared before the totals because the totals are recomputed
                 ' from grid columns 7 (sf_total) and 5 (sf_count), not from the text boxes.
@@ -359,7 +359,7 @@ Partial Public Class stor_trans
                     newrow("shohna") = 0
                     newrow("tot") = tot0.Text
                     newrow("fs_code") = fs_code.Text
-                    newrow("wasf") = NZ(DLookup("wasf", "kinds", "k_code like '%" & k_n_nom0.Text.Replace("'", "''") & "%'"))
+                    newrow("wasf") = NZ(DLookup("wasf", "kinds", "k_code = '" & k_n_nom0.Text.Replace("'", "''") & "'"))
 
                     DSet2.Tables("sub_stor_trans").Rows.Add(newrow)
                     ' Numbers every row from 1 in column 0 after the add, so the sequence stays
