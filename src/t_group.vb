@@ -63,15 +63,12 @@ Public Class t_group
                 cmd.Parameters.AddWithValue("@k_unit_name", units_list.Items(i).SubItems(3).Text)
                 Conn.Open()
                 Dim i2 As Integer = cmd.ExecuteNonQuery
-                ' A nonzero count reads as True, so the connection is closed only when the row was
-                ' found.
-                If i2 Then
-                    Conn.Close()
-                End If
+                ' The connection is closed after every row, whether or not the row was found.
+                Conn.Close()
             Next
         Catch ex As Exception
             Conn.Close()
-
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -98,6 +95,9 @@ Public Class t_group
                 sv_units()
                 msgbox_save2n("تم التعديل على المجموعة بنجاح  ")
                 clos()
+            Else
+                Conn.Close()
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             End If
         Catch ex As Exception
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
@@ -126,6 +126,7 @@ Public Class t_group
             End If
 
         Catch
+            Throw
         End Try
     End Sub
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -201,7 +202,9 @@ Public Class t_group
                 Dim selectedPath As String
                 selectedPath = OpenFileDialog1.FileName
                 fullpath.Text = selectedPath
+                Dim oldImage As Image = Pic1.Image
                 Pic1.Image = Image.FromFile(selectedPath)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 ' Only the name is stored now. The file itself is copied under this name on save.
                 Txte_image.Text = "group_" & g_nom.Text & ".jpg"
             End If
@@ -372,8 +375,7 @@ Public Class t_group
     End Sub
     ''' <summary>
     ''' A non-numeric entry, or a short number, with no item picked keeps focus in the box. Numeric
-    ''' text longer than 8 characters is treated as a barcode. Numeric text of exactly 8 characters
-    ''' with no item picked matches no branch and is left as typed.
+    ''' text of 8 or more characters is treated as a barcode.
     ''' </summary>
     Sub leave_code()
         kind_in.Close()
@@ -381,15 +383,14 @@ Public Class t_group
             k_n_nom.Focus()
         ElseIf IsNumeric(k_n_nom.Text) = True And k_n_nom0.Text.Length = 0 And k_n_nom.Text.Length < 8 Then
             k_n_nom.Focus()
-        ElseIf IsNumeric(k_n_nom.Text) = True And k_n_nom.Text.Length > 8 Then
-            ' The match is "contains", so a partial barcode can match. The scalar lookup returns
-            ' only the first matching row's value.
-            If NZ(LookupValue("k_code", "f_in", "k_unit_barcode like '%' + @p0 + '%'", k_n_nom.Text)) <> 0 Then
-                k_n_nom0.Text = LookupValue("k_code", "f_in", "k_unit_barcode like '%' + @p0 + '%'", k_n_nom.Text)
-                k_name0.Text = LookupValue("k_name", "f_in", "k_unit_barcode like '%' + @p0 + '%'", k_n_nom.Text)
-                k_unit_name0.Text = LookupValue("k_unit_name", "f_in", "k_unit_barcode like '%' + @p0 + '%'", k_n_nom.Text)
+        ElseIf IsNumeric(k_n_nom.Text) = True And k_n_nom.Text.Length >= 8 Then
+            ' A unit's barcode field may hold several barcodes joined by dashes; only one equal to the typed digits matches.
+            If NZ(LookupValue("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-' + @p0 + '-%'", k_n_nom.Text)) <> 0 Then
+                k_n_nom0.Text = LookupValue("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-' + @p0 + '-%'", k_n_nom.Text)
+                k_name0.Text = LookupValue("k_name", "f_in", "'-' + k_unit_barcode + '-' like '%-' + @p0 + '-%'", k_n_nom.Text)
+                k_unit_name0.Text = LookupValue("k_unit_name", "f_in", "'-' + k_unit_barcode + '-' like '%-' + @p0 + '-%'", k_n_nom.Text)
                 k_n_nom.Text = k_name0.Text
-            ElseIf NZ(LookupValue("k_code", "f_in", "k_unit_barcode like '%' + @p0 + '%'", k_n_nom.Text)) = 0 Then
+            ElseIf NZ(LookupValue("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-' + @p0 + '-%'", k_n_nom.Text)) = 0 Then
                 msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
                 If msgbox_3.DialogResult = Windows.Forms.DialogResult.Yes Then
                     kind_in.Left = k_n_nom.Left + k_n_nom.Width - kind_in.Width
@@ -498,14 +499,14 @@ Public Class t_group
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim i As Integer
+        Dim ra As New Random
         For i = 0 To units_list.Items.Count - 1
             Dim ls As String
-            Dim num1 As Integer = New Random().Next(0, 999999999)
-            Dim num2 As Integer = New Random().Next(1, 777777777)
-            ' Two numbers of up to 9 digits each are joined, then cut or space-padded to 13
-            ' characters. Example: 123456789 and 987654321 give "1234567899876". 5 and 7 give "57"
-            ' followed by 11 spaces.
-            ls = LSet(CStr(num1) & CStr(num2), 13)
+            Dim num1 As Integer = ra.Next(0, 999999999)
+            Dim num2 As Integer = ra.Next(1, 777777777)
+            ' Two numbers are written as nine digits each with leading zeros, joined, then cut to 13
+            ' characters. Example: 123456789 and 987654321 give "1234567899876".
+            ls = LSet(num1.ToString("D9") & num2.ToString("D9"), 13)
             If String.IsNullOrEmpty(units_list.Items(i).SubItems(4).Text) Then
                 units_list.Items(i).SubItems(4).Text = ls
                 MsgBox("تم توليد الرقم " & ls, , " توليد رقم بار كود")
