@@ -83,20 +83,20 @@ Partial Public Class tas
                             .Rows(.Rows.Count - 1).Cells("setu").Value = "new"
                             ' Apostrophes are doubled so the code fits inside the SQL string
                             ' literal.
-                            .Rows(.Rows.Count - 1).Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code like '%" & k_n_nom0.Text.Replace("'", "''") & "%'"))
-                            .Rows(.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code like '%" & k_n_nom0.Text.Replace("'", "''") & "%'"))
+                            .Rows(.Rows.Count - 1).Cells("wasf").Value = NZ(DLookup("wasf", "kinds", "k_code='" & k_n_nom0.Text.Replace("'", "''") & "'"))
+                            .Rows(.Rows.Count - 1).Cells("model").Value = NZ(DLookup("model", "kinds", "k_code='" & k_n_nom0.Text.Replace("'", "''") & "'"))
                         End With
                     Else
                         Dim grow As New DataGridViewRow
                         grow = Me.dg.Rows(roww)
                         With grow
-                            ' CDbl throws if countt is empty or not numeric. The new-line branch
-                            ' uses Val instead, which turns such text into 0.
-                            .Cells("sf_count").Value = (CDbl(Me.countt.Text) + CDbl(.Cells("sf_count").Value))
+                            ' Val turns empty or non-numeric text into 0, as in the new-line
+                            ' branch.
+                            .Cells("sf_count").Value = (Val(Me.countt.Text) + Val(.Cells("sf_count").Value))
                             ' A merged line keeps its old unit cost but adds the new quantity at
                             ' the current price. For example, 2 at 5 (10.00) plus 3 at 6 gives
                             ' count 5 and total 28.00, while sf_cost still shows 5.
-                            .Cells("sf_total").Value = ((Val(Me.countt.Text) * CDbl(Me.sale_p.Text)) + CDbl(.Cells("sf_total").Value)).ToString("#.00")
+                            .Cells("sf_total").Value = ((Val(Me.countt.Text) * Val(Me.sale_p.Text)) + Val(.Cells("sf_total").Value)).ToString("#.00")
                         End With
                     End If
 
@@ -113,13 +113,16 @@ Partial Public Class tas
 
                     ' v_chk2 is compared as the text "True", not as a Boolean.
                     If GlobalVariables.v_chk2 = "True" Then
-                        My.Forms.kind_prop.Lbl1.Text = dg.Rows(dg.RowCount - 1).Cells("sf_k_name").Value
-                        My.Forms.kind_prop.serials.Text = dg.Rows(dg.RowCount - 1).Cells("serials").Value
-                        My.Forms.kind_prop.shohna.Text = dg.Rows(dg.RowCount - 1).Cells("shohna").Value
-                        My.Forms.kind_prop.wasf.Text = dg.Rows(dg.RowCount - 1).Cells("wasf").Value
-                        My.Forms.kind_prop.frm.Text = "new"
+                        If roww = -1 Then roww = dg.RowCount - 1
+                        dg.Rows(roww).Selected = True
+                        My.Forms.kind_prop.Lbl1.Text = dg.Rows(roww).Cells("sf_k_name").Value
+                        My.Forms.kind_prop.serials.Text = dg.Rows(roww).Cells("serials").Value
+                        My.Forms.kind_prop.shohna.Text = dg.Rows(roww).Cells("shohna").Value
+                        My.Forms.kind_prop.wasf.Text = dg.Rows(roww).Cells("wasf").Value
+                        My.Forms.kind_prop.frm.Text = "edit"
                         My.Forms.kind_prop.f.Text = "tas"
                         My.Forms.kind_prop.ShowDialog()
+                        dg.ClearSelection()
 
                     End If
                 Case "edit"
@@ -148,7 +151,7 @@ Partial Public Class tas
                         nrow("shohna") = 0
                         nrow("tot") = Me.tot0.Text
                         nrow("fs_code") = Me.fs_code.Text
-                        nrow("wasf") = NZ(DLookup("wasf", "kinds", "k_code like '%" & k_n_nom0.Text.Replace("'", "''") & "%'"))
+                        nrow("wasf") = NZ(DLookup("wasf", "kinds", "k_code='" & k_n_nom0.Text.Replace("'", "''") & "'"))
                         DSet2.Tables("sub_tas").Rows.Add(nrow)
                         ' Column 0 of every row is renumbered 1..n after the add.
                         For inx As Integer = 0 To dg.RowCount - 1
@@ -172,13 +175,16 @@ Partial Public Class tas
                     My.Forms.kind_in.Close()
                     dg.ClearSelection()
                     If GlobalVariables.v_chk2 = "True" Then
-                        My.Forms.kind_prop.Lbl1.Text = dg.SelectedRows(0).Cells("sf_k_name").Value
-                        My.Forms.kind_prop.serials.Text = dg.SelectedRows(0).Cells("serials").Value
-                        My.Forms.kind_prop.shohna.Text = dg.SelectedRows(0).Cells("shohna").Value
-                        My.Forms.kind_prop.wasf.Text = dg.SelectedRows(0).Cells("wasf").Value
-                        My.Forms.kind_prop.frm.Text = "new"
+                        If roww1 = -1 Then roww1 = dg.RowCount - 1
+                        dg.Rows(roww1).Selected = True
+                        My.Forms.kind_prop.Lbl1.Text = dg.Rows(roww1).Cells("sf_k_name").Value
+                        My.Forms.kind_prop.serials.Text = dg.Rows(roww1).Cells("serials").Value
+                        My.Forms.kind_prop.shohna.Text = dg.Rows(roww1).Cells("shohna").Value
+                        My.Forms.kind_prop.wasf.Text = dg.Rows(roww1).Cells("wasf").Value
+                        My.Forms.kind_prop.frm.Text = "edit"
                         My.Forms.kind_prop.f.Text = "tas"
                         My.Forms.kind_prop.ShowDialog()
+                        dg.ClearSelection()
                     End If
 
             End Select
@@ -219,37 +225,36 @@ Partial Public Class tas
     Sub leave_code()
         My.Forms.kind_in.Close()
         ' An empty box, or a non-numeric entry once an item is already chosen, passes through
-        ' without action. Numeric text of exactly 8 characters matches no branch and is also left
-        ' as is.
+        ' without action.
         If Not IsNumeric(k_n_nom.Text) And k_n_nom0.Text.Length = 0 And k_n_nom.Text.Length <> 0 Then
             k_n_nom.Focus()
         ElseIf IsNumeric(k_n_nom.Text) And k_n_nom0.Text.Length = 0 And k_n_nom.Text.Length < 8 Then
             k_n_nom.Focus()
-        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length > 8 Then
+        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length >= 8 Then
 
             ' A nonzero k_code means the barcode belongs to a registered item.
-            If NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")) <> 0 Then
+            If NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")) <> 0 Then
                 ' If the chosen store has no balance row, s_raseed is left untouched.
-                If Not IsDBNull(DLookup("raseed", "f_in_2", "k_unit_barcode like '%" & k_n_nom.Text & "%' and stor_name='" & stor_name.Text.Replace("'", "''") & "'")) Then
+                If Not IsDBNull(DLookup("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%' and stor_name='" & stor_name.Text.Replace("'", "''") & "'")) Then
                     ' Items flagged k_nosale always show zero stock.
-                    If DLookup("k_nosale", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%' ") = True Then
+                    If DLookup("k_nosale", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%' ") = True Then
                         Me.s_raseed.Text = 0
                     Else
 
                         ' With u_fasl set, the balance is limited to the current year's row.
                         ' Otherwise all rows for this barcode and store are added together.
                         If GlobalVariables.u_fasl = "True" Then
-                            Me.s_raseed.Text = NZ(DLookup("raseed", "f_in_2", "k_unit_barcode like '%" & k_n_nom.Text & "%' and stor_name='" & stor_name.Text.Replace("'", "''") & "'and yr ='" & GlobalVariables.curnt_year & "'"))
+                            Me.s_raseed.Text = NZ(DLookup("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%' and stor_name='" & stor_name.Text.Replace("'", "''") & "'and yr ='" & GlobalVariables.curnt_year & "'"))
                         Else
-                            Me.s_raseed.Text = NZ(Dsum("raseed", "f_in_2", "k_unit_barcode like '%" & k_n_nom.Text & "%' and stor_name='" & stor_name.Text.Replace("'", "''") & "'"))
+                            Me.s_raseed.Text = NZ(Dsum("raseed", "f_in_2", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%' and stor_name='" & stor_name.Text.Replace("'", "''") & "'"))
                         End If
 
                     End If
                 End If
 
-                k_n_nom0.Text = DLookup("k_code", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
-                k_name0.Text = DLookup("k_name", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
-                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")
+                k_n_nom0.Text = DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
+                k_name0.Text = DLookup("k_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
+                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")
 
                 ' Any g_cost value other than 1, 2 or 3 leaves sale_p unchanged.
                 Select Case DLookup2("g_cost", "prop")
@@ -271,7 +276,7 @@ Partial Public Class tas
                 End If
 
 
-            ElseIf NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & k_n_nom.Text & "%'")) = 0 Then
+            ElseIf NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & k_n_nom.Text & "-%'")) = 0 Then
 
                 Call msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
 
@@ -282,7 +287,7 @@ Partial Public Class tas
                     My.Forms.kind_in.Top = k_n_nom.Top + 3 * k_n_nom.Height + 5
                     My.Forms.kind_in.s1.Text = k_n_nom.Text
                     My.Forms.kind_in.stor_name0.Text = stor_name.Text
-                    My.Forms.kind_in.f.Text = "f_sale"
+                    My.Forms.kind_in.f.Text = "tas"
                     My.Forms.kind_in.fill_all_kinds()
                     My.Forms.kind_in.Show()
                     k_n_nom.Focus()
