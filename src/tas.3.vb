@@ -34,6 +34,7 @@ Partial Public Class tas
     Friend WithEvents user_mod As System.Windows.Forms.TextBox
     Friend WithEvents date_add As System.Windows.Forms.TextBox
     Friend WithEvents user_add As System.Windows.Forms.TextBox
+    Private sav_ok As Boolean
 
     Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
         ' Each click toggles the quick-pick panel. The splitter is set to 145 below the container
@@ -157,6 +158,7 @@ Partial Public Class tas
 
     End Sub
     Sub sav()
+        sav_ok = False
 
         ' A slip is saved only if it has at least one item line and a store name. Otherwise a
         ' message is shown and nothing is written.
@@ -177,8 +179,8 @@ Partial Public Class tas
             maxid_tas()
             id_ky.Text = fs_code.Text & "-1-" & Year(s_date.EditValue)
             Try
-                Dim str As String = "INSERT INTO tas (fs_code,fs_date,fs_time,stor_name,fs_ref,fs_total,fs_tak,fs_reph,fs_memo,user_add,date_add,to_stor,yr,branch_id,id_ky,gor_id,gor_id_ky,lok)" _
-                       & "values (@fs_code,@fs_date,@fs_time,@stor_name,@fs_ref,@fs_total,@fs_tak,@fs_reph,@fs_memo,@user_add,@date_add,@to_stor,@yr,@branch_id,@id_ky,@gor_id,@gor_id_ky,@lok)"
+                Dim str As String = "INSERT INTO tas (fs_code,fs_date,fs_time,stor_name,fs_ref,fs_total,fs_khasm_p,fs_tak,fs_reph,fs_memo,user_add,date_add,to_stor,yr,branch_id,id_ky,gor_id,gor_id_ky,lok)" _
+                       & "values (@fs_code,@fs_date,@fs_time,@stor_name,@fs_ref,@fs_total,@fs_khasm_p,@fs_tak,@fs_reph,@fs_memo,@user_add,@date_add,@to_stor,@yr,@branch_id,@id_ky,@gor_id,@gor_id_ky,@lok)"
                 Dim cmd As SqlCommand = New SqlCommand(str, Conn)
                 Conn.Open()
                 cmd.Parameters.Add("@fs_code", SqlDbType.Int).Value = fs_code.Text
@@ -207,6 +209,7 @@ Partial Public Class tas
                     ' Conn is closed before in_sub_tas runs, so the shared connection is not left
                     ' open across that call.
                     Conn.Close()
+                    sav_ok = True
                     in_sub_tas()
                     msgbox_save2n("تم حفظ الكشف بنجاح ")
                 End If
@@ -218,6 +221,7 @@ Partial Public Class tas
                 Conn.Close()
             End Try
         ElseIf hala.Text = "edit" Then
+            sav_ok = True
             Try
                 Dim strSQL1 As New SqlCommand
                 strSQL1.Connection = Conn
@@ -243,6 +247,7 @@ Partial Public Class tas
                 Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                sav_ok = False
                 Conn.Close()
             End Try
             ' Item-line changes are saved in a separate Try. A failed header update does not stop
@@ -287,9 +292,10 @@ Partial Public Class tas
                 End If
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 02 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                sav_ok = False
                 Conn.Close()
             End Try
-            msgbox_save2n("تم حفظ الكشف بنجاح ")
+            If sav_ok Then msgbox_save2n("تم حفظ الكشف بنجاح ")
         End If
     End Sub
 
@@ -304,6 +310,7 @@ Partial Public Class tas
             Exit Sub
         End If
         sav()
+        If Not sav_ok Then Exit Sub
         lok_b()
         ' After the first save the form switches to edit mode. A later save then runs the UPDATE
         ' branch instead of inserting another slip.
