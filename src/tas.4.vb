@@ -76,7 +76,9 @@ Partial Public Class tas
                 End If
             Next
 
-        Catch
+        Catch ex As Exception
+            Conn.Close()
+            Throw
         End Try
     End Sub
 
@@ -293,6 +295,8 @@ Partial Public Class tas
             Conn.Close()
         Catch ex As Exception
             Conn.Close()
+            fs_code.Text = ""
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
 
@@ -363,8 +367,10 @@ Partial Public Class tas
             dg.DataMember = "sub_tas"
 
         Catch ex As SqlException
+            Conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "SQL Error")
         Catch ex As Exception
+            Conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
         ' The grid is summed by column index 5, so reordering the grid columns changes what
@@ -470,9 +476,9 @@ Partial Public Class tas
                 kind_prop.f.Text = "tas"
                 kind_prop.ShowDialog()
 
-            Else
-                Mod2.msgbox_f0("اختر صنف للتعديل عليه")
             End If
+        Else
+            Mod2.msgbox_f0("اختر صنف للتعديل عليه")
         End If
     End Sub
 
