@@ -158,13 +158,15 @@ Public Class user21
 
             Conn.Open()
 
-            Dim rea As SqlDataReader = comm10.ExecuteReader
-            rea.Read()
-            rea.Close()
+            Using rea As SqlDataReader = comm10.ExecuteReader
+                rea.Read()
+                rea.Close()
+            End Using
 
-            Conn.Close()
         Catch ex As Exception
 
+        Finally
+            Conn.Close()
         End Try
     End Sub
 
