@@ -1,6 +1,8 @@
 ' Stand-in for SQL Server: one client connection. PRELOGIN, LOGIN7, SQL batches and RPC sp_executesql,
 ' each statement translated from T-SQL and run on its own PostgreSQL connection; browse mode (key
-' information for SqlCommandBuilder), SET FMTONLY, the reset flag of a pooled connection, attention.
+' information for SqlCommandBuilder), SET FMTONLY, the reset flag of a pooled connection, attention, and
+' local transactions (BEGIN/COMMIT/ROLLBACK on that connection, each statement in it under a savepoint, so
+' an error leaves the transaction usable as in SQL Server).
 Public Class TdsSession
 
     ' Arabic_CI_AS: LCID 0x0401, ignore case, kana and width
@@ -12,7 +14,7 @@ Public Class TdsSession
     Private pg As NpgsqlConnection
     Private tr As TSqlTranslator
     Private Shared ReadOnly Trace As Boolean = Environment.GetEnvironmentVariable("TDS_TRACE") = "1"
-    Private browse, fmtOnly, noCount, resetAck As Boolean
+    Private browse, fmtOnly, noCount, resetAck, inTran As Boolean
 
     Public Sub New(c As TcpClient)
         client = c
@@ -55,12 +57,14 @@ Public Class TdsSession
                 If Trace Then Console.WriteLine("message type " & type & " status " & status)
                 If (status And &H18) <> 0 Then
                     browse = False : fmtOnly = False : noCount = False : resetAck = True
+                    If inTran Then PgRun("ROLLBACK") : inTran = False
                 End If
                 Select Case type
                     Case &H12 : PreLogin()
                     Case &H10 : If Not Login(data) Then Exit Do
                     Case &H1 : Batch(data)
                     Case &H3 : Rpc(data)
+                    Case &HE : Tm(data)
                     Case &H6
                         Dim w As New TdsWriter()
                         w.Done(&HFD, TdsWriter.DONE_ATTN, 0, 0)
@@ -163,6 +167,32 @@ Public Class TdsSession
         w.Send(stream, packetSize)
     End Sub
 
+    ' transaction manager request: 5 begins, 7 commits, 8 rolls back; one descriptor serves
+    Private Sub Tm(d() As Byte)
+        Dim p As Integer = SkipHeaders(d)
+        Dim kind As Integer = d(p) Or (CInt(d(p + 1)) << 8)
+        Dim desc() As Byte = BitConverter.GetBytes(1L)
+        Dim w As New TdsWriter()
+        Select Case kind
+            Case 5
+                PgRun("BEGIN") : inTran = True
+                w.EnvChangeBytes(8, desc, New Byte() {})
+            Case 7, 8
+                PgRun(If(kind = 7, "COMMIT", "ROLLBACK")) : inTran = False
+                w.EnvChangeBytes(kind + 2, New Byte() {}, desc)
+            Case Else
+                w.Message(True, 40000, 16, "transaction request " & kind & " is not supported")
+        End Select
+        w.Done(&HFD, If(kind = 5 OrElse kind = 7 OrElse kind = 8, TdsWriter.DONE_FINAL, TdsWriter.DONE_ERROR), 0, 0)
+        w.Send(stream, packetSize)
+    End Sub
+
+    Private Sub PgRun(sql As String)
+        Using cmd As New NpgsqlCommand(sql, pg)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
     Private Sub Rpc(d() As Byte)
         Dim r As New TdsReader(d, SkipHeaders(d))
         Dim w As New TdsWriter()
@@ -255,6 +285,7 @@ Public Class TdsSession
         If Trace Then Console.WriteLine("sql: " & sql & " | " & String.Join(", ", ps.Select(Function(p) p.Name & "=" & Convert.ToString(p.Value))))
         For attempt As Integer = 0 To 1
             Dim mark As Long = w.Buf.Length
+            If inTran Then PgRun("SAVEPOINT tds")
             Try
                 Using cmd As New NpgsqlCommand(sql, pg)
                     For Each p As TdsParam In ps
@@ -272,10 +303,13 @@ Public Class TdsSession
                         End If
                     End Using
                 End Using
+                If inTran Then PgRun("RELEASE SAVEPOINT tds")
                 Return True
             Catch ex As PostgresException When attempt = 0 AndAlso ps.Count > 0 AndAlso (ex.SqlState = "42P18" OrElse ex.SqlState = "42P08" OrElse ex.SqlState = "42725" OrElse ex.SqlState = "42883")
                 w.Buf.SetLength(mark)   ' untyped parameters gave PostgreSQL no type: again, typed
+                If inTran Then PgRun("ROLLBACK TO SAVEPOINT tds")
             Catch ex As Exception
+                If inTran Then PgRun("ROLLBACK TO SAVEPOINT tds")
                 Dim num As Integer = 50000
                 Dim pe As PostgresException = TryCast(ex, PostgresException)
                 If pe IsNot Nothing Then
