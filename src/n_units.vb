@@ -212,13 +212,11 @@ Public Class n_units
         Dim randomGenerater1 As New Random
         ' The upper bound of Next is exclusive, so each part is at most 9 digits.
         Dim randomNumber1 As Integer = randomGenerater1.Next(0, 999999999)
-        Dim randomGenerater2 As New Random
-        Dim randomNumber2 As Integer = randomGenerater2.Next(1, 777777777)
+        Dim randomNumber2 As Integer = randomGenerater1.Next(1, 777777777)
 
-        ' LSet pads or cuts the joined digits to exactly 13 characters. For example, 123456789 and
-        ' 45 join to "12345678945", which gets two trailing spaces; two 9-digit numbers lose their
-        ' last 5 digits.
-        bcode = LSet(randomNumber1 & randomNumber2, 13).ToString
+        ' LSet cuts the joined digits to exactly 13 characters. Each number is written as nine
+        ' digits with leading zeros, so the two give 18 digits and lose their last 5.
+        bcode = LSet(randomNumber1.ToString("D9") & randomNumber2.ToString("D9"), 13).ToString
 
         k_unit_barcode.Text = bcode
     End Sub
