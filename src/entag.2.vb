@@ -241,8 +241,8 @@ Partial Public Class entag
     ''' inserted, rows marked "edit" are updated, and any other value is skipped.
     ''' </summary>
     Sub in_sub_entag()
-        ' Any exception ends the loop with no message. Rows written before the failure stay in the
-        ' table.
+        ' Any exception ends the loop and is passed to the caller. Rows written before the failure
+        ' stay in the table.
         Try
 
             For ia = 0 To dg.RowCount - 1
@@ -310,7 +310,8 @@ Partial Public Class entag
 
 
         Catch ex As Exception
-
+            Conn.Close()
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -377,7 +378,8 @@ Partial Public Class entag
 
 
         Catch ex As Exception
-
+            Conn.Close()
+            Throw
         End Try
     End Sub
 
