@@ -303,15 +303,14 @@ Public Class khamat
             k_n_nom.Focus()
         ElseIf IsNumeric(k_n_nom.Text) And k_n_nom0.Text.Length = 0 And k_n_nom.Text.Length < 8 Then
             k_n_nom.Focus()
-        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length > 8 Then
-            ' LIKE with wildcards on both sides matches any barcode that contains the typed
-            ' digits, not only an exact barcode.
-            If NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")) <> 0 Then
-                k_n_nom0.Text = DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")
-                k_name0.Text = DLookup("k_name", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")
-                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")
+        ElseIf IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length >= 8 Then
+            ' A unit's barcode field may hold several barcodes joined by dashes; only one equal to the typed digits matches.
+            If NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")) <> 0 Then
+                k_n_nom0.Text = DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")
+                k_name0.Text = DLookup("k_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")
+                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")
                 k_n_nom.Text = k_name0.Text
-            ElseIf NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & SqlLiteral(k_n_nom.Text) & "%'")) = 0 Then
+            ElseIf NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & SqlLiteral(k_n_nom.Text) & "-%'")) = 0 Then
                 msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
                 If msgbox_3.DialogResult = Windows.Forms.DialogResult.Yes Then
                     kind_in.Left = k_n_nom.Left + k_n_nom.Width - kind_in.Width
@@ -427,7 +426,13 @@ Public Class khamat
                     cmd.Parameters.Add("@sf_k_unit_name", SqlDbType.NVarChar).Value = k_unit_name0.Text
                     Dim adp As New SqlClient.SqlDataAdapter(cmd)
                     Dim ds As New DataSet
-                    adp.Fill(ds, "Tablev")
+                    Try
+                        adp.Fill(ds, "Tablev")
+                    Catch ex As Exception
+                        Conn.Close()
+                        MsgBox(ex.Message)
+                        Exit Sub
+                    End Try
                     Conn.Close()
                     Dim X As Integer = 0
                     Dim rr1 As Double = 0
