@@ -122,6 +122,8 @@ Partial Public Class f_sale
     Public Sub cleartxt2()
         k_n_nom.Text = ""
         k_n_nom0.Text = ""
+        kham01.Text = ""
+        kham02.Checked = False
         countt.Text = "1"
         countt_mt.Text = "0"
         sale_p.Text = "0"
