@@ -225,8 +225,11 @@ Partial Public Class ohd
                         com.Parameters.AddWithValue("@sf_k_unit_name", k_unit_name0.Text)
                         Dim ad As New SqlClient.SqlDataAdapter(com)
                         Dim ds As New DataSet
-                        ad.Fill(ds, "Tablev")
-                        Conn.Close()
+                        Try
+                            ad.Fill(ds, "Tablev")
+                        Finally
+                            Conn.Close()
+                        End Try
 
                         Dim ii As Integer = 0
                         Dim sum_sf_count As Double = 0
@@ -259,8 +262,8 @@ Partial Public Class ohd
             row("tot") = tot0.Text
             row("fs_code") = u_nom.Text
             'نوع الأصل
-            row("wasf") = DLookup("wasf", "kinds", "k_code like '%" & SqlLiteral(k_n_nom0.Text) & "%'")
-            row("shamel") = NZ(DLookup("shamel", "kinds", "k_code like '%" & SqlLiteral(k_n_nom0.Text) & "%'"))
+            row("wasf") = DLookup("wasf", "kinds", "k_code='" & SqlLiteral(k_n_nom0.Text) & "'")
+            row("shamel") = NZ(DLookup("shamel", "kinds", "k_code='" & SqlLiteral(k_n_nom0.Text) & "'"))
             DSet2.Tables("sf_ohd").Rows.Add(row)
             ' Renumbers column 0 after every add so the serials stay 1..n.
             For i = 0 To dg.RowCount - 1
@@ -273,7 +276,7 @@ Partial Public Class ohd
             ' Merging adds the new quantity and value onto the existing row. The cost below is
             ' then fetched again for the whole row, not averaged with the old cost.
             row.Cells("sf_count").Value = Val(countt.Text) + Val(row.Cells("sf_count").Value).ToString("#.00")
-            row.Cells("sf_b_total").Value = (Val(Val(countt.Text) * CDbl(sale_p.Text)) + CDbl(row.Cells("sf_b_total").Value)).ToString("#.00")
+            row.Cells("sf_b_total").Value = (Val(Val(countt.Text) * Val(sale_p.Text)) + CDbl(row.Cells("sf_b_total").Value)).ToString("#.00")
 
             Select Case u_p_cost
                 Case "1"
@@ -300,8 +303,11 @@ Partial Public Class ohd
                         com.Parameters.AddWithValue("@sf_k_unit_name", k_unit_name0.Text)
                         Dim ad As New SqlClient.SqlDataAdapter(com)
                         Dim ds As New DataSet
-                        ad.Fill(ds, "Tablev")
-                        Conn.Close()
+                        Try
+                            ad.Fill(ds, "Tablev")
+                        Finally
+                            Conn.Close()
+                        End Try
 
                         Dim ii As Integer = 0
                         Dim sum_sf_count As Double = 0
@@ -387,7 +393,7 @@ Partial Public Class ohd
         Dim total As Decimal
         Dim i As Short
         For i = 0 To dg.RowCount - 1
-            If dg.Item(w, i).Value = "True" Then : total += Val(dg.Item(c, i).Value)
+            If Convert.ToString(dg.Item(w, i).Value) = "True" Then : total += Val(dg.Item(c, i).Value)
             Else : total += 0
             End If
         Next
