@@ -15,6 +15,7 @@ Partial Public Class ohd
         ' Only numeric codes of at least 8 characters are looked up; other text that passed the
         ' checks above leaves the form unchanged.
         If IsNumeric(k_n_nom.Text) And k_n_nom.Text.Length >= 8 Then
+            mizan_vr = False
             If u_miz_ok = True Then
                 If k_n_nom.Text.Length = u_miz_tall Then
                     ' A scale barcode must have exactly u_miz_tall digits and start with
@@ -22,9 +23,9 @@ Partial Public Class ohd
                     ' characters, and the weight follows right after it.
                     If Mid(k_n_nom.Text, 1, 2) = u_miz_begn Then
                         Dim k_cod2 As String = Mid(k_n_nom.Text, 3, CInt(u_miz_code))
-                        kind_code = DLookup("k_unit_barcode", "f_in", "k_code ='" & sql_str(k_cod2.ToString) & "'")
+                        kind_code = Convert.ToString(DLookup("k_unit_barcode", "f_in", "k_code ='" & sql_str(k_cod2.ToString) & "'"))
                         kind_wzn = Mid(k_n_nom.Text, 3 + u_miz_code, CInt(u_miz_wzn))
-                        mizan_vr = True
+                        mizan_vr = Not String.IsNullOrEmpty(kind_code)
                     End If
                 End If
             End If
@@ -32,18 +33,20 @@ Partial Public Class ohd
                 ' The weight digits are read as thousandths, so "01250" gives a quantity of 1.25.
                 countt.Text = kind_wzn / 1000
                 ' The scanned scale code is replaced by the item's unit barcode so the lookups
-                ' below find the item; mizan_vr is cleared again only once the item is found.
+                ' below find the item; mizan_vr is set only when the item code was found.
                 k_n_nom.Text = kind_code
             End If
-            If NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")) <> 0 Then
-                k_nosale.Checked = DLookup("k_nosale", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")
-                k_n_nom0.Text = DLookup("k_code", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")
-                k_name0.Text = DLookup("k_name", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")
-                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")
-                sale_p.Text = DLookup("k_unit_price1", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")
-                k_khasm0.Text = DLookup("k_khasm", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")
-                k_tax.Checked = DLookup("tax", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")
-                k_tax_valu.Text = DLookup("k_tax_valu", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")
+            ' A unit's barcode field may hold several barcodes joined by dashes; the scanned code
+            ' must equal one of them, not sit inside a longer one.
+            If NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")) <> 0 Then
+                k_nosale.Checked = DLookup("k_nosale", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")
+                k_n_nom0.Text = DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")
+                k_name0.Text = DLookup("k_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")
+                k_unit_name0.Text = DLookup("k_unit_name", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")
+                sale_p.Text = DLookup("k_unit_price1", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")
+                k_khasm0.Text = DLookup("k_khasm", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")
+                k_tax.Checked = DLookup("tax", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")
+                k_tax_valu.Text = DLookup("k_tax_valu", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")
                 ' The discount amount is percent times price: 10 and 50 give 5.
                 k_khasm0_c.Text = Val(k_khasm0.Text) * Val(sale_p.Text) / 100
                 tot0.Text = k_n_nom0.Text & "-" & k_unit_name0.Text
@@ -51,8 +54,6 @@ Partial Public Class ohd
                 ' balance query.
                 k_n_nom.Text = k_name0.Text
                 mizan_vr = False
-                ' With ChkB1 checked, the found item is added at once without a second click.
-                If ChkB1.Checked Then Button1.PerformClick()
                 ' The balance stays 0 unless p_rassed is "False" or u_p_cost is "3".
                 chk_raseed.Text = 0
                 If p_rassed = "False" Or u_p_cost = "3" Then
@@ -66,7 +67,9 @@ Partial Public Class ohd
                         chk_raseed.Text = Val(Dsum("raseed", "f_in_2", "k_code='" & sql_str(k_n_nom0.Text) & "' and k_unit_name='" & sql_str(k_unit_name0.Text) & "' and branch_id = '" & c_Branch_Id & "'")).ToString("#.00")
                     End If
                 End If
-            ElseIf NZ(DLookup("k_code", "f_in", "k_unit_barcode like '%" & sql_str(k_n_nom.Text) & "%'")) = 0 Then
+                ' With ChkB1 checked, the found item is added at once without a second click.
+                If ChkB1.Checked Then Button1.PerformClick()
+            ElseIf NZ(DLookup("k_code", "f_in", "'-' + k_unit_barcode + '-' like '%-" & sql_str(k_n_nom.Text) & "-%'")) = 0 Then
                 ' Asks whether to register the unknown code as a new item; Yes opens the item
                 ' popup pre-filled with the typed text.
                 msgbox_30("صنف غير مسجل .. هل تريد تكويد صنف جديد ؟")
