@@ -1064,7 +1064,9 @@ Public Class all_kinds
 
     Dim r As New k01
     If File.Exists(logopath) Then
-      r.Pic.Image = Image.FromFile(logopath)
+      Using logo As Image = Image.FromFile(logopath)
+        r.Pic.Image = New Bitmap(logo)
+      End Using
     End If
     r.copmpany.Text = copmpany_a_t
     r.et1.Text = eta_t
