@@ -90,9 +90,7 @@ Public Class edarat
 
     Private Sub e_nom_KeyPress(sender As Object, e As KeyPressEventArgs) Handles e_nom.KeyPress
         If Not IsNumeric(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
-            If e.KeyChar <> "." Then
-                e.Handled = True
-            End If
+            e.Handled = True
         End If
     End Sub
 End Class
