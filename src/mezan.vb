@@ -343,7 +343,9 @@ Public Class mezan
         Try
             Dim report As New mezan01
             If System.IO.File.Exists(logopath) Then
-                report.Pic.Image = Image.FromFile(logopath)
+                Using logo As Image = Image.FromFile(logopath)
+                    report.Pic.Image = New Bitmap(logo)
+                End Using
             End If
             report.copmpany.Text = copmpany_a_t
             report.et1.Text = eta_t
