@@ -364,7 +364,9 @@ Partial Public Class mezania_o
             Dim rpt As New p_mezania
             ' The logo is optional and is loaded only when the file exists.
             If System.IO.File.Exists(logopath) = True Then
-                rpt.Pic.Image = Image.FromFile(logopath)
+                Using logo As Image = Image.FromFile(logopath)
+                    rpt.Pic.Image = New Bitmap(logo)
+                End Using
             End If
             rpt.copmpany.Text = copmpany_a_t
             rpt.et1.Text = eta_t
