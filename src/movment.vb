@@ -211,7 +211,9 @@ Public Class movment
 
             Dim rpt As New r_movment
             Try
-                rpt.Pic.Image = Image.FromFile(logopath)
+                Using logo As Image = Image.FromFile(logopath)
+                    rpt.Pic.Image = New Bitmap(logo)
+                End Using
             Catch
             End Try
             rpt.copmpany.Text = copmpany_a_t
