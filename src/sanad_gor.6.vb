@@ -68,8 +68,13 @@ Partial Public Class sanad_gor
         End Try
     End Sub
 
+    ' The transaction of the posting under way: isert_gornal (in_gor_eftt itself) begins it on Conn,
+    ' the lines and the lock join it, and the posting routine commits it, or rolls it back when a
+    ' step throws.
+    Private gor_tr As SqlClient.SqlTransaction
+
     ''' <summary>
-    ''' Writes one line of the entry maxid_gornal_nom into sub_gornal. Errors go to the caller.
+    ''' Writes one line of the entry maxid_gornal_nom into sub_gornal, in gor_tr. Errors go to the caller.
     ''' </summary>
     Sub isert_sub_gor(ByVal gor_id As Integer, ByVal ac_code As String, ByVal ac_name As String, ByVal maden As Decimal, ByVal dayen As Decimal, ByVal memo As String, ByVal id_ky As String)
         Dim sql_ins As String = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
@@ -81,15 +86,13 @@ Partial Public Class sanad_gor
         cmd_s.Parameters.Add("@ac_dayen", SqlDbType.Decimal).Value = dayen
         cmd_s.Parameters.Add("@ac_memo", SqlDbType.NVarChar).Value = memo & ""
         cmd_s.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky
-        Conn.Close()
-        Conn.Open()
+        cmd_s.Transaction = gor_tr
         cmd_s.ExecuteNonQuery()
-        Conn.Close()
     End Sub
 
     ''' <summary>
     ''' Marks the posted source row of table as locked and links it to the entry. sub_acounts is
-    ''' keyed by ac_code in the current year and branch, kinds_frist_r by oto, the rest by id_ky.
+    ''' keyed by ac_code in the current year and branch, kinds_frist_r by oto, the rest by id_ky. Runs in gor_tr.
     ''' </summary>
     Sub updat_sanad_gor_ac(ByVal table As String, ByVal gor_id As Integer, ByVal gor_id_ky As String, ByVal key As String)
         Dim whr As String = " WHERE id_ky=@key"
@@ -101,10 +104,8 @@ Partial Public Class sanad_gor
         cmd_u.Parameters.Add("@key", SqlDbType.NVarChar).Value = key
         cmd_u.Parameters.Add("@yr", SqlDbType.Int).Value = curnt_year
         cmd_u.Parameters.Add("@branch_id", SqlDbType.Int).Value = c_Branch_Id
-        Conn.Close()
-        Conn.Open()
+        cmd_u.Transaction = gor_tr
         cmd_u.ExecuteNonQuery()
-        Conn.Close()
     End Sub
 
     ''' <summary>
@@ -137,7 +138,8 @@ Partial Public Class sanad_gor
 
     ''' <summary>
     ''' Writes the header of the entry maxid_gornal_nom (call maxid_gornal first) and sets id_ky_in
-    ''' to gor_id-branch-year. True when the row was written; errors go to the caller.
+    ''' to gor_id-branch-year. It begins gor_tr on Conn, left open for the lines and the lock.
+    ''' True when the row was written; errors go to the caller.
     ''' </summary>
     Private Function isert_gornal(ByVal gor_date As Object, ByVal gor_time As Object, ByVal gor_kind As String, ByVal gor_ref As String, ByVal gor_memo As String, ByVal total As Decimal, ByVal Branch_Id As Object, ByVal s_kind As String, ByVal s_id_ky As String) As Boolean
         Dim sql_ins1 As String = "INSERT INTO gornal (gor_id,gor_date,gor_time,gor_kind,gor_ref,gor_memo,total_ac_maden,total_ac_dayen,aprove,user_add,date_add,Branch_Id,id_ky,yr,lok,s_kind,s_id_ky)values (@gor_id,@gor_date,@gor_time,@gor_kind,@gor_ref,@gor_memo,@total_ac_maden,@total_ac_dayen,@aprove,@user_add,@date_add,@Branch_Id,@id_ky,@yr,@lok,@s_kind,@s_id_ky)"
@@ -162,8 +164,9 @@ Partial Public Class sanad_gor
         cmd_g.Parameters.Add("@s_id_ky", SqlDbType.NVarChar).Value = s_id_ky
         Conn.Close()
         Conn.Open()
+        gor_tr = Conn.BeginTransaction()
+        cmd_g.Transaction = gor_tr
         isert_gornal = cmd_g.ExecuteNonQuery > 0
-        Conn.Close()
     End Function
 
     ''' <summary>
@@ -180,10 +183,12 @@ Partial Public Class sanad_gor
                 isert_sub_gor(maxid_gornal_nom, box_code, r("box_name").ToString, amount, 0, r("memo").ToString, id_ky_in)
                 isert_sub_gor(maxid_gornal_nom, r("ac_code").ToString, r("ac_name").ToString, 0, amount, r("memo").ToString, id_ky_in)
                 updat_sanad_gor_ac("kabd", maxid_gornal_nom, id_ky_in, r("id_ky").ToString)
+                gor_tr.Commit()
                 msgbox_save2n("تم ترحيل القيد بنجاح ")
             End If
             Conn.Close()
         Catch ex As Exception
+            If gor_tr IsNot Nothing AndAlso gor_tr.Connection IsNot Nothing Then gor_tr.Rollback()
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try
@@ -239,10 +244,12 @@ Partial Public Class sanad_gor
                     End If
                 End If
                 updat_sanad_gor_ac(table, maxid_gornal_nom, id_ky_in, r("id_ky").ToString)
+                gor_tr.Commit()
                 msgbox_save2n("تم ترحيل القيد بنجاح ")
             End If
             Conn.Close()
         Catch ex As Exception
+            If gor_tr IsNot Nothing AndAlso gor_tr.Connection IsNot Nothing Then gor_tr.Rollback()
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try
@@ -268,10 +275,12 @@ Partial Public Class sanad_gor
                     isert_sub_gor(maxid_gornal_nom, hesb_code, ac_nm(hesb_code), 0, safi, m, id_ky_in)
                 End If
                 updat_sanad_gor_ac(table, maxid_gornal_nom, id_ky_in, r("id_ky").ToString)
+                gor_tr.Commit()
                 msgbox_save2n("تم ترحيل القيد بنجاح ")
             End If
             Conn.Close()
         Catch ex As Exception
+            If gor_tr IsNot Nothing AndAlso gor_tr.Connection IsNot Nothing Then gor_tr.Rollback()
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try
@@ -309,10 +318,12 @@ Partial Public Class sanad_gor
                 isert_sub_gor(maxid_gornal_nom, ac1_code, ac_nm(ac1_code), total, 0, m, id_ky_in)
                 isert_sub_gor(maxid_gornal_nom, ac2_code, ac_nm(ac2_code), 0, total, m, id_ky_in)
                 updat_sanad_gor_ac("kinds_frist_r", maxid_gornal_nom, id_ky_in, r("oto").ToString)
+                gor_tr.Commit()
                 msgbox_save2n("تم ترحيل القيد بنجاح ")
             End If
             Conn.Close()
         Catch ex As Exception
+            If gor_tr IsNot Nothing AndAlso gor_tr.Connection IsNot Nothing Then gor_tr.Rollback()
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try
@@ -340,10 +351,12 @@ Partial Public Class sanad_gor
                     isert_sub_gor(maxid_gornal_nom, ac2_code, ac_nm(ac2_code), 0, total, m, id_ky_in)
                 Next
                 updat_sanad_gor_ac("gard", maxid_gornal_nom, id_ky_in, r("id_ky").ToString)
+                gor_tr.Commit()
                 msgbox_save2n("تم ترحيل القيد بنجاح ")
             End If
             Conn.Close()
         Catch ex As Exception
+            If gor_tr IsNot Nothing AndAlso gor_tr.Connection IsNot Nothing Then gor_tr.Rollback()
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             Conn.Close()
         End Try
@@ -455,8 +468,8 @@ Partial Public Class sanad_gor
                 d1.Text = DateAdd(DateInterval.Day, -1, Date.Today)
                 d2.Text = DateAdd(DateInterval.Day, -1, Date.Today)
             Case "الأسبوع الحالي"
-                d1.Text = Date.Today.AddDays(-1 - Date.Today.DayOfWeek)
-                d2.Text = Date.Today.AddDays(5 - Date.Today.DayOfWeek)
+                d1.Text = Date.Today.AddDays(-((Date.Today.DayOfWeek + 1) Mod 7))
+                d2.Text = Date.Today.AddDays(6 - (Date.Today.DayOfWeek + 1) Mod 7)
             Case "الشهر الحالي"
                 d1.Text = New Date(Date.Today.Year, Date.Today.Month, 1)
                 d2.Text = New Date(Date.Today.Year, Date.Today.Month, Date.DaysInMonth(Date.Today.Year, Date.Today.Month))
@@ -478,7 +491,11 @@ Partial Public Class sanad_gor
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Try
             Dim r As New f_rep01
-            If System.IO.File.Exists(logopath) Then r.Pic.Image = Image.FromFile(logopath)
+            If System.IO.File.Exists(logopath) Then
+                Using logo As Image = Image.FromFile(logopath)
+                    r.Pic.Image = New Bitmap(logo)
+                End Using
+            End If
             r.Branch_Head1_Ar.Text = copmpany_a_t
             r.Branch_Head2_Ar.Text = eta_t
             r.Branch_Head1_En.Text = copmpany_e_t
