@@ -52,7 +52,9 @@ Public Class stor_balanc
 
             Dim r As New stor_balanc0
             Try
-                r.Pic.Image = Image.FromFile(logopath)
+                Using logo As Image = Image.FromFile(logopath)
+                    r.Pic.Image = New Bitmap(logo)
+                End Using
             Catch
             End Try
             r.copmpany.Text = copmpany_a_t
