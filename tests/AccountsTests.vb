@@ -74,7 +74,7 @@ Public Class AccountsTests
         Dim k As String = "s" & Key()
         Dim ac As String = NewAccount("مصروف " & k)
         Sql("INSERT INTO sarf (id_ky,s_code,s_date,s_time,amount,befor_tax,tax,box_name,ac_code,ac_name,memo,Branch_Id,lok,user_add,yr) " &
-            "VALUES (@p0,@p1,@p2,'10:00',115,100,15,N'الصندوق الرئيسي',@p3,@p4,N'نثريات',1,0,'admin',@p5)", k, k, Date.Today, ac, "مصروف " & k, Date.Today.Year)
+            "VALUES (@p0,@p1,@p2,'10:00',115.5,100.5,15,N'الصندوق الرئيسي',@p3,@p4,N'نثريات',1,0,'admin',@p5)", k, k, Date.Today, ac, "مصروف " & k, Date.Today.Year)
         Dim f As sanad_gor = CType(Open("m_sanad_gor"), sanad_gor)
         Ui.Run(Sub()
                    ' A voucher dated today is outside a range that ends yesterday, and inside one that ends today.
@@ -91,9 +91,10 @@ Public Class AccountsTests
         Assert.Contains("تم ترحيل القيد بنجاح", Ui.TakeShown())
         Dim gor_id_ky As String = CStr(Sql("SELECT gor_id_ky FROM sarf WHERE id_ky=@p0", k))
         Assert.False(String.IsNullOrEmpty(gor_id_ky))
-        Assert.Equal(115D, CDec(Sql("SELECT total_ac_maden FROM gornal WHERE id_ky=@p0", gor_id_ky)))
-        Assert.Equal(100D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", gor_id_ky, ac)))
-        Assert.Equal(115D, CDec(Sql("SELECT SUM(ac_dayen) FROM sub_gornal WHERE id_ky=@p0", gor_id_ky)))
+        ' The header keeps the fraction of the lines (it was rounded to 116).
+        Assert.Equal({115.5D, 115.5D, 115.5D}, Totals(gor_id_ky))
+        Assert.Equal(115.5D, CDec(Sql("SELECT total_ac_dayen FROM gornal WHERE id_ky=@p0", gor_id_ky)))
+        Assert.Equal(100.5D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", gor_id_ky, ac)))
         Ui.Run(Sub()
                    ' The voucher has left the list of unposted ones; among the posted ones a second posting is
                    ' refused, and its entry opens.
@@ -213,28 +214,35 @@ Public Class AccountsTests
     Public Sub Gornal_saves_a_balanced_entry_of_several_lines_and_prints_it()
         Dim a1 As String = NewAccount("أ"), a2 As String = NewAccount("ب"), a3 As String = NewAccount("ج")
         Dim g As gornal = CType(Open("m_gornal"), gornal)
-        Dim id_ky As String = Ui.Run(Function()
-                                         AddLine(g, a1, 100, 0)
-                                         AddLine(g, a2, 50, 0)
-                                         AddLine(g, a3, 0, 150)
-                                         Assert.Equal("قيد متوازن", g.taz.Text)
-                                         g.gor_kind.Text = "قيد عام"
-                                         g.aprove.Text = "قيد معتمد"
-                                         g.gor_memo.Text = "قيد اختبار"
-                                         Ui.TakeShown()
-                                         g.Button4.PerformClick()
-                                         Assert.Equal("edit", g.hala.Text)
-                                         Return g.gor_id0.Text & "-" & GlobalVariables.c_Branch_Id & "-" & Date.Today.Year
-                                     End Function)
-        Assert.Contains("تم حفظ القيد بنجاح", Ui.TakeShown())
-        Assert.Equal(150D, CDec(Sql("SELECT total_ac_dayen FROM gornal WHERE id_ky=@p0 AND aprove=N'قيد معتمد' AND lok=1", id_ky)))
-        Assert.Equal(3, CInt(Sql("SELECT COUNT(*) FROM sub_gornal WHERE id_ky=@p0", id_ky)))
-        Assert.Equal(50D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", id_ky, a2)))
-        Ui.Run(Sub() g.Button5.PerformClick())
-        Dim text As String = Preview(Of p_gornal)()
-        Assert.Contains("حساب " & a3, text)
-        Assert.Contains("قيد اختبار", text)
-        Ui.Run(Sub() g.Close())
+        ' On a branch other than 1 the printout still finds the entry (its key was built with branch 1).
+        Dim branch As Integer = GlobalVariables.c_Branch_Id
+        GlobalVariables.c_Branch_Id = 2
+        Try
+            Dim id_ky As String = Ui.Run(Function()
+                                             AddLine(g, a1, 100, 0)
+                                             AddLine(g, a2, 50, 0)
+                                             AddLine(g, a3, 0, 150)
+                                             Assert.Equal("قيد متوازن", g.taz.Text)
+                                             g.gor_kind.Text = "قيد عام"
+                                             g.aprove.Text = "قيد معتمد"
+                                             g.gor_memo.Text = "قيد اختبار"
+                                             Ui.TakeShown()
+                                             g.Button4.PerformClick()
+                                             Assert.Equal("edit", g.hala.Text)
+                                             Return g.gor_id0.Text & "-" & GlobalVariables.c_Branch_Id & "-" & Date.Today.Year
+                                         End Function)
+            Assert.Contains("تم حفظ القيد بنجاح", Ui.TakeShown())
+            Assert.Equal(150D, CDec(Sql("SELECT total_ac_dayen FROM gornal WHERE id_ky=@p0 AND aprove=N'قيد معتمد' AND lok=1", id_ky)))
+            Assert.Equal(3, CInt(Sql("SELECT COUNT(*) FROM sub_gornal WHERE id_ky=@p0", id_ky)))
+            Assert.Equal(50D, CDec(Sql("SELECT ac_maden FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", id_ky, a2)))
+            Ui.Run(Sub() g.Button5.PerformClick())
+            Dim text As String = Preview(Of p_gornal)()
+            Assert.Contains("حساب " & a3, text)
+            Assert.Contains("قيد اختبار", text)
+        Finally
+            Ui.Run(Sub() g.Close())
+            GlobalVariables.c_Branch_Id = branch
+        End Try
     End Sub
 
     <Fact>
@@ -516,6 +524,15 @@ Public Class AccountsTests
                    Dim p As acount_in = LorbeVik.My.MyProject.Forms.acount_in
                    p.frms.Text = "sanad_gor"
                    p.Show()
+                   ' Up in a list that the search left empty does nothing (it threw NullReferenceException).
+                   p.s1.Text = "لا يوجد " & k
+                   Assert.Equal(0, p.ListView1.Items.Count)
+                   Try
+                       Ui.Press(p.ListView1, "OnKeyDown", Keys.Up)
+                   Catch
+                       p.Close()   ' so that the pickers of later tests open
+                       Throw
+                   End Try
                    p.s1.Text = "بحث " & k
                    Assert.Equal(1, p.ListView1.Items.Count)
                    p.ListView1.Items(0).Selected = True

@@ -555,6 +555,11 @@ Public Class CustodyTests
                    f.date_to_h.Text = "45/13/" & y + 1
                    GetType(Control).GetMethod("OnLeave", flags).Invoke(f.date_to_h, {EventArgs.Empty})
                    Assert.Contains("تاريخ غير صالح", Ui.TakeShown())
+                   ' The Gregorian presets: this year ends on 31/12, and "from the beginning" starts at prop.mindate.
+                   f.reng.SelectedItem = "العام الحالي"
+                   Assert.Equal("31/12/" & Date.Today.Year, f.date_to.Text)
+                   f.reng.SelectedItem = "من البداية"
+                   Assert.Equal({Format(CDate(Q("SELECT TOP 1 mindate FROM prop")), "dd/MM/yyyy"), "31/12/" & Date.Today.Year}, {f.date_from.Text, f.date_to.Text})
                    CloseAll()
                End Sub)
     End Sub

@@ -60,7 +60,7 @@ Public Class SalesTests
             f.Close()
         Next
         main.m_re_sl.PerformClick()
-        Return main.MdiChildren.OfType(Of re_sl)().Single()
+        Return main.MdiChildren.OfType(Of re_sl)().SingleOrDefault()
     End Function
 
     ''' <summary>Raises a control's event as Windows Forms does (a double click, leaving the box).</summary>
@@ -218,15 +218,11 @@ Public Class SalesTests
             Assert.Equal(DialogResult.OK, Session.TrySignIn("n" & Tag, "p").DialogResult)
             Ui.Run(Sub()
                        Ui.TakeShown()
-                       Dim l = OpenList()
-                       Assert.Contains("ليس لديك صلاحية", Ui.TakeShown())
-                       Period(l, Date.Today, Date.Today)
-                       l.fs_code_0.Text = a.ToString()
-                       l.Button9.PerformClick()
-                       Assert.Equal(0, l.ListView1.Items.Count)
-                       l.Close()
+                       OpenList()
                    End Sub)
-            Ui.TakeShown()
+            Assert.Contains("ليس لديك صلاحية", Ui.TakeShown())
+            ' The refused user keeps no list: Load posts its disposal, which runs once the loop turns.
+            Assert.False(Ui.Run(Function() GlobalVariables.g_mainform.MdiChildren.OfType(Of re_sl)().Any()))
             Assert.Equal(DialogResult.OK, Session.TrySignIn("v" & Tag, "p").DialogResult)
             Ui.Run(Sub()
                        Dim l = OpenList()

@@ -206,7 +206,11 @@ Public Class StoresTests
     Public Sub Gard_stock_take_books_the_differences_and_reopens_and_prints()
         Session.SignIn()
         Dim a As String = NewStore("جرد-أ")
-        Dim bc1 As String = NewItem("81", a, 10), bc2 As String = NewItem("82", a, 4)
+        ' Item 1's barcode has exactly 8 digits. Item 1982, registered first, has a barcode that contains item 82's.
+        ' Item 83's unit holds two barcodes joined by a dash, as ad_parcode stores them, and is scanned by the second.
+        NewItem("1982", a, 9)
+        Dim bc1 As String = NewItem("1", a, 10), bc2 As String = NewItem("82", a, 4), bc3 As String = NewItem("83", a, 1)
+        Q("UPDATE kinds_units SET k_unit_barcode = @p0 WHERE k_code = @p1", "7" & Tag & "-" & bc3, "83" & Tag)
         Dim idKy As String = Nothing, printout As String = Nothing
         Ui.TakeShown()
         Ui.Run(Sub()
@@ -216,6 +220,8 @@ Public Class StoresTests
                    f.gard_kind.Text = "تسوية بضاعة"
                    AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "7", f.Button1)
                    AddLine(f.k_n_nom, AddressOf f.leave_code, bc2, f.countt, "6", f.Button1)
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc3, f.countt, "3", f.Button1)
+                   Assert.Equal({"1" & Tag, "82" & Tag, "83" & Tag}, f.dg.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("sf_k_code").Value)))
                    Assert.Equal(-3D, CDec(f.dg.Rows(0).Cells("added").Value))
                    Assert.Equal(2D, CDec(f.dg.Rows(1).Cells("added").Value))
                    f.Button4.PerformClick()
@@ -227,9 +233,10 @@ Public Class StoresTests
                    f.Close()
                End Sub)
         Assert.Contains("تم حفظ الجرد بنجاح", Ui.TakeShown())
-        Assert.Equal(7D, Balance("81", a))
+        Assert.Equal(7D, Balance("1", a))
         Assert.Equal(6D, Balance("82", a))
-        Assert.Contains("صنف 81" & Tag, printout)
+        Assert.Equal(3D, Balance("83", a))
+        Assert.Contains("صنف 1" & Tag, printout)
         Assert.Contains("صنف 82" & Tag, printout)
 
         Ui.Run(Sub()
@@ -238,7 +245,7 @@ Public Class StoresTests
                                       GlobalVariables.SQLstr_gard = "SELECT * FROM gard WHERE id_ky = '" & idKy & "'"
                                       GlobalVariables.SQLstr_sub_gard = "SELECT * FROM sub_gard WHERE id_ky = '" & idKy & "'"
                                   End Sub, AddressOf LorbeVik.My.MyProject.Forms.gard.t_Open_gard)
-                   Assert.Equal(2, f.dg.RowCount)
+                   Assert.Equal(3, f.dg.RowCount)
                    Assert.Equal("تسوية بضاعة", f.gard_kind.Text)
                    f.Close()
                    Assert.True(f.IsDisposed)
@@ -337,25 +344,37 @@ Public Class StoresTests
         Session.SignIn()
         Dim raw As String = NewStore("خامات-أ"), made As String = NewStore("إنتاج-ب")
         Dim bcP As String = NewItem("61", made, 0), bcC As String = NewItem("62", raw, 20)
+        ' The component's last purchase cost (5), which cost mode 2 prices it at; it is entered twice and merged.
+        Q("INSERT INTO sub_purch (sf_k_code, sf_k_unit_name, sf_cost, sf_count) VALUES (@p0, N'حبة', 5, 1)", "62" & Tag)
+        Dim oldCost As String = GlobalVariables.ent_p_cost, oldRepet As Boolean = GlobalVariables.repet
+        GlobalVariables.ent_p_cost = "2"
+        GlobalVariables.repet = True
         Dim idKy As String = Nothing, printout As String = Nothing
         Ui.TakeShown()
-        Ui.Run(Sub()
-                   Dim f = OpenFromMenu(Of entag)(Function(m) m.m_entag)
-                   f.ChkB1.Checked = False
-                   f.ChkB1_ent.Checked = False
-                   f.entag_kind.Text = "إنتاج عادي"
-                   f.stor_name.Text = made
-                   f.stor_name_ent.Text = raw
-                   AddLine(f.k_n_nom, AddressOf f.leave_code, bcP, f.countt, "2", f.Button1)
-                   AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC, f.countt_ent, "6", f.Button1_ent)
-                   Assert.Equal(1, f.dg.RowCount)
-                   Assert.Equal(1, f.dg_ent.RowCount)
-                   f.Button4.PerformClick()
-                   idKy = f.id_ky.Text
-                   f.Button5.PerformClick()
-                   printout = Printed(Of gard_a4)()
-                   f.Close()
-               End Sub)
+        Try
+            Ui.Run(Sub()
+                       Dim f = OpenFromMenu(Of entag)(Function(m) m.m_entag)
+                       f.ChkB1.Checked = False
+                       f.ChkB1_ent.Checked = False
+                       f.entag_kind.Text = "إنتاج عادي"
+                       f.stor_name.Text = made
+                       f.stor_name_ent.Text = raw
+                       AddLine(f.k_n_nom, AddressOf f.leave_code, bcP, f.countt, "2", f.Button1)
+                       AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC, f.countt_ent, "4", f.Button1_ent)
+                       AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC, f.countt_ent, "2", f.Button1_ent)
+                       Assert.Equal(1, f.dg.RowCount)
+                       Assert.Equal(1, f.dg_ent.RowCount)
+                       Assert.Equal(30D, Val(f.dg_ent.Rows(0).Cells("sf_total_ent").Value))
+                       f.Button4.PerformClick()
+                       idKy = f.id_ky.Text
+                       f.Button5.PerformClick()
+                       printout = Printed(Of gard_a4)()
+                       f.Close()
+                   End Sub)
+        Finally
+            GlobalVariables.ent_p_cost = oldCost
+            GlobalVariables.repet = oldRepet
+        End Try
         Assert.Contains("تم حفظ الأمر بنجاح", Ui.TakeShown())
         Assert.Equal(2D, Balance("61", made))
         Assert.Equal(14D, Balance("62", raw))

@@ -399,6 +399,7 @@ Public Class VouchersTests
         Session.SignIn()
         Dim store = NewStore()
         NewItem(1, store, 2)
+        Q("UPDATE kinds SET tax = 1, k_tax_valu = 15 WHERE k_code = @p0", "71" & Tag)
         Dim code As String = Nothing
         Ui.Run(Sub()
                    Dim list = OpenList("إضافة مواد")
@@ -414,6 +415,16 @@ Public Class VouchersTests
                    picker.ListView1.Items(0).Selected = True
                    picker.kind_in_in()
                    Assert.Equal("71" & Tag, f.k_n_nom0.Text)
+                   ' With tax on, leaving the discount box taxes count x price less count x unit discount.
+                   f.countt.Text = "4" : f.sale_p.Text = "50" : f.pu_k.Text = "5"
+                   Dim taxOn = GlobalVariables.tax_ok0
+                   GlobalVariables.tax_ok0 = True
+                   Try
+                       GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.pu_k, {EventArgs.Empty})
+                   Finally
+                       GlobalVariables.tax_ok0 = taxOn
+                   End Try
+                   Assert.Equal(27D, CDec(f.pu_tax.Text))
                    f.countt.Text = "6"
                    f.sale_p.Text = "10"
                    f.pu_k.Text = "1"
