@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The print layouts of the vouchers (table inv_kind): each layout name k_name belongs to a
 ''' voucher kind, and user21 offers the names of each kind in its combos. The code prints by
-''' these names (f_sale.7.vb:296, f_purch.9.vb:30, f_talab.5.vb:124).
+''' these names (f_sale.LineSavingAndPrinting.vb:300, f_purch.DialogsAndPickers.vb:30,
+''' f_talab.PrintingAndOpening.vb:127).
 ''' </summary>
 Public Class inv_kind_f
 

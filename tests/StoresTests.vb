@@ -86,7 +86,7 @@ Public Class StoresTests
         Return f
     End Function
 
-    ''' <summary>Reopens a saved voucher the way a list screen opens one (all_f_sale.2.vb): view mode, in the main
+    ''' <summary>Reopens a saved voucher the way a list screen opens one (all_f_sale.VoucherList.vb): view mode, in the main
     ''' window, shown, then its queries set and its t_Open_* run. Closing it validates every bound box, so a value
     ''' that cannot go back into its column (e.g. a NULL decimal) keeps it open.</summary>
     Private Shared Function Reopen(Of T As Form)(f As T, queries As Action, open As Action) As T

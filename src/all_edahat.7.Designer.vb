@@ -1,4 +1,0 @@
-Partial Class all_edahat
-    Inherits System.Windows.Forms.Form
-
-End Class
