@@ -17,7 +17,7 @@ Public Class re_sl
     Private Sub all_acounts_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         If u_level = "مستخدم" And u_s01 = False And u_s05 = False And u_s17 = False Then
             msgbox_f0("عفوا يا سيد : " & My.Settings.user_in & "  ليس لديك صلاحية")
-            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
+            AddHandler Shown, Sub() BeginInvoke(New MethodInvoker(AddressOf Dispose))
             Return
         End If
         ComboBoxData(stor_name0, "stors", "stor_name", "stor_name like'%%'", "stor_name")
