@@ -80,6 +80,14 @@ Public Module Mod2
     End Sub
 
     ' A modal information box, right to left; callers go on when the user presses OK.
+    ' A picture read from a file as a copy, so the file is not kept locked as Image.FromFile keeps it
+    ' while the image lives (a report's logo, an item's picture).
+    Public Function ImageCopy(ByVal path As String) As Image
+        Using img As Image = Image.FromFile(path)
+            Return New Bitmap(img)
+        End Using
+    End Function
+
     Public Sub msgbox_f0(ByVal message As String)
         MsgBox(message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "تنبيه")
     End Sub

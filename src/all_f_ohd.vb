@@ -720,9 +720,7 @@ Public Class all_f_ohd
         Dim st As New report_01_oh
 
         If System.IO.File.Exists(logopath) = True Then
-            Using logo As Image = Image.FromFile(logopath)
-                st.Pic.Image = New Bitmap(logo)
-            End Using
+            st.Pic.Image = ImageCopy(logopath)
         End If
         st.copmpany.Text = copmpany_a_t
         st.et1.Text = eta_t
@@ -788,9 +786,7 @@ Public Class all_f_ohd
     Sub print_rep()
         Dim report_emplo_oh As New emplo_move
         If System.IO.File.Exists(logopath) = True Then
-            Using logo As Image = Image.FromFile(logopath)
-                report_emplo_oh.Pic.Image = New Bitmap(logo)
-            End Using
+            report_emplo_oh.Pic.Image = ImageCopy(logopath)
         End If
 
         report_emplo_oh.copmpany.Text = copmpany_a_t
@@ -1064,9 +1060,7 @@ Public Class all_f_ohd
     Sub print_rep_safi()
         Dim report_emplo_safi_oh As New emplo_safi
         If System.IO.File.Exists(logopath) = True Then
-            Using logo As Image = Image.FromFile(logopath)
-                report_emplo_safi_oh.Pic.Image = New Bitmap(logo)
-            End Using
+            report_emplo_safi_oh.Pic.Image = ImageCopy(logopath)
         End If
 
         report_emplo_safi_oh.copmpany.Text = copmpany_a_t

@@ -566,9 +566,7 @@ Partial Public Class all_f_sale
         On Error Resume Next
         Dim st As New report_01
         If System.IO.File.Exists(logopath) = True Then
-            Using logo As Image = Image.FromFile(logopath)
-                st.Pic.Image = New Bitmap(logo)
-            End Using
+            st.Pic.Image = ImageCopy(logopath)
         End If
         st.copmpany.Text = copmpany_a_t
         st.et1.Text = eta_t

@@ -1064,9 +1064,7 @@ Public Class all_kinds
 
     Dim r As New k01
     If File.Exists(logopath) Then
-      Using logo As Image = Image.FromFile(logopath)
-        r.Pic.Image = New Bitmap(logo)
-      End Using
+      r.Pic.Image = ImageCopy(logopath)
     End If
     r.copmpany.Text = copmpany_a_t
     r.et1.Text = eta_t

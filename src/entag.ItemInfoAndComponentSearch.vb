@@ -67,9 +67,7 @@ Partial Public Class entag
             ' The file name stored in kinds is joined to the image folder read from prop.
             If Not String.IsNullOrEmpty(ccode) Then
                 Dim oldImg As Image = memo.Pic1.Image
-                Using src As Image = Bitmap.FromFile(DLookup2("img_path", "prop") & "\" & ccode)
-                    memo.Pic1.Image = New Bitmap(src)
-                End Using
+                memo.Pic1.Image = ImageCopy(DLookup2("img_path", "prop") & "\" & ccode)
                 If oldImg IsNot Nothing Then oldImg.Dispose()
             End If
             fill_rassed()
@@ -219,9 +217,7 @@ Partial Public Class entag
 
             If Not String.IsNullOrEmpty(ccode) Then
                 Dim oldImg As Image = memo.Pic1.Image
-                Using src As Image = Bitmap.FromFile(DLookup2("img_path", "prop") & "\" & ccode)
-                    memo.Pic1.Image = New Bitmap(src)
-                End Using
+                memo.Pic1.Image = ImageCopy(DLookup2("img_path", "prop") & "\" & ccode)
                 If oldImg IsNot Nothing Then oldImg.Dispose()
             End If
             fill_rassed_ent()

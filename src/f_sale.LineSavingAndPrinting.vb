@@ -313,9 +313,7 @@ Partial Public Class f_sale
         Dim report2 As New inv_netaq
         If GlobalVariables.v_hed_1_t = True Then
             If File.Exists(GlobalVariables.logopath) Then
-                Using logo As Image = Image.FromFile(GlobalVariables.logopath)
-                    report2.Pic.Image = New Bitmap(logo)
-                End Using
+                report2.Pic.Image = ImageCopy(GlobalVariables.logopath)
             End If
             report2.copmpany_a.Text = GlobalVariables.copmpany_a_t
             report2.copmpany_e.Text = GlobalVariables.copmpany_e_t

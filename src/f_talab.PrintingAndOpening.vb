@@ -138,9 +138,7 @@ Partial Public Class f_talab
         ' its file to exist on disk.
         If v_hed_1_t Then
             If IO.File.Exists(logopath) = True Then
-                Using logo As System.Drawing.Image = System.Drawing.Image.FromFile(logopath)
-                    rpt.Pic.Image = New System.Drawing.Bitmap(logo)
-                End Using
+                rpt.Pic.Image = ImageCopy(logopath)
             End If
 
             rpt.copmpany_a.Text = copmpany_a_t

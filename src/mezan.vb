@@ -343,9 +343,7 @@ Public Class mezan
         Try
             Dim report As New mezan01
             If System.IO.File.Exists(logopath) Then
-                Using logo As Image = Image.FromFile(logopath)
-                    report.Pic.Image = New Bitmap(logo)
-                End Using
+                report.Pic.Image = ImageCopy(logopath)
             End If
             report.copmpany.Text = copmpany_a_t
             report.et1.Text = eta_t

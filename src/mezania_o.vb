@@ -364,9 +364,7 @@ Partial Public Class mezania_o
             Dim rpt As New p_mezania
             ' The logo is optional and is loaded only when the file exists.
             If System.IO.File.Exists(logopath) = True Then
-                Using logo As Image = Image.FromFile(logopath)
-                    rpt.Pic.Image = New Bitmap(logo)
-                End Using
+                rpt.Pic.Image = ImageCopy(logopath)
             End If
             rpt.copmpany.Text = copmpany_a_t
             rpt.et1.Text = eta_t

@@ -211,9 +211,7 @@ Public Class movment
 
             Dim rpt As New r_movment
             Try
-                Using logo As Image = Image.FromFile(logopath)
-                    rpt.Pic.Image = New Bitmap(logo)
-                End Using
+                rpt.Pic.Image = ImageCopy(logopath)
             Catch
             End Try
             rpt.copmpany.Text = copmpany_a_t

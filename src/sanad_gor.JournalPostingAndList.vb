@@ -492,9 +492,7 @@ Partial Public Class sanad_gor
         Try
             Dim r As New f_rep01
             If System.IO.File.Exists(logopath) Then
-                Using logo As Image = Image.FromFile(logopath)
-                    r.Pic.Image = New Bitmap(logo)
-                End Using
+                r.Pic.Image = ImageCopy(logopath)
             End If
             r.Branch_Head1_Ar.Text = copmpany_a_t
             r.Branch_Head2_Ar.Text = eta_t

@@ -52,9 +52,7 @@ Public Class stor_balanc
 
             Dim r As New stor_balanc0
             Try
-                Using logo As Image = Image.FromFile(logopath)
-                    r.Pic.Image = New Bitmap(logo)
-                End Using
+                r.Pic.Image = ImageCopy(logopath)
             Catch
             End Try
             r.copmpany.Text = copmpany_a_t
