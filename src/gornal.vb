@@ -404,44 +404,32 @@ Public Class gornal
    End Sub
 
    Sub in_sub_gornal()
-      Try
-         Dim j As Integer
-         ' Outside a save transaction each new line opens and closes Conn on its own. Within sav
-         ' the lines use its open connection and transaction.
-         For j = 0 To dg.RowCount - 1
+      Dim j As Integer
+      ' The lines go in on sav's open connection, within its transaction; an error goes back to
+      ' sav, whose Catch closes Conn and so rolls the header back with them.
+      For j = 0 To dg.RowCount - 1
 
-            If dg.Item("stu", j).Value = "new" Then
-               Dim qin2 = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
-               Dim cmd2 As New SqlCommand(qin2, Conn, sav_tr)
-               If sav_tr Is Nothing Then Conn.Open()
-               cmd2.Parameters.Add("@gor_id", SqlDbType.Int).Value = gor_id0.Text
-               cmd2.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = dg.Item("ac_code", j).Value
-               cmd2.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = dg.Item("ac_name", j).Value
-               cmd2.Parameters.Add("@ac_maden", SqlDbType.Decimal).Value = dg.Item("ac_maden", j).Value
-               cmd2.Parameters.Add("@ac_dayen", SqlDbType.Decimal).Value = dg.Item("ac_dayen", j).Value
-               cmd2.Parameters.Add("@ac_memo", SqlDbType.NVarChar).Value = dg.Item("ac_memo", j).Value
-               cmd2.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = gor_id0.Text & "-" & c_Branch_Id & "-" & Year(CDate(gor_date.Text))
-               cmd2.ExecuteNonQuery()
-               If sav_tr Is Nothing Then Conn.Close()
-            ElseIf dg.Item(17, j).Value = "edit" Then
+         If dg.Item("stu", j).Value = "new" Then
+            Dim qin2 = "INSERT INTO sub_gornal (gor_id,ac_code,ac_name,ac_maden,ac_dayen,ac_memo,id_ky)values (@gor_id,@ac_code,@ac_name,@ac_maden,@ac_dayen,@ac_memo,@id_ky)"
+            Dim cmd2 As New SqlCommand(qin2, Conn, sav_tr)
+            cmd2.Parameters.Add("@gor_id", SqlDbType.Int).Value = gor_id0.Text
+            cmd2.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = dg.Item("ac_code", j).Value
+            cmd2.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = dg.Item("ac_name", j).Value
+            cmd2.Parameters.Add("@ac_maden", SqlDbType.Decimal).Value = dg.Item("ac_maden", j).Value
+            cmd2.Parameters.Add("@ac_dayen", SqlDbType.Decimal).Value = dg.Item("ac_dayen", j).Value
+            cmd2.Parameters.Add("@ac_memo", SqlDbType.NVarChar).Value = dg.Item("ac_memo", j).Value
+            cmd2.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = gor_id0.Text & "-" & c_Branch_Id & "-" & Year(CDate(gor_date.Text))
+            cmd2.ExecuteNonQuery()
+         ElseIf dg.Item(17, j).Value = "edit" Then
 
-            End If
-         Next
-
-      Catch ex As Exception
-         If sav_tr IsNot Nothing Then Throw
-         MsgBox(ex.ToString)
-         msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
-         Conn.Close()
-      End Try
+         End If
+      Next
    End Sub
    Sub print_invoice()
       Dim r As New p_gornal
       ' The logo is optional; a missing file just leaves the picture empty.
       If File.Exists(logopath) Then
-         Using logo As Image = Image.FromFile(logopath)
-            r.Pic.Image = New Bitmap(logo)
-         End Using
+         r.Pic.Image = ImageCopy(logopath)
       End If
       r.copmpany_a.Text = copmpany_a_t
       r.copmpany_e.Text = copmpany_e_t
