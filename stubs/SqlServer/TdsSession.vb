@@ -173,6 +173,7 @@ Public Class TdsSession
         Dim kind As Integer = d(p) Or (CInt(d(p + 1)) << 8)
         Dim desc() As Byte = BitConverter.GetBytes(1L)
         Dim w As New TdsWriter()
+        Dim done As Integer = TdsWriter.DONE_FINAL
         Select Case kind
             Case 5
                 PgRun("BEGIN") : inTran = True
@@ -182,8 +183,9 @@ Public Class TdsSession
                 w.EnvChangeBytes(kind + 2, New Byte() {}, desc)
             Case Else
                 w.Message(True, 40000, 16, "transaction request " & kind & " is not supported")
+                done = TdsWriter.DONE_ERROR
         End Select
-        w.Done(&HFD, If(kind = 5 OrElse kind = 7 OrElse kind = 8, TdsWriter.DONE_FINAL, TdsWriter.DONE_ERROR), 0, 0)
+        w.Done(&HFD, done, 0, 0)
         w.Send(stream, packetSize)
     End Sub
 
