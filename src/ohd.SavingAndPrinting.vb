@@ -157,7 +157,10 @@ Partial Public Class ohd
         fs_tak.Text = Val(gerTotal(dg, 7))
     End Sub
 
+    Private sav_ok As Boolean
+
     Public Sub sav()
+        sav_ok = False
         Try
             Dim CMD As New SqlClient.SqlCommand
             CMD.Connection = mod_main.Conn
@@ -208,14 +211,18 @@ Partial Public Class ohd
                 DSet2.AcceptChanges()
             End If
         Catch ex As Exception
+            msgbox_f0("حدث خطأ 02 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
             mod_main.Conn.Close()
+            Exit Sub
         End Try
+        sav_ok = True
         msgbox_save2n("تم حفظ السند بنجاح ")
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         sav()
-        ' After saving, the form is locked and switched to view mode.
+        If Not sav_ok Then Exit Sub
+        ' After a completed save, the form is locked and switched to view mode.
         lok_b()
         hala.Text = "view"
         hala2.Text = "عرض"

@@ -488,6 +488,23 @@ Public Class CustodyTests
                End Sub)
         Assert.Equal(21D, CDec(Q("SELECT fs_total FROM hikal WHERE u_nom = @p0", nom)))
         Assert.Equal(15D, CDec(Q("SELECT fs_tak FROM hikal WHERE u_nom = @p0", nom)))
+        ' The line is changed elsewhere once the screen has read it: deleting it here fails, the screen says so
+        ' and stays open for work.
+        Ui.Run(Sub()
+                   Dim f = OpenCustody(nom)
+                   Q("UPDATE sf_ohd SET sf_count = 4 WHERE id_ky = @p0", nom)
+                   f.dg.Rows(0).Selected = True
+                   f.Button14.PerformClick()
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Dim shown = Ui.TakeShown()
+                   Assert.Contains("حدث خطأ", shown)
+                   Assert.DoesNotContain("تم حفظ السند بنجاح", shown)
+                   Assert.NotEqual("view", f.hala.Text)
+                   CloseAll()
+                   LorbeVik.My.MyProject.Forms.ohd = Nothing
+               End Sub)
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM sf_ohd WHERE id_ky = @p0", nom)))
     End Sub
     ' ---------------------------------------------------------------- quick add from the item picker (issue #19)
 
