@@ -244,7 +244,7 @@ Partial Public Class ohd
                 dg.SelectedRows(0).Cells("wasf").Value = kind_prop.wasf.Text
                 ' Cost is replaced only when serials are in use and the entered cost is neither
                 ' empty nor 0.
-                If u_use_serial And Not String.IsNullOrEmpty(kind_prop.cost.Text) And kind_prop.cost.Text <> 0 Then
+                If u_use_serial AndAlso Not String.IsNullOrEmpty(kind_prop.cost.Text) AndAlso kind_prop.cost.Text <> 0 Then
                     dg.SelectedRows(0).Cells("sf_cost").Value = Val(kind_prop.cost.Text)
                     ' The total cost follows the new cost: 12.5 × 4 = 50.
                     dg.SelectedRows(0).Cells("sf_total_cost").Value = dg.SelectedRows(0).Cells("sf_cost").Value * dg.SelectedRows(0).Cells("sf_count").Value

@@ -224,6 +224,19 @@ Public Class CustodyTests
                    f.countt.Text = "2"
                    f.Button1.PerformClick()
                    Assert.Equal(2, f.dg.RowCount)
+                   ' A line's options confirmed with the cost box empty keep the line's cost.
+                   Dim cost = f.dg.Rows(0).Cells("sf_cost").Value
+                   Dim serial = GlobalVariables.u_use_serial
+                   GlobalVariables.u_use_serial = True
+                   Ui.OnModal = Sub(d) If TypeOf d Is kind_prop Then CType(d, kind_prop).cost.Text = ""
+                   Try
+                       f.dg.Rows(0).Selected = True
+                       f.Button15.PerformClick()
+                   Finally
+                       Ui.OnModal = Nothing
+                       GlobalVariables.u_use_serial = serial
+                   End Try
+                   Assert.Equal(cost, f.dg.Rows(0).Cells("sf_cost").Value)
                    Ui.TakeShown()
                    f.Button4.PerformClick()
                    Assert.Contains("تم حفظ السند بنجاح", Ui.TakeShown())
