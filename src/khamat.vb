@@ -20,7 +20,8 @@ Public Class khamat
     ''' <summary>
     ''' Deletes every saved line for this product code and unit, then re-inserts the list in its
     ''' current order. Saving therefore replaces the recipe, and the order from the move buttons
-    ''' becomes insert order.
+    ''' becomes insert order. A failed delete or insert is reported and stops the save there,
+    ''' before the success message.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
@@ -39,6 +40,8 @@ Public Class khamat
 
         Catch ex As Exception
             conn.Close()
+            msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+            Exit Sub
         End Try
 
         Dim t As Integer
@@ -80,6 +83,8 @@ Public Class khamat
 
             Catch ex As Exception
                 conn.Close()
+                msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                Exit Sub
             End Try
 
         Next t

@@ -251,6 +251,26 @@ Public Class ItemsTests
         Assert.Equal(part, Q("SELECT kh_name FROM khamat WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
         Assert.Equal(2D, CDec(Q("SELECT kh_count FROM khamat WHERE k_code=@p0", code)))
         Assert.Equal(8D, CDec(Q("SELECT k_uint_puy FROM khamat WHERE k_code=@p0", code)))
+        Dim shown As New List(Of String)
+        Ui.Run(Sub()
+                   FindInList(product).Button2.PerformClick()
+                   F.kinds.kham01.Text = "صنف منتج"
+                   F.kinds.dg1.ClearSelection() : F.kinds.dg1.Rows(0).Selected = True
+                   F.kinds.Button8.PerformClick()
+                   Dim kh As khamat = F.khamat
+                   ' Saved with the shared connection left open, the delete of the old lines fails.
+                   LorbeVik.mod_main.Conn.Open()
+                   kh.Button2.PerformClick()
+                   shown.Add(Ui.TakeShown())
+                   ' A line whose quantity the database cannot take fails its insert.
+                   kh.k_n_nom.Text = part : kh.But7.PerformClick() : kh.countt.Text = "1e3" : kh.Button9.PerformClick()
+                   kh.Button2.PerformClick()
+                   shown.Add(Ui.TakeShown())
+                   kh.Close() : F.kinds.Close()
+               End Sub)
+        Assert.All(shown, Sub(s) Assert.Contains("حدث خطأ غير معروف", s))
+        Assert.All(shown, Sub(s) Assert.DoesNotContain("تم حفظ الصنف بنجاح", s))
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM khamat WHERE k_code=@p0", code)))
     End Sub
 
     <Fact>
