@@ -136,7 +136,10 @@ Public Class n_first
         ad_un.units_list.Items.Clear()
         For j As Integer = 0 To kinds.dg1.RowCount - 1
 
-            ad_un.units_list.Items.Add(kinds.dg1.Rows(j).Clone)
+            ' One line per unit, in the list's columns: key, code, unit number, name, pieces, barcode.
+            With kinds.dg1.Rows(j)
+                ad_un.units_list.Items.Add(New ListViewItem({.Cells("oto_u").Value & "", .Cells("k_code0").Value & "", .Cells("k_unit_nom0").Value & "", .Cells("k_unit_name0").Value & "", .Cells("k_unit_shad0").Value & "", .Cells("k_unit_barcode0").Value & ""}))
+            End With
 
         Next
 

@@ -211,6 +211,16 @@ Public Class ItemsTests
                                         Return s
                                     End Function)
         Assert.Contains(MainStore() & "=7;", rows)
+        ' The opening quantities screen's units button lists the card's units by name.
+        Dim units As String = Ui.Run(Function()
+                                         FindInList(name).Button2.PerformClick()
+                                         F.n_first.Show()
+                                         F.n_first.Button13.PerformClick()
+                                         Dim s As String = String.Join("|", F.ad_un.units_list.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(3).Text))
+                                         F.ad_un.Close() : F.n_first.Close() : F.kinds.Close()
+                                         Return s
+                                     End Function)
+        Assert.Equal("حبة|كرتون", units)
     End Sub
 
     <Fact>
