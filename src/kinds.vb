@@ -225,6 +225,8 @@ Public Class kinds
         If hala.Text = "new" Then
             ' On insert the code is regenerated here. A code typed or shown earlier can change.
             maxid_kinds()
+            ' A chosen picture is stored under the code it is copied under (copy_img).
+            If String.IsNullOrEmpty(fullpath.Text) = False Then Txte_image.Text = k_code.Text & ".jpg"
 
             Try
                 Dim strInsert As String = "INSERT INTO kinds " & _
@@ -306,6 +308,7 @@ Public Class kinds
 
         ElseIf hala.Text = "edit" Then
             ' Rows are matched by oto, not k_code, so the code itself can be edited here.
+            If String.IsNullOrEmpty(fullpath.Text) = False Then Txte_image.Text = k_code.Text & ".jpg"
             Try
 
                 Dim sqlComm5 As New SqlCommand()
@@ -667,7 +670,7 @@ Public Class kinds
     End Sub
     ''' <summary>
     ''' The picture is only previewed here. copy_img copies it at save time, under the code-based
-    ''' name set below.
+    ''' name set below, which the save sets again from the code saved.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Try

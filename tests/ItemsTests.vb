@@ -143,9 +143,15 @@ Public Class ItemsTests
         Session.SignIn()
         Dim name As String = Uniq("صنف اختبار")
         Dim bar As String = NewBarcode()
-        Dim code As String = Ui.Run(Function() NewItem(name, bar))
+        ' Another code typed, then a picture chosen (Button5 names it after the code shown); the save gives the next code.
+        Dim code As String = Ui.Run(Function() NewItem(name, bar, beforeSave:=Sub(k)
+                                                                                   k.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+                                                                                   k.fullpath.Text = IO.Path.Combine(IO.Path.GetTempPath(), "no picture.jpg")
+                                                                                   k.Txte_image.Text = k.k_code.Text & ".jpg"
+                                                                               End Sub))
         Assert.Contains("تم حفظ الصنف بنجاح", Ui.TakeShown())
         Assert.Equal(name, Q("SELECT k_name FROM kinds WHERE k_code=@p0", code))
+        Assert.Equal(code & ".jpg", Q("SELECT Txte_image FROM kinds WHERE k_code=@p0", code))
         Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0", code)))
         Assert.Equal(55D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'كرتون'", code)))
         Assert.Equal(bar, Q("SELECT k_unit_barcode FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
