@@ -143,9 +143,15 @@ Public Class ItemsTests
         Session.SignIn()
         Dim name As String = Uniq("صنف اختبار")
         Dim bar As String = NewBarcode()
-        Dim code As String = Ui.Run(Function() NewItem(name, bar))
+        ' Another code typed, then a picture chosen (Button5 names it after the code shown); the save gives the next code.
+        Dim code As String = Ui.Run(Function() NewItem(name, bar, beforeSave:=Sub(k)
+                                                                                   k.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+                                                                                   k.fullpath.Text = IO.Path.Combine(IO.Path.GetTempPath(), "no picture.jpg")
+                                                                                   k.Txte_image.Text = k.k_code.Text & ".jpg"
+                                                                               End Sub))
         Assert.Contains("تم حفظ الصنف بنجاح", Ui.TakeShown())
         Assert.Equal(name, Q("SELECT k_name FROM kinds WHERE k_code=@p0", code))
+        Assert.Equal(code & ".jpg", Q("SELECT Txte_image FROM kinds WHERE k_code=@p0", code))
         Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0", code)))
         Assert.Equal(55D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'كرتون'", code)))
         Assert.Equal(bar, Q("SELECT k_unit_barcode FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
@@ -211,6 +217,16 @@ Public Class ItemsTests
                                         Return s
                                     End Function)
         Assert.Contains(MainStore() & "=7;", rows)
+        ' The opening quantities screen's units button lists the card's units by name.
+        Dim units As String = Ui.Run(Function()
+                                         FindInList(name).Button2.PerformClick()
+                                         F.n_first.Show()
+                                         F.n_first.Button13.PerformClick()
+                                         Dim s As String = String.Join("|", F.ad_un.units_list.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(3).Text))
+                                         F.ad_un.Close() : F.n_first.Close() : F.kinds.Close()
+                                         Return s
+                                     End Function)
+        Assert.Equal("حبة|كرتون", units)
     End Sub
 
     <Fact>
@@ -251,6 +267,26 @@ Public Class ItemsTests
         Assert.Equal(part, Q("SELECT kh_name FROM khamat WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
         Assert.Equal(2D, CDec(Q("SELECT kh_count FROM khamat WHERE k_code=@p0", code)))
         Assert.Equal(8D, CDec(Q("SELECT k_uint_puy FROM khamat WHERE k_code=@p0", code)))
+        Dim shown As New List(Of String)
+        Ui.Run(Sub()
+                   FindInList(product).Button2.PerformClick()
+                   F.kinds.kham01.Text = "صنف منتج"
+                   F.kinds.dg1.ClearSelection() : F.kinds.dg1.Rows(0).Selected = True
+                   F.kinds.Button8.PerformClick()
+                   Dim kh As khamat = F.khamat
+                   ' Saved with the shared connection left open, the delete of the old lines fails.
+                   LorbeVik.mod_main.Conn.Open()
+                   kh.Button2.PerformClick()
+                   shown.Add(Ui.TakeShown())
+                   ' A line whose quantity the database cannot take fails its insert.
+                   kh.k_n_nom.Text = part : kh.But7.PerformClick() : kh.countt.Text = "1e3" : kh.Button9.PerformClick()
+                   kh.Button2.PerformClick()
+                   shown.Add(Ui.TakeShown())
+                   kh.Close() : F.kinds.Close()
+               End Sub)
+        Assert.All(shown, Sub(s) Assert.Contains("حدث خطأ غير معروف", s))
+        Assert.All(shown, Sub(s) Assert.DoesNotContain("تم حفظ الصنف بنجاح", s))
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM khamat WHERE k_code=@p0", code)))
     End Sub
 
     <Fact>
