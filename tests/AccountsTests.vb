@@ -552,7 +552,17 @@ Public Class AccountsTests
                        Assert.Equal(old, f.edahat_19.Text)
                        f.edahat_19.Text = "4" & old
                        f.edahat_19.DataBindings(0).WriteValue()
+                       ' An added row that the database refuses (too long) fails after the edit is saved;
+                       ' once it is taken away, saving again goes through (it failed on the saved edit).
+                       Dim t As DataTable = CType(f.edahat_19.DataBindings(0).DataSource, DataSet).Tables("edahat")
+                       Dim bad As DataRow = t.Rows.Add()
+                       bad("a09") = New String("9"c, 60)
+                       Ui.TakeShown()
                        f.Button9.PerformClick()
+                       Assert.Contains("حدث خطأ", Ui.TakeShown())
+                       t.Rows.Remove(bad)
+                       f.Button9.PerformClick()
+                       Assert.True(f.IsDisposed, Ui.TakeShown())
                    End Sub)
             Assert.Equal("4" & old, CStr(Sql("SELECT edahat_19 FROM edahat")))
         Finally
