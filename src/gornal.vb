@@ -290,8 +290,38 @@ Public Class gornal
             ' writes the lines inside the same transaction.
             If cmd.ExecuteNonQuery Then
                in_sub_gornal()
+               ' The edit path that follows the save matches the header by oto and saves the lines
+               ' through DSet2, so both are read back from the entry just written.
+               cmd = New SqlCommand("SELECT oto FROM gornal WHERE id_ky=@id_ky", Conn, sav_tr)
+               cmd.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky.Text
+               oto.Text = cmd.ExecuteScalar()
+               cmd.CommandText = "SELECT * FROM sub_gornal WHERE id_ky=@id_ky"
+               DSet2.Clear()
+               Dim da As New SqlDataAdapter(cmd)
+               da.Fill(DSet2, "sub_gornal")
                sav_tr.Commit()
                sav_ok = True
+               ' The grid is bound to those lines as t_Open_gornal binds it. The cell left in edit
+               ' mode is let go first: under Mono its editor keeps the text it had before the value
+               ' was set, cannot commit it, and so stays current on a cleared row.
+               dg.CancelEdit()
+               dg.Rows.Clear()
+               dg.AutoGenerateColumns = False
+               dg.Columns("oto_sub").DataPropertyName = "oto"
+               dg.Columns("id_ky0").DataPropertyName = "id_ky"
+               dg.Columns("gor_id").DataPropertyName = "gor_id"
+               dg.Columns("ac_code").DataPropertyName = "ac_code"
+               dg.Columns("ac_name").DataPropertyName = "ac_name"
+               dg.Columns("ac_maden").DataPropertyName = "ac_maden"
+               dg.Columns("ac_dayen").DataPropertyName = "ac_dayen"
+               dg.Columns("ac_memo").DataPropertyName = "ac_memo"
+               dg.Columns("stu").DataPropertyName = "edit"
+               dg.DataSource = DSet2
+               dg.DataMember = "sub_gornal"
+               Dim j1 As Integer
+               For j1 = 0 To dg.RowCount - 1
+                  dg.Rows(j1).Cells(0).Value = j1 + 1
+               Next
                msgbox_save2n("تم حفظ القيد بنجاح ")
             End If
             Conn.Close()
@@ -351,18 +381,21 @@ Public Class gornal
             ' Pushes any cell still being edited into DSet2 so HasChanges sees it.
             Me.BindingContext(DSet2, "sub_gornal").EndCurrentEdit()
 
-            ' Changes are sent as modified, then added, then deleted. AcceptChanges runs only
-            ' after all three passes, so a failure leaves the changes pending in DSet2.
+            ' Changes are sent as modified, then added, then deleted. GetChanges returns copies,
+            ' so the rows of each pass that succeeds are accepted in DSet2 too: a retry after a
+            ' later pass fails does not send them again.
             If DSet2.HasChanges Then
                ds = DSet2.GetChanges()
                dsChangesS = ds.GetChanges(DataRowState.Modified)
                If Not dsChangesS Is Nothing Then
                   da1.Update(dsChangesS.Tables(0))
                End If
+               For Each r As DataRow In DSet2.Tables("sub_gornal").Select("", "", DataViewRowState.ModifiedCurrent) : r.AcceptChanges() : Next
                dsChangesS = ds.GetChanges(DataRowState.Added)
                If Not dsChangesS Is Nothing Then
                   da1.Update(dsChangesS.Tables(0))
                End If
+               For Each r As DataRow In DSet2.Tables("sub_gornal").Select("", "", DataViewRowState.Added) : r.AcceptChanges() : Next
                dsChangesS = ds.GetChanges(DataRowState.Deleted)
                If Not dsChangesS Is Nothing Then
                   da1.Update(dsChangesS.Tables(0))

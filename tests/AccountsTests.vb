@@ -239,6 +239,24 @@ Public Class AccountsTests
             Dim text As String = Preview(Of p_gornal)()
             Assert.Contains("حساب " & a3, text)
             Assert.Contains("قيد اختبار", text)
+            ' Saved again once a line's memo is edited, the line and the header are updated (the edit path
+            ' had no header key and no bound lines); a line the database refuses fails that save, and once
+            ' it is taken away the next save goes through (it failed on the memo already saved).
+            Ui.Run(Sub()
+                       g.dg.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("ac_code").Value) = a2).Cells("ac_memo").Value = "تعديل"
+                       Dim t As DataTable = CType(g.dg.DataSource, DataSet).Tables("sub_gornal")
+                       Dim bad As DataRow = t.Rows.Add()
+                       bad("ac_code") = New String("9"c, 60)
+                       Ui.TakeShown()
+                       g.Button4.PerformClick()
+                       Assert.Contains("حدث خطأ 02", Ui.TakeShown())
+                       t.Rows.Remove(bad)
+                       g.Button4.PerformClick()
+                       Dim shown As String = Ui.TakeShown()
+                       Assert.True(shown.Contains("تم حفظ القيد بنجاح") AndAlso Not shown.Contains("حدث خطأ"), shown)
+                   End Sub)
+            Assert.Equal("تعديل", CStr(Sql("SELECT ac_memo FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", id_ky, a2)))
+            Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM gornal WHERE id_ky=@p0 AND date_mod IS NOT NULL", id_ky)))
         Finally
             Ui.Run(Sub() g.Close())
             GlobalVariables.c_Branch_Id = branch
