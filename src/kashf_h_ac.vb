@@ -97,15 +97,16 @@ Public Class kashf_h_ac
             ' The account code is spliced into Dsum criteria text, so single quotes are doubled
             ' first.
             Dim s_ac_code As String = ac_code.Text.Replace("'", "''")
+            ' Like the listing query, the sums below take only the current year and branch.
+            Dim s_yr_branch As String = " and yr ='" & curnt_year & "' and branch_id ='" & c_Branch_Id & "'"
 
-            total_maden = Dsum("ac_maden", "all_hesabat2", "ac_code= '" & s_ac_code & "' and ac_r_date >='" & s_from_date & "' and  ac_r_date <='" & s_to_date & "' ")
-            total_dayen = Dsum("ac_dayen", "all_hesabat2", "ac_code= '" & s_ac_code & "' and ac_r_date >='" & s_from_date & "' and  ac_r_date <='" & s_to_date & "'")
+            total_maden = Dsum("ac_maden", "all_hesabat2", "ac_code= '" & s_ac_code & "' and ac_r_date >='" & s_from_date & "' and  ac_r_date <='" & s_to_date & "' " & s_yr_branch)
+            total_dayen = Dsum("ac_dayen", "all_hesabat2", "ac_code= '" & s_ac_code & "' and ac_r_date >='" & s_from_date & "' and  ac_r_date <='" & s_to_date & "'" & s_yr_branch)
 
             Dim balance_m1, balance_d1 As Decimal
-            ' Opening balance is every entry strictly before from_date. Unlike the listing query,
-            ' these sums and the period totals are not limited by yr or branch_id.
-            balance_m1 = Dsum("ac_maden", "all_hesabat2", "ac_code= '" & s_ac_code & "' and ac_r_date <'" & s_from_date & "' ")
-            balance_d1 = Dsum("ac_dayen", "all_hesabat2", "ac_code= '" & s_ac_code & "' and ac_r_date <'" & s_from_date & "' ")
+            ' Opening balance is every entry of the year and branch strictly before from_date.
+            balance_m1 = Dsum("ac_maden", "all_hesabat2", "ac_code= '" & s_ac_code & "' and ac_r_date <'" & s_from_date & "' " & s_yr_branch)
+            balance_d1 = Dsum("ac_dayen", "all_hesabat2", "ac_code= '" & s_ac_code & "' and ac_r_date <'" & s_from_date & "' " & s_yr_branch)
             rpt1.a1.Text = balance_m1
             rpt1.a2.Text = balance_d1
 

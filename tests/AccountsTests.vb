@@ -412,6 +412,9 @@ Public Class AccountsTests
         NewEntry(New Date(y, 1, 5), ac, 400, other, -400)
         NewEntry(New Date(y, 2, 10), ac, 75, other, -75)
         NewEntry(New Date(y, 2, 20), other, 30, ac, -30)
+        ' An entry of another branch is left out of the rows and of the totals alike.
+        NewEntry(New Date(y, 2, 25), ac, 999, other, -999)
+        Sql("UPDATE gornal SET Branch_Id=2 WHERE total_ac_maden=999 AND id_ky IN (SELECT id_ky FROM sub_gornal WHERE ac_code=@p0)", ac)
         Dim f As kashf_h_ac = CType(Open("m_kashf_h_ac"), kashf_h_ac)
         Dim text As String = Ui.Run(Function()
                                         f.ac_code.Text = ac
