@@ -55,7 +55,8 @@ Public Class mezan
             Conn.Close()
             cmd1.CommandType = CommandType.Text
             ' dakhl is a work table rebuilt from acounts on every run, so the report reflects only
-            ' this run. Failures here are swallowed and the run continues.
+            ' this run. A failure on it here or below stops the run with a message, so that no
+            ' report is built from stale figures.
             cmd1.CommandText = "DELETE  from dakhl "
 
             Conn.Open()
@@ -64,6 +65,7 @@ Public Class mezan
 
         Catch ex As Exception
             Conn.Close()
+            Call msgbox_f0("حدث خطأ غير معروف أثناء إعداد بيانات الميزان يرجى المحاوله مره أخرى") : Exit Sub
         End Try
         ProgBar.Value = 1
         Try
@@ -86,6 +88,7 @@ Public Class mezan
 
         Catch ex As Exception
             Conn.Close()
+            Call msgbox_f0("حدث خطأ غير معروف أثناء إعداد بيانات الميزان يرجى المحاوله مره أخرى") : Exit Sub
         End Try
         ProgBar.Value = 2
         ' Converting the text uses the current culture. It is then rewritten as MM/dd/yyyy so the
@@ -107,9 +110,10 @@ Public Class mezan
             Dim ac_code = dakhl_ds.Tables(0).Rows(y)("ac_code").ToString()
             ' Each side of the OR repeats every filter because AND binds tighter than OR; dropping
             ' a copy would let the other opening-entry kind match any account, year or branch.
-            ' Opening figures are the sum of both opening-entry kinds up to to_date.
-            Dim eft_maden As Decimal = NZ(Dsum("ac_maden", "all_h_from_gornal", " ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <='" & to_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "' and gor_kind = 'قيد ترصيد إفتتاحي' or  ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <='" & to_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "' and gor_kind = 'قيد افتتاحي'"))
-            Dim eft_dayen As Decimal = NZ(Dsum("ac_dayen", "all_h_from_gornal", " ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <='" & to_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "' and gor_kind = 'قيد ترصيد إفتتاحي' or  ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <='" & to_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "' and gor_kind = 'قيد افتتاحي'"))
+            ' Opening figures are the sum of both opening-entry kinds up to to_date, and of every
+            ' entry before from_date, which so rolls into the opening.
+            Dim eft_maden As Decimal = NZ(Dsum("ac_maden", "all_h_from_gornal", " ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <='" & to_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "' and gor_kind = 'قيد ترصيد إفتتاحي' or  ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <='" & to_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "' and gor_kind = 'قيد افتتاحي' or  ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <'" & from_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "'"))
+            Dim eft_dayen As Decimal = NZ(Dsum("ac_dayen", "all_h_from_gornal", " ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <='" & to_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "' and gor_kind = 'قيد ترصيد إفتتاحي' or  ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <='" & to_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "' and gor_kind = 'قيد افتتاحي' or  ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <'" & from_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "'"))
             ' Closing figures take every entry up to to_date for the current year and branch,
             ' opening entries included. No lower bound on the date is applied here.
             Dim end_maden As Decimal = NZ(Dsum("ac_maden", "all_h_from_gornal", " ac_code='" & SqlLiteral(ac_code) & "'and  ac_r_date <='" & to_date & "' and yr = '" & curnt_year & "' and branch_id ='" & c_Branch_Id & "'"))
@@ -141,6 +145,7 @@ Public Class mezan
 
             Catch ex As Exception
                 Conn.Close()
+                Call msgbox_f0("حدث خطأ غير معروف أثناء إعداد بيانات الميزان يرجى المحاوله مره أخرى") : Exit Sub
             End Try
         Next
         ProgBar.Value = 3
@@ -192,6 +197,7 @@ Public Class mezan
 
             Catch ex As Exception
                 Conn.Close()
+                Call msgbox_f0("حدث خطأ غير معروف أثناء إعداد بيانات الميزان يرجى المحاوله مره أخرى") : Exit Sub
             End Try
         Next
         ProgBar.Value = 4
@@ -235,6 +241,7 @@ Public Class mezan
 
             Catch ex As Exception
                 Conn.Close()
+                Call msgbox_f0("حدث خطأ غير معروف أثناء إعداد بيانات الميزان يرجى المحاوله مره أخرى") : Exit Sub
             End Try
         Next
         ProgBar.Value = 5
@@ -280,6 +287,7 @@ Public Class mezan
 
             Catch ex As Exception
                 Conn.Close()
+                Call msgbox_f0("حدث خطأ غير معروف أثناء إعداد بيانات الميزان يرجى المحاوله مره أخرى") : Exit Sub
             End Try
         Next
         ProgBar.Value = 6
@@ -323,6 +331,7 @@ Public Class mezan
 
             Catch ex As Exception
                 Conn.Close()
+                Call msgbox_f0("حدث خطأ غير معروف أثناء إعداد بيانات الميزان يرجى المحاوله مره أخرى") : Exit Sub
             End Try
         Next
         ProgBar.Value = 7

@@ -335,14 +335,21 @@ Public Class AccountsTests
         Dim k As String = Key()
         ' The two accounts sit under two top-level accounts (expenses 4, revenues 3).
         Dim a1 As String = NewAccount("ميزان أ " & k), a2 As String = NewAccount("ميزان ب " & k, "31")
-        NewEntry(Date.Today, a1, 300, a2, -300)
+        Dim y As Integer = Date.Today.Year
+        NewEntry(New Date(y, 2, 10), a1, 300, a2, -300)
+        ' From 1 February: an entry of January rolls into the opening figures (it counted as movement).
+        NewEntry(New Date(y, 1, 15), a1, 50, a2, -50)
         Dim f As mezan = CType(Open("m_mezan"), mezan)
         Ui.Run(Sub()
+                   f.date_from.Text = "01/02/" & y
+                   f.date_to.Text = "31/12/" & y
                    f.CheckedListBox1.SetItemChecked(2, True)
                    f.Button9.PerformClick()
                End Sub)
-        Assert.Equal(300D, CDec(Sql("SELECT end_maden FROM dakhl WHERE ac_code=@p0", a1)))
-        Assert.Equal(300D, CDec(Sql("SELECT end_dayen FROM dakhl WHERE ac_code=@p0", a2)))
+        Assert.Equal(50D, CDec(Sql("SELECT eft_maden FROM dakhl WHERE ac_code=@p0", a1)))
+        Assert.Equal(300D, CDec(Sql("SELECT ac_maden FROM dakhl WHERE ac_code=@p0", a1)))
+        Assert.Equal(350D, CDec(Sql("SELECT end_maden FROM dakhl WHERE ac_code=@p0", a1)))
+        Assert.Equal(350D, CDec(Sql("SELECT end_dayen FROM dakhl WHERE ac_code=@p0", a2)))
         ' The totals line holds the sums of all the top-level accounts, not the figures of one of them.
         Dim totals As String() = Ui.Run(Function()
                                             Dim r As mezan01 = CType(Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Last(Function(x) TypeOf x.Report Is mezan01).Report, mezan01)
@@ -353,6 +360,20 @@ Public Class AccountsTests
         Dim text As String = Preview(Of mezan01)()
         Assert.Contains("ميزان أ " & k, text)
         Assert.Contains("300", text)
+        ' A write that the work table refuses stops the run with a message, and no report is built. The
+        ' refusal holds for a1 alone, whose account is then removed (the stand-in cannot drop it).
+        Sql("DELETE FROM dakhl WHERE ac_code=@p0", a1)
+        Sql("ALTER TABLE dakhl ADD CONSTRAINT ck_mezan_" & a1 & " CHECK (ac_code <> '" & a1 & "')")
+        Try
+            Ui.Run(Sub()
+                       Ui.TakeShown()
+                       f.Button9.PerformClick()
+                       Assert.Contains("حدث خطأ", Ui.TakeShown())
+                       Assert.DoesNotContain(Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)(), Function(x) TypeOf x.Report Is mezan01)
+                   End Sub)
+        Finally
+            Sql("DELETE FROM acounts WHERE ac_code=@p0", a1)
+        End Try
         Ui.Run(Sub() f.Close())
     End Sub
 
