@@ -239,6 +239,24 @@ Public Class AccountsTests
             Dim text As String = Preview(Of p_gornal)()
             Assert.Contains("حساب " & a3, text)
             Assert.Contains("قيد اختبار", text)
+            ' Saved again once a line's memo is edited, the line and the header are updated (the edit path
+            ' had no header key and no bound lines); a line the database refuses fails that save, and once
+            ' it is taken away the next save goes through (it failed on the memo already saved).
+            Ui.Run(Sub()
+                       g.dg.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("ac_code").Value) = a2).Cells("ac_memo").Value = "تعديل"
+                       Dim t As DataTable = CType(g.dg.DataSource, DataSet).Tables("sub_gornal")
+                       Dim bad As DataRow = t.Rows.Add()
+                       bad("ac_code") = New String("9"c, 60)
+                       Ui.TakeShown()
+                       g.Button4.PerformClick()
+                       Assert.Contains("حدث خطأ 02", Ui.TakeShown())
+                       t.Rows.Remove(bad)
+                       g.Button4.PerformClick()
+                       Dim shown As String = Ui.TakeShown()
+                       Assert.True(shown.Contains("تم حفظ القيد بنجاح") AndAlso Not shown.Contains("حدث خطأ"), shown)
+                   End Sub)
+            Assert.Equal("تعديل", CStr(Sql("SELECT ac_memo FROM sub_gornal WHERE id_ky=@p0 AND ac_code=@p1", id_ky, a2)))
+            Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM gornal WHERE id_ky=@p0 AND date_mod IS NOT NULL", id_ky)))
         Finally
             Ui.Run(Sub() g.Close())
             GlobalVariables.c_Branch_Id = branch
@@ -317,14 +335,21 @@ Public Class AccountsTests
         Dim k As String = Key()
         ' The two accounts sit under two top-level accounts (expenses 4, revenues 3).
         Dim a1 As String = NewAccount("ميزان أ " & k), a2 As String = NewAccount("ميزان ب " & k, "31")
-        NewEntry(Date.Today, a1, 300, a2, -300)
+        Dim y As Integer = Date.Today.Year
+        NewEntry(New Date(y, 2, 10), a1, 300, a2, -300)
+        ' From 1 February: an entry of January rolls into the opening figures (it counted as movement).
+        NewEntry(New Date(y, 1, 15), a1, 50, a2, -50)
         Dim f As mezan = CType(Open("m_mezan"), mezan)
         Ui.Run(Sub()
+                   f.date_from.Text = "01/02/" & y
+                   f.date_to.Text = "31/12/" & y
                    f.CheckedListBox1.SetItemChecked(2, True)
                    f.Button9.PerformClick()
                End Sub)
-        Assert.Equal(300D, CDec(Sql("SELECT end_maden FROM dakhl WHERE ac_code=@p0", a1)))
-        Assert.Equal(300D, CDec(Sql("SELECT end_dayen FROM dakhl WHERE ac_code=@p0", a2)))
+        Assert.Equal(50D, CDec(Sql("SELECT eft_maden FROM dakhl WHERE ac_code=@p0", a1)))
+        Assert.Equal(300D, CDec(Sql("SELECT ac_maden FROM dakhl WHERE ac_code=@p0", a1)))
+        Assert.Equal(350D, CDec(Sql("SELECT end_maden FROM dakhl WHERE ac_code=@p0", a1)))
+        Assert.Equal(350D, CDec(Sql("SELECT end_dayen FROM dakhl WHERE ac_code=@p0", a2)))
         ' The totals line holds the sums of all the top-level accounts, not the figures of one of them.
         Dim totals As String() = Ui.Run(Function()
                                             Dim r As mezan01 = CType(Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)().Last(Function(x) TypeOf x.Report Is mezan01).Report, mezan01)
@@ -335,6 +360,20 @@ Public Class AccountsTests
         Dim text As String = Preview(Of mezan01)()
         Assert.Contains("ميزان أ " & k, text)
         Assert.Contains("300", text)
+        ' A write that the work table refuses stops the run with a message, and no report is built. The
+        ' refusal holds for a1 alone, whose account is then removed (the stand-in cannot drop it).
+        Sql("DELETE FROM dakhl WHERE ac_code=@p0", a1)
+        Sql("ALTER TABLE dakhl ADD CONSTRAINT ck_mezan_" & a1 & " CHECK (ac_code <> '" & a1 & "')")
+        Try
+            Ui.Run(Sub()
+                       Ui.TakeShown()
+                       f.Button9.PerformClick()
+                       Assert.Contains("حدث خطأ", Ui.TakeShown())
+                       Assert.DoesNotContain(Application.OpenForms.OfType(Of DevExpress.XtraReports.UI.ReportPreviewForm)(), Function(x) TypeOf x.Report Is mezan01)
+                   End Sub)
+        Finally
+            Sql("DELETE FROM acounts WHERE ac_code=@p0", a1)
+        End Try
         Ui.Run(Sub() f.Close())
     End Sub
 
@@ -394,6 +433,9 @@ Public Class AccountsTests
         NewEntry(New Date(y, 1, 5), ac, 400, other, -400)
         NewEntry(New Date(y, 2, 10), ac, 75, other, -75)
         NewEntry(New Date(y, 2, 20), other, 30, ac, -30)
+        ' An entry of another branch is left out of the rows and of the totals alike.
+        NewEntry(New Date(y, 2, 25), ac, 999, other, -999)
+        Sql("UPDATE gornal SET Branch_Id=2 WHERE total_ac_maden=999 AND id_ky IN (SELECT id_ky FROM sub_gornal WHERE ac_code=@p0)", ac)
         Dim f As kashf_h_ac = CType(Open("m_kashf_h_ac"), kashf_h_ac)
         Dim text As String = Ui.Run(Function()
                                         f.ac_code.Text = ac
@@ -552,7 +594,17 @@ Public Class AccountsTests
                        Assert.Equal(old, f.edahat_19.Text)
                        f.edahat_19.Text = "4" & old
                        f.edahat_19.DataBindings(0).WriteValue()
+                       ' An added row that the database refuses (too long) fails after the edit is saved;
+                       ' once it is taken away, saving again goes through (it failed on the saved edit).
+                       Dim t As DataTable = CType(f.edahat_19.DataBindings(0).DataSource, DataSet).Tables("edahat")
+                       Dim bad As DataRow = t.Rows.Add()
+                       bad("a09") = New String("9"c, 60)
+                       Ui.TakeShown()
                        f.Button9.PerformClick()
+                       Assert.Contains("حدث خطأ", Ui.TakeShown())
+                       t.Rows.Remove(bad)
+                       f.Button9.PerformClick()
+                       Assert.True(f.IsDisposed, Ui.TakeShown())
                    End Sub)
             Assert.Equal("4" & old, CStr(Sql("SELECT edahat_19 FROM edahat")))
         Finally
