@@ -169,7 +169,7 @@ Partial Public Class stor_trans
         Rep.sf_total.DataBindings.Add(bindingGetX4)
 
         Dim bindingGetX9 = New DevExpress.XtraReports.UI.XRBinding("Text", DSet, "sub_stor_trans.sf_raseed")
-        Rep.t_sf_count.DataBindings.Add(bindingGetX9)
+        Rep.sf_raseed.DataBindings.Add(bindingGetX9)
         Dim bindingGetX5 = New DevExpress.XtraReports.UI.XRBinding("Text", DSet, "sub_stor_trans.sf_count")
         Rep.t_sf_count.DataBindings.Add(bindingGetX5)
         Dim bindingGetX6 = New DevExpress.XtraReports.UI.XRBinding("Text", DSet, "sub_stor_trans.sf_total")

@@ -27,6 +27,7 @@ Public Class stor_trans_a4
         Me.m = New DevExpress.XtraReports.UI.XRLabel()
         Me.sf_k_name = New DevExpress.XtraReports.UI.XRLabel()
         Me.sf_k_unit_name = New DevExpress.XtraReports.UI.XRLabel()
+        Me.sf_raseed = New DevExpress.XtraReports.UI.XRLabel()
         Me.sf_count = New DevExpress.XtraReports.UI.XRLabel()
         Me.sf_cost = New DevExpress.XtraReports.UI.XRLabel()
         Me.sf_total = New DevExpress.XtraReports.UI.XRLabel()
@@ -51,6 +52,7 @@ Public Class stor_trans_a4
         Me.XrLabel24 = New DevExpress.XtraReports.UI.XRLabel()
         Me.XrLabel25 = New DevExpress.XtraReports.UI.XRLabel()
         Me.XrLabel26 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel27 = New DevExpress.XtraReports.UI.XRLabel()
         Me.GroupFooter1 = New DevExpress.XtraReports.UI.GroupFooterBand()
         Me.t_sf_count = New DevExpress.XtraReports.UI.XRLabel()
         Me.t_sf_cost = New DevExpress.XtraReports.UI.XRLabel()
@@ -63,7 +65,7 @@ Public Class stor_trans_a4
         '
         'Detail
         '
-        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.m, Me.sf_k_name, Me.sf_k_unit_name, Me.sf_count, Me.sf_cost, Me.sf_total})
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.m, Me.sf_k_name, Me.sf_k_unit_name, Me.sf_raseed, Me.sf_count, Me.sf_cost, Me.sf_total})
         Me.Detail.Dpi = 254.0!
         Me.Detail.HeightF = 71.0!
         Me.Detail.Name = "Detail"
@@ -103,11 +105,11 @@ Public Class stor_trans_a4
         Me.sf_k_name.Dpi = 254.0!
         Me.sf_k_name.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.sf_k_name.KeepTogether = True
-        Me.sf_k_name.LocationFloat = New DevExpress.Utils.PointFloat(706.524!, 0.0!)
+        Me.sf_k_name.LocationFloat = New DevExpress.Utils.PointFloat(883.155!, 0.0!)
         Me.sf_k_name.Multiline = True
         Me.sf_k_name.Name = "sf_k_name"
         Me.sf_k_name.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
-        Me.sf_k_name.SizeF = New System.Drawing.SizeF(1116.275!, 71.0!)
+        Me.sf_k_name.SizeF = New System.Drawing.SizeF(939.644!, 71.0!)
         Me.sf_k_name.StylePriority.UseBorders = False
         Me.sf_k_name.StylePriority.UseBorderWidth = False
         Me.sf_k_name.StylePriority.UseFont = False
@@ -124,7 +126,7 @@ Public Class stor_trans_a4
         Me.sf_k_unit_name.Dpi = 254.0!
         Me.sf_k_unit_name.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
         Me.sf_k_unit_name.KeepTogether = True
-        Me.sf_k_unit_name.LocationFloat = New DevExpress.Utils.PointFloat(529.893!, 0.0!)
+        Me.sf_k_unit_name.LocationFloat = New DevExpress.Utils.PointFloat(706.524!, 0.0!)
         Me.sf_k_unit_name.Multiline = True
         Me.sf_k_unit_name.Name = "sf_k_unit_name"
         Me.sf_k_unit_name.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
@@ -135,6 +137,27 @@ Public Class stor_trans_a4
         Me.sf_k_unit_name.StylePriority.UsePadding = False
         Me.sf_k_unit_name.StylePriority.UseTextAlignment = False
         Me.sf_k_unit_name.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'sf_raseed
+        '
+        Me.sf_raseed.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.sf_raseed.BorderWidth = 0.5!
+        Me.sf_raseed.Dpi = 254.0!
+        Me.sf_raseed.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.sf_raseed.KeepTogether = True
+        Me.sf_raseed.LocationFloat = New DevExpress.Utils.PointFloat(529.893!, 0.0!)
+        Me.sf_raseed.Multiline = True
+        Me.sf_raseed.Name = "sf_raseed"
+        Me.sf_raseed.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.sf_raseed.SizeF = New System.Drawing.SizeF(176.631!, 71.0!)
+        Me.sf_raseed.StylePriority.UseBorders = False
+        Me.sf_raseed.StylePriority.UseBorderWidth = False
+        Me.sf_raseed.StylePriority.UseFont = False
+        Me.sf_raseed.StylePriority.UsePadding = False
+        Me.sf_raseed.StylePriority.UseTextAlignment = False
+        Me.sf_raseed.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'sf_count
         '
@@ -217,7 +240,7 @@ Public Class stor_trans_a4
         '
         'ReportHeader
         '
-        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.copmpany, Me.et1, Me.Pic, Me.xrLabel17, Me.XrLabel20, Me.stor_name, Me.XrLabel21, Me.to_stor, Me.XrLabel4, Me.fs_code, Me.XrLabel8, Me.fs_date, Me.xrLabel13, Me.XrLabel22, Me.XrLabel23, Me.XrLabel24, Me.XrLabel25, Me.XrLabel26})
+        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.copmpany, Me.et1, Me.Pic, Me.xrLabel17, Me.XrLabel20, Me.stor_name, Me.XrLabel21, Me.to_stor, Me.XrLabel4, Me.fs_code, Me.XrLabel8, Me.fs_date, Me.xrLabel13, Me.XrLabel22, Me.XrLabel23, Me.XrLabel24, Me.XrLabel25, Me.XrLabel26, Me.XrLabel27})
         Me.ReportHeader.Dpi = 254.0!
         Me.ReportHeader.HeightF = 641.96!
         Me.ReportHeader.Name = "ReportHeader"
@@ -422,11 +445,11 @@ Public Class stor_trans_a4
         Me.XrLabel22.Dpi = 254.0!
         Me.XrLabel22.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
         Me.XrLabel22.KeepTogether = True
-        Me.XrLabel22.LocationFloat = New DevExpress.Utils.PointFloat(706.524!, 565.019!)
+        Me.XrLabel22.LocationFloat = New DevExpress.Utils.PointFloat(883.155!, 565.019!)
         Me.XrLabel22.Multiline = True
         Me.XrLabel22.Name = "XrLabel22"
         Me.XrLabel22.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
-        Me.XrLabel22.SizeF = New System.Drawing.SizeF(1116.275!, 76.941!)
+        Me.XrLabel22.SizeF = New System.Drawing.SizeF(939.644!, 76.941!)
         Me.XrLabel22.StylePriority.UseBackColor = False
         Me.XrLabel22.StylePriority.UseBorders = False
         Me.XrLabel22.StylePriority.UseBorderWidth = False
@@ -446,7 +469,7 @@ Public Class stor_trans_a4
         Me.XrLabel23.Dpi = 254.0!
         Me.XrLabel23.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
         Me.XrLabel23.KeepTogether = True
-        Me.XrLabel23.LocationFloat = New DevExpress.Utils.PointFloat(529.893!, 565.019!)
+        Me.XrLabel23.LocationFloat = New DevExpress.Utils.PointFloat(706.524!, 565.019!)
         Me.XrLabel23.Multiline = True
         Me.XrLabel23.Name = "XrLabel23"
         Me.XrLabel23.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
@@ -531,6 +554,30 @@ Public Class stor_trans_a4
         Me.XrLabel26.StylePriority.UseTextAlignment = False
         Me.XrLabel26.Text = "إجمالي القيمة"
         Me.XrLabel26.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'XrLabel27
+        '
+        Me.XrLabel27.BackColor = System.Drawing.Color.Gainsboro
+        Me.XrLabel27.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel27.BorderWidth = 0.5!
+        Me.XrLabel27.Dpi = 254.0!
+        Me.XrLabel27.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel27.KeepTogether = True
+        Me.XrLabel27.LocationFloat = New DevExpress.Utils.PointFloat(529.893!, 565.019!)
+        Me.XrLabel27.Multiline = True
+        Me.XrLabel27.Name = "XrLabel27"
+        Me.XrLabel27.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
+        Me.XrLabel27.SizeF = New System.Drawing.SizeF(176.631!, 76.941!)
+        Me.XrLabel27.StylePriority.UseBackColor = False
+        Me.XrLabel27.StylePriority.UseBorders = False
+        Me.XrLabel27.StylePriority.UseBorderWidth = False
+        Me.XrLabel27.StylePriority.UseFont = False
+        Me.XrLabel27.StylePriority.UsePadding = False
+        Me.XrLabel27.StylePriority.UseTextAlignment = False
+        Me.XrLabel27.Text = "الرصيد"
+        Me.XrLabel27.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'GroupFooter1
         '
@@ -694,6 +741,7 @@ Public Class stor_trans_a4
     Public WithEvents m As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents sf_k_name As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents sf_k_unit_name As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents sf_raseed As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents sf_count As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents sf_cost As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents sf_total As DevExpress.XtraReports.UI.XRLabel
@@ -715,6 +763,7 @@ Public Class stor_trans_a4
     Public WithEvents XrLabel24 As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents XrLabel25 As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents XrLabel26 As DevExpress.XtraReports.UI.XRLabel
+    Public WithEvents XrLabel27 As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents t_sf_count As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents t_sf_cost As DevExpress.XtraReports.UI.XRLabel
     Public WithEvents t_sf_total As DevExpress.XtraReports.UI.XRLabel

@@ -127,6 +127,8 @@ Public Class StoresTests
         Assert.Equal(2D, Balance("72", b))
         Assert.Contains("صنف 71" & Tag, printout)
         Assert.Contains("صنف 72" & Tag, printout)
+        ' Each line prints its store balance in a column of its own.
+        Assert.Contains("صنف 71" & Tag & " | حبة | 10.000 | 3.000 | 5.000 | 15.000", printout)
         Assert.Contains("| 5.000 | 10.000 | 25.000 | أعده /", printout)
 
         Ui.Run(Sub()
