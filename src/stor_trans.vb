@@ -317,18 +317,21 @@ Partial Public Class stor_trans
                 kind_in.Close()
                 dg.ClearSelection()
 
-                ' The details dialog is always filled from the last grid row. That row is the
-                ' merged row only when the merged item happens to be last.
+                ' The details dialog is filled from the added row, or from the merged row wherever
+                ' it is. That row is selected, and the dialog ("edit") writes back to it.
                 If v_chk2 = "True" Then
-                    kind_prop.Lbl1.Text = dg.Rows(dg.RowCount - 1).Cells("sf_k_name").Value
-                    kind_prop.serials.Text = dg.Rows(dg.RowCount - 1).Cells("serials").Value
-                    kind_prop.shohna.Text = dg.Rows(dg.RowCount - 1).Cells("shohna").Value
+                    If find = -1 Then find = dg.RowCount - 1
+                    dg.Rows(find).Selected = True
+                    kind_prop.Lbl1.Text = dg.Rows(find).Cells("sf_k_name").Value
+                    kind_prop.serials.Text = dg.Rows(find).Cells("serials").Value
+                    kind_prop.shohna.Text = dg.Rows(find).Cells("shohna").Value
 
-                    kind_prop.wasf.Text = dg.Rows(dg.RowCount - 1).Cells("wasf").Value
-                    kind_prop.frm.Text = "new"
+                    kind_prop.wasf.Text = dg.Rows(find).Cells("wasf").Value
+                    kind_prop.frm.Text = "edit"
                     kind_prop.f.Text = "stor_trans"
 
                     kind_prop.ShowDialog()
+                    dg.ClearSelection()
 
                 End If
 
@@ -383,15 +386,18 @@ Partial Public Class stor_trans
                 kind_in.Close()
                 dg.ClearSelection()
                 If v_chk2 = "True" Then
-                    kind_prop.Lbl1.Text = dg.Rows(dg.RowCount - 1).Cells("sf_k_name").Value
-                    kind_prop.serials.Text = dg.Rows(dg.RowCount - 1).Cells("serials").Value
-                    kind_prop.shohna.Text = dg.Rows(dg.RowCount - 1).Cells("shohna").Value
+                    If find = -1 Then find = dg.RowCount - 1
+                    dg.Rows(find).Selected = True
+                    kind_prop.Lbl1.Text = dg.Rows(find).Cells("sf_k_name").Value
+                    kind_prop.serials.Text = dg.Rows(find).Cells("serials").Value
+                    kind_prop.shohna.Text = dg.Rows(find).Cells("shohna").Value
 
-                    kind_prop.wasf.Text = dg.Rows(dg.RowCount - 1).Cells("wasf").Value
-                    kind_prop.frm.Text = "new"
+                    kind_prop.wasf.Text = dg.Rows(find).Cells("wasf").Value
+                    kind_prop.frm.Text = "edit"
                     kind_prop.f.Text = "stor_trans"
 
                     kind_prop.ShowDialog()
+                    dg.ClearSelection()
                 End If
         End Select
     End Sub

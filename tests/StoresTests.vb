@@ -170,7 +170,7 @@ Public Class StoresTests
     Public Sub StorTrans_and_Tas_merge_a_repeated_item_and_unit_into_one_line()
         Session.SignIn()
         Dim a As String = NewStore("دمج-أ"), b As String = NewStore("دمج-ب")
-        Dim bc1 As String = NewItem("75", a, 10), bc2 As String = NewItem("96", a, 10)
+        Dim bc1 As String = NewItem("75", a, 10), bc2 As String = NewItem("96", a, 10), bc3 As String = NewItem("76", a, 10)
         Dim old As Boolean = GlobalVariables.repet
         GlobalVariables.repet = True
         Try
@@ -179,11 +179,23 @@ Public Class StoresTests
                        f.ChkB1.Checked = False
                        f.stor_name.Text = a
                        f.to_stor.Text = b
+                       ' Each line's details dialog (kind_prop) gets an "x" added to its serials and is confirmed.
+                       Ui.OnModal = Sub(d)
+                                        If TypeOf d Is kind_prop Then
+                                            CType(d, kind_prop).serials.Text &= "x"
+                                            CType(d, kind_prop).Button9.PerformClick()
+                                        End If
+                                    End Sub
                        AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "3", f.Button1)
+                       AddLine(f.k_n_nom, AddressOf f.leave_code, bc3, f.countt, "1", f.Button1)
                        AddLine(f.k_n_nom, AddressOf f.leave_code, bc1, f.countt, "2", f.Button1)
-                       Assert.Equal(1, f.dg.RowCount)
+                       Ui.OnModal = Nothing
+                       Assert.Equal(2, f.dg.RowCount)
                        Assert.Equal(5D, CDec(f.dg.Rows(0).Cells("sf_count").Value))
-                       Assert.Equal(25D, Val(f.fs_total.Text))
+                       Assert.Equal(30D, Val(f.fs_total.Text))
+                       ' The merge's dialog went to the merged first row, not to the last one.
+                       Assert.Equal("xx", f.dg.Rows(0).Cells("serials").Value)
+                       Assert.Equal("x", f.dg.Rows(1).Cells("serials").Value)
                        f.Button4.PerformClick()
                        f.Close()
 
@@ -195,6 +207,7 @@ Public Class StoresTests
                        t.Close()
                    End Sub)
         Finally
+            Ui.OnModal = Nothing
             GlobalVariables.repet = old
         End Try
         Assert.Equal(5D, Balance("75", a))
