@@ -74,6 +74,7 @@ Partial Public Class entag
             msgbox_f0("يجب اختيار اسم المخزن ونوع الجرد قبل الحفظ")
         Else
             sav()
+            If Not sav_ok Then Exit Sub
             s_date.Text = Date.Today
             s_date_h.Text = DateConvert(Date.Today)
             s_time.EditValue = DateTime.Now

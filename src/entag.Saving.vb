@@ -6,12 +6,15 @@ Imports DevExpress.XtraTreeList
 Partial Public Class entag
     Inherits System.Windows.Forms.Form
 
+    Private sav_ok As Boolean
+
     ''' <summary>
     ''' Saves the order header and then its two item grids. hala.Text picks the path: "new" inserts
     ''' everything, "edit" updates the header and pushes the bound DataSet changes. Any other value
     ''' saves nothing.
     ''' </summary>
     Sub sav()
+        sav_ok = False
         ' Both grids must hold rows: dg holds the consumed items and dg_ent the produced ones. If
         ' either is empty the user gets a message and nothing is written.
         If dg.RowCount > 0 And dg_ent.RowCount > 0 Then
@@ -76,10 +79,20 @@ Partial Public Class entag
                     ' This closes Conn before the item inserts, because each of them opens Conn
                     ' again and SqlConnection.Open throws on a connection that is already open.
                     Conn.Close()
-                    in_sub_entag()
-                    in_sub_entag_ent()
+                    Try
+                        in_sub_entag()
+                        in_sub_entag_ent()
+                    Catch
+                        ' A line failed: the header and the lines already written are removed, so
+                        ' nothing half-saved stays and the next save starts afresh.
+                        Dim cmddel As New SqlCommand("DELETE FROM sub_entag1 WHERE id_ky=@id_ky; DELETE FROM sub_entag2 WHERE id_ky_ent=@id_ky; DELETE FROM entag WHERE id_ky=@id_ky", Conn)
+                        cmddel.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky.Text
+                        Conn.Open()
+                        cmddel.ExecuteNonQuery()
+                        Throw
+                    End Try
 
-
+                    sav_ok = True
                     msgbox_save2n("تم حفظ الأمر بنجاح ")
                 End If
                 ' This is reached on success too. Calling Close on a connection that is already
@@ -89,8 +102,8 @@ Partial Public Class entag
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
             End Try
-            ' From here on the form is in edit mode, so the next save goes through the UPDATE
-            ' path.
+            ' A failed save leaves the form new, so the next save inserts the order again.
+            If Not sav_ok Then Exit Sub
             lok_b()
             hala.Text = "edit"
             hala2.Text = "تعديل"
@@ -241,8 +254,8 @@ Partial Public Class entag
     ''' inserted, rows marked "edit" are updated, and any other value is skipped.
     ''' </summary>
     Sub in_sub_entag()
-        ' Any exception ends the loop and is passed to the caller. Rows written before the failure
-        ' stay in the table.
+        ' Any exception ends the loop and is passed to the caller, sav, which removes the rows
+        ' written before the failure.
         Try
 
             For ia = 0 To dg.RowCount - 1

@@ -365,8 +365,16 @@ Public Class StoresTests
                        Assert.Equal(1, f.dg.RowCount)
                        Assert.Equal(1, f.dg_ent.RowCount)
                        Assert.Equal(30D, Val(f.dg_ent.Rows(0).Cells("sf_total_ent").Value))
+                       ' A reference too long for its column fails the header insert: the order stays new.
+                       f.fs_ref.Text = New String("x"c, 101)
+                       Ui.TakeShown()
+                       f.Button4.PerformClick()
+                       Assert.Contains("حدث خطأ", Ui.TakeShown())
+                       Assert.Equal("new", f.hala.Text)
+                       f.fs_ref.Text = ""
                        f.Button4.PerformClick()
                        idKy = f.id_ky.Text
+                       Assert.Contains("تم حفظ الأمر بنجاح", Ui.TakeShown())
                        f.Button5.PerformClick()
                        printout = Printed(Of gard_a4)()
                        f.Close()
@@ -375,7 +383,6 @@ Public Class StoresTests
             GlobalVariables.ent_p_cost = oldCost
             GlobalVariables.repet = oldRepet
         End Try
-        Assert.Contains("تم حفظ الأمر بنجاح", Ui.TakeShown())
         Assert.Equal(2D, Balance("61", made))
         Assert.Equal(14D, Balance("62", raw))
         Assert.Contains("صنف 61" & Tag, printout)
