@@ -102,11 +102,12 @@ Partial Public Class entag
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
             End Try
-            ' A failed save leaves the form new, so the next save inserts the order again.
+            ' A failed save leaves the form new, so the next save inserts the order again. A saved
+            ' one is shown locked: the form holds no oto or bound lines for the UPDATE path.
             If Not sav_ok Then Exit Sub
             lok_b()
-            hala.Text = "edit"
-            hala2.Text = "تعديل"
+            hala.Text = "view"
+            hala2.Text = "عرض"
         ElseIf hala.Text = "edit" Then
 
             Try

@@ -195,11 +195,11 @@ Partial Public Class gard
         End If
         sav()
         If Not sav_ok Then Exit Sub
-        ' After the save the form is locked and switched to "edit", so a second save updates this
-        ' count instead of inserting it again.
+        ' After the save the form is locked and switched to "view", so a second save writes nothing:
+        ' the form holds no oto or bound lines for the "edit" path.
         lok_b()
-        hala.Text = "edit"
-        hala2.Text = "تعديل"
+        hala.Text = "view"
+        hala2.Text = "عرض"
     End Sub
     ''' <summary>
     ''' Writes the grid lines row by row. Column 14 marks each row as "new" (insert) or "edit"

@@ -226,13 +226,16 @@ Public Class StoresTests
                    Assert.Equal(2D, CDec(f.dg.Rows(1).Cells("added").Value))
                    f.Button4.PerformClick()
                    idKy = f.id_ky.Text
-                   Assert.Equal("edit", f.hala.Text)
+                   Assert.Contains("تم حفظ الجرد بنجاح", Ui.TakeShown())
+                   Assert.Equal("view", f.hala.Text)
                    Assert.False(f.Button1.Enabled)
+                   ' Saved again, the count (which the form holds no oto for) writes nothing and claims nothing.
+                   f.Button4.PerformClick()
+                   Assert.Equal("", Ui.TakeShown())
                    f.Button5.PerformClick()
                    printout = Printed(Of gard_a4)()
                    f.Close()
                End Sub)
-        Assert.Contains("تم حفظ الجرد بنجاح", Ui.TakeShown())
         Assert.Equal(7D, Balance("1", a))
         Assert.Equal(6D, Balance("82", a))
         Assert.Equal(3D, Balance("83", a))
@@ -375,6 +378,10 @@ Public Class StoresTests
                        f.Button4.PerformClick()
                        idKy = f.id_ky.Text
                        Assert.Contains("تم حفظ الأمر بنجاح", Ui.TakeShown())
+                       ' Saved again, the order (which the form holds no oto for) writes nothing and claims nothing.
+                       Assert.Equal("view", f.hala.Text)
+                       f.Button4.PerformClick()
+                       Assert.Equal("", Ui.TakeShown())
                        f.Button5.PerformClick()
                        printout = Printed(Of gard_a4)()
                        f.Close()
