@@ -349,7 +349,7 @@ Partial Public Class entag
     Private Sub stor_name_ent_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stor_name_ent.SelectionChangeCommitted
         On Error Resume Next
         stor_id.Text = ""
-        stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & SqlText(stor_name.Text) & "'"))
+        stor_id.Text = NZ(DLookup("stor_id", "stors", "stor_name= '" & SqlText(stor_name_ent.Text) & "'"))
     End Sub
 
 

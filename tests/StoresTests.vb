@@ -345,7 +345,8 @@ Public Class StoresTests
     <Fact>
     Public Sub Entag_production_takes_components_out_and_puts_the_product_in_and_reopens_and_prints()
         Session.SignIn()
-        Dim raw As String = NewStore("خامات-أ"), made As String = NewStore("إنتاج-ب")
+        ' Names of different lengths, so the two stores' ids differ.
+        Dim raw As String = NewStore("خامات-أ"), made As String = NewStore("إنتاجات-ب")
         Dim bcP As String = NewItem("61", made, 0), bcC As String = NewItem("62", raw, 20)
         ' The component's last purchase cost (5), which cost mode 2 prices it at; it is entered twice and merged.
         Q("INSERT INTO sub_purch (sf_k_code, sf_k_unit_name, sf_cost, sf_count) VALUES (@p0, N'حبة', 5, 1)", "62" & Tag)
@@ -362,6 +363,10 @@ Public Class StoresTests
                        f.entag_kind.Text = "إنتاج عادي"
                        f.stor_name.Text = made
                        f.stor_name_ent.Text = raw
+                       ' Each store chosen as from its list.
+                       For Each c As ComboBox In {f.stor_name, f.stor_name_ent}
+                           GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+                       Next
                        AddLine(f.k_n_nom, AddressOf f.leave_code, bcP, f.countt, "2", f.Button1)
                        AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC, f.countt_ent, "4", f.Button1_ent)
                        AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC, f.countt_ent, "2", f.Button1_ent)
@@ -405,6 +410,7 @@ Public Class StoresTests
                    Assert.Equal(1, f.dg_ent.RowCount)
                    Assert.Equal(made, f.stor_name.Text)
                    Assert.Equal(raw, f.stor_name_ent.Text)
+                   Assert.Equal(Q("SELECT stor_id FROM stors WHERE stor_name = @p0", raw), Q("SELECT stor_id FROM entag WHERE id_ky = @p0", idKy))
                    f.Close()
                    Assert.True(f.IsDisposed)
                End Sub)
