@@ -114,8 +114,9 @@ Partial Public Class entag
                 Dim Comm As New SqlCommand
                 Comm.Connection = Conn
                 Comm.CommandType = CommandType.Text
-                ' The row is found by oto.Text. Values go as NVarChar and SQL Server converts them
-                ' to the column types, so non-numeric text in a total field fails the update.
+                ' The row is found by oto.Text. Values other than the date go as NVarChar and SQL
+                ' Server converts them to the column types, so non-numeric text in a total field
+                ' fails the update. The date is converted here, in the program's day-first culture.
                 Comm.CommandText = "UPDATE entag SET stor_name=@stor_name,fs_ref=@fs_ref,fs_total=@fs_total,fs_khasm_p=@fs_khasm_p,fs_tak=@fs_tak,entag_kind=@entag_kind,fs_safi=@fs_safi,fs_reph=@fs_reph,fs_memo=@fs_memo,user_mod=@user_mod,fs_code_sale=@fs_code_sale,fs_date_sale=@fs_date_sale,stor_name_ent=@stor_name_ent,ac_code=@ac_code,ac_name=@ac_name,fs_date_h=@fs_date_h,fs_date=@fs_date,stor_id=@stor_id,stor_id_to=@stor_id_to,yr_h=@yr_h WHERE oto=@oto"
                 Comm.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name.Text
                 Comm.Parameters.Add("@fs_ref", SqlDbType.NVarChar).Value = fs_ref.Text
@@ -134,7 +135,7 @@ Partial Public Class entag
                 Comm.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = ac_code0.Text
                 Comm.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = ac_name0.Text
                 Comm.Parameters.Add("@fs_date_h", SqlDbType.NVarChar).Value = s_date_h.Text
-                Comm.Parameters.Add("@fs_date", SqlDbType.NVarChar).Value = s_date.Text
+                Comm.Parameters.Add("@fs_date", SqlDbType.Date).Value = CDate(s_date.Text)
                 Comm.Parameters.Add("@stor_id", SqlDbType.NVarChar).Value = stor_id.Text
                 Comm.Parameters.Add("@stor_id_to", SqlDbType.NVarChar).Value = stor_id_to.Text
                 Comm.Parameters.Add("@yr_h", SqlDbType.NVarChar).Value = Strings.Right(s_date_h.Text, 4)
