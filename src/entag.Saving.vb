@@ -117,10 +117,11 @@ Partial Public Class entag
                 ' The row is found by oto.Text. Values other than the date go as NVarChar and SQL
                 ' Server converts them to the column types, so non-numeric text in a total field
                 ' fails the update. The date is converted here, in the program's day-first culture.
-                Comm.CommandText = "UPDATE entag SET stor_name=@stor_name,fs_ref=@fs_ref,fs_total=@fs_total,fs_khasm_p=@fs_khasm_p,fs_tak=@fs_tak,entag_kind=@entag_kind,fs_safi=@fs_safi,fs_reph=@fs_reph,fs_memo=@fs_memo,user_mod=@user_mod,fs_code_sale=@fs_code_sale,fs_date_sale=@fs_date_sale,stor_name_ent=@stor_name_ent,ac_code=@ac_code,ac_name=@ac_name,fs_date_h=@fs_date_h,fs_date=@fs_date,stor_id=@stor_id,stor_id_to=@stor_id_to,yr_h=@yr_h WHERE oto=@oto"
+                Comm.CommandText = "UPDATE entag SET stor_name=@stor_name,fs_ref=@fs_ref,fs_total=@fs_total,fs_total_ent=@fs_total_ent,fs_khasm_p=@fs_khasm_p,fs_tak=@fs_tak,entag_kind=@entag_kind,fs_safi=@fs_safi,fs_reph=@fs_reph,fs_memo=@fs_memo,user_mod=@user_mod,fs_code_sale=@fs_code_sale,fs_date_sale=@fs_date_sale,stor_name_ent=@stor_name_ent,ac_code=@ac_code,ac_name=@ac_name,fs_date_h=@fs_date_h,fs_date=@fs_date,stor_id=@stor_id,stor_id_to=@stor_id_to,yr_h=@yr_h WHERE oto=@oto"
                 Comm.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name.Text
                 Comm.Parameters.Add("@fs_ref", SqlDbType.NVarChar).Value = fs_ref.Text
                 Comm.Parameters.Add("@fs_total", SqlDbType.NVarChar).Value = fs_total.Text
+                Comm.Parameters.Add("@fs_total_ent", SqlDbType.NVarChar).Value = fs_total_ent.Text
                 Comm.Parameters.Add("@fs_khasm_p", SqlDbType.NVarChar).Value = fs_khasm_p.Text
                 Comm.Parameters.Add("@fs_tak", SqlDbType.NVarChar).Value = fs_tak.Text
                 Comm.Parameters.Add("@entag_kind", SqlDbType.NVarChar).Value = entag_kind.Text

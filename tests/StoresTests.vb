@@ -347,7 +347,7 @@ Public Class StoresTests
         Session.SignIn()
         ' Names of different lengths, so the two stores' ids differ.
         Dim raw As String = NewStore("خامات-أ"), made As String = NewStore("إنتاجات-ب")
-        Dim bcP As String = NewItem("61", made, 0), bcC As String = NewItem("62", raw, 20)
+        Dim bcP As String = NewItem("61", made, 0), bcC As String = NewItem("62", raw, 20), bcC2 As String = NewItem("64", raw, 10)
         ' The component's last purchase cost (5), which cost mode 2 prices it at; it is entered twice and merged.
         Q("INSERT INTO sub_purch (sf_k_code, sf_k_unit_name, sf_cost, sf_count) VALUES (@p0, N'حبة', 5, 1)", "62" & Tag)
         Dim oldCost As String = GlobalVariables.ent_p_cost, oldRepet As Boolean = GlobalVariables.repet
@@ -411,6 +411,15 @@ Public Class StoresTests
                    Assert.Equal(made, f.stor_name.Text)
                    Assert.Equal(raw, f.stor_name_ent.Text)
                    Assert.Equal(Q("SELECT stor_id FROM stors WHERE stor_name = @p0", raw), Q("SELECT stor_id FROM entag WHERE id_ky = @p0", idKy))
+                   ' Edited: a component added.
+                   f.hala.Text = "edit"
+                   f.ChkB1_ent.Checked = False
+                   AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC2, f.countt_ent, "3", f.Button1_ent)
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Assert.Contains("تم حفظ امر انتاج بنجاح", Ui.TakeShown())
+                   Assert.Equal(CDec(Val(f.fs_total_ent.Text)), CDec(Q("SELECT fs_total_ent FROM entag WHERE id_ky = @p0", idKy)))
+                   Assert.NotEqual(30D, CDec(Val(f.fs_total_ent.Text)))
                    f.Close()
                    Assert.True(f.IsDisposed)
                End Sub)
