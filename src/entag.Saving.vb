@@ -109,7 +109,7 @@ Partial Public Class entag
             hala.Text = "view"
             hala2.Text = "عرض"
         ElseIf hala.Text = "edit" Then
-
+            sav_ok = True
             Try
                 Dim Comm As New SqlCommand
                 Comm.Connection = Conn
@@ -146,6 +146,7 @@ Partial Public Class entag
                 Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                sav_ok = False
                 Conn.Close()
 
             End Try
@@ -166,33 +167,34 @@ Partial Public Class entag
                 ' not be counted by HasChanges.
                 BindingContext(DSet2, "sub_entag1").EndCurrentEdit()
                 If DSet2.HasChanges Then
-                    ' GetChanges returns a copy. Update accepts the rows in that copy, not in
-                    ' DSet2, so DSet2 is accepted separately below.
+                    ' GetChanges returns a copy, which shows what is pending. Each batch is sent
+                    ' from DSet2's own rows, and Update accepts each row once it is written.
                     DSet2New = DSet2.GetChanges
                     ' Modified, Added and Deleted rows are sent in that order, each as its own
                     ' batch. GetChanges returns Nothing when no rows are in a state, hence the
                     ' checks.
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Modified)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet2.Tables(0).Select("", "", DataViewRowState.ModifiedCurrent))
                     End If
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Added)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet2.Tables(0).Select("", "", DataViewRowState.Added))
                     End If
 
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Deleted)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet2.Tables(0).Select("", "", DataViewRowState.Deleted))
                     End If
 
-                    ' This runs only if all three updates succeed. When one throws, DSet2 keeps
-                    ' its pending changes and the next save sends them again.
+                    ' When a batch throws, the rows already written stay accepted, so the next
+                    ' save sends only the changes still pending.
                     DSet2.AcceptChanges()
                 End If
 
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 03 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                sav_ok = False
                 Conn.Close()
             End Try
 
@@ -210,16 +212,16 @@ Partial Public Class entag
                     DSet2New = DSet22.GetChanges
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Modified)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet22.Tables(0).Select("", "", DataViewRowState.ModifiedCurrent))
                     End If
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Added)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet22.Tables(0).Select("", "", DataViewRowState.Added))
                     End If
 
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Deleted)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet22.Tables(0).Select("", "", DataViewRowState.Deleted))
                     End If
 
                     DSet22.AcceptChanges()
@@ -227,10 +229,12 @@ Partial Public Class entag
 
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 03 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                sav_ok = False
                 Conn.Close()
             End Try
 
-
+            ' The success message and the lock follow only when no step above failed.
+            If Not sav_ok Then Exit Sub
             msgbox_save2n("تم حفظ امر انتاج بنجاح ")
 
 

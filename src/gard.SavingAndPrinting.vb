@@ -144,28 +144,29 @@ Partial Public Class gard
 
                     ' The changes are applied in three passes: modified rows, then added rows,
                     ' then deleted rows. The adapter opens and closes the closed connection on its
-                    ' own.
+                    ' own. Each pass sends DSet2's own rows, and Update accepts each row once it is
+                    ' written, so after a failed pass the next save sends only what is pending.
                     changes = DSet2.GetChanges()
 
                     ' Update any modified rows. 
                     Dim modified As DataSet = changes.GetChanges( _
                                      DataRowState.Modified)
                     If Not modified Is Nothing Then
-                        da.Update(modified.Tables(0))
+                        da.Update(DSet2.Tables(0).Select("", "", DataViewRowState.ModifiedCurrent))
                     End If
 
                     ' Insert any new rows. 
                     Dim newrows As DataSet = changes.GetChanges( _
                                     DataRowState.Added)
                     If Not newrows Is Nothing Then
-                        da.Update(newrows.Tables(0))
+                        da.Update(DSet2.Tables(0).Select("", "", DataViewRowState.Added))
                     End If
 
                     ' Delete any deleted rows. 
                     Dim deletedRows As DataSet = changes.GetChanges( _
                             DataRowState.Deleted)
                     If Not deletedRows Is Nothing Then
-                        da.Update(deletedRows.Tables(0))
+                        da.Update(DSet2.Tables(0).Select("", "", DataViewRowState.Deleted))
                     End If
 
                     ' Reset the dataset indicating that the 

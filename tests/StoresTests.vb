@@ -209,7 +209,7 @@ Public Class StoresTests
         ' Item 1's barcode has exactly 8 digits. Item 1982, registered first, has a barcode that contains item 82's.
         ' Item 83's unit holds two barcodes joined by a dash, as ad_parcode stores them, and is scanned by the second.
         NewItem("1982", a, 9)
-        Dim bc1 As String = NewItem("1", a, 10), bc2 As String = NewItem("82", a, 4), bc3 As String = NewItem("83", a, 1)
+        Dim bc1 As String = NewItem("1", a, 10), bc2 As String = NewItem("82", a, 4), bc3 As String = NewItem("83", a, 1), bc4 As String = NewItem("84", a, 2)
         Q("UPDATE kinds_units SET k_unit_barcode = @p0 WHERE k_code = @p1", "7" & Tag & "-" & bc3, "83" & Tag)
         Dim idKy As String = Nothing, printout As String = Nothing
         Ui.TakeShown()
@@ -250,6 +250,20 @@ Public Class StoresTests
                                   End Sub, AddressOf LorbeVik.My.MyProject.Forms.gard.t_Open_gard)
                    Assert.Equal(3, f.dg.RowCount)
                    Assert.Equal("تسوية بضاعة", f.gard_kind.Text)
+                   ' Edited: a line added, another deleted while another user changes it, so its delete fails.
+                   f.hala.Text = "edit"
+                   f.ChkB1.Checked = False
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc4, f.countt, "3", f.Button1)
+                   ' Deleted as the grid's Rows.Remove deletes a bound row on .NET; under Mono it leaves the DataRow.
+                   CType(f.dg.Rows(0).DataBoundItem, DataRowView).Delete()
+                   Q("UPDATE sub_gard SET sf_count = 9 WHERE id_ky = @p0 AND sf_k_code = @p1", idKy, "1" & Tag)
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Assert.Contains("حدث خطأ 02", Ui.TakeShown())
+                   ' Saved again, the added line is not written twice.
+                   f.Button4.PerformClick()
+                   Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM sub_gard WHERE id_ky = @p0 AND sf_k_code = @p1", idKy, "84" & Tag)))
+                   Ui.TakeShown()
                    f.Close()
                    Assert.True(f.IsDisposed)
                End Sub)
@@ -411,15 +425,23 @@ Public Class StoresTests
                    Assert.Equal(made, f.stor_name.Text)
                    Assert.Equal(raw, f.stor_name_ent.Text)
                    Assert.Equal(Q("SELECT stor_id FROM stors WHERE stor_name = @p0", raw), Q("SELECT stor_id FROM entag WHERE id_ky = @p0", idKy))
-                   ' Edited: a component added.
+                   ' Edited: a component added, the other removed while another user changes it, so its delete fails.
                    f.hala.Text = "edit"
                    f.ChkB1_ent.Checked = False
                    AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC2, f.countt_ent, "3", f.Button1_ent)
+                   CType(f.dg_ent.Rows(0).DataBoundItem, DataRowView).Delete()
+                   Q("UPDATE sub_entag2 SET sf_count_ent = 7 WHERE id_ky_ent = @p0", idKy)
                    Ui.TakeShown()
                    f.Button4.PerformClick()
-                   Assert.Contains("تم حفظ امر انتاج بنجاح", Ui.TakeShown())
+                   Dim shown As String = Ui.TakeShown()
+                   Assert.Contains("حدث خطأ 03", shown)
+                   Assert.DoesNotContain("بنجاح", shown)
                    Assert.Equal(CDec(Val(f.fs_total_ent.Text)), CDec(Q("SELECT fs_total_ent FROM entag WHERE id_ky = @p0", idKy)))
                    Assert.NotEqual(30D, CDec(Val(f.fs_total_ent.Text)))
+                   ' Saved again, the added component is not written twice.
+                   f.Button4.PerformClick()
+                   Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM sub_entag2 WHERE id_ky_ent = @p0 AND sf_k_code_ent = @p1", idKy, "64" & Tag)))
+                   Ui.TakeShown()
                    f.Close()
                    Assert.True(f.IsDisposed)
                End Sub)
