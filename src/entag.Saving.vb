@@ -6,12 +6,15 @@ Imports DevExpress.XtraTreeList
 Partial Public Class entag
     Inherits System.Windows.Forms.Form
 
+    Private sav_ok As Boolean
+
     ''' <summary>
     ''' Saves the order header and then its two item grids. hala.Text picks the path: "new" inserts
     ''' everything, "edit" updates the header and pushes the bound DataSet changes. Any other value
     ''' saves nothing.
     ''' </summary>
     Sub sav()
+        sav_ok = False
         ' Both grids must hold rows: dg holds the consumed items and dg_ent the produced ones. If
         ' either is empty the user gets a message and nothing is written.
         If dg.RowCount > 0 And dg_ent.RowCount > 0 Then
@@ -76,10 +79,20 @@ Partial Public Class entag
                     ' This closes Conn before the item inserts, because each of them opens Conn
                     ' again and SqlConnection.Open throws on a connection that is already open.
                     Conn.Close()
-                    in_sub_entag()
-                    in_sub_entag_ent()
+                    Try
+                        in_sub_entag()
+                        in_sub_entag_ent()
+                    Catch
+                        ' A line failed: the header and the lines already written are removed, so
+                        ' nothing half-saved stays and the next save starts afresh.
+                        Dim cmddel As New SqlCommand("DELETE FROM sub_entag1 WHERE id_ky=@id_ky; DELETE FROM sub_entag2 WHERE id_ky_ent=@id_ky; DELETE FROM entag WHERE id_ky=@id_ky", Conn)
+                        cmddel.Parameters.Add("@id_ky", SqlDbType.NVarChar).Value = id_ky.Text
+                        Conn.Open()
+                        cmddel.ExecuteNonQuery()
+                        Throw
+                    End Try
 
-
+                    sav_ok = True
                     msgbox_save2n("تم حفظ الأمر بنجاح ")
                 End If
                 ' This is reached on success too. Calling Close on a connection that is already
@@ -89,23 +102,26 @@ Partial Public Class entag
                 msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
                 Conn.Close()
             End Try
-            ' From here on the form is in edit mode, so the next save goes through the UPDATE
-            ' path.
+            ' A failed save leaves the form new, so the next save inserts the order again. A saved
+            ' one is shown locked: the form holds no oto or bound lines for the UPDATE path.
+            If Not sav_ok Then Exit Sub
             lok_b()
-            hala.Text = "edit"
-            hala2.Text = "تعديل"
+            hala.Text = "view"
+            hala2.Text = "عرض"
         ElseIf hala.Text = "edit" Then
-
+            sav_ok = True
             Try
                 Dim Comm As New SqlCommand
                 Comm.Connection = Conn
                 Comm.CommandType = CommandType.Text
-                ' The row is found by oto.Text. Values go as NVarChar and SQL Server converts them
-                ' to the column types, so non-numeric text in a total field fails the update.
-                Comm.CommandText = "UPDATE entag SET stor_name=@stor_name,fs_ref=@fs_ref,fs_total=@fs_total,fs_khasm_p=@fs_khasm_p,fs_tak=@fs_tak,entag_kind=@entag_kind,fs_safi=@fs_safi,fs_reph=@fs_reph,fs_memo=@fs_memo,user_mod=@user_mod,fs_code_sale=@fs_code_sale,fs_date_sale=@fs_date_sale,stor_name_ent=@stor_name_ent,ac_code=@ac_code,ac_name=@ac_name,fs_date_h=@fs_date_h,fs_date=@fs_date,stor_id=@stor_id,stor_id_to=@stor_id_to,yr_h=@yr_h WHERE oto=@oto"
+                ' The row is found by oto.Text. Values other than the date go as NVarChar and SQL
+                ' Server converts them to the column types, so non-numeric text in a total field
+                ' fails the update. The date is converted here, in the program's day-first culture.
+                Comm.CommandText = "UPDATE entag SET stor_name=@stor_name,fs_ref=@fs_ref,fs_total=@fs_total,fs_total_ent=@fs_total_ent,fs_khasm_p=@fs_khasm_p,fs_tak=@fs_tak,entag_kind=@entag_kind,fs_safi=@fs_safi,fs_reph=@fs_reph,fs_memo=@fs_memo,user_mod=@user_mod,fs_code_sale=@fs_code_sale,fs_date_sale=@fs_date_sale,stor_name_ent=@stor_name_ent,ac_code=@ac_code,ac_name=@ac_name,fs_date_h=@fs_date_h,fs_date=@fs_date,stor_id=@stor_id,stor_id_to=@stor_id_to,yr_h=@yr_h WHERE oto=@oto"
                 Comm.Parameters.Add("@stor_name", SqlDbType.NVarChar).Value = stor_name.Text
                 Comm.Parameters.Add("@fs_ref", SqlDbType.NVarChar).Value = fs_ref.Text
                 Comm.Parameters.Add("@fs_total", SqlDbType.NVarChar).Value = fs_total.Text
+                Comm.Parameters.Add("@fs_total_ent", SqlDbType.NVarChar).Value = fs_total_ent.Text
                 Comm.Parameters.Add("@fs_khasm_p", SqlDbType.NVarChar).Value = fs_khasm_p.Text
                 Comm.Parameters.Add("@fs_tak", SqlDbType.NVarChar).Value = fs_tak.Text
                 Comm.Parameters.Add("@entag_kind", SqlDbType.NVarChar).Value = entag_kind.Text
@@ -120,7 +136,7 @@ Partial Public Class entag
                 Comm.Parameters.Add("@ac_code", SqlDbType.NVarChar).Value = ac_code0.Text
                 Comm.Parameters.Add("@ac_name", SqlDbType.NVarChar).Value = ac_name0.Text
                 Comm.Parameters.Add("@fs_date_h", SqlDbType.NVarChar).Value = s_date_h.Text
-                Comm.Parameters.Add("@fs_date", SqlDbType.NVarChar).Value = s_date.Text
+                Comm.Parameters.Add("@fs_date", SqlDbType.Date).Value = CDate(s_date.Text)
                 Comm.Parameters.Add("@stor_id", SqlDbType.NVarChar).Value = stor_id.Text
                 Comm.Parameters.Add("@stor_id_to", SqlDbType.NVarChar).Value = stor_id_to.Text
                 Comm.Parameters.Add("@yr_h", SqlDbType.NVarChar).Value = Strings.Right(s_date_h.Text, 4)
@@ -130,6 +146,7 @@ Partial Public Class entag
                 Conn.Close()
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 01 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                sav_ok = False
                 Conn.Close()
 
             End Try
@@ -150,33 +167,34 @@ Partial Public Class entag
                 ' not be counted by HasChanges.
                 BindingContext(DSet2, "sub_entag1").EndCurrentEdit()
                 If DSet2.HasChanges Then
-                    ' GetChanges returns a copy. Update accepts the rows in that copy, not in
-                    ' DSet2, so DSet2 is accepted separately below.
+                    ' GetChanges returns a copy, which shows what is pending. Each batch is sent
+                    ' from DSet2's own rows, and Update accepts each row once it is written.
                     DSet2New = DSet2.GetChanges
                     ' Modified, Added and Deleted rows are sent in that order, each as its own
                     ' batch. GetChanges returns Nothing when no rows are in a state, hence the
                     ' checks.
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Modified)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet2.Tables(0).Select("", "", DataViewRowState.ModifiedCurrent))
                     End If
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Added)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet2.Tables(0).Select("", "", DataViewRowState.Added))
                     End If
 
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Deleted)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet2.Tables(0).Select("", "", DataViewRowState.Deleted))
                     End If
 
-                    ' This runs only if all three updates succeed. When one throws, DSet2 keeps
-                    ' its pending changes and the next save sends them again.
+                    ' When a batch throws, the rows already written stay accepted, so the next
+                    ' save sends only the changes still pending.
                     DSet2.AcceptChanges()
                 End If
 
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 03 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                sav_ok = False
                 Conn.Close()
             End Try
 
@@ -194,16 +212,16 @@ Partial Public Class entag
                     DSet2New = DSet22.GetChanges
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Modified)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet22.Tables(0).Select("", "", DataViewRowState.ModifiedCurrent))
                     End If
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Added)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet22.Tables(0).Select("", "", DataViewRowState.Added))
                     End If
 
                     DSet2NewChanges = DSet2New.GetChanges(DataRowState.Deleted)
                     If DSet2NewChanges IsNot Nothing Then
-                        DAdapt2.Update(DSet2NewChanges.Tables(0))
+                        DAdapt2.Update(DSet22.Tables(0).Select("", "", DataViewRowState.Deleted))
                     End If
 
                     DSet22.AcceptChanges()
@@ -211,10 +229,12 @@ Partial Public Class entag
 
             Catch ex As Exception
                 msgbox_f0("حدث خطأ 03 غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+                sav_ok = False
                 Conn.Close()
             End Try
 
-
+            ' The success message and the lock follow only when no step above failed.
+            If Not sav_ok Then Exit Sub
             msgbox_save2n("تم حفظ امر انتاج بنجاح ")
 
 
@@ -241,8 +261,8 @@ Partial Public Class entag
     ''' inserted, rows marked "edit" are updated, and any other value is skipped.
     ''' </summary>
     Sub in_sub_entag()
-        ' Any exception ends the loop and is passed to the caller. Rows written before the failure
-        ' stay in the table.
+        ' Any exception ends the loop and is passed to the caller, sav, which removes the rows
+        ' written before the failure.
         Try
 
             For ia = 0 To dg.RowCount - 1

@@ -144,28 +144,29 @@ Partial Public Class gard
 
                     ' The changes are applied in three passes: modified rows, then added rows,
                     ' then deleted rows. The adapter opens and closes the closed connection on its
-                    ' own.
+                    ' own. Each pass sends DSet2's own rows, and Update accepts each row once it is
+                    ' written, so after a failed pass the next save sends only what is pending.
                     changes = DSet2.GetChanges()
 
                     ' Update any modified rows. 
                     Dim modified As DataSet = changes.GetChanges( _
                                      DataRowState.Modified)
                     If Not modified Is Nothing Then
-                        da.Update(modified.Tables(0))
+                        da.Update(DSet2.Tables(0).Select("", "", DataViewRowState.ModifiedCurrent))
                     End If
 
                     ' Insert any new rows. 
                     Dim newrows As DataSet = changes.GetChanges( _
                                     DataRowState.Added)
                     If Not newrows Is Nothing Then
-                        da.Update(newrows.Tables(0))
+                        da.Update(DSet2.Tables(0).Select("", "", DataViewRowState.Added))
                     End If
 
                     ' Delete any deleted rows. 
                     Dim deletedRows As DataSet = changes.GetChanges( _
                             DataRowState.Deleted)
                     If Not deletedRows Is Nothing Then
-                        da.Update(deletedRows.Tables(0))
+                        da.Update(DSet2.Tables(0).Select("", "", DataViewRowState.Deleted))
                     End If
 
                     ' Reset the dataset indicating that the 
@@ -195,11 +196,11 @@ Partial Public Class gard
         End If
         sav()
         If Not sav_ok Then Exit Sub
-        ' After the save the form is locked and switched to "edit", so a second save updates this
-        ' count instead of inserting it again.
+        ' After the save the form is locked and switched to "view", so a second save writes nothing:
+        ' the form holds no oto or bound lines for the "edit" path.
         lok_b()
-        hala.Text = "edit"
-        hala2.Text = "تعديل"
+        hala.Text = "view"
+        hala2.Text = "عرض"
     End Sub
     ''' <summary>
     ''' Writes the grid lines row by row. Column 14 marks each row as "new" (insert) or "edit"

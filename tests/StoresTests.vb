@@ -224,7 +224,7 @@ Public Class StoresTests
         ' Item 1's barcode has exactly 8 digits. Item 1982, registered first, has a barcode that contains item 82's.
         ' Item 83's unit holds two barcodes joined by a dash, as ad_parcode stores them, and is scanned by the second.
         NewItem("1982", a, 9)
-        Dim bc1 As String = NewItem("1", a, 10), bc2 As String = NewItem("82", a, 4), bc3 As String = NewItem("83", a, 1)
+        Dim bc1 As String = NewItem("1", a, 10), bc2 As String = NewItem("82", a, 4), bc3 As String = NewItem("83", a, 1), bc4 As String = NewItem("84", a, 2)
         Q("UPDATE kinds_units SET k_unit_barcode = @p0 WHERE k_code = @p1", "7" & Tag & "-" & bc3, "83" & Tag)
         Dim idKy As String = Nothing, printout As String = Nothing
         Ui.TakeShown()
@@ -241,13 +241,16 @@ Public Class StoresTests
                    Assert.Equal(2D, CDec(f.dg.Rows(1).Cells("added").Value))
                    f.Button4.PerformClick()
                    idKy = f.id_ky.Text
-                   Assert.Equal("edit", f.hala.Text)
+                   Assert.Contains("تم حفظ الجرد بنجاح", Ui.TakeShown())
+                   Assert.Equal("view", f.hala.Text)
                    Assert.False(f.Button1.Enabled)
+                   ' Saved again, the count (which the form holds no oto for) writes nothing and claims nothing.
+                   f.Button4.PerformClick()
+                   Assert.Equal("", Ui.TakeShown())
                    f.Button5.PerformClick()
                    printout = Printed(Of gard_a4)()
                    f.Close()
                End Sub)
-        Assert.Contains("تم حفظ الجرد بنجاح", Ui.TakeShown())
         Assert.Equal(7D, Balance("1", a))
         Assert.Equal(6D, Balance("82", a))
         Assert.Equal(3D, Balance("83", a))
@@ -262,6 +265,20 @@ Public Class StoresTests
                                   End Sub, AddressOf LorbeVik.My.MyProject.Forms.gard.t_Open_gard)
                    Assert.Equal(3, f.dg.RowCount)
                    Assert.Equal("تسوية بضاعة", f.gard_kind.Text)
+                   ' Edited: a line added, another deleted while another user changes it, so its delete fails.
+                   f.hala.Text = "edit"
+                   f.ChkB1.Checked = False
+                   AddLine(f.k_n_nom, AddressOf f.leave_code, bc4, f.countt, "3", f.Button1)
+                   ' Deleted as the grid's Rows.Remove deletes a bound row on .NET; under Mono it leaves the DataRow.
+                   CType(f.dg.Rows(0).DataBoundItem, DataRowView).Delete()
+                   Q("UPDATE sub_gard SET sf_count = 9 WHERE id_ky = @p0 AND sf_k_code = @p1", idKy, "1" & Tag)
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Assert.Contains("حدث خطأ 02", Ui.TakeShown())
+                   ' Saved again, the added line is not written twice.
+                   f.Button4.PerformClick()
+                   Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM sub_gard WHERE id_ky = @p0 AND sf_k_code = @p1", idKy, "84" & Tag)))
+                   Ui.TakeShown()
                    f.Close()
                    Assert.True(f.IsDisposed)
                End Sub)
@@ -357,8 +374,9 @@ Public Class StoresTests
     <Fact>
     Public Sub Entag_production_takes_components_out_and_puts_the_product_in_and_reopens_and_prints()
         Session.SignIn()
-        Dim raw As String = NewStore("خامات-أ"), made As String = NewStore("إنتاج-ب")
-        Dim bcP As String = NewItem("61", made, 0), bcC As String = NewItem("62", raw, 20)
+        ' Names of different lengths, so the two stores' ids differ.
+        Dim raw As String = NewStore("خامات-أ"), made As String = NewStore("إنتاجات-ب")
+        Dim bcP As String = NewItem("61", made, 0), bcC As String = NewItem("62", raw, 20), bcC2 As String = NewItem("64", raw, 10)
         ' The component's last purchase cost (5), which cost mode 2 prices it at; it is entered twice and merged.
         Q("INSERT INTO sub_purch (sf_k_code, sf_k_unit_name, sf_cost, sf_count) VALUES (@p0, N'حبة', 5, 1)", "62" & Tag)
         Dim oldCost As String = GlobalVariables.ent_p_cost, oldRepet As Boolean = GlobalVariables.repet
@@ -374,14 +392,30 @@ Public Class StoresTests
                        f.entag_kind.Text = "إنتاج عادي"
                        f.stor_name.Text = made
                        f.stor_name_ent.Text = raw
+                       ' Each store chosen as from its list.
+                       For Each c As ComboBox In {f.stor_name, f.stor_name_ent}
+                           GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+                       Next
                        AddLine(f.k_n_nom, AddressOf f.leave_code, bcP, f.countt, "2", f.Button1)
                        AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC, f.countt_ent, "4", f.Button1_ent)
                        AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC, f.countt_ent, "2", f.Button1_ent)
                        Assert.Equal(1, f.dg.RowCount)
                        Assert.Equal(1, f.dg_ent.RowCount)
                        Assert.Equal(30D, Val(f.dg_ent.Rows(0).Cells("sf_total_ent").Value))
+                       ' A reference too long for its column fails the header insert: the order stays new.
+                       f.fs_ref.Text = New String("x"c, 101)
+                       Ui.TakeShown()
+                       f.Button4.PerformClick()
+                       Assert.Contains("حدث خطأ", Ui.TakeShown())
+                       Assert.Equal("new", f.hala.Text)
+                       f.fs_ref.Text = ""
                        f.Button4.PerformClick()
                        idKy = f.id_ky.Text
+                       Assert.Contains("تم حفظ الأمر بنجاح", Ui.TakeShown())
+                       ' Saved again, the order (which the form holds no oto for) writes nothing and claims nothing.
+                       Assert.Equal("view", f.hala.Text)
+                       f.Button4.PerformClick()
+                       Assert.Equal("", Ui.TakeShown())
                        f.Button5.PerformClick()
                        printout = Printed(Of gard_a4)()
                        f.Close()
@@ -390,7 +424,6 @@ Public Class StoresTests
             GlobalVariables.ent_p_cost = oldCost
             GlobalVariables.repet = oldRepet
         End Try
-        Assert.Contains("تم حفظ الأمر بنجاح", Ui.TakeShown())
         Assert.Equal(2D, Balance("61", made))
         Assert.Equal(14D, Balance("62", raw))
         Assert.Contains("صنف 61" & Tag, printout)
@@ -406,6 +439,24 @@ Public Class StoresTests
                    Assert.Equal(1, f.dg_ent.RowCount)
                    Assert.Equal(made, f.stor_name.Text)
                    Assert.Equal(raw, f.stor_name_ent.Text)
+                   Assert.Equal(Q("SELECT stor_id FROM stors WHERE stor_name = @p0", raw), Q("SELECT stor_id FROM entag WHERE id_ky = @p0", idKy))
+                   ' Edited: a component added, the other removed while another user changes it, so its delete fails.
+                   f.hala.Text = "edit"
+                   f.ChkB1_ent.Checked = False
+                   AddLine(f.k_n_nom_ent, AddressOf f.leave_code_ent, bcC2, f.countt_ent, "3", f.Button1_ent)
+                   CType(f.dg_ent.Rows(0).DataBoundItem, DataRowView).Delete()
+                   Q("UPDATE sub_entag2 SET sf_count_ent = 7 WHERE id_ky_ent = @p0", idKy)
+                   Ui.TakeShown()
+                   f.Button4.PerformClick()
+                   Dim shown As String = Ui.TakeShown()
+                   Assert.Contains("حدث خطأ 03", shown)
+                   Assert.DoesNotContain("بنجاح", shown)
+                   Assert.Equal(CDec(Val(f.fs_total_ent.Text)), CDec(Q("SELECT fs_total_ent FROM entag WHERE id_ky = @p0", idKy)))
+                   Assert.NotEqual(30D, CDec(Val(f.fs_total_ent.Text)))
+                   ' Saved again, the added component is not written twice.
+                   f.Button4.PerformClick()
+                   Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM sub_entag2 WHERE id_ky_ent = @p0 AND sf_k_code_ent = @p1", idKy, "64" & Tag)))
+                   Ui.TakeShown()
                    f.Close()
                    Assert.True(f.IsDisposed)
                End Sub)
