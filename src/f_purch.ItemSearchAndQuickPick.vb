@@ -178,8 +178,8 @@ Partial Public Class f_purch
         ' The payment value must equal the radio group's item values exactly. A method that is
         ' neither cash nor credit leaves the balance box unchanged.
         If fs_pmethod.EditValue = "نقدي" Then
-            ' For cash the paid box takes the whole fs_safi_a, so the balance is 0.
-            fs_madfo.Text = fs_safi_a.Text
+            ' For cash the paid box is reset to 0, so the balance always equals fs_safi_a.
+            fs_madfo.Text = 0
             fs_baki.Text = Val(NZ(fs_safi_a.Text) - NZ(fs_madfo.Text)).ToString("#.00")
         ElseIf fs_pmethod.EditValue = "آجل" Then
             ' For credit the typed paid amount is kept and subtracted.

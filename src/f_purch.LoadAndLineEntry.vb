@@ -32,7 +32,7 @@ Partial Public Class f_purch
         fs_ref.Text = ""
         ac_code0.Text = ""
         ac_name0.Text = ""
-        ' Must equal the value sum_all_invoice compares against, or the net is not counted as paid.
+        ' Must equal the value sum_all_invoice compares against, or the paid amount is not reset.
         fs_pmethod.Text = "نقدي"
         fs_total.Text = 0
         fs_khasm_p.Text = 0
@@ -350,10 +350,10 @@ Partial Public Class f_purch
         fs_safi_a.Text = Val(TotalAmount.Text).ToString("#.00")
         fs_reph.Text = (Val(gerTotal(dg, 14)) - Val(NZ(fs_khasm_c.Text))).ToString("#.00")
 
-        ' The default method set by cleartxt2 is cash, which pays the whole net, so nothing is
-        ' left remaining. Any method matching neither branch leaves fs_baki as it was.
+        ' Only the default method set by cleartxt2 forces the paid amount to 0, so the whole net
+        ' is left remaining. Any method matching neither branch leaves fs_baki as it was.
         If fs_pmethod.EditValue = "نقدي" Then
-            fs_madfo.Text = fs_safi_a.Text
+            fs_madfo.Text = 0
             fs_baki.Text = Val(NZ(fs_safi_a.Text) - NZ(fs_madfo.Text)).ToString("#.00")
         ElseIf fs_pmethod.EditValue = "آجل" Then
 

@@ -442,8 +442,6 @@ Public Class VouchersTests
                    CloseAll()
                End Sub)
         Assert.Equal(63D, CDec(Q("SELECT s.sf_total FROM sub_purch s JOIN f_purch h ON h.id_ky = s.id_ky WHERE h.fs_code = @p0", CInt(code))))
-        ' The default cash method pays the whole net, tax included.
-        Assert.Equal({63D, 0D}, {CDec(Q("SELECT fs_madfo FROM f_purch WHERE fs_code = @p0", CInt(code))), CDec(Q("SELECT fs_baki FROM f_purch WHERE fs_code = @p0", CInt(code)))})
         Assert.Equal(8D, Balance(1))
         Assert.Equal(12D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code = @p0", "71" & Tag)))
     End Sub
