@@ -21,20 +21,17 @@ Public Class edahat03
             Me.BindingContext(DSet1, "edahat").EndCurrentEdit()
             If DSet1.HasChanges Then
                 tmp0 = DSet1.GetChanges()
-                ' Modified, added and deleted rows go to the adapter as separate tables, in that
+                ' Modified, added and deleted rows go to the adapter as separate batches, in that
                 ' order. The command builder derives their SQL from SQLstr_edahat, which t_Open
                 ' sets.
-                ' GetChanges returns copies, so Update marks only those copies as saved: the rows
-                ' of each batch that succeeds are accepted in DSet1 too, so that a retry after a
-                ' later batch fails does not send them again.
+                ' Each batch is sent from DSet1's own rows, which Update accepts as each is
+                ' written, so that a retry after a later batch fails does not send them again.
                 tmp1 = tmp0.GetChanges(DataRowState.Modified)
-                If Not tmp1 Is Nothing Then DAdapter1.Update(tmp1.Tables(0))
-                For Each r As DataRow In DSet1.Tables("edahat").Select("", "", DataViewRowState.ModifiedCurrent) : r.AcceptChanges() : Next
+                If Not tmp1 Is Nothing Then DAdapter1.Update(DSet1.Tables("edahat").Select("", "", DataViewRowState.ModifiedCurrent))
                 tmp1 = tmp0.GetChanges(DataRowState.Added)
-                If Not tmp1 Is Nothing Then DAdapter1.Update(tmp1.Tables(0))
-                For Each r As DataRow In DSet1.Tables("edahat").Select("", "", DataViewRowState.Added) : r.AcceptChanges() : Next
+                If Not tmp1 Is Nothing Then DAdapter1.Update(DSet1.Tables("edahat").Select("", "", DataViewRowState.Added))
                 tmp1 = tmp0.GetChanges(DataRowState.Deleted)
-                If Not tmp1 Is Nothing Then DAdapter1.Update(tmp1.Tables(0))
+                If Not tmp1 Is Nothing Then DAdapter1.Update(DSet1.Tables("edahat").Select("", "", DataViewRowState.Deleted))
                 DSet1.AcceptChanges()
             End If
             ' Closes only after a successful save. On an error the form stays open so the user can

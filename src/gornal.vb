@@ -381,24 +381,22 @@ Public Class gornal
             ' Pushes any cell still being edited into DSet2 so HasChanges sees it.
             Me.BindingContext(DSet2, "sub_gornal").EndCurrentEdit()
 
-            ' Changes are sent as modified, then added, then deleted. GetChanges returns copies,
-            ' so the rows of each pass that succeeds are accepted in DSet2 too: a retry after a
-            ' later pass fails does not send them again.
+            ' Changes are sent as modified, then added, then deleted, each from DSet2's own rows,
+            ' which Update accepts as each is written: a retry after a later pass fails does not
+            ' send them again.
             If DSet2.HasChanges Then
                ds = DSet2.GetChanges()
                dsChangesS = ds.GetChanges(DataRowState.Modified)
                If Not dsChangesS Is Nothing Then
-                  da1.Update(dsChangesS.Tables(0))
+                  da1.Update(DSet2.Tables("sub_gornal").Select("", "", DataViewRowState.ModifiedCurrent))
                End If
-               For Each r As DataRow In DSet2.Tables("sub_gornal").Select("", "", DataViewRowState.ModifiedCurrent) : r.AcceptChanges() : Next
                dsChangesS = ds.GetChanges(DataRowState.Added)
                If Not dsChangesS Is Nothing Then
-                  da1.Update(dsChangesS.Tables(0))
+                  da1.Update(DSet2.Tables("sub_gornal").Select("", "", DataViewRowState.Added))
                End If
-               For Each r As DataRow In DSet2.Tables("sub_gornal").Select("", "", DataViewRowState.Added) : r.AcceptChanges() : Next
                dsChangesS = ds.GetChanges(DataRowState.Deleted)
                If Not dsChangesS Is Nothing Then
-                  da1.Update(dsChangesS.Tables(0))
+                  da1.Update(DSet2.Tables("sub_gornal").Select("", "", DataViewRowState.Deleted))
                End If
                DSet2.AcceptChanges()
 
