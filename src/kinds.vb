@@ -13,6 +13,7 @@ Public Class kinds
     Public DSet3 As New DataSet
     Dim da As New SqlDataAdapter(sql_kind_first, Conn)
     Dim da3 As New SqlDataAdapter(sql_kind_units, Conn)
+    Dim sav_ok As Boolean
 
     Private Sub KINDS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ComboBoxData(k_kind1, "kinds", "k_kind1", "k_kind1 like'%%' and k_kind1 <>''", "k_kind1")
@@ -113,21 +114,21 @@ Public Class kinds
                 ds = DSet3.GetChanges()
 
                 chds = ds.GetChanges(DataRowState.Modified)
-                If Not chds Is Nothing Then adp.Update(chds.Tables(0))
+                If Not chds Is Nothing Then adp.Update(DSet3.Tables("ku").Select("", "", DataViewRowState.ModifiedCurrent))
                 chds = ds.GetChanges(DataRowState.Added)
-                If Not chds Is Nothing Then adp.Update(chds.Tables(0))
+                If Not chds Is Nothing Then adp.Update(DSet3.Tables("ku").Select("", "", DataViewRowState.Added))
 
                 chds = ds.GetChanges(DataRowState.Deleted)
-                If Not chds Is Nothing Then adp.Update(chds.Tables(0))
+                If Not chds Is Nothing Then adp.Update(DSet3.Tables("ku").Select("", "", DataViewRowState.Deleted))
 
-                ' This marks everything as saved so the next save does not send the same rows
-                ' again. If any Update throws, this line is skipped, but batches already sent stay
-                ' written.
+                ' Each batch is sent from DSet3's own rows, and Update accepts each row once it is
+                ' written, so after a failed batch the next save sends only what is still pending.
                 DSet3.AcceptChanges()
             End If
         Catch ex As Exception
             msgbox_f0(ex.ToString _
                      & "حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى ")
+            sav_ok = False
             Conn.Close()
         End Try
     End Sub
@@ -151,15 +152,16 @@ Public Class kinds
             If DSet2.HasChanges() Then
                 ds = DSet2.GetChanges()
                 chds = ds.GetChanges(DataRowState.Modified)
-                If Not chds Is Nothing Then adp.Update(chds.Tables(0))
+                If Not chds Is Nothing Then adp.Update(DSet2.Tables("kf").Select("", "", DataViewRowState.ModifiedCurrent))
                 chds = ds.GetChanges(DataRowState.Added)
-                If Not chds Is Nothing Then adp.Update(chds.Tables(0))
+                If Not chds Is Nothing Then adp.Update(DSet2.Tables("kf").Select("", "", DataViewRowState.Added))
                 chds = ds.GetChanges(DataRowState.Deleted)
-                If Not chds Is Nothing Then adp.Update(chds.Tables(0))
+                If Not chds Is Nothing Then adp.Update(DSet2.Tables("kf").Select("", "", DataViewRowState.Deleted))
                 DSet2.AcceptChanges()
             End If
         Catch ex As Exception
             msgbox_f0("حدث خطأ غير معروف أثناء تخزين البيانات يرجى التدقيق والمحاوله مره أخرى11 ")
+            sav_ok = False
             Conn.Close()
         End Try
     End Sub
@@ -282,8 +284,12 @@ Public Class kinds
                     Conn.Close()
 
                     ' Order is product row, then units, then opening stock, then the picture copy.
+                    sav_ok = True
                     sv_units()
                     ad_first_list()
+                    ' When a unit or stock batch failed, the stored product is kept and the screen
+                    ' turns to edit, so the next save updates it and sends the rows still pending.
+                    If Not sav_ok Then hala.Text = "edit" : hala2.Text = "تعديل " : Exit Sub
 
                     copy_img()
                     msgbox_save2n("تم حفظ الصنف بنجاح ")
@@ -375,8 +381,10 @@ Public Class kinds
                 If (sqlComm5.ExecuteNonQuery()) Then
                     Conn.Close()
                     copy_img()
+                    sav_ok = True
                     sv_units()
                     ad_first_list()
+                    If Not sav_ok Then Exit Sub
                     msgbox_save2n("تم التعديل على الصنف بنجاح  ")
                     ' On a successful edit the screen closes with OK.
                     Me.DialogResult = DialogResult.OK

@@ -155,6 +155,33 @@ Public Class ItemsTests
         Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM kinds_units WHERE k_code=@p0", code)))
         Assert.Equal(55D, CDec(Q("SELECT k_unit_price1 FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'كرتون'", code)))
         Assert.Equal(bar, Q("SELECT k_unit_barcode FROM kinds_units WHERE k_code=@p0 AND k_unit_name=N'حبة'", code))
+        ' A barcode longer than its column fails the unit save: no success is shown and the card turns to edit;
+        ' mended in the unit dialog, the next save keeps the one product and sends only the unit still pending.
+        Dim name2 As String = Uniq("صنف باركود طويل")
+        Dim shown As New List(Of String)
+        Ui.Run(Sub()
+                   Main().m_all_kinds.PerformClick()
+                   F.all_kinds.Button3.PerformClick()
+                   Dim k As kinds = F.kinds
+                   If k.k_code.Text = "" Then k.k_code.Text = CStr(rnd.Next(1000000, 9999999))
+                   k.k_name.Text = name2
+                   AddUnit("حبة", "1", NewBarcode(), "5", "4")
+                   AddUnit("كرتون", "12", New String("7"c, 60), "55", "45")
+                   k.Button2.PerformClick()
+                   shown.Add(Ui.TakeShown())
+                   k.dg1.ClearSelection()
+                   k.dg1.Rows(1).Selected = True
+                   k.Button14.PerformClick()
+                   F.n_units.k_unit_barcode.Text = NewBarcode()
+                   F.n_units.Button2.PerformClick()
+                   k.Button2.PerformClick()
+                   shown.Add(Ui.TakeShown())
+               End Sub)
+        Assert.Contains("حدث خطأ غير معروف", shown(0))
+        Assert.DoesNotContain("تم حفظ الصنف بنجاح", shown(0))
+        Assert.Contains("تم التعديل على الصنف بنجاح", shown(1))
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM kinds WHERE k_name=@p0", name2)))
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM kinds_units u INNER JOIN kinds k ON k.k_code = u.k_code WHERE k.k_name=@p0", name2)))
     End Sub
 
 
